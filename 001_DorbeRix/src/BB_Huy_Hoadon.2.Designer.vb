@@ -1,0 +1,4 @@
+Partial Class BB_Huy_Hoadon
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

@@ -1,0 +1,663 @@
+Partial Class Report_Hoadon4
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'NOTE: The following procedure is required by the ReportDesigner
+    'It can be modified using the ReportDesigner.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim XrSummary1 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.XrTable2 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow4 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell19 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTab_TenHangHoa = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell21 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell22 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell23 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell42 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.Txt_Ma_TraCuu = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_TraCuu = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Tit_BQ_Footer = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_SoTrang = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_Tongtrang = New DevExpress.XtraReports.UI.XRPageInfo()
+        Me.DataSet11 = New DorbeRix.DataSet_HoaDon()
+        Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand()
+        Me.XrLine5 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLine4 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLine1 = New DevExpress.XtraReports.UI.XRLine()
+        Me.PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand()
+        Me.XrTable1 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow1 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell1 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell2 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell3 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell4 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell5 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell34 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableRow2 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell7 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell8 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell9 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell10 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell11 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell36 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Lbl_Key_CKSo_CTy = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Key_CKSo_KH = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_NguoiChuyenDoi = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_ThayTheHD = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_Sign_KH = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_Sign_NguoiBan = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_NguoiBan = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Ky_NguoiMua = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_NguoiMua = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_Sign = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTable_TienBangChu = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrRow_TienBangChu = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell35 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Lbl_Tien_bangchu2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Tien_bangchu1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell38 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.ThanhTien_Text = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_QuyDoi = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell18 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_TyGia = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_Quydoi = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Quydoi_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Quydoi = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_TyGia = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_TyGia_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_ChuKy = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell54 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Lbl_NgayChuyenDoi = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_CQT_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_Sign_CQT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Key_CKSo_CQT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_CQT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_Sign_CQT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Img_Sign_CQT = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.Lbl_NguoiChuyenDoi_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Custom = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel39 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Ky_NguoiChuyenDoi = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Img_Sign = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.Img_Sign_KH = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.XrTable_TongTien = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrRow_TienHang = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell15 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel25 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel49 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell45 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tong_TienHang = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_TienGiamGia = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell13 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Lbl_Title_GiamGia_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_GiamGia = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell14 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tien_GiamGia = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_TienKhongVAT = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell50 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel45 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel35 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_KhongVAT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell61 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_KhongVAT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_VAT0 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell16 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel28 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel27 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel4 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell17 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tong_VAT0 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_VAT5 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell27 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel30 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel29 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Tong_VAT5 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell47 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tong_VAT5 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_VAT10 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell30 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel33 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel32 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Tong_VAT10 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell48 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tong_VAT10 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_VATKhac = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell33 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Lbl_Tong_VAT_Khac = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel12 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_tit_Tong_VAT_Khac = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell49 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tong_VATKhac = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_TongThue = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell52 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel37 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel14 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell53 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tong_VAT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_ThueKhac = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell20 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrLabel44 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel15 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell24 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_ThueKhac = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_PhiKhac = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell25 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.LbL_TenPhi_Khac_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LbL_TenPhi_Khac = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell26 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_PhiKhac = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_TienDichVu = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell28 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tile_PhiDVu = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_PhiDVu_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Title_PhiDVu = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell29 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_TienDichvu = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrRow_TongCong = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell56 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Lbl_Tong_Tien_TT_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Tong_Tien_TT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Giam20_HKD = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrTableCell57 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.Txt_Tong_Cong_TT = New DevExpress.XtraReports.UI.XRLabel()
+        Me.GroupHeader1 = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        Me.GroupHeader2 = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        Me.Lbl_CCCD_Eng = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_MDVQHNSach_Eng = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_CCCD = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_CCCD = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_MDVQHNSach = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_MDVQHNSach = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel41 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel17 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Mau_HoaDon2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEN_HOADON_E = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel40 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel24 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel23 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel22 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel21 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel26 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel19 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel18 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel11 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel9 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel7 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel20 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Mau_HoaDon = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel5 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_Ma_Hoadon = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel16 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_Diachi_CTy = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEN_CONGTY = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel10 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LBL_HD_ChuyenDoi = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Lbl_TaiKhoan_CTy = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEN_NH_CONGTY = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEL_CONGTY = New DevExpress.XtraReports.UI.XRLabel()
+        Me.MST_CONGTY = New DevExpress.XtraReports.UI.XRLabel()
+        Me.DIACHI_CONGTY = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel13 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEN_HOADON = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel8 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.NGAY_HOADON = New DevExpress.XtraReports.UI.XRLabel()
+        Me.So_HoaDon = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLine2 = New DevExpress.XtraReports.UI.XRLine()
+        Me.Txt_HT_THANHTOAN = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEN_NH_KHACHHANG = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel3 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.KyHieu_HoaDon = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEL_KHACHHANG = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel34 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEN_NGUOIMUA = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLine3 = New DevExpress.XtraReports.UI.XRLine()
+        Me.XrLabel31 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.DIACHI_KHACHHANG = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel43 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.MST_KHACHHANG = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel38 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.TEN_KHACHHANG = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel36 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Txt_DV_TIENTE = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Gach_Cheo2 = New DevExpress.XtraReports.UI.XRLine()
+        Me.Gach_Cheo1 = New DevExpress.XtraReports.UI.XRLine()
+        Me.Img_Logo = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.Lbl_DV_TIENTE = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrLabel42 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Pic_QRCode = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.XrBarCode1 = New DevExpress.XtraReports.UI.XRBarCode()
+        Me.GroupFooter1 = New DevExpress.XtraReports.UI.GroupFooterBand()
+        CType(Me.XrTable2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable_TienBangChu, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.XrTable_TongTien, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable2})
+        Me.Detail.Font = New System.Drawing.Font("Tahoma", 9.0!)
+        Me.Detail.HeightF = 26.50001!
+        Me.Detail.Name = "Detail"
+        Me.Detail.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.Detail.StylePriority.UseFont = False
+        Me.Detail.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'XrTable2
+        '
+        Me.XrTable2.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.Solid
+        Me.XrTable2.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTable2.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTable2.ForeColor = System.Drawing.Color.Black
+        Me.XrTable2.LocationFloat = New DevExpress.Utils.PointFloat(1.000261!, 0.0!)
+        Me.XrTable2.Name = "XrTable2"
+        Me.XrTable2.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 2, 2, 100.0!)
+        Me.XrTable2.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow4})
+        Me.XrTable2.SizeF = New System.Drawing.SizeF(756.9998!, 26.5!)
+        Me.XrTable2.StylePriority.UseBorderDashStyle = False
+        Me.XrTable2.StylePriority.UseBorders = False
+        Me.XrTable2.StylePriority.UseFont = False
+        Me.XrTable2.StylePriority.UseForeColor = False
+        Me.XrTable2.StylePriority.UsePadding = False
+        Me.XrTable2.StylePriority.UseTextAlignment = False
+        Me.XrTable2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        '
+        'XrTableRow4
+        '
+        Me.XrTableRow4.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell19, Me.XrTab_TenHangHoa, Me.XrTableCell21, Me.XrTableCell22, Me.XrTableCell23, Me.XrTableCell42})
+        Me.XrTableRow4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableRow4.Name = "XrTableRow4"
+        Me.XrTableRow4.StylePriority.UseFont = False
+        Me.XrTableRow4.Weight = 0.46153823710653075R
+        '
+        'XrTableCell19
+        '
+        Me.XrTableCell19.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.Solid
+        Me.XrTableCell19.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DM_HANGHOA.STT")})
+        Me.XrTableCell19.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell19.Name = "XrTableCell19"
+        Me.XrTableCell19.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 1, 2, 2, 100.0!)
+        Me.XrTableCell19.StylePriority.UseBorderDashStyle = False
+        Me.XrTableCell19.StylePriority.UseFont = False
+        Me.XrTableCell19.StylePriority.UsePadding = False
+        Me.XrTableCell19.StylePriority.UseTextAlignment = False
+        Me.XrTableCell19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell19.Weight = 0.16160285450436826R
+        '
+        'XrTab_TenHangHoa
+        '
+        Me.XrTab_TenHangHoa.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DM_HANGHOA.COL_TEN_VT")})
+        Me.XrTab_TenHangHoa.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTab_TenHangHoa.Multiline = True
+        Me.XrTab_TenHangHoa.Name = "XrTab_TenHangHoa"
+        Me.XrTab_TenHangHoa.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 5, 2, 2, 100.0!)
+        Me.XrTab_TenHangHoa.StylePriority.UseFont = False
+        Me.XrTab_TenHangHoa.StylePriority.UsePadding = False
+        Me.XrTab_TenHangHoa.Text = "B"
+        Me.XrTab_TenHangHoa.Weight = 1.7765087248307474R
+        '
+        'XrTableCell21
+        '
+        Me.XrTableCell21.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DM_HANGHOA.COL_DV_TINH")})
+        Me.XrTableCell21.Font = New System.Drawing.Font("Times New Roman", 10.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell21.Multiline = True
+        Me.XrTableCell21.Name = "XrTableCell21"
+        Me.XrTableCell21.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 1, 1, 1, 100.0!)
+        Me.XrTableCell21.StylePriority.UseFont = False
+        Me.XrTableCell21.StylePriority.UsePadding = False
+        Me.XrTableCell21.StylePriority.UseTextAlignment = False
+        Me.XrTableCell21.Text = "C"
+        Me.XrTableCell21.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.XrTableCell21.Weight = 0.26260464465894545R
+        '
+        'XrTableCell22
+        '
+        Me.XrTableCell22.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DM_HANGHOA.COL_SO_LUONG", "{0:n0}")})
+        Me.XrTableCell22.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell22.Name = "XrTableCell22"
+        Me.XrTableCell22.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 3, 1, 1, 100.0!)
+        Me.XrTableCell22.StylePriority.UseFont = False
+        Me.XrTableCell22.StylePriority.UsePadding = False
+        Me.XrTableCell22.StylePriority.UseTextAlignment = False
+        XrSummary1.FormatString = "{0:n0}"
+        Me.XrTableCell22.Summary = XrSummary1
+        Me.XrTableCell22.Text = "XrTableCell22"
+        Me.XrTableCell22.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.XrTableCell22.Weight = 0.474708398067789R
+        '
+        'XrTableCell23
+        '
+        Me.XrTableCell23.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DM_HANGHOA.COL_DON_GIA", "{0:n0}")})
+        Me.XrTableCell23.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell23.Name = "XrTableCell23"
+        Me.XrTableCell23.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 3, 1, 1, 100.0!)
+        Me.XrTableCell23.StylePriority.UseFont = False
+        Me.XrTableCell23.StylePriority.UsePadding = False
+        Me.XrTableCell23.StylePriority.UseTextAlignment = False
+        Me.XrTableCell23.Text = "2"
+        Me.XrTableCell23.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.XrTableCell23.Weight = 0.5155901103596214R
+        '
+        'XrTableCell42
+        '
+        Me.XrTableCell42.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "DM_HANGHOA.COL_THANH_TIEN", "{0:n1}")})
+        Me.XrTableCell42.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell42.Name = "XrTableCell42"
+        Me.XrTableCell42.StylePriority.UseFont = False
+        Me.XrTableCell42.StylePriority.UseTextAlignment = False
+        Me.XrTableCell42.Text = "XrTableCell42"
+        Me.XrTableCell42.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleRight
+        Me.XrTableCell42.Weight = 0.631901832519934R
+        '
+        'TopMargin
+        '
+        Me.TopMargin.HeightF = 34.0!
+        Me.TopMargin.Name = "TopMargin"
+        Me.TopMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.TopMargin.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'BottomMargin
+        '
+        Me.BottomMargin.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.BottomMargin.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Txt_Ma_TraCuu, Me.Lbl_TraCuu, Me.Lbl_Tit_BQ_Footer, Me.Lbl_SoTrang, Me.Txt_Tongtrang})
+        Me.BottomMargin.HeightF = 65.0!
+        Me.BottomMargin.Name = "BottomMargin"
+        Me.BottomMargin.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.BottomMargin.StylePriority.UseBorders = False
+        Me.BottomMargin.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        '
+        'Txt_Ma_TraCuu
+        '
+        Me.Txt_Ma_TraCuu.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Ma_TraCuu.ForeColor = System.Drawing.Color.Black
+        Me.Txt_Ma_TraCuu.LocationFloat = New DevExpress.Utils.PointFloat(288.9204!, 11.99998!)
+        Me.Txt_Ma_TraCuu.Multiline = True
+        Me.Txt_Ma_TraCuu.Name = "Txt_Ma_TraCuu"
+        Me.Txt_Ma_TraCuu.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.Txt_Ma_TraCuu.SizeF = New System.Drawing.SizeF(133.6667!, 12.99998!)
+        Me.Txt_Ma_TraCuu.StylePriority.UseFont = False
+        Me.Txt_Ma_TraCuu.StylePriority.UseForeColor = False
+        Me.Txt_Ma_TraCuu.StylePriority.UseTextAlignment = False
+        Me.Txt_Ma_TraCuu.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.Txt_Ma_TraCuu.Visible = False
+        '
+        'Lbl_TraCuu
+        '
+        Me.Lbl_TraCuu.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_TraCuu.ForeColor = System.Drawing.Color.Black
+        Me.Lbl_TraCuu.LocationFloat = New DevExpress.Utils.PointFloat(3.254028!, 11.99998!)
+        Me.Lbl_TraCuu.Multiline = True
+        Me.Lbl_TraCuu.Name = "Lbl_TraCuu"
+        Me.Lbl_TraCuu.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.Lbl_TraCuu.SizeF = New System.Drawing.SizeF(288.3185!, 12.99998!)
+        Me.Lbl_TraCuu.StylePriority.UseFont = False
+        Me.Lbl_TraCuu.StylePriority.UseForeColor = False
+        Me.Lbl_TraCuu.StylePriority.UseTextAlignment = False
+        Me.Lbl_TraCuu.Text = "- Tra cứu hóa đơn tại Https://tracuu.example - mã tra cứu: "
+        Me.Lbl_TraCuu.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.Lbl_TraCuu.Visible = False
+        '
+        'Lbl_Tit_BQ_Footer
+        '
+        Me.Lbl_Tit_BQ_Footer.Font = New System.Drawing.Font("Tahoma", 6.75!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Tit_BQ_Footer.ForeColor = System.Drawing.Color.Black
+        Me.Lbl_Tit_BQ_Footer.LocationFloat = New DevExpress.Utils.PointFloat(3.254028!, 0.9999599!)
+        Me.Lbl_Tit_BQ_Footer.Multiline = True
+        Me.Lbl_Tit_BQ_Footer.Name = "Lbl_Tit_BQ_Footer"
+        Me.Lbl_Tit_BQ_Footer.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.Lbl_Tit_BQ_Footer.SizeF = New System.Drawing.SizeF(752.492!, 12.99998!)
+        Me.Lbl_Tit_BQ_Footer.StylePriority.UseFont = False
+        Me.Lbl_Tit_BQ_Footer.StylePriority.UseForeColor = False
+        Me.Lbl_Tit_BQ_Footer.Text = "- Giải pháp Hóa đơn điện tử Công ty Cổ phần Phát triển Công nghệ Nam Phong - MST : 0100" & _
+            "000000 - Hotline : 0900 00 00 00 - https://tracuu.example"
+        '
+        'Lbl_SoTrang
+        '
+        Me.Lbl_SoTrang.Font = New System.Drawing.Font("Tahoma", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_SoTrang.ForeColor = System.Drawing.Color.Black
+        Me.Lbl_SoTrang.LocationFloat = New DevExpress.Utils.PointFloat(434.0454!, 11.99998!)
+        Me.Lbl_SoTrang.Name = "Lbl_SoTrang"
+        Me.Lbl_SoTrang.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.Lbl_SoTrang.SizeF = New System.Drawing.SizeF(281.0144!, 15.00002!)
+        Me.Lbl_SoTrang.StylePriority.UseFont = False
+        Me.Lbl_SoTrang.StylePriority.UseForeColor = False
+        Me.Lbl_SoTrang.StylePriority.UseTextAlignment = False
+        Me.Lbl_SoTrang.Text = "Trang :"
+        Me.Lbl_SoTrang.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.Lbl_SoTrang.Visible = False
+        '
+        'Txt_Tongtrang
+        '
+        Me.Txt_Tongtrang.Font = New System.Drawing.Font("Tahoma", 7.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_Tongtrang.ForeColor = System.Drawing.Color.Black
+        Me.Txt_Tongtrang.LocationFloat = New DevExpress.Utils.PointFloat(715.0599!, 11.99998!)
+        Me.Txt_Tongtrang.Name = "Txt_Tongtrang"
+        Me.Txt_Tongtrang.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.Txt_Tongtrang.SizeF = New System.Drawing.SizeF(38.94006!, 15.00003!)
+        Me.Txt_Tongtrang.StylePriority.UseFont = False
+        Me.Txt_Tongtrang.StylePriority.UseForeColor = False
+        Me.Txt_Tongtrang.Visible = False
+        '
+        'DataSet11
+        '
+        Me.DataSet11.DataSetName = "DataSet_Hoadon"
+        Me.DataSet11.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.Solid
+        Me.ReportHeader.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.ReportHeader.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ReportHeader.HeightF = 0.0!
+        Me.ReportHeader.Name = "ReportHeader"
+        Me.ReportHeader.StylePriority.UseBorderDashStyle = False
+        Me.ReportHeader.StylePriority.UseBorders = False
+        Me.ReportHeader.StylePriority.UseFont = False
+        '
+        'XrLine5
+        '
+        Me.XrLine5.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
+        Me.XrLine5.LineDirection = DevExpress.XtraReports.UI.LineDirection.BackSlant
+        Me.XrLine5.LocationFloat = New DevExpress.Utils.PointFloat(756.9167!, 3.999996!)
+        Me.XrLine5.Name = "XrLine5"
+        Me.XrLine5.SizeF = New System.Drawing.SizeF(2.083313!, 374.0!)
+        '
+        'XrLine4
+        '
+        Me.XrLine4.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Both
+        Me.XrLine4.LineDirection = DevExpress.XtraReports.UI.LineDirection.BackSlant
+        Me.XrLine4.LocationFloat = New DevExpress.Utils.PointFloat(0.374802!, 3.999996!)
+        Me.XrLine4.Name = "XrLine4"
+        Me.XrLine4.SizeF = New System.Drawing.SizeF(2.083333!, 374.0!)
+        '
+        'XrLine1
+        '
+        Me.XrLine1.LocationFloat = New DevExpress.Utils.PointFloat(1.374803!, 0.0!)
+        Me.XrLine1.Name = "XrLine1"
+        Me.XrLine1.SizeF = New System.Drawing.SizeF(757.6252!, 6.000002!)
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.PageHeader.HeightF = 0.0!
+        Me.PageHeader.Name = "PageHeader"
+        Me.PageHeader.StylePriority.UseBorders = False
+        Me.PageHeader.StylePriority.UseTextAlignment = False
+        Me.PageHeader.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTable1
+        '
+        Me.XrTable1.BorderDashStyle = DevExpress.XtraPrinting.BorderDashStyle.Solid
+        Me.XrTable1.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+                    Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTable1.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTable1.ForeColor = System.Drawing.Color.Black
+        Me.XrTable1.LocationFloat = New DevExpress.Utils.PointFloat(1.000261!, 0.0!)
+        Me.XrTable1.Name = "XrTable1"
+        Me.XrTable1.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 2, 2, 100.0!)
+        Me.XrTable1.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow1, Me.XrTableRow2})
+        Me.XrTable1.SizeF = New System.Drawing.SizeF(756.9999!, 70.0!)
+        Me.XrTable1.StylePriority.UseBorderDashStyle = False
+        Me.XrTable1.StylePriority.UseBorders = False
+        Me.XrTable1.StylePriority.UseFont = False
+        Me.XrTable1.StylePriority.UseForeColor = False
+        Me.XrTable1.StylePriority.UsePadding = False
+        Me.XrTable1.StylePriority.UseTextAlignment = False
+        Me.XrTable1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        '
+        'XrTableRow1
+        '
+        Me.XrTableRow1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell1, Me.XrTableCell2, Me.XrTableCell3, Me.XrTableCell4, Me.XrTableCell5, Me.XrTableCell34})
+        Me.XrTableRow1.Name = "XrTableRow1"
+        Me.XrTableRow1.StylePriority.UseTextAlignment = False
+        Me.XrTableRow1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableRow1.Weight = 1.097972098550086R
+        '
+        'XrTableCell1
+        '
+        Me.XrTableCell1.Font = New System.Drawing.Font("Times New Roman", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell1.Name = "XrTableCell1"
+        Me.XrTableCell1.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 100.0!)
+        Me.XrTableCell1.StylePriority.UseFont = False
+        Me.XrTableCell1.StylePriority.UsePadding = False
+        Me.XrTableCell1.StylePriority.UseTextAlignment = False
+        Me.XrTableCell1.Text = "STT"
+        Me.XrTableCell1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell1.Weight = 0.15402811352691806R
+        '
+        'XrTableCell2
+        '
+        Me.XrTableCell2.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell2.Multiline = True
+        Me.XrTableCell2.Name = "XrTableCell2"
+        Me.XrTableCell2.StylePriority.UseFont = False
+        Me.XrTableCell2.Text = "Tên hàng hóa, dịch vụ"
+        Me.XrTableCell2.Weight = 1.6932391136308313R
+        '
+        'XrTableCell3
+        '
+        Me.XrTableCell3.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell3.Multiline = True
+        Me.XrTableCell3.Name = "XrTableCell3"
+        Me.XrTableCell3.StylePriority.UseFont = False
+        Me.XrTableCell3.Text = "Đơn vị tính"
+        Me.XrTableCell3.Weight = 0.2502956816733758R
+        '
+        'XrTableCell4
+        '
+        Me.XrTableCell4.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell4.Multiline = True
+        Me.XrTableCell4.Name = "XrTableCell4"
+        Me.XrTableCell4.StylePriority.UseFont = False
+        Me.XrTableCell4.Text = "Số lượng"
+        Me.XrTableCell4.Weight = 0.4524575824547765R
+        '
+        'XrTableCell5
+        '
+        Me.XrTableCell5.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell5.Multiline = True
+        Me.XrTableCell5.Name = "XrTableCell5"
+        Me.XrTableCell5.StylePriority.UseFont = False
+        Me.XrTableCell5.Text = "Đơn giá"
+        Me.XrTableCell5.Weight = 0.491423053922898R
+        '
+        'XrTableCell34
+        '
+        Me.XrTableCell34.Font = New System.Drawing.Font("Times New Roman", 11.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell34.Name = "XrTableCell34"
+        Me.XrTableCell34.StylePriority.UseFont = False
+        Me.XrTableCell34.Text = "Thành tiền"
+        Me.XrTableCell34.Weight = 0.6022833665647933R
+        '
+        'XrTableRow2
+        '
+        Me.XrTableRow2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell7, Me.XrTableCell8, Me.XrTableCell9, Me.XrTableCell10, Me.XrTableCell11, Me.XrTableCell36})
+        Me.XrTableRow2.Name = "XrTableRow2"
+        Me.XrTableRow2.StylePriority.UseTextAlignment = False
+        Me.XrTableRow2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableRow2.Weight = 0.7319813287439176R
+        '
+        'XrTableCell7
+        '
+        Me.XrTableCell7.Font = New System.Drawing.Font("Times New Roman", 9.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell7.Name = "XrTableCell7"
+        Me.XrTableCell7.StylePriority.UseFont = False
+        Me.XrTableCell7.Text = "(No)"
+        Me.XrTableCell7.Weight = 0.15809015003441065R
+        '
+        'XrTableCell8
+        '
+        Me.XrTableCell8.Font = New System.Drawing.Font("Times New Roman", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell8.Name = "XrTableCell8"
+        Me.XrTableCell8.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 8, 2, 2, 100.0!)
+        Me.XrTableCell8.StylePriority.UseFont = False
+        Me.XrTableCell8.StylePriority.UsePadding = False
+        Me.XrTableCell8.Text = "(Description)"
+        Me.XrTableCell8.Weight = 1.7378933485783101R
+        '
+        'XrTableCell9
+        '
+        Me.XrTableCell9.Font = New System.Drawing.Font("Times New Roman", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell9.Name = "XrTableCell9"
+        Me.XrTableCell9.StylePriority.UseFont = False
+        Me.XrTableCell9.Text = "(Unit)"
+        Me.XrTableCell9.Weight = 0.2568964833442918R
+        '
+        'XrTableCell10
+        '
+        Me.XrTableCell10.Font = New System.Drawing.Font("Times New Roman", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell10.Name = "XrTableCell10"
+        Me.XrTableCell10.StylePriority.UseFont = False
+        Me.XrTableCell10.Text = "(Quantity)"
+        Me.XrTableCell10.Weight = 0.4643897911336267R
+        '
+        'XrTableCell11
+        '
+        Me.XrTableCell11.Font = New System.Drawing.Font("Times New Roman", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell11.Name = "XrTableCell11"
+        Me.XrTableCell11.StylePriority.UseFont = False
+        Me.XrTableCell11.Text = "(Unit price)"
+        Me.XrTableCell11.Weight = 0.504382871474332R
+        '
+        'XrTableCell36
+        '
+        Me.XrTableCell36.Font = New System.Drawing.Font("Times New Roman", 9.75!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell36.Name = "XrTableCell36"
+        Me.XrTableCell36.StylePriority.UseFont = False
+        Me.XrTableCell36.Text = "(Amount)"
+        Me.XrTableCell36.Weight = 0.6181667746716395R
+        '
+        'Lbl_Key_CKSo_CTy
+        '
+        Me.Lbl_Key_CKSo_CTy.BorderColor = System.Drawing.Color.Red
+        Me.Lbl_Key_CKSo_CTy.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+                    Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.Lbl_Key_CKSo_CTy.BorderWidth = 0
+        Me.Lbl_Key_CKSo_CTy.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Key_CKSo_CTy.ForeColor = System.Drawing.Color.Red
+        Me.Lbl_Key_CKSo_CTy.LocationFloat = New DevExpress.Utils.PointFloat(528.7233!, 107.9585!)
+        Me.Lbl_Key_CKSo_CTy.Multiline = True
+        Me.Lbl_Key_CKSo_CTy.Name = "Lbl_Key_CKSo_CTy"
+        Me.Lbl_Key_CKSo_CTy.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.Lbl_Key_CKSo_CTy.SizeF = New System.Drawing.SizeF(216.3837!, 24.0415!)
+        Me.Lbl_Key_CKSo_CTy.StylePriority.UseBorderColor = False
+        Me.Lbl_Key_CKSo_CTy.StylePriority.UseBorders = False
+        Me.Lbl_Key_CKSo_CTy.StylePriority.UseBorderWidth = False
+        Me.Lbl_Key_CKSo_CTy.StylePriority.UseFont = False
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+        InitializeComponentPart5()
+        InitializeComponentPart6()
+    End Sub
+End Class
