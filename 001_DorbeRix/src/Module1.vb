@@ -11,8 +11,12 @@ Imports System.Drawing.Imaging
 
 Module Module1
     Public Language() As String
-    Declare Function OSWritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal AppName$, ByVal KeyName$, ByVal keydefault$, ByVal FileName$) As Int16
-    Declare Function OSGetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal AppName$, ByVal KeyName$, ByVal keydefault$, ByVal ReturnString$, ByVal NumBytes As Int16, ByVal FileName$) As Int16
+    Function OSWritePrivateProfileString(ByVal AppName$, ByVal KeyName$, ByVal keydefault$, ByVal FileName$) As Int16
+        Return Kernel32.WritePrivateProfileStringA(AppName, KeyName, keydefault, FileName)
+    End Function
+    Function OSGetPrivateProfileString(ByVal AppName$, ByVal KeyName$, ByVal keydefault$, ByRef ReturnString$, ByVal NumBytes As Int16, ByVal FileName$) As Int16
+        Return Kernel32.GetPrivateProfileStringA(AppName, KeyName, keydefault, ReturnString, NumBytes, FileName)
+    End Function
     Public TenMayIn As String = ""
     Public ThaydoiDL As Boolean = False
     Public TieuDe_ElroRexPro As String = ""

@@ -18,8 +18,12 @@ Module Module1
     Public MaCCCD_CongTy As String
     Public Ten_CongTy As String
     Public MNam As Integer
-    Declare Function OSWritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal AppName$, ByVal KeyName$, ByVal keydefault$, ByVal FileName$) As Short
-    Declare Function OSGetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal AppName$, ByVal KeyName$, ByVal keydefault$, ByVal ReturnString$, ByVal NumBytes As Short, ByVal FileName$) As Short
+    Function OSWritePrivateProfileString(ByVal AppName$, ByVal KeyName$, ByVal keydefault$, ByVal FileName$) As Short
+        Return Kernel32.WritePrivateProfileStringA(AppName, KeyName, keydefault, FileName)
+    End Function
+    Function OSGetPrivateProfileString(ByVal AppName$, ByVal KeyName$, ByVal keydefault$, ByRef ReturnString$, ByVal NumBytes As Short, ByVal FileName$) As Short
+        Return Kernel32.GetPrivateProfileStringA(AppName, KeyName, keydefault, ReturnString, NumBytes, FileName)
+    End Function
 
     Public TenMayIn As String = ""
     Public ThaydoiDL As Boolean = False
