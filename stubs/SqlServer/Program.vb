@@ -1,0 +1,4 @@
+Module Program
+    Sub Main(ByVal Args() As String)
+    End Sub
+End Module
