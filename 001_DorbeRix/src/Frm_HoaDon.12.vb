@@ -1614,14 +1614,5 @@ Partial Public Class Frm_HoaDon
 
     End Sub
 
-    Private Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc As String) As Boolean
-        Try
-            Dim Goc As String = Path.GetFullPath(Thu_Muc).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
-            Return Path.GetFullPath(Duong_Dan).StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
-
 
 End Class

@@ -1081,20 +1081,6 @@ Exxit:
             MsgBox("Hóa đơn điện tử không hợp lệ.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
         End Try
     End Sub
-
-    ''' <summary>
-    ''' Returns True only when Duong_Dan resolves to a location inside Thu_Muc. GetFullPath resolves
-    ''' any ".." segments first, so the text that comes from the XML is compared after it has been
-    ''' fully expanded. Invalid path characters make GetFullPath throw, and the caller's outer Catch
-    ''' takes that.
-    ''' </summary>
-    Private Function NamTrongThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc As String) As Boolean
-        ' One trailing separator is forced onto the root so a sibling folder sharing the prefix
-        ' does not match. For example, "...\SO_BAOCAO_DIENTU2\Logo.png" fails against the root
-        ' "...\SO_BAOCAO_DIENTU\". The comparison ignores case, as Windows paths do.
-        Dim Goc As String = Path.GetFullPath(Thu_Muc).TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar
-        Return Path.GetFullPath(Duong_Dan).StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-    End Function
 #End Region
 #End Region
 End Class

@@ -805,22 +805,5 @@ Partial Public Class Frm_HoaDon
         End Try
     End Sub
 
-    ''' <summary>
-    ''' Returns True only when Duong_Dan resolves to a path inside Thu_Muc. A path that cannot be
-    ''' resolved returns False.
-    ''' </summary>
-    Private Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc As String) As Boolean
-        Try
-            Dim Goc As String = Path.GetFullPath(Thu_Muc)
-            ' The trailing separator keeps a sibling folder with the same prefix from matching.
-            ' For example, "...\SO_BAOCAO_DIENTU2\x" is not inside "...\SO_BAOCAO_DIENTU\".
-            If Not Goc.EndsWith(Path.DirectorySeparatorChar.ToString()) Then Goc = Goc + Path.DirectorySeparatorChar
-            ' Windows paths ignore case, so the prefix test does too.
-            Return Path.GetFullPath(Duong_Dan).StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
-
 End Class
 #Enable Warning

@@ -835,16 +835,4 @@ Partial Public Class Frm_HoaDon
 
     End Sub
 
-    ''' <summary>
-    ''' Returns True only when Duong_Dan resolves to a location under Thu_Muc. The trailing "\"
-    ''' keeps a sibling such as "...\SO_BAOCAO_DIENTU2" from matching "...\SO_BAOCAO_DIENTU". The
-    ''' comparison ignores case. GetFullPath throws on an invalid path, and the caller's outer catch
-    ''' turns that into the invalid-document message.
-    ''' </summary>
-    Private Shared Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc As String) As Boolean
-        Dim Goc As String = System.IO.Path.GetFullPath(Thu_Muc)
-        If Not Goc.EndsWith("\") Then Goc &= "\"
-        Return System.IO.Path.GetFullPath(Duong_Dan).StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-    End Function
-
 End Class

@@ -1696,23 +1696,4 @@ Ket_Thuc:
         End Try
 
     End Sub
-
-    ''' <summary>
-    ''' Returns True only when Duong_Dan, once made absolute, lies under Thu_Muc_Goc or one of its
-    ''' subfolders. Any error gives False.
-    ''' </summary>
-    Private Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc_Goc As String) As Boolean
-        Try
-            ' The trailing backslash keeps a sibling folder from passing the prefix test. For root
-            ' "C:\App\SO", "C:\App\SO2\a.png" fails and "C:\App\SO\x\a.png" passes.
-            Dim Goc As String = Path.GetFullPath(Thu_Muc_Goc).TrimEnd("\"c) & "\"
-            ' GetFullPath resolves ".." segments before the comparison, so "root\..\x.png" fails.
-            ' Case is ignored, as Windows paths are.
-            Return Path.GetFullPath(Duong_Dan).StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            ' Paths GetFullPath rejects, such as ones with invalid characters, count as outside
-            ' the root.
-            Return False
-        End Try
-    End Function
 End Class

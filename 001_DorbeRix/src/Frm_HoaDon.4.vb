@@ -1741,21 +1741,5 @@ Partial Public Class Frm_HoaDon
 
     End Sub
 
-    ''' <summary>
-    ''' Returns True only when the path resolves to a location under the given folder.
-    ''' </summary>
-    Private Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc_Goc As String) As Boolean
-        Try
-            ' The trailing backslash stops a sibling folder from matching by prefix. For example,
-            ' "C:\R\SOx\a.png" is not inside "C:\R\SO\". The comparison ignores case.
-            Dim Goc As String = System.IO.Path.GetFullPath(Thu_Muc_Goc).TrimEnd("\"c) & "\"
-            Dim Duong_Dan_Day_Du As String = System.IO.Path.GetFullPath(Duong_Dan)
-            Return Duong_Dan_Day_Du.StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            ' A path that GetFullPath rejects counts as outside the folder.
-            Return False
-        End Try
-    End Function
-
 #End Region
 End Class

@@ -1825,23 +1825,4 @@ ThoatCmd:
         End Try
 
     End Sub
-
-    ''' <summary>
-    ''' Tells whether Duong_Dan resolves to a location inside Thu_Muc. Both paths go through
-    ''' GetFullPath first, so relative parts such as ".." are resolved before the comparison. One
-    ''' separator is appended to the folder so that a sibling like "Rep_Form\SO_BAOCAO_DIENTU2" does
-    ''' not pass as being inside "Rep_Form\SO_BAOCAO_DIENTU". Any exception, such as from an empty
-    ''' or badly formed path, returns False.
-    ''' </summary>
-    Private Shared Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc As String) As Boolean
-        Try
-            ' TrimEnd and then one appended separator give a single trailing separator whether or
-            ' not Thu_Muc already ended with one.
-            Dim Goc As String = System.IO.Path.GetFullPath(Thu_Muc).TrimEnd(System.IO.Path.DirectorySeparatorChar) & System.IO.Path.DirectorySeparatorChar
-            ' The comparison ignores case, to match how Windows treats folder names.
-            Return System.IO.Path.GetFullPath(Duong_Dan).StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
 End Class

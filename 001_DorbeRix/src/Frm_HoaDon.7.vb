@@ -1637,21 +1637,4 @@ Partial Public Class Frm_HoaDon
 
     End Sub
 
-    ''' <summary>
-    ''' True only when Duong_Dan resolves to a location under Thu_Muc. GetFullPath collapses "..",
-    ''' so a tax code or symbol such as "..\x" inside the built path cannot move it out of the root.
-    ''' Any exception, such as invalid path characters, gives False.
-    ''' </summary>
-    Private Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc As String) As Boolean
-        Try
-            ' The trailing backslash makes the prefix test stop at a folder boundary. Without it,
-            ' a root of "...\SO_BAOCAO_DIENTU" would also match "...\SO_BAOCAO_DIENTU2\...".
-            Dim Goc As String = System.IO.Path.GetFullPath(Thu_Muc).TrimEnd("\"c) & "\"
-            Dim Day_Du As String = System.IO.Path.GetFullPath(Duong_Dan)
-            Return Day_Du.StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
-
 End Class

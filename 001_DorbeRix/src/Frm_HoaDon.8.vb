@@ -1042,24 +1042,4 @@ BO_QUA_HOADON:
 
     End Sub
 
-    ''' <summary>
-    ''' Returns True only when Duong_Dan, fully resolved, lies under Thu_Muc. A trailing separator
-    ''' is added to the root so a sibling folder such as "...\SO_BAOCAO_DIENTU2" does not match.
-    ''' Paths are compared ordinal, ignoring case. A path that cannot be resolved returns False.
-    ''' </summary>
-    Private Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc As String) As Boolean
-        Try
-            Dim Goc As String = Path.GetFullPath(Thu_Muc)
-            ' Without this separator, a prefix match would accept any folder whose name merely
-            ' starts with the root's name.
-            If Not Goc.EndsWith(Path.DirectorySeparatorChar.ToString()) Then
-                Goc &= Path.DirectorySeparatorChar
-            End If
-            Dim Day_Du As String = Path.GetFullPath(Duong_Dan)
-            Return Day_Du.StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
-
 End Class

@@ -1467,25 +1467,5 @@ Thoat_Ham:
 
     End Sub
 
-    ''' <summary>
-    ''' Returns True only when the full form of Duong_Dan lies under Thu_Muc, compared without
-    ''' regard to case. Any exception from path resolution, such as illegal characters or a null
-    ''' argument, gives False.
-    ''' </summary>
-    Private Function Nam_Trong_ThuMuc(ByVal Duong_Dan As String, ByVal Thu_Muc As String) As Boolean
-        Try
-            Dim Goc As String = System.IO.Path.GetFullPath(Thu_Muc)
-            If Not Goc.EndsWith(System.IO.Path.DirectorySeparatorChar.ToString()) Then Goc &= System.IO.Path.DirectorySeparatorChar
-            ' Appending the separator to the root keeps a sibling folder from matching by
-            ' prefix. With root "C:\App\Rep_Form\SO_BAOCAO_DIENTU\", a path in
-            ' "C:\App\Rep_Form\SO_BAOCAO_DIENTU2\" is rejected. GetFullPath resolves ".."
-            ' first, so "Root\..\x.png" is tested as the folder above the root and returns
-            ' False.
-            Return System.IO.Path.GetFullPath(Duong_Dan).StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
-
 
 End Class

@@ -1486,22 +1486,4 @@ nhan:
         End Try
 
     End Sub
-
-    ''' <summary>
-    ''' Returns True only when Duong_dan, after full-path resolution, lies under Thu_muc. Any
-    ''' exception from GetFullPath, such as illegal path characters, yields False.
-    ''' </summary>
-    Private Function Nam_Trong_ThuMuc(ByVal Duong_dan As String, ByVal Thu_muc As String) As Boolean
-        Try
-            Dim Goc As String = Path.GetFullPath(Thu_muc)
-            ' The trailing separator stops a sibling folder sharing the prefix from matching.
-            ' Example: SO_BAOCAO_DIENTU2 does not pass as inside SO_BAOCAO_DIENTU.
-            If Not Goc.EndsWith(Path.DirectorySeparatorChar.ToString()) Then Goc &= Path.DirectorySeparatorChar
-            ' GetFullPath resolves ".." segments first, so a path that climbs out of the root
-            ' fails. The comparison ignores case.
-            Return Path.GetFullPath(Duong_dan).StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
 End Class

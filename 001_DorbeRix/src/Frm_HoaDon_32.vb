@@ -256,8 +256,8 @@ Partial Public Class Frm_HoaDon
 
                 Is_Download_Online = False
                 TN_MoiTruong = ""
-                Is_ThuMuc_HopLe = Nam_Trong_ThuMuc(My.Application.Info.DirectoryPath & "\Rep_Form\SO_BAOCAO_DIENTU\", LogoPath) _
-                    AndAlso Nam_Trong_ThuMuc(My.Application.Info.DirectoryPath & "\Rep_Form\SO_BAOCAO_DIENTU\", Water_Mark)
+                Is_ThuMuc_HopLe = Nam_Trong_ThuMuc(LogoPath, My.Application.Info.DirectoryPath & "\Rep_Form\SO_BAOCAO_DIENTU\") _
+                    AndAlso Nam_Trong_ThuMuc(Water_Mark, My.Application.Info.DirectoryPath & "\Rep_Form\SO_BAOCAO_DIENTU\")
                 If Is_ThuMuc_HopLe Then
                     Create_Dir(LogoPath)
                 End If
@@ -949,14 +949,4 @@ SKIP_LOI:
         End Try
 
     End Sub
-
-    Private Function Nam_Trong_ThuMuc(ByVal ThuMuc_Goc As String, ByVal DuongDan As String) As Boolean
-        Try
-            Dim Goc As String = System.IO.Path.GetFullPath(ThuMuc_Goc).TrimEnd("\"c) & "\"
-            Dim Day_Du As String = System.IO.Path.GetFullPath(DuongDan)
-            Return Day_Du.StartsWith(Goc, StringComparison.OrdinalIgnoreCase)
-        Catch ex As Exception
-            Return False
-        End Try
-    End Function
 End Class
