@@ -62,6 +62,11 @@ Partial Public Class Chungtu_TNCN
     Friend WithEvents Lbl_19_English As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Lbl_19 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Lbl_19_1 As DevExpress.XtraReports.UI.XRLabel
+    Dim FileXml As String
+    Dim Trang_ky As Integer
+    Dim Trang_nguoiky As Integer
+    Dim Pin As Integer
+    Dim LanChay As Integer = 0
 
     ''' <summary>
     ''' Only stores the two values; nothing is read or checked here.

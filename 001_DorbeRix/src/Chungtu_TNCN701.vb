@@ -68,6 +68,11 @@ Partial Public Class Chungtu_TNCN701
     Friend WithEvents Lbl_Title_Sign_CQT As XRLabel
     Friend WithEvents Txt_Sign_CQT As XRLabel
     Friend WithEvents Lbl_Title_CQT As XRLabel
+    Dim FileXml As String
+    Dim Trang_ky As Integer
+    Dim Trang_nguoiky As Integer
+    Dim Pin As Integer
+    Dim LanChay As Integer = 0
 
     ''' <summary>
     ''' Both values are kept as given with no check, so an empty path or a zero passes through
