@@ -12,7 +12,7 @@ Public Class BB_SS04_Hoadon
     End Sub
 #Region "Chu so"
 
-    Private Sub Txt_Sign_PreviewClick(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PreviewMouseEventArgs)
+    Private Sub Txt_Sign_PreviewClick(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PreviewMouseEventArgs) Handles Txt_Sign.PreviewClick
         Frm_HoaDon.Hien_ChuKySo(Lbl_Key_CKSo_CTy.Text)
     End Sub
     
@@ -41,7 +41,7 @@ Public Class BB_SS04_Hoadon
 
 #Region "Kiem tra trang ki"
     
-    Private Sub Lbl_Title_NguoiBan_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_Title_NguoiBan_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_Title_NguoiBan.PrintOnPage
         ' Records the page of the signer's title block, which Ngat_TrangKy compares with Trang_ky.
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1
@@ -59,7 +59,7 @@ Public Class BB_SS04_Hoadon
         Ngat_TrangKy()
     End Sub
 
-    Private Sub Txt_Sign_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Txt_Sign_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
         LanChay = LanChay + 1
         Ngat_TrangKy()

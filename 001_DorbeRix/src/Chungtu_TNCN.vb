@@ -94,7 +94,7 @@ Partial Public Class Chungtu_TNCN
         Ngat_TrangKy()
     End Sub
 
-    Private Sub Lbl_Title_ThayTheHD_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_Title_ThayTheHD_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_Title_ThayTheHD.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1
         Ngat_TrangKy()

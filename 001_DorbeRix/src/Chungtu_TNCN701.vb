@@ -102,7 +102,7 @@ Partial Public Class Chungtu_TNCN701
         Ngat_TrangKy()
     End Sub
 
-    Private Sub Lbl_Title_ThayTheHD_PrintOnPage(ByVal sender As Object, ByVal e As PrintOnPageEventArgs)
+    Private Sub Lbl_Title_ThayTheHD_PrintOnPage(ByVal sender As Object, ByVal e As PrintOnPageEventArgs) Handles Lbl_Title_ThayTheHD.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1
         Ngat_TrangKy()

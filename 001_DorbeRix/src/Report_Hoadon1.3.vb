@@ -61,7 +61,7 @@ Partial Public Class Report_Hoadon1
         Ngat_TrangKy()
     End Sub
 
-    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As Object, e As PrintOnPageEventArgs)
+    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As Object, e As PrintOnPageEventArgs) Handles Lbl_NgayChuyenDoi.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay += 1
         Ngat_TrangKy()

@@ -61,7 +61,7 @@ Partial Public Class Report_Hoadon10
         Ngat_TrangKy()
     End Sub
 
-    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As System.Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As System.Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_NgayChuyenDoi.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1
         Ngat_TrangKy()
@@ -87,7 +87,7 @@ Partial Public Class Report_Hoadon10
         End If
     End Sub
 
-    Private Sub Txt_Sign_CQT_PreviewClick(sender As Object, e As DevExpress.XtraReports.UI.PreviewMouseEventArgs)
+    Private Sub Txt_Sign_CQT_PreviewClick(sender As Object, e As DevExpress.XtraReports.UI.PreviewMouseEventArgs) Handles Txt_Sign_CQT.PreviewClick
         Frm_HoaDon.Hien_ChuKySo(Lbl_Key_CKSo_CQT.Text)
     End Sub
 End Class

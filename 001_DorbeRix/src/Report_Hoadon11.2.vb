@@ -51,7 +51,7 @@ Partial Public Class Report_Hoadon11
         LanChay = LanChay + 1
         Ngat_TrangKy()
     End Sub
-    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_NgayChuyenDoi.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1
         Ngat_TrangKy()
@@ -76,7 +76,7 @@ Partial Public Class Report_Hoadon11
         End If
     End Sub
 
-    Private Sub Txt_Sign_CQT_PreviewClick(sender As Object, e As DevExpress.XtraReports.UI.PreviewMouseEventArgs)
+    Private Sub Txt_Sign_CQT_PreviewClick(sender As Object, e As DevExpress.XtraReports.UI.PreviewMouseEventArgs) Handles Txt_Sign_CQT.PreviewClick
         Frm_HoaDon.Hien_ChuKySo(Lbl_Key_CKSo_CQT.Text)
     End Sub
 End Class

@@ -56,7 +56,7 @@ Partial Public Class Report_Hoadon2
     ''' Records the page of the seller title block, in the same way as
     ''' Lbl_Title_ThayTheHD_PrintOnPage.
     ''' </summary>
-    Private Sub Lbl_Title_NguoiBan_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_Title_NguoiBan_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_Title_NguoiBan.PrintOnPage
         'Rắc rối khi in chuyển đổi có thể in 2 trang ký hoặc 1 trang ký
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1
@@ -72,7 +72,7 @@ Partial Public Class Report_Hoadon2
         Ngat_TrangKy()
     End Sub
 
-    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_NgayChuyenDoi.PrintOnPage
         'Rắc rối khi in chuyển đổi có thể in 2 trang ký hoặc 1 trang ký
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1

@@ -54,7 +54,7 @@ Partial Public Class Report_Hoadon5
         LanChay += 1
         Ngat_TrangKy()
     End Sub
-    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As System.Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As System.Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_NgayChuyenDoi.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay += 1
         Ngat_TrangKy()

@@ -53,7 +53,7 @@ Partial Public Class Report_Hoadon6
       Ngat_TrangKy()
    End Sub
 
-   Private Sub Lbl_NgayChuyenDoi_PrintOnPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+   Private Sub Lbl_NgayChuyenDoi_PrintOnPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_NgayChuyenDoi.PrintOnPage
       Trang_nguoiky = e.PageIndex
       LanChay = LanChay + 1
       Ngat_TrangKy()

@@ -64,7 +64,7 @@ Partial Public Class Report_Hoadon9
         End If
     End Sub
 
-    Private Sub Lbl_Title_NguoiBan_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_Title_NguoiBan_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_Title_NguoiBan.PrintOnPage
         ' Trang_nguoiky and LanChay are both set before Ngat_TrangKy runs, so it sees the current
         ' signer page and run count.
         Trang_nguoiky = e.PageIndex

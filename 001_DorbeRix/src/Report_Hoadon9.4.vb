@@ -4,7 +4,7 @@ Partial Public Class Report_Hoadon9
 
 #Region "2. Ngat trang chu ky khong la nguoi ky"
 
-    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_NgayChuyenDoi_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_NgayChuyenDoi.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay += 1
         Ngat_TrangKy()
