@@ -251,7 +251,7 @@ Public Class CData_HoadonDT
         Try
             Get_Table_All = ExecuteProcedure_DataTable("Select_All_Table", Parr, Value, 3)
         Catch ex As Exception
-            Print("")
+            Debug.Print("")
         End Try
         CloseConnect()
     End Function
