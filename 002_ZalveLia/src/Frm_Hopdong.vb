@@ -160,7 +160,7 @@ Public Class Frm_Hopdong
             GridView1.Focus()
 
 
-            MyConnectString = MyConnectString_BQ
+            MyConnectString_HoaDonDT = MyConnectString_BQ
             If CData_HoadonDT.Connect() = True Then
                 Dim M_TABLE As DataTable = CData_HoadonDT.ExecuteProcedure_DataTable("Read_HopDongDienTu_Server_Online", MyP, MyV, 0)
                 If M_TABLE.Rows.Count <> 0 Then
@@ -171,7 +171,7 @@ Public Class Frm_Hopdong
                             TenCongTy_TaoHD = M_TABLE.Rows(i).Item("TEN_CONGTY")
                             MyConnectString_HOPDONG = "server=" & M_TABLE.Rows(i).Item("SERVER") & ";database=" & Ten_Database_HopDongDientu & ";trusted_connection=false;uid=" & M_TABLE.Rows(i).Item("USER_NAME") & ";pwd=" & M_TABLE.Rows(i).Item("PASSWORD") & ""
                             If Trim(MyConnectString_HOPDONG) = "" Then MsgBox("Không tìm thấy MST Doanh nghiệp tạo hợp đồng điện tử.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation, Text) : Exit Sub
-                            MyConnectString = MyConnectString_HOPDONG
+                            MyConnectString_HoaDonDT = MyConnectString_HOPDONG
                             Dim obj As New CData_HoadonDT
                             Dim M_TABLE1 As DataTable
                             ' With an ID number set, contracts match on either the company tax
@@ -205,7 +205,7 @@ Public Class Frm_Hopdong
                                         ' "20240305", so text order matches date order for the
                                         ' descending NGAY_TAO sort. CDate parses the dd/mm text
                                         ' using the current culture.
-                                        myRow("NGAY_TAO") = CInt(Year(CDate(Ma_HD))) & Month(CDate(Ma_HD)).ToString("00") & Day(CDate(Ma_HD)).ToString("00")
+                                        myRow("NGAY_TAO") = CInt(Year(CDate(Ma_HD))) & Month(CDate(Ma_HD)).ToString("00") & DateAndTime.Day(CDate(Ma_HD)).ToString("00")
                                         myRow("NGAY_HD") = Microsoft.VisualBasic.Left(Ma_HD, 10)
                                         myRow("NGAY_HH") = Microsoft.VisualBasic.Left(M_TABLE1.Rows(j).Item("NGAY_HH"), 10)
                                         myRow("SO_HD") = M_TABLE1.Rows(j).Item("MA_HD")

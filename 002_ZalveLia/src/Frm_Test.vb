@@ -24,9 +24,9 @@ Public Class Frm_Test
         End If
 
         Path_PDF = Txt_Path.Text
-        ' Cut the path back to its last backslash to get the folder. For example, "C:\HD\a.pdf"
+        ' Cut the path back to its folder. For example, "C:\HD\a.pdf"
         ' becomes "C:\HD".
-        Path_PDF = Microsoft.VisualBasic.Left(Path_PDF, InStrRev(Path_PDF, "\", Len(Path_PDF)) - 1)
+        Path_PDF = IO.Path.GetDirectoryName(Path_PDF)
 
         Dir = New System.IO.DirectoryInfo(Path_PDF)
         ' The picked file is in this folder, so it is signed again here along with its neighbours.

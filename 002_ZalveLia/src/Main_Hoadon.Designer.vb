@@ -42,6 +42,7 @@ Partial Class Main_Hoadon
         Me.Cmd_TT_HopDong = New DevExpress.XtraBars.BarButtonItem()
         Me.Cmd_Chuyen_MST = New DevExpress.XtraBars.BarButtonItem()
         Me.Cmd_Doi_MK = New DevExpress.XtraBars.BarButtonItem()
+        Me.Cmd_KySo_PDF = New DevExpress.XtraBars.BarButtonItem()
         Me.Rib_Dulieu = New DevExpress.XtraBars.Ribbon.RibbonPage()
         Me.Rib_InChuyenDoi = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
         Me.RibbonPageGroup1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
@@ -85,7 +86,7 @@ Partial Class Main_Hoadon
         Me.RibbonControl.ExpandCollapseItem.Id = 0
         Me.RibbonControl.ExpandCollapseItem.Name = ""
         Me.RibbonControl.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.RibbonControl.ExpandCollapseItem, Me.Button_Thoat, Me.Lbl_UserName, Me.LblTendulieu, Me.LblNgay, Me.LblTen_DATA, Me.Cmd_CapNhat, Me.Cmd_TT_HopDong, Me.Cmd_Chuyen_MST, Me.Cmd_Doi_MK})
+        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.RibbonControl.ExpandCollapseItem, Me.Button_Thoat, Me.Lbl_UserName, Me.LblTendulieu, Me.LblNgay, Me.LblTen_DATA, Me.Cmd_CapNhat, Me.Cmd_TT_HopDong, Me.Cmd_Chuyen_MST, Me.Cmd_Doi_MK, Me.Cmd_KySo_PDF})
         Me.RibbonControl.Location = New System.Drawing.Point(0, 0)
         Me.RibbonControl.Margin = New System.Windows.Forms.Padding(2)
         Me.RibbonControl.MaxItemId = 344
@@ -171,6 +172,12 @@ Partial Class Main_Hoadon
         Me.Cmd_Doi_MK.LargeGlyph = CType(resources.GetObject("Cmd_Doi_MK.LargeGlyph"), System.Drawing.Image)
         Me.Cmd_Doi_MK.Name = "Cmd_Doi_MK"
         '
+        'Cmd_KySo_PDF
+        '
+        Me.Cmd_KySo_PDF.Caption = "Ký file PDF"
+        Me.Cmd_KySo_PDF.Id = 344
+        Me.Cmd_KySo_PDF.Name = "Cmd_KySo_PDF"
+        '
         'Rib_Dulieu
         '
         Me.Rib_Dulieu.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.Rib_InChuyenDoi, Me.RibbonPageGroup1, Me.RibbonPageGroup2, Me.Rib_CapNhat, Me.Rib_KT_Thoat})
@@ -180,6 +187,7 @@ Partial Class Main_Hoadon
         'Rib_InChuyenDoi
         '
         Me.Rib_InChuyenDoi.ItemLinks.Add(Me.Cmd_TT_HopDong)
+        Me.Rib_InChuyenDoi.ItemLinks.Add(Me.Cmd_KySo_PDF)
         Me.Rib_InChuyenDoi.Name = "Rib_InChuyenDoi"
         Me.Rib_InChuyenDoi.ShowCaptionButton = False
         '
@@ -250,4 +258,5 @@ Partial Class Main_Hoadon
     Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
     Friend WithEvents Cmd_Doi_MK As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Cmd_KySo_PDF As DevExpress.XtraBars.BarButtonItem
 End Class

@@ -71,6 +71,7 @@ Public Class Main_Hoadon
             End If
         End If
 
+        If Trim(Getini_Str("CONECTDATA", "MyConnectString_BQ", File_Config)) <> "" Then MyConnectString_BQ = Trim(Getini_Str("CONECTDATA", "MyConnectString_BQ", File_Config))
         File_Config_VAT = ""
         Me.Show()
     End Sub
@@ -142,7 +143,7 @@ Public Class Main_Hoadon
     End Sub
     Private Sub KiemTra_CapNhat_Hoadon()
         ' This assigns the shared connection string, so every later database call also uses it.
-        MyConnectString = MyConnectString_BQ
+        MyConnectString_HoaDonDT = MyConnectString_BQ
 
         Dim cData As New CData_HoadonDT
         Dim DataTable_Tmp As DataTable
@@ -153,7 +154,7 @@ Public Class Main_Hoadon
         If Trim(Str_Ngay_Temp) <> "" Then
             ' Builds yyyyMMdd to match SQL Server style 112. For example, 5 March 2026 gives
             ' "20260305".
-            Str_Ngay_Temp = Year(Str_Ngay_Temp) & Month(Str_Ngay_Temp).ToString("00") & Day(Str_Ngay_Temp).ToString("00")
+            Str_Ngay_Temp = Year(Str_Ngay_Temp) & Month(Str_Ngay_Temp).ToString("00") & DateAndTime.Day(Str_Ngay_Temp).ToString("00")
             Str_Ngay = " and Convert(varchar(8), Ngay, 112) >= " & Str_Ngay_Temp
         End If
         ' TOP 1 is enough because only whether any row exists is checked.
@@ -188,6 +189,10 @@ Public Class Main_Hoadon
         ' This form is an MDI container, so the contract form opens inside it.
         Frm_Hopdong.MdiParent = Me
         Frm_Hopdong.Show()
+    End Sub
+    Private Sub Cmd_KySo_PDF_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Cmd_KySo_PDF.ItemClick
+        Frm_Test.MdiParent = Me
+        Frm_Test.Show()
     End Sub
     Private Sub Cmd_Chuyen_MST_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Cmd_Chuyen_MST.ItemClick
         ' This form is disposed before the login form is shown, so nothing on it may be used

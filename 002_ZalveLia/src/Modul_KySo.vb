@@ -134,9 +134,9 @@ a1:
             Dim stp As PdfStamper = PdfStamper.CreateSignature(rdr, fsfsdfsdf, "\"c, Nothing, True)
             Dim sap As PdfSignatureAppearance = stp.SignatureAppearance
 
-            Dim signatureImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(My.Resources.Check_Sign, ImageFormat.Png)
+            Dim signatureImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(giaimaBase64(ImageToBase64(My.Resources.Check_Sign, ImageFormat.Png)))
             sap.SignatureGraphic = signatureImage
-            sap.SignatureRenderingMode = PdfSignatureAppearance.RenderingMode.DESCRIPTION
+            sap.Render = PdfSignatureAppearance.SignatureRender.Description
             sap.SignatureGraphic.SetAbsolutePosition(10, 15)
             Dim n2 As PdfTemplate = PdfTemplate.CreateTemplate(stp.Writer, X, X)           ' Hố ký điện tử
             n2.AddImage(signatureImage) '' Cho ô vuông  trong suốt
@@ -250,9 +250,9 @@ a1:
             Dim stp As PdfStamper = PdfStamper.CreateSignature(rdr, fsfsdfsdf, "\"c, Nothing, True)
             Dim sap As PdfSignatureAppearance = stp.SignatureAppearance
 
-            Dim signatureImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(My.Resources.Check_Sign, ImageFormat.Png)
+            Dim signatureImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(giaimaBase64(ImageToBase64(My.Resources.Check_Sign, ImageFormat.Png)))
             sap.SignatureGraphic = signatureImage
-            sap.SignatureRenderingMode = PdfSignatureAppearance.RenderingMode.DESCRIPTION
+            sap.Render = PdfSignatureAppearance.SignatureRender.Description
             sap.SignatureGraphic.SetAbsolutePosition(10, 15)
             Dim n2 As PdfTemplate = PdfTemplate.CreateTemplate(stp.Writer, X, X)           ' Hố ký điện tử
             n2.AddImage(signatureImage) '' Cho ô vuông  trong suốt

@@ -33,7 +33,7 @@ Module Module1
     Public Ten_Database_HopDongDientu As String = ""
     Public MyConnectString_HOPDONG As String = ""
     Public MyConnectString_BQ As String = "server=203.0.113.10;database=qlkh_banquyen;trusted_connection=false;uid=sa;pwd=YOUR_PASSWORD"
-    Public MyConnectString As String = ""
+    Public MyConnectString_HoaDonDT As String = ""
     Public File_Anh_Nen As String = ""
     Public Path_FTP_Online As String = ""
     Public LogoPath_Online As String = ""
@@ -42,6 +42,8 @@ Module Module1
     Public DANGNHAP_FTP_SERVER As String = ""
     Public MATKHAU_FTP_SERVER As String = ""
     Public Get_KySo_Auto As Boolean = False
+    Public Language() As String
+    Public NgonNgu_VietNam_English As String = "VIETNAMESSE"
     Public Sub Chon_MayIn(ByVal Cb_Print1 As String)
         Dim WshNetwork As Object
 
