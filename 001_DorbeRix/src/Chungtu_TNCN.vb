@@ -62,6 +62,11 @@ Partial Public Class Chungtu_TNCN
     Friend WithEvents Lbl_19_English As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Lbl_19 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Lbl_19_1 As DevExpress.XtraReports.UI.XRLabel
+    Dim FileXml As String
+    Dim Trang_ky As Integer
+    Dim Trang_nguoiky As Integer
+    Dim Pin As Integer
+    Dim LanChay As Integer = 0
 
     ''' <summary>
     ''' Only stores the two values; nothing is read or checked here.
@@ -89,7 +94,7 @@ Partial Public Class Chungtu_TNCN
         Ngat_TrangKy()
     End Sub
 
-    Private Sub Lbl_Title_ThayTheHD_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs)
+    Private Sub Lbl_Title_ThayTheHD_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Lbl_Title_ThayTheHD.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1
         Ngat_TrangKy()
