@@ -133,25 +133,36 @@ Namespace DevExpress.XtraReports.UI
             _top = _y
         End Sub
 
-        ''' <summary>Puts a band at the next free position: on a new page when it is a footer that breaks the page
-        ''' before it or when it doesn't fit; a band taller than a page goes on over the next pages, cut between
-        ''' its controls.</summary>
+        ''' <summary>Puts a band at the next free position, on a new page when it is a footer that breaks the page
+        ''' before it. A band that doesn't fit in what is left of the page is cut between its controls: those that
+        ''' don't fit go on over the next page, under its page header and repeated group headers.</summary>
         Private Sub Place(p As Printed)
             If Not p.Band.Visible Then Return
             Dim r = Render(p.Band, p.Row)
             Dim footer = TryCast(p.Band, GroupFooterBand)
             If footer IsNot Nothing AndAlso footer.PageBreak = PageBreak.BeforeBand AndAlso _y > _top Then NewPage(p.Repeats)
-            If _y + r.Height > _bottom AndAlso _y > _top Then NewPage(p.Repeats)
             Dim offset As Single = 0
-            While r.Height - offset > _bottom - _y
-                Dim cut = offset + Math.Max(_bottom - _y, 1)
-                Dim crossing = r.Items.Where(Function(i) i.Bounds.Top >= offset AndAlso i.Bounds.Top < cut AndAlso i.Bounds.Bottom > cut).ToList()
-                If crossing.Count > 0 AndAlso crossing.Min(Function(i) i.Bounds.Top) > offset Then cut = crossing.Min(Function(i) i.Bounds.Top)
-                Put(r.Items.Where(Function(i) i.Bounds.Top >= offset AndAlso i.Bounds.Top < cut), _y - offset)
+            Dim pending = r.Items.ToList()
+            Do While r.Height - offset > _bottom - _y
+                Dim cut = offset + _bottom - _y
+                Dim crossing = pending.Where(Function(i) i.Bounds.Top < cut AndAlso i.Bounds.Bottom > cut).ToList()
+                If crossing.Count > 0 Then cut = Math.Min(cut, crossing.Min(Function(i) i.Bounds.Top))
+                If cut <= offset Then
+                    ' Nothing fits here: start on a new page; on a page of its own, a control taller than the page
+                    ' is printed all the same.
+                    If _y > _top Then
+                        NewPage(p.Repeats)
+                        Continue Do
+                    End If
+                    cut = If(crossing.Count > 0, crossing.Max(Function(i) i.Bounds.Bottom), r.Height)
+                End If
+                Dim part = pending.Where(Function(i) i.Bounds.Top < cut).ToList()
+                pending = pending.Except(part).ToList()
+                Put(part, _y - offset)
                 NewPage(p.Repeats)
                 offset = cut
-            End While
-            Put(r.Items.Where(Function(i) i.Bounds.Top >= offset), _y - offset)
+            Loop
+            Put(pending, _y - offset)
             _y += r.Height - offset
         End Sub
 
@@ -162,60 +173,91 @@ Namespace DevExpress.XtraReports.UI
             Next
         End Sub
 
-        ''' <summary>A band's controls as page items, with the bound texts of row. Hidden table rows are left out and
-        ''' their space is closed where nothing else is printed beside them.</summary>
+        ''' <summary>The vertical spans of a band's table rows and controls (X from, Y to): hidden, printed, and grown
+        ''' (Z: height added at the bottom of the span).</summary>
+        Private Class Spans
+            Friend ReadOnly Hidden As New List(Of PointF)
+            Friend ReadOnly Shown As New List(Of PointF)
+            Friend ReadOnly Grown As New List(Of Tuple(Of PointF, Single))
+        End Class
+
+        ''' <summary>A band's controls as page items, with the bound texts of row (page margins don't grow).</summary>
         Private Function Render(band As Band, row As DataRow) As BandRender
+            Return Layout(band.Controls, band.HeightF, row, Not TypeOf band Is TopMarginBand AndAlso Not TypeOf band Is BottomMarginBand)
+        End Function
+
+        ''' <summary>The controls of a band or table cell as items placed relative to it, and its height. Hidden table
+        ''' rows are left out and their space is closed where nothing else is printed beside them; a label or table
+        ''' row whose text needs more height grows, and what lies below it moves down.</summary>
+        Private Function Layout(controls As IEnumerable(Of XRControl), height As Single, row As DataRow, grows As Boolean) As BandRender
             Dim r As New BandRender
-            Dim hidden As New List(Of PointF)
-            Dim shown As New List(Of PointF)
-            For Each c In band.Controls
-                AddControl(c, 0, 0, row, r.Items, hidden, shown)
+            Dim spans As New Spans
+            For Each c In controls
+                AddControl(c, row, r.Items, spans, grows)
             Next
-            Dim gaps = Subtract(hidden, shown)
-            Dim closed = Function(y As Single) y - gaps.Sum(Function(g) Math.Max(0, Math.Min(g.Y, y) - g.X))
+            Dim gaps = Subtract(spans.Hidden, spans.Shown)
+            Dim growth = Clusters(spans.Grown)
+            Dim moved = Function(y As Single) y - gaps.Sum(Function(g) Math.Max(0, Math.Min(g.Y, y) - g.X)) + growth.Where(Function(g) g.X <= y).Sum(Function(g) g.Y)
             For Each i In r.Items
-                i.Bounds = New RectangleF(i.Bounds.X, closed(i.Bounds.Y), i.Bounds.Width, i.Bounds.Height)
+                i.Bounds.Y = moved(i.Bounds.Y)
             Next
-            r.Height = closed(band.HeightF)
+            r.Height = moved(height)
             Return r
         End Function
 
-        ''' <summary>Adds control c placed at (ox, oy); hidden and shown collect the vertical spans (X from, Y to) of
-        ''' hidden and printed table rows and controls of the band itself.</summary>
-        Private Sub AddControl(c As XRControl, ox As Single, oy As Single, row As DataRow, items As List(Of PageItem), hidden As List(Of PointF), shown As List(Of PointF))
+        ''' <summary>Adds the items of control c and records the vertical spans of its rows or of itself.</summary>
+        Private Sub AddControl(c As XRControl, row As DataRow, items As List(Of PageItem), spans As Spans, grows As Boolean)
             If Not c.Visible Then Return
-            Dim topLevel = TypeOf c.Parent Is Band
-            Dim rect As New RectangleF(ox + c.LeftF, oy + c.TopF, c.WidthF, c.HeightF)
+            Dim rect As New RectangleF(c.LeftF, c.TopF, c.WidthF, c.HeightF)
             Dim table = TryCast(c, XRTable)
             If table IsNot Nothing Then
                 Dim y = rect.Y
                 For Each tr In table.Rows
                     Dim h = tr.HeightF
-                    If topLevel Then
-                        If tr.Visible Then shown.Add(New PointF(y, y + h)) Else hidden.Add(New PointF(y, y + h))
+                    If Not tr.Visible Then
+                        spans.Hidden.Add(New PointF(y, y + h))
+                        y += h
+                        Continue For
                     End If
-                    If tr.Visible Then
-                        Dim x = rect.X
-                        Dim total = tr.Cells.Sum(Function(cell) cell.Weight)
-                        For Each cell In tr.Cells
-                            Dim w = CSng(rect.Width * cell.Weight / If(total > 0, total, 1))
-                            If cell.Visible Then
-                                items.Add(TextItem(cell, New RectangleF(x, y, w, h), row))
-                                For Each child In cell.Controls
-                                    AddControl(child, x, y, row, items, hidden, shown)
-                                Next
-                            End If
-                            x += w
+                    spans.Shown.Add(New PointF(y, y + h))
+                    Dim x = rect.X
+                    Dim total = tr.Cells.Sum(Function(cell) cell.Weight)
+                    Dim cells As New List(Of Tuple(Of PageItem, BandRender))
+                    For Each cell In tr.Cells
+                        Dim w = CSng(rect.Width * cell.Weight / If(total > 0, total, 1))
+                        If cell.Visible Then
+                            ' A cell that holds controls shows them instead of its own text.
+                            Dim text = TextItem(cell, New RectangleF(x, y, w, h), row)
+                            If cell.Controls.Count > 0 Then text.Text = ""
+                            cells.Add(Tuple.Create(text, Layout(cell.Controls, h, row, grows)))
+                        End If
+                        x += w
+                    Next
+                    Dim needed = If(cells.Count = 0, h, cells.Max(Function(t) Math.Max(t.Item2.Height, If(grows, PageGeometry.NeededHeight(t.Item1), 0))))
+                    For Each t In cells
+                        items.Add(t.Item1)
+                        For Each i In t.Item2.Items
+                            i.Bounds.Offset(t.Item1.Bounds.X, y)
+                            items.Add(i)
                         Next
-                    End If
+                        If needed > h Then t.Item1.Bounds.Height = needed
+                    Next
+                    If needed > h Then spans.Grown.Add(Tuple.Create(New PointF(y, y + h), needed - h))
                     y += h
                 Next
                 Return
             End If
-            If topLevel Then shown.Add(New PointF(rect.Top, rect.Bottom))
+            spans.Shown.Add(New PointF(rect.Top, rect.Bottom))
             Dim item As PageItem
             If TypeOf c Is XRLabel Then
                 item = TextItem(DirectCast(c, XRLabel), rect, row)
+                Dim needed = PageGeometry.NeededHeight(item)
+                If grows AndAlso needed > rect.Height Then
+                    item.Bounds.Height = needed
+                    spans.Grown.Add(Tuple.Create(New PointF(rect.Top, rect.Bottom), needed - rect.Height))
+                End If
+                items.Add(item)
+                Return
             ElseIf TypeOf c Is XRLine Then
                 Dim line = DirectCast(c, XRLine)
                 item = New PageItem With {.Kind = ItemKind.Line, .LineDirection = line.LineDirection, .LineWidth = line.LineWidth}
@@ -232,6 +274,30 @@ Namespace DevExpress.XtraReports.UI
             Describe(item, c, rect)
             items.Add(item)
         End Sub
+
+        ''' <summary>Grown spans that overlap act together: the space added under them (X at the lowest bottom,
+        ''' Y the height added) is what the one reaching lowest needs below that bottom.</summary>
+        Private Shared Function Clusters(grown As List(Of Tuple(Of PointF, Single))) As List(Of PointF)
+            Dim result As New List(Of PointF)
+            Dim open = False
+            Dim bottom, reach As Single
+            For Each g In grown.OrderBy(Function(t) t.Item1.X)
+                If open AndAlso g.Item1.X >= bottom Then
+                    result.Add(New PointF(bottom, reach - bottom))
+                    open = False
+                End If
+                If open Then
+                    bottom = Math.Max(bottom, g.Item1.Y)
+                    reach = Math.Max(reach, g.Item1.Y + g.Item2)
+                Else
+                    bottom = g.Item1.Y
+                    reach = g.Item1.Y + g.Item2
+                    open = True
+                End If
+            Next
+            If open Then result.Add(New PointF(bottom, reach - bottom))
+            Return result
+        End Function
 
         Private Shared Function TextItem(c As XRLabel, rect As RectangleF, row As DataRow) As PageItem
             Dim binding = c.DataBindings.FirstOrDefault(Function(b) b.PropertyName = "Text")
