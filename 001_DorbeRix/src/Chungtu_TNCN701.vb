@@ -68,6 +68,11 @@ Partial Public Class Chungtu_TNCN701
     Friend WithEvents Lbl_Title_Sign_CQT As XRLabel
     Friend WithEvents Txt_Sign_CQT As XRLabel
     Friend WithEvents Lbl_Title_CQT As XRLabel
+    Dim FileXml As String
+    Dim Trang_ky As Integer
+    Dim Trang_nguoiky As Integer
+    Dim Pin As Integer
+    Dim LanChay As Integer = 0
 
     ''' <summary>
     ''' Both values are kept as given with no check, so an empty path or a zero passes through
@@ -97,7 +102,7 @@ Partial Public Class Chungtu_TNCN701
         Ngat_TrangKy()
     End Sub
 
-    Private Sub Lbl_Title_ThayTheHD_PrintOnPage(ByVal sender As Object, ByVal e As PrintOnPageEventArgs)
+    Private Sub Lbl_Title_ThayTheHD_PrintOnPage(ByVal sender As Object, ByVal e As PrintOnPageEventArgs) Handles Lbl_Title_ThayTheHD.PrintOnPage
         Trang_nguoiky = e.PageIndex
         LanChay = LanChay + 1
         Ngat_TrangKy()
