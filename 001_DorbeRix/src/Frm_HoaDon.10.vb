@@ -140,13 +140,13 @@ Partial Public Class Frm_HoaDon
 
                         StrValue = Trim(Node1("NLap").InnerText)
                         ' stNgayLapHD is passed as dd/MM/yyyy.
-                        stNgayLapHD = Day(StrValue).ToString("00") & "/" & Month(StrValue).ToString("00") & "/" & Year(StrValue).ToString("0000")
+                        stNgayLapHD = DateAndTime.Day(StrValue).ToString("00") & "/" & Month(StrValue).ToString("00") & "/" & Year(StrValue).ToString("0000")
 
                         ' Nếu có Nghị quyết thay thông tư thay đổi theo ngày
                         TenNghiQuyet_GiamThue_HKD(stNgayLapHD)
 
-                        View_HoaDon_9.NGAY_HOADON.Text = "Ngày " & Day(StrValue).ToString("00") & " tháng " & Month(StrValue).ToString("00") & " năm " & Year(StrValue).ToString("0000")
-                        MaBarcode = MaBarcode & "-NGAY:" & Day(StrValue).ToString("00") & "/" & Month(StrValue).ToString("00") & "/" & Year(StrValue).ToString("0000")
+                        View_HoaDon_9.NGAY_HOADON.Text = "Ngày " & DateAndTime.Day(StrValue).ToString("00") & " tháng " & Month(StrValue).ToString("00") & " năm " & Year(StrValue).ToString("0000")
+                        MaBarcode = MaBarcode & "-NGAY:" & DateAndTime.Day(StrValue).ToString("00") & "/" & Month(StrValue).ToString("00") & "/" & Year(StrValue).ToString("0000")
 
                         ''LOẠI TIỀN TỆ 
                         Try
@@ -387,7 +387,7 @@ Partial Public Class Frm_HoaDon
                     nodeList = mNode.GetElementsByTagName("TTHDLQuan")
                     For Each mNode In nodeList
                         StrValue = Trim(mNode("NLHDCLQuan").InnerText)
-                        StrValue = Day(StrValue).ToString("00") & "/" & Month(StrValue).ToString("00") & "/" & Year(StrValue).ToString("0000")
+                        StrValue = DateAndTime.Day(StrValue).ToString("00") & "/" & Month(StrValue).ToString("00") & "/" & Year(StrValue).ToString("0000")
                         ' Nếu có Nghị quyết thay thông tư thay đổi theo ngày
                         TenNghiQuyet_GiamThue_HKD(StrValue)
                         Dim STT_Root As String = ""
@@ -1180,10 +1180,10 @@ Partial Public Class Frm_HoaDon
                                 ' with the seconds.
                                 nSign_Time = Replace(Trim(Node1("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    nSign_Time = Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000") & Strings.Right(nSign_Time, 9)
+                                    nSign_Time = DateAndTime.Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000") & Strings.Right(nSign_Time, 9)
                                 Else
 
-                                    nSign_Time = Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000")
+                                    nSign_Time = DateAndTime.Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000")
                                 End If
                                 StrValue = StrValue & "Ký ngày : " & nSign_Time
                                 View_HoaDon_9.Txt_Sign.Text = StrValue
@@ -1206,9 +1206,9 @@ Partial Public Class Frm_HoaDon
                                 StrValue = "Ký bởi : " & View_HoaDon_9.TEN_KHACHHANG.Text & vbNewLine
                                 nSign_Time = Replace(Trim(Node1("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    nSign_Time = Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000") & Strings.Right(nSign_Time, 9)
+                                    nSign_Time = DateAndTime.Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000") & Strings.Right(nSign_Time, 9)
                                 Else
-                                    nSign_Time = Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000")
+                                    nSign_Time = DateAndTime.Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000")
                                 End If
 
                                 StrValue = StrValue & "Ký ngày : " & nSign_Time
@@ -1233,9 +1233,9 @@ Partial Public Class Frm_HoaDon
 
                                 nSign_Time = Replace(Trim(Node1("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    nSign_Time = Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000") & Strings.Right(nSign_Time, 9)
+                                    nSign_Time = DateAndTime.Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000") & Strings.Right(nSign_Time, 9)
                                 Else
-                                    nSign_Time = Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000")
+                                    nSign_Time = DateAndTime.Day(nSign_Time).ToString("00") & "/" & Month(nSign_Time).ToString("00") & "/" & Year(nSign_Time).ToString("0000")
                                 End If
                                 View_HoaDon_9.Txt_Sign_CQT.Text = "Ký ngày : " & nSign_Time
                             Catch ex As Exception
@@ -1547,7 +1547,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_9.Lbl_NguoiChuyenDoi.Visible = True
                 View_HoaDon_9.Lbl_Ky_NguoiChuyenDoi.Visible = True
                 View_HoaDon_9.Lbl_NgayChuyenDoi.Visible = True
-                View_HoaDon_9.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
+                View_HoaDon_9.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
             End If
 
             PrintControl1.PrintingSystem = Me.View_HoaDon_9.PrintingSystem

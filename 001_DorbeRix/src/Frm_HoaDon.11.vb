@@ -85,10 +85,10 @@ Partial Public Class Frm_HoaDon
                             End If
                             KyHieu_NoiDung += "-SO:" & View_HoaDon_10.So_HoaDon.Text
                             Dim NgayHD As String = Trim(row("NLap").InnerText)
-                            TenNghiQuyet_GiamThue_HKD(Day(CDate(NgayHD)).ToString("00") & "/" & Month(CDate(NgayHD)).ToString("00") & "/" & Year(CDate(NgayHD)).ToString("0000"))
-                            View_HoaDon_10.NGAY_HOADON.Text = "Ngày " & Day(CDate(NgayHD)).ToString("00") & " tháng " & Month(CDate(NgayHD)).ToString("00") & " năm " & Year(CDate(NgayHD)).ToString("0000")
+                            TenNghiQuyet_GiamThue_HKD(DateAndTime.Day(CDate(NgayHD)).ToString("00") & "/" & Month(CDate(NgayHD)).ToString("00") & "/" & Year(CDate(NgayHD)).ToString("0000"))
+                            View_HoaDon_10.NGAY_HOADON.Text = "Ngày " & DateAndTime.Day(CDate(NgayHD)).ToString("00") & " tháng " & Month(CDate(NgayHD)).ToString("00") & " năm " & Year(CDate(NgayHD)).ToString("0000")
 
-                            KyHieu_NoiDung += "-NGAY:" & Day(CDate(NgayHD)).ToString("00") & "/" & Month(CDate(NgayHD)).ToString("00") & "/" & Year(CDate(NgayHD)).ToString("0000")
+                            KyHieu_NoiDung += "-NGAY:" & DateAndTime.Day(CDate(NgayHD)).ToString("00") & "/" & Month(CDate(NgayHD)).ToString("00") & "/" & Year(CDate(NgayHD)).ToString("0000")
 
 
                             Try
@@ -273,7 +273,7 @@ Partial Public Class Frm_HoaDon
                     For Each row As Object In Result
                         Try
                             STKNHang = Trim(row("NLHDCLQuan").InnerText)
-                            NgayTT = Day(CDate(STKNHang)).ToString("00") & "/" & Month(CDate(STKNHang)).ToString("00") & "/" & Year(CDate(STKNHang)).ToString("0000")
+                            NgayTT = DateAndTime.Day(CDate(STKNHang)).ToString("00") & "/" & Month(CDate(STKNHang)).ToString("00") & "/" & Year(CDate(STKNHang)).ToString("0000")
                             TenNghiQuyet_GiamThue_HKD(NgayTT)
                             Dim So_HD_QT As String = ""
                             If KhongHien_So_0000 = False Then
@@ -938,9 +938,9 @@ Partial Public Class Frm_HoaDon
                                 Ngay_KYSO = Trim(row("SigningTime").InnerText)
                                 Ngay_KYSO = Replace(Ngay_KYSO, "T", " ")
                                 If GIOKY = 0 Then
-                                    Ngay_KYSO = Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000") & Microsoft.VisualBasic.Right(Ngay_KYSO, 9)
+                                    Ngay_KYSO = DateAndTime.Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000") & Microsoft.VisualBasic.Right(Ngay_KYSO, 9)
                                 Else
-                                    Ngay_KYSO = Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000")
+                                    Ngay_KYSO = DateAndTime.Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000")
                                 End If
                                 STKNHang += ("Ký ngày : " & Ngay_KYSO)
                                 View_HoaDon_10.Txt_Sign.Text = STKNHang
@@ -968,9 +968,9 @@ Partial Public Class Frm_HoaDon
                                 Ngay_KYSO = Trim(row("SigningTime").InnerText)
                                 Ngay_KYSO = Replace(Ngay_KYSO, "T", " ")
                                 If GIOKY = 0 Then
-                                    Ngay_KYSO = Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000") & Microsoft.VisualBasic.Right(Ngay_KYSO, 9)
+                                    Ngay_KYSO = DateAndTime.Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000") & Microsoft.VisualBasic.Right(Ngay_KYSO, 9)
                                 Else
-                                    Ngay_KYSO = Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000")
+                                    Ngay_KYSO = DateAndTime.Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000")
                                 End If
                                 STKNHang += ("Ký ngày : " & Ngay_KYSO)
                                 View_HoaDon_10.Txt_Sign_KH.Text = STKNHang
@@ -997,9 +997,9 @@ Partial Public Class Frm_HoaDon
                                 Ngay_KYSO = Trim(row("SigningTime").InnerText)
                                 Ngay_KYSO = Replace(Ngay_KYSO, "T", " ")
                                 If GIOKY = 0 Then
-                                    Ngay_KYSO = Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000") & Microsoft.VisualBasic.Right(Ngay_KYSO, 9)
+                                    Ngay_KYSO = DateAndTime.Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000") & Microsoft.VisualBasic.Right(Ngay_KYSO, 9)
                                 Else
-                                    Ngay_KYSO = Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000")
+                                    Ngay_KYSO = DateAndTime.Day(CDate(Ngay_KYSO)).ToString("00") & "/" & Month(CDate(Ngay_KYSO)).ToString("00") & "/" & Year(CDate(Ngay_KYSO)).ToString("0000")
                                 End If
                                 View_HoaDon_10.Txt_Sign_CQT.Text = "Ký ngày : " & Ngay_KYSO
                             Catch ex As Exception
@@ -1292,7 +1292,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_10.Lbl_NguoiChuyenDoi.Visible = True
                 View_HoaDon_10.Lbl_Ky_NguoiChuyenDoi.Visible = True
                 View_HoaDon_10.Lbl_NgayChuyenDoi.Visible = True
-                View_HoaDon_10.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(CDate(Now.ToString)).ToString("00") & " tháng " & Month(CDate(Now.ToString)).ToString("00") & " năm " & Year(CDate(Now.ToString)).ToString("0000")
+                View_HoaDon_10.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(CDate(Now.ToString)).ToString("00") & " tháng " & Month(CDate(Now.ToString)).ToString("00") & " năm " & Year(CDate(Now.ToString)).ToString("0000")
             End If
             PrintControl1.PrintingSystem = View_HoaDon_10.PrintingSystem
 

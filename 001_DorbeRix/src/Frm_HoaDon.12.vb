@@ -107,9 +107,9 @@ Partial Public Class Frm_HoaDon
 
                         'Ngày hóa đơn
                         Chuoi = Trim(ChildNode11("NLap").InnerText)
-                        TenNghiQuyet_GiamThue_HKD(Day(CDate(Chuoi)).ToString("00") & "/" & Month(CDate(Chuoi)).ToString("00") & "/" & Year(CDate(Chuoi)).ToString("0000"))
-                        View_HoaDon_11.NGAY_HOADON.Text = "Ngày " & Day(CDate(Chuoi)).ToString("00") & " tháng " & Month(CDate(Chuoi)).ToString("00") & " năm " & Year(CDate(Chuoi)).ToString("0000")
-                        Noi_Dung_In = Noi_Dung_In & "-NGAY:" & Day(CDate(Chuoi)).ToString("00") & "/" & Month(CDate(Chuoi)).ToString("00") & "/" & Year(CDate(Chuoi)).ToString("0000")
+                        TenNghiQuyet_GiamThue_HKD(DateAndTime.Day(CDate(Chuoi)).ToString("00") & "/" & Month(CDate(Chuoi)).ToString("00") & "/" & Year(CDate(Chuoi)).ToString("0000"))
+                        View_HoaDon_11.NGAY_HOADON.Text = "Ngày " & DateAndTime.Day(CDate(Chuoi)).ToString("00") & " tháng " & Month(CDate(Chuoi)).ToString("00") & " năm " & Year(CDate(Chuoi)).ToString("0000")
+                        Noi_Dung_In = Noi_Dung_In & "-NGAY:" & DateAndTime.Day(CDate(Chuoi)).ToString("00") & "/" & Month(CDate(Chuoi)).ToString("00") & "/" & Year(CDate(Chuoi)).ToString("0000")
 
                         Try
                             View_HoaDon_11.Txt_DV_TIENTE.Text = Trim(ChildNode11("DVTTe").InnerText)
@@ -323,7 +323,7 @@ Partial Public Class Frm_HoaDon
                         Try
 
                             Chuoi = Trim(ChildNode11("NLHDCLQuan").InnerText)
-                            Chuoi = Day(CDate(Chuoi)).ToString("00") & "/" & Month(CDate(Chuoi)).ToString("00") & "/" & Year(CDate(Chuoi)).ToString("0000")
+                            Chuoi = DateAndTime.Day(CDate(Chuoi)).ToString("00") & "/" & Month(CDate(Chuoi)).ToString("00") & "/" & Year(CDate(Chuoi)).ToString("0000")
                             TenNghiQuyet_GiamThue_HKD(Chuoi)
 
                             'Chỗ này xử lý để chổ số điều chỉnh/thay thế =0000
@@ -1134,10 +1134,10 @@ Partial Public Class Frm_HoaDon
 
 
                                 If GIOKY = 0 Then
-                                    Ngay_KySO = Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
+                                    Ngay_KySO = DateAndTime.Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
                                                 & Year(CDate(Ngay_KySO)).ToString("0000") & VB.Right(Ngay_KySO, 9)
                                 Else
-                                    Ngay_KySO = Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
+                                    Ngay_KySO = DateAndTime.Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
                                                 & Year(CDate(Ngay_KySO)).ToString("0000")
                                 End If
 
@@ -1161,10 +1161,10 @@ Partial Public Class Frm_HoaDon
                                 Chuoi = "Ký bởi : " & View_HoaDon_11.TEN_KHACHHANG.Text & vbCrLf
                                 Ngay_KySO = Replace(Trim(ChildNode11.Item("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    Ngay_KySO = Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
+                                    Ngay_KySO = DateAndTime.Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
                                                 & Year(CDate(Ngay_KySO)).ToString("0000") & VB.Right(Ngay_KySO, 9)
                                 Else
-                                    Ngay_KySO = Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
+                                    Ngay_KySO = DateAndTime.Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
                                                 & Year(CDate(Ngay_KySO)).ToString("0000")
                                 End If
 
@@ -1191,10 +1191,10 @@ Partial Public Class Frm_HoaDon
 
                                 Ngay_KySO = Replace(Trim(ChildNode11.Item("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    Ngay_KySO = Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
+                                    Ngay_KySO = DateAndTime.Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
                                                 & Year(CDate(Ngay_KySO)).ToString("0000") & VB.Right(Ngay_KySO, 9)
                                 Else
-                                    Ngay_KySO = Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
+                                    Ngay_KySO = DateAndTime.Day(CDate(Ngay_KySO)).ToString("00") & "/" & Month(CDate(Ngay_KySO)).ToString("00") & "/" _
                                                 & Year(CDate(Ngay_KySO)).ToString("0000")
                                 End If
 
@@ -1560,7 +1560,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_11.Lbl_Ky_NguoiChuyenDoi.Visible = True
                 View_HoaDon_11.Lbl_NgayChuyenDoi.Visible = True
 
-                View_HoaDon_11.Lbl_NgayChuyenDoi.Text = "Ngày " & (Day(DateAndTime.Now.ToString()).ToString("00") & " tháng " & Month(DateAndTime.Now.ToString()).ToString("00") & " năm " & Year(DateAndTime.Now.ToString()).ToString("0000"))
+                View_HoaDon_11.Lbl_NgayChuyenDoi.Text = "Ngày " & (DateAndTime.Day(DateAndTime.Now.ToString()).ToString("00") & " tháng " & Month(DateAndTime.Now.ToString()).ToString("00") & " năm " & Year(DateAndTime.Now.ToString()).ToString("0000"))
 
             End If
 

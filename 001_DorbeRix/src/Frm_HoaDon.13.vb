@@ -116,7 +116,7 @@ Partial Public Class Frm_HoaDon
 
                         ' NLap is read with CDate, so it is parsed with the current culture. A
                         ' value it cannot read makes this section fail and leave through Exxit.
-                        View_HoaDon_Nuoc_2.Txt_NgayHoadon.Text = "Ngày " & Day(CDate(S_1)).ToString("00") & " tháng " & Month(CDate(S_1)).ToString("00") & " năm " & Year(CDate(S_1)).ToString("0000")
+                        View_HoaDon_Nuoc_2.Txt_NgayHoadon.Text = "Ngày " & DateAndTime.Day(CDate(S_1)).ToString("00") & " tháng " & Month(CDate(S_1)).ToString("00") & " năm " & Year(CDate(S_1)).ToString("0000")
 
                     Next
 
@@ -259,7 +259,7 @@ Partial Public Class Frm_HoaDon
                             ' The related-invoice date is turned into dd/MM/yyyy. It is passed to
                             ' TenNghiQuyet_GiamThue_HKD before the label text is built.
                             S_1 = Trim(row("NLHDCLQuan").InnerText)
-                            S_1 = Day(CDate(S_1)).ToString("00") & "/" & Month(CDate(S_1)).ToString("00") & "/" & Year(CDate(S_1)).ToString("0000")
+                            S_1 = DateAndTime.Day(CDate(S_1)).ToString("00") & "/" & Month(CDate(S_1)).ToString("00") & "/" & Year(CDate(S_1)).ToString("0000")
                             TenNghiQuyet_GiamThue_HKD(S_1)
                             Dim So_HoaDon_cu As String = ""
                             If KhongHien_So_0000 = False Then
@@ -800,7 +800,7 @@ Partial Public Class Frm_HoaDon
                                     ' SigningTime uses a "T" between date and time. It is replaced
                                     ' by a space so CDate can read it.
                                     S_CTime = Replace(Trim(row("SigningTime").InnerText), "T", " ")
-                                    S_CTime = Day(CDate(S_CTime)).ToString("00") & "/" & Month(CDate(S_CTime)).ToString("00") & "/" & Year(CDate(S_CTime)).ToString("0000")
+                                    S_CTime = DateAndTime.Day(CDate(S_CTime)).ToString("00") & "/" & Month(CDate(S_CTime)).ToString("00") & "/" & Year(CDate(S_CTime)).ToString("0000")
                                     S_1 &= "Ký ngày : " & S_CTime
                                     View_HoaDon_Nuoc_2.Txt_Sign.Text = S_1
                                     View_HoaDon_Nuoc_2.Txt_Sign.Visible = True
@@ -810,7 +810,7 @@ Partial Public Class Frm_HoaDon
                                 ElseIf row.Attributes("Id").InnerText = "NMua_TimeStamp" Then
                                     S_1 = "Ký bởi : " & View_HoaDon_Nuoc_2.TEN_KHACHHANG.Text & vbCrLf
                                     S_CTime = Replace(Trim(row("SigningTime").InnerText), "T", " ")
-                                    S_CTime = Day(CDate(S_CTime)).ToString("00") & "/" & Month(CDate(S_CTime)).ToString("00") & "/" & Year(CDate(S_CTime)).ToString("0000")
+                                    S_CTime = DateAndTime.Day(CDate(S_CTime)).ToString("00") & "/" & Month(CDate(S_CTime)).ToString("00") & "/" & Year(CDate(S_CTime)).ToString("0000")
                                     S_1 &= "Ký ngày : " & S_CTime
                                     View_HoaDon_Nuoc_2.Txt_Sign_KH.Text = S_1
                                     Is_HopLeChuyenDoi = True
@@ -1023,7 +1023,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_Nuoc_2.Lbl_NguoiChuyenDoi.Visible = True
                 View_HoaDon_Nuoc_2.Lbl_Ky_NguoiChuyenDoi.Visible = True
                 View_HoaDon_Nuoc_2.Lbl_NgayChuyenDoi.Visible = True
-                View_HoaDon_Nuoc_2.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(CDate(Now.ToString)).ToString("00") & " tháng " &
+                View_HoaDon_Nuoc_2.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(CDate(Now.ToString)).ToString("00") & " tháng " &
                                                             Month(CDate(Now.ToString)).ToString("00") & " năm " &
                                                             Year(CDate(Now.ToString)).ToString("0000")
             End If

@@ -150,15 +150,15 @@ Partial Public Class Frm_HoaDon
                         Dleu = Trim(FNode.Item("NLap").InnerText)
                         ' Day, Month and Year convert the NLap string to a date using the current
                         ' culture, so the XML date must be readable in that culture.
-                        TenNghiQuyet_GiamThue_HKD(Day(Dleu).ToString("00") + "/" + Month(Dleu).ToString("00") + "/" + Year(Dleu).ToString("0000"))
-                        View_BB_Huy.Txt_NgayHuy.Text = "Hôm nay, ngày " + Day(Dleu).ToString("00") + "/" + Month(Dleu).ToString("00") + "/" + Year(Dleu).ToString("0000") + " chúng tôi gồm có:"
+                        TenNghiQuyet_GiamThue_HKD(DateAndTime.Day(Dleu).ToString("00") + "/" + Month(Dleu).ToString("00") + "/" + Year(Dleu).ToString("0000"))
+                        View_BB_Huy.Txt_NgayHuy.Text = "Hôm nay, ngày " + DateAndTime.Day(Dleu).ToString("00") + "/" + Month(Dleu).ToString("00") + "/" + Year(Dleu).ToString("0000") + " chúng tôi gồm có:"
 
-                        View_BB_Huy.Txt_HoaDon_Huy.Text = View_BB_Huy.Txt_HoaDon_Huy.Text + Day(Dleu).ToString("00") + "/" + Month(Dleu).ToString("00") + "/" + Year(Dleu).ToString("0000")
+                        View_BB_Huy.Txt_HoaDon_Huy.Text = View_BB_Huy.Txt_HoaDon_Huy.Text + DateAndTime.Day(Dleu).ToString("00") + "/" + Month(Dleu).ToString("00") + "/" + Year(Dleu).ToString("0000")
 
                         ' K is the number of days from the cutoff in DateDiff to the issue date.
                         ' Only invoices issued after that cutoff get the newer decree and circular
                         ' text. Others keep the template wording.
-                        K = DateDiff("D", "01/07/2025", Day(Dleu).ToString("00") + "/" + Month(Dleu).ToString("00") + "/" + Year(Dleu).ToString("0000"))
+                        K = DateDiff("D", "01/07/2025", DateAndTime.Day(Dleu).ToString("00") + "/" + Month(Dleu).ToString("00") + "/" + Year(Dleu).ToString("0000"))
                         If K > 0 Then
 
                             View_BB_Huy.Txt_NghiDinh.Text = "Căn cứ Nghị định số 70/2025/NĐ-CP ngày 20 tháng 03 năm 2025 của Chính phủ quy định về hóa đơn, chứng từ;"
@@ -564,9 +564,9 @@ Partial Public Class Frm_HoaDon
                                 ' no fractional seconds or time zone follow the time.
                                 XmlDocDate = Replace(Trim(FNode_NB.Item("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    XmlDocDate = Day(XmlDocDate).ToString("00") + "/" + Month(XmlDocDate).ToString("00") + "/" + Year(XmlDocDate).ToString("0000") + Strings.Right(XmlDocDate, 9)
+                                    XmlDocDate = DateAndTime.Day(XmlDocDate).ToString("00") + "/" + Month(XmlDocDate).ToString("00") + "/" + Year(XmlDocDate).ToString("0000") + Strings.Right(XmlDocDate, 9)
                                 Else
-                                    XmlDocDate = Day(XmlDocDate).ToString("00") + "/" + Month(XmlDocDate).ToString("00") + "/" + Year(XmlDocDate).ToString("0000")
+                                    XmlDocDate = DateAndTime.Day(XmlDocDate).ToString("00") + "/" + Month(XmlDocDate).ToString("00") + "/" + Year(XmlDocDate).ToString("0000")
                                 End If
                                 AttributeValue = AttributeValue + "Ký ngày : " + XmlDocDate
                                 View_BB_Huy.Txt_Sign.Text = AttributeValue
@@ -590,9 +590,9 @@ Partial Public Class Frm_HoaDon
                                 AttributeValue = "Ký bởi : " + View_BB_Huy.TEN_KHACHHANG.Text + vbCrLf
                                 XmlDocDate = Replace(Trim(FNode_KH.Item("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    XmlDocDate = Day(XmlDocDate).ToString("00") + "/" + Month(XmlDocDate).ToString("00") + "/" + Year(XmlDocDate).ToString("0000") + Strings.Right(XmlDocDate, 9)
+                                    XmlDocDate = DateAndTime.Day(XmlDocDate).ToString("00") + "/" + Month(XmlDocDate).ToString("00") + "/" + Year(XmlDocDate).ToString("0000") + Strings.Right(XmlDocDate, 9)
                                 Else
-                                    XmlDocDate = Day(XmlDocDate).ToString("00") + "/" + Month(XmlDocDate).ToString("00") + "/" + Year(XmlDocDate).ToString("0000")
+                                    XmlDocDate = DateAndTime.Day(XmlDocDate).ToString("00") + "/" + Month(XmlDocDate).ToString("00") + "/" + Year(XmlDocDate).ToString("0000")
                                 End If
                                 AttributeValue = AttributeValue + "Ký ngày : " + XmlDocDate
                                 View_BB_Huy.Txt_Sign_KH.Text = AttributeValue

@@ -85,7 +85,7 @@ Partial Public Class Frm_HoaDon
                         NgayThongBao = Trim(Matches("NTBao").InnerText)
                         ' The date is parsed as a string by Day, Month and Year, then shown as
                         ' "Ngày dd tháng MM năm yyyy".
-                        View_BB_SS.Txt_Ngay_Thongbao.Text = "Ngày " & Day(NgayThongBao).ToString("00") & " tháng " & Month(NgayThongBao).ToString("00") & " năm " & Year(NgayThongBao).ToString("0000")
+                        View_BB_SS.Txt_Ngay_Thongbao.Text = "Ngày " & DateAndTime.Day(NgayThongBao).ToString("00") & " tháng " & Month(NgayThongBao).ToString("00") & " năm " & Year(NgayThongBao).ToString("0000")
                     Next
                 Catch ex As Exception
                     MsgBox("Thông báo sai sót không hợp lệ. Thông tin người nộp thuế.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
@@ -119,7 +119,7 @@ Partial Public Class Frm_HoaDon
                                     ' The T is replaced by a space so the ISO date-time form can
                                     ' be parsed by Day, Month and Year.
                                     Ngay_Ky = Replace(Trim(Matches("SigningTime").InnerText), "T", " ")
-                                    Ngay_Ky = Day(Ngay_Ky).ToString("00") & "/" & Month(Ngay_Ky).ToString("00") & "/" & Year(Ngay_Ky).ToString("0000")
+                                    Ngay_Ky = DateAndTime.Day(Ngay_Ky).ToString("00") & "/" & Month(Ngay_Ky).ToString("00") & "/" & Year(Ngay_Ky).ToString("0000")
                                     TThai = TThai & "Ký ngày : " & Ngay_Ky
 
                                     View_BB_SS.Txt_Sign.Text = TThai
@@ -202,7 +202,7 @@ Partial Public Class Frm_HoaDon
                             newRow_NSD("SHDon") = Trim(Matches("SHDon").InnerText)
 
                             Ngay = Trim(Matches("Ngay").InnerText)
-                            Ngay = Day(Ngay).ToString("00") & "/" & Month(Ngay).ToString("00") & "/" & Year(Ngay).ToString("0000")
+                            Ngay = DateAndTime.Day(Ngay).ToString("00") & "/" & Month(Ngay).ToString("00") & "/" & Year(Ngay).ToString("0000")
                             newRow_NSD("Ngay") = Ngay
 
                             Loai_ThongBao = Trim(Matches("LADHDDT").InnerText)
@@ -313,7 +313,7 @@ Partial Public Class Frm_HoaDon
                                 For Each Matches As XmlNode In xtable
                                     Try
                                         Ngay_Ky = Replace(Trim(Matches("SigningTime").InnerText), "T", " ")
-                                        Ngay_Ky = Day(Ngay_Ky).ToString("00") & "/" & Month(Ngay_Ky).ToString("00") & "/" & Year(Ngay_Ky).ToString("0000")
+                                        Ngay_Ky = DateAndTime.Day(Ngay_Ky).ToString("00") & "/" & Month(Ngay_Ky).ToString("00") & "/" & Year(Ngay_Ky).ToString("0000")
                                         ' TThai still holds the "Ký bởi" line built from the
                                         ' X509Data block above, so this block must keep running
                                         ' after that one.

@@ -77,16 +77,16 @@ Partial Public Class Frm_HoaDon
                         Chuoi = Trim(nItem("NLap").InnerText)
                         ' NLap is reformatted as dd/MM/yyyy, e.g. "2025-07-15" becomes
                         ' "15/07/2025".
-                        TenNghiQuyet_GiamThue_HKD(Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000"))
-                        tmpDate = Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000")
+                        TenNghiQuyet_GiamThue_HKD(DateAndTime.Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000"))
+                        tmpDate = DateAndTime.Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000")
                         'Cho xem bien ban
-                        View_BB_Huy2.Txt_NgayHuy.Text = "Hôm nay, ngày " & Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000") & " chúng tôi gồm có:"
-                        View_BB_Huy2.Txt_HoaDon_Huy.Text = View_BB_Huy2.Txt_HoaDon_Huy.Text & Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000")
+                        View_BB_Huy2.Txt_NgayHuy.Text = "Hôm nay, ngày " & DateAndTime.Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000") & " chúng tôi gồm có:"
+                        View_BB_Huy2.Txt_HoaDon_Huy.Text = View_BB_Huy2.Txt_HoaDon_Huy.Text & DateAndTime.Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000")
                         ' Both strings are converted to dates using the current culture. The newer
                         ' decree and circular texts replace the template wording only when the
                         ' invoice date is strictly later than the reference date; the same day or
                         ' earlier keeps the template texts.
-                        nSoNgay = DateDiff("D", "01/07/2025", Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000"))
+                        nSoNgay = DateDiff("D", "01/07/2025", DateAndTime.Day(Chuoi).ToString("00") & "/" & Month(Chuoi).ToString("00") & "/" & Year(Chuoi).ToString("0000"))
                         If nSoNgay > 0 Then
                             View_BB_Huy2.Txt_NghiDinh.Text = "Căn cứ Nghị định số 70/2025/NĐ-CP ngày 20 tháng 03 năm 2025 của Chính phủ quy định về hóa đơn, chứng từ;"
                             View_BB_Huy2.Txt_ThongTu.Text = "Căn cứ Thông tư số 32/2025/TT-BTC ngày 31 tháng 5 năm 2025 của Bộ Tài chính hướng dẫn thực hiện một số điều của Luật Quản lý thuế ngày 13 tháng 6 năm 2019, Nghị định số 123/2020/NĐ-CP ngày 19 tháng 10 năm 2020 của Chính phủ quy định về hóa đơn, chứng từ;"
@@ -396,9 +396,9 @@ Partial Public Class Frm_HoaDon
                                     ' value shows the date only.
                                     Chuoi = "Ký bởi : " & View_BB_Huy2.TEN_CONGTY.Text & vbCrLf : Tmp_NgayKy = Replace(Trim(Tmp1("SigningTime").InnerText), "T", " ")
                                     If GIOKY = 0 Then
-                                        Tmp_NgayKy = (Day(Tmp_NgayKy).ToString("00") & "/" & Month(Tmp_NgayKy).ToString("00") & "/" & Year(Tmp_NgayKy).ToString("0000") & Strings.Right(Tmp_NgayKy, 9))
+                                        Tmp_NgayKy = (DateAndTime.Day(Tmp_NgayKy).ToString("00") & "/" & Month(Tmp_NgayKy).ToString("00") & "/" & Year(Tmp_NgayKy).ToString("0000") & Strings.Right(Tmp_NgayKy, 9))
                                     Else
-                                        Tmp_NgayKy = (Day(Tmp_NgayKy).ToString("00") & "/" & Month(Tmp_NgayKy).ToString("00") & "/" & Year(Tmp_NgayKy).ToString("0000"))
+                                        Tmp_NgayKy = (DateAndTime.Day(Tmp_NgayKy).ToString("00") & "/" & Month(Tmp_NgayKy).ToString("00") & "/" & Year(Tmp_NgayKy).ToString("0000"))
                                     End If
                                     Chuoi = Chuoi & "Ký ngày : " & Tmp_NgayKy
                                     View_BB_Huy2.Txt_Sign.Text = Chuoi : View_BB_Huy2.Txt_Sign.Visible = True : View_BB_Huy2.Img_Sign.Visible = True : Is_ChuKySo = True
@@ -406,9 +406,9 @@ Partial Public Class Frm_HoaDon
                                     If Tmp1.Attributes("Id").InnerText = "NMua_TimeStamp" Then
                                         Chuoi = "Ký bởi : " & View_BB_Huy2.TEN_KHACHHANG.Text & vbCrLf : Tmp_NgayKy = Replace(Trim(Tmp1("SigningTime").InnerText), "T", " ")
                                         If GIOKY = 0 Then
-                                            Tmp_NgayKy = (Day(Tmp_NgayKy).ToString("00") & "/" & Month(Tmp_NgayKy).ToString("00") & "/" & Year(Tmp_NgayKy).ToString("0000") & Strings.Right(Tmp_NgayKy, 9))
+                                            Tmp_NgayKy = (DateAndTime.Day(Tmp_NgayKy).ToString("00") & "/" & Month(Tmp_NgayKy).ToString("00") & "/" & Year(Tmp_NgayKy).ToString("0000") & Strings.Right(Tmp_NgayKy, 9))
                                         Else
-                                            Tmp_NgayKy = (Day(Tmp_NgayKy).ToString("00") & "/" & Month(Tmp_NgayKy).ToString("00") & "/" & Year(Tmp_NgayKy).ToString("0000"))
+                                            Tmp_NgayKy = (DateAndTime.Day(Tmp_NgayKy).ToString("00") & "/" & Month(Tmp_NgayKy).ToString("00") & "/" & Year(Tmp_NgayKy).ToString("0000"))
                                         End If
                                         Chuoi = Chuoi & "Ký ngày : " & Tmp_NgayKy
                                         View_BB_Huy2.Txt_Sign_KH.Text = Chuoi : Is_ChuKySo = True : View_BB_Huy2.Txt_Sign_KH.Visible = True : View_BB_Huy2.Img_Sign_KH.Visible = True

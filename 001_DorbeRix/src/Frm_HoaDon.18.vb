@@ -102,15 +102,15 @@ Partial Public Class Frm_HoaDon
                         Ngay_Hoa_Don = Trim([ON]("NLap").InnerText)
                         ' NLap is parsed as a date and rebuilt as dd/MM/yyyy. For example,
                         ' "yyyy-MM-dd" input becomes "dd/MM/yyyy".
-                        Me.TenNghiQuyet_GiamThue_HKD("" & Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000"))
+                        Me.TenNghiQuyet_GiamThue_HKD("" & DateAndTime.Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000"))
 
-                        View_BB_DC.Txt_NgayHuy.Text = "Hôm nay, ngày " & Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000") & " chúng tôi gồm có:"
-                        View_BB_DC.Txt_Mau_KyHieu.Text = View_BB_DC.Txt_Mau_KyHieu.Text & "" & Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000") & ""
+                        View_BB_DC.Txt_NgayHuy.Text = "Hôm nay, ngày " & DateAndTime.Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000") & " chúng tôi gồm có:"
+                        View_BB_DC.Txt_Mau_KyHieu.Text = View_BB_DC.Txt_Mau_KyHieu.Text & "" & DateAndTime.Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000") & ""
                         ' Both strings are turned into dates using the current culture. Dem_Trang
                         ' is reused here as a day count. Only an invoice date after the fixed date
                         ' replaces the decree and circular lines; the same day or earlier keeps
                         ' the report's own text.
-                        Dem_Trang = DateDiff("D", "01/07/2025", "" & Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000") & "")
+                        Dem_Trang = DateDiff("D", "01/07/2025", "" & DateAndTime.Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000") & "")
                         If Dem_Trang > 0 Then
                             View_BB_DC.Txt_NghiDinh.Text = "Căn cứ Nghị định số 70/2025/NĐ-CP ngày 20 tháng 03 năm 2025 của Chính phủ quy định về hóa đơn, chứng từ;"
                             View_BB_DC.Txt_ThongTu.Text = "Căn cứ Thông tư số 32/2025/TT-BTC ngày 31 tháng 5 năm 2025 của Bộ Tài chính hướng dẫn thực hiện một số điều của Luật Quản lý thuế ngày 13 tháng 6 năm 2019, Nghị định số 123/2020/NĐ-CP ngày 19 tháng 10 năm 2020 của Chính phủ quy định về hóa đơn, chứng từ;"
@@ -173,7 +173,7 @@ Partial Public Class Frm_HoaDon
                         Try
                             View_BB_DC.Txt_HoaDon_Huy.Text = " - Mẫu " & Trim([ON]("KHMSHDCLQuan").InnerText) & " Ký hiệu: " & Trim([ON]("KHHDCLQuan").InnerText) & " số : " & Val(Trim([ON]("SHDCLQuan").InnerText.ToString)).ToString("00000000") & " phát hành: "
                             Ngay_Hoa_Don = Trim([ON]("NLHDCLQuan").InnerText)
-                            View_BB_DC.Txt_HoaDon_Huy.Text = View_BB_DC.Txt_HoaDon_Huy.Text & "" & Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000") & ""
+                            View_BB_DC.Txt_HoaDon_Huy.Text = View_BB_DC.Txt_HoaDon_Huy.Text & "" & DateAndTime.Day(Ngay_Hoa_Don).ToString("00") & "/" & Month(Ngay_Hoa_Don).ToString("00") & "/" & Year(Ngay_Hoa_Don).ToString("0000") & ""
 
                             ' The text is converted to a number for the comparison. "2" sets
                             ' Is_DieuChinhHD to 2, which makes an adjustment record; any other
@@ -467,9 +467,9 @@ Partial Public Class Frm_HoaDon
                                 ' the date only.
                                 ChuKy = Replace(Trim(ChiTietNode("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    ChuKy = "" & Day(ChuKy).ToString("00") & "/" & Month(ChuKy).ToString("00") & "/" & Year(ChuKy).ToString("0000") & "" & Microsoft.VisualBasic.Right(ChuKy, 9)
+                                    ChuKy = "" & DateAndTime.Day(ChuKy).ToString("00") & "/" & Month(ChuKy).ToString("00") & "/" & Year(ChuKy).ToString("0000") & "" & Microsoft.VisualBasic.Right(ChuKy, 9)
                                 Else
-                                    ChuKy = "" & Day(ChuKy).ToString("00") & "/" & Month(ChuKy).ToString("00") & "/" & Year(ChuKy).ToString("0000") & ""
+                                    ChuKy = "" & DateAndTime.Day(ChuKy).ToString("00") & "/" & Month(ChuKy).ToString("00") & "/" & Year(ChuKy).ToString("0000") & ""
                                 End If
                                 BufferKetQua = BufferKetQua & "Ký ngày : " & ChuKy
                                 View_BB_DC.Txt_Sign.Text = BufferKetQua
@@ -497,9 +497,9 @@ Partial Public Class Frm_HoaDon
                                 BufferKetQua = "Ký bởi : " & View_BB_DC.TEN_KHACHHANG.Text & vbNewLine
                                 ChuKy = Replace(Trim(ChiTietNode("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    ChuKy = "" & Day(ChuKy).ToString("00") & "/" & Month(ChuKy).ToString("00") & "/" & Year(ChuKy).ToString("0000") & "" & Microsoft.VisualBasic.Right(ChuKy, 9)
+                                    ChuKy = "" & DateAndTime.Day(ChuKy).ToString("00") & "/" & Month(ChuKy).ToString("00") & "/" & Year(ChuKy).ToString("0000") & "" & Microsoft.VisualBasic.Right(ChuKy, 9)
                                 Else
-                                    ChuKy = "" & Day(ChuKy).ToString("00") & "/" & Month(ChuKy).ToString("00") & "/" & Year(ChuKy).ToString("0000") & ""
+                                    ChuKy = "" & DateAndTime.Day(ChuKy).ToString("00") & "/" & Month(ChuKy).ToString("00") & "/" & Year(ChuKy).ToString("0000") & ""
                                 End If
                                 BufferKetQua = BufferKetQua & "Ký ngày : " & ChuKy
                                 View_BB_DC.Txt_Sign_KH.Text = BufferKetQua

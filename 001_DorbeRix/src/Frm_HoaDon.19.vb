@@ -177,7 +177,7 @@ Partial Public Class Frm_HoaDon
 
                         'Ngày ghi trên hoá đơn
 
-                        View_ChungTu_TNCN.Txt_Ngay_HD.Text = "Ngày (date) " & Day(CDate(Gia_Tri)).ToString("00") &
+                        View_ChungTu_TNCN.Txt_Ngay_HD.Text = "Ngày (date) " & DateAndTime.Day(CDate(Gia_Tri)).ToString("00") &
                                                     " tháng (month) " & Month(CDate(Gia_Tri)).ToString("00") &
                                                     " năm (year) " & Year(CDate(Gia_Tri)).ToString("0000")
 
@@ -711,7 +711,7 @@ Partial Public Class Frm_HoaDon
                                 ' replaced by a space, Day, Month and Year can convert it, and the
                                 ' result is "dd/MM/yyyy". Is_Chung_Tu_Thuc becomes True only when
                                 ' this conversion succeeds.
-                                Ngay_KySo_CTy = Day(Ngay_KySo_CTy).ToString("00") & "/" & Month(Ngay_KySo_CTy).ToString("00") & "/" & Year(Ngay_KySo_CTy).ToString("0000")
+                                Ngay_KySo_CTy = DateAndTime.Day(Ngay_KySo_CTy).ToString("00") & "/" & Month(Ngay_KySo_CTy).ToString("00") & "/" & Year(Ngay_KySo_CTy).ToString("0000")
                                 Gia_Tri = Gia_Tri & "Ký ngày : " & Ngay_KySo_CTy
 
                                 View_ChungTu_TNCN.Txt_Sign.Text = Gia_Tri

@@ -72,7 +72,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception : End Try
                         MST_Buyer = Replace(MST, "-", "") : If Trim(MST_Buyer) = "" Then MST_Buyer = "          "
                         For i = 1 To Len(MST_Buyer)
-                            If i = 1 Then View_ChungTu_TNCN701.MST_0.Text = Left(MST_Buyer, 1) : View_ChungTu_TNCN701.MST_0.Visible = True
+                            If i = 1 Then View_ChungTu_TNCN701.MST_0.Text = Strings.Left(MST_Buyer, 1) : View_ChungTu_TNCN701.MST_0.Visible = True
                             If i = 2 Then View_ChungTu_TNCN701.MST_1.Text = Mid(MST_Buyer, i, 1) : View_ChungTu_TNCN701.MST_1.Visible = True
                             If i = 3 Then View_ChungTu_TNCN701.MST_2.Text = Mid(MST_Buyer, i, 1) : View_ChungTu_TNCN701.MST_2.Visible = True
                             If i = 4 Then View_ChungTu_TNCN701.MST_3.Text = Mid(MST_Buyer, i, 1) : View_ChungTu_TNCN701.MST_3.Visible = True
@@ -127,7 +127,7 @@ Partial Public Class Frm_HoaDon
                         ''-----------------------------------------------------------------
                         MST_Buyer = "" : Try : MST_Buyer = Trim(cn("MST").InnerText) : Catch ex As Exception : End Try : If Trim(MST_Buyer) = "" Then MST_Buyer = "          "
                         For i = 1 To Len(MST_Buyer)
-                            If i = 1 Then View_ChungTu_TNCN701.MST_NT_0.Text = Left(MST_Buyer, 1) : View_ChungTu_TNCN701.MST_NT_0.Visible = True
+                            If i = 1 Then View_ChungTu_TNCN701.MST_NT_0.Text = Strings.Left(MST_Buyer, 1) : View_ChungTu_TNCN701.MST_NT_0.Visible = True
                             If i = 2 Then View_ChungTu_TNCN701.MST_NT_1.Text = Mid(MST_Buyer, i, 1) : View_ChungTu_TNCN701.MST_NT_1.Visible = True
                             If i = 3 Then View_ChungTu_TNCN701.MST_NT_2.Text = Mid(MST_Buyer, i, 1) : View_ChungTu_TNCN701.MST_NT_2.Visible = True
                             If i = 4 Then View_ChungTu_TNCN701.MST_NT_3.Text = Mid(MST_Buyer, i, 1) : View_ChungTu_TNCN701.MST_NT_3.Visible = True

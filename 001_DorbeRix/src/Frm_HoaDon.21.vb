@@ -49,7 +49,7 @@ Partial Public Class Frm_HoaDon
                             ' NLap "2021-03-05" becomes "Ngày 05 tháng 03 năm 2021". If the
                             ' date fails to parse, the date text stays empty, but the
                             ' registration/change mark set above is kept.
-                            NgayThangNam = "Ngày " & Day(NgayThangNam).ToString("00") & " tháng " & Month(NgayThangNam).ToString("00") & " năm " & Year(NgayThangNam).ToString("0000")
+                            NgayThangNam = "Ngày " & DateAndTime.Day(NgayThangNam).ToString("00") & " tháng " & Month(NgayThangNam).ToString("00") & " năm " & Year(NgayThangNam).ToString("0000")
                             View_ToKhai.Txt_NgayThangNam_Lap.Text = NgayThangNam
                         Catch ex As Exception
 
@@ -77,7 +77,7 @@ Partial Public Class Frm_HoaDon
                             View_ToKhai.Txt_Tel_DaiDienPL.Text = Trim(nd("DTDDPLuat").InnerText)
                             View_ToKhai.Txt_So_CCCD.Text = Trim(nd("CCCDan").InnerText)
                             View_ToKhai.Txt_GioiTinh.Text = IIf(Trim(nd("GTinh").InnerText) = "1", "Nam", "Nữ")
-                            View_ToKhai.Txt_NgaySinh.Text = Day(Trim(nd("NSDDPLuat").InnerText)).ToString("00") & "/" & Month(Trim(nd("NSDDPLuat").InnerText)).ToString("00") & "/" & Year(Trim(nd("NSDDPLuat").InnerText)).ToString("0000")
+                            View_ToKhai.Txt_NgaySinh.Text = DateAndTime.Day(Trim(nd("NSDDPLuat").InnerText)).ToString("00") & "/" & Month(Trim(nd("NSDDPLuat").InnerText)).ToString("00") & "/" & Year(Trim(nd("NSDDPLuat").InnerText)).ToString("0000")
                             ' The passport number is used only when CCCDan is present but
                             ' empty. If CCCDan, GTinh or NSDDPLuat is missing, the exception
                             ' skips this fallback.
@@ -183,7 +183,7 @@ Partial Public Class Frm_HoaDon
                                 ' parsed leaves the signature hidden, because the visibility
                                 ' flags come after the parse.
                                 NgayThangNam = Replace(Trim(nd("SigningTime").InnerText), "T", " ")
-                                NgayThangNam = Day(NgayThangNam).ToString("00") & "/" & Month(NgayThangNam).ToString("00") & "/" & Year(NgayThangNam).ToString("0000")
+                                NgayThangNam = DateAndTime.Day(NgayThangNam).ToString("00") & "/" & Month(NgayThangNam).ToString("00") & "/" & Year(NgayThangNam).ToString("0000")
                                 Ten_Cong_Ty = Ten_Cong_Ty & "Ký ngày : " & NgayThangNam
                                 View_ToKhai.Txt_Sign.Text = Ten_Cong_Ty
                                 View_ToKhai.Txt_Sign.Visible = True
@@ -406,7 +406,7 @@ Partial Public Class Frm_HoaDon
                             For Each nd As XmlNode In xn
                                 Try
                                     NgayThangNam = Replace(Trim(nd("SigningTime").InnerText), "T", " ")
-                                    NgayThangNam = Day(NgayThangNam).ToString("00") & "/" & Month(NgayThangNam).ToString("00") & "/" & Year(NgayThangNam).ToString("0000")
+                                    NgayThangNam = DateAndTime.Day(NgayThangNam).ToString("00") & "/" & Month(NgayThangNam).ToString("00") & "/" & Year(NgayThangNam).ToString("0000")
                                     ' This appends to the "Ký bởi" text left by the X509Data
                                     ' loop instead of starting fresh, so it depends on that
                                     ' loop having run first.

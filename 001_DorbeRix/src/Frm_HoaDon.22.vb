@@ -86,7 +86,7 @@ Partial Public Class Frm_HoaDon
                             ' An NLap in yyyy-MM-dd form becomes "Ngày dd tháng MM năm yyyy". If
                             ' the date fails to parse, the whole block is skipped and the date
                             ' label stays unset.
-                            ngay = "Ngày " & Day(CDate(ngay)).ToString("00") & " tháng " & Month(CDate(ngay)).ToString("00") & " năm " & Year(CDate(ngay)).ToString("0000")
+                            ngay = "Ngày " & DateAndTime.Day(CDate(ngay)).ToString("00") & " tháng " & Month(CDate(ngay)).ToString("00") & " năm " & Year(CDate(ngay)).ToString("0000")
                             View_ToKhai_CTDT.Txt_NgayThangNam_Lap.Text = ngay
                         Catch ex As Exception
 
@@ -185,7 +185,7 @@ Partial Public Class Frm_HoaDon
                                 ' "yyyy-MM-ddTHH:mm:ss". Only the date part is shown, as
                                 ' dd/MM/yyyy.
                                 ngay = Replace(Trim(xmlNode("SigningTime").InnerText), "T", " ")
-                                ngay = Day(CDate(ngay)).ToString("00") & "/" & Month(CDate(ngay)).ToString("00") & "/" & Year(CDate(ngay)).ToString("0000")
+                                ngay = DateAndTime.Day(CDate(ngay)).ToString("00") & "/" & Month(CDate(ngay)).ToString("00") & "/" & Year(CDate(ngay)).ToString("0000")
                                 sMsg = sMsg & "Ký ngày : " & ngay
                                 View_ToKhai_CTDT.Txt_Sign.Text = sMsg
                                 View_ToKhai_CTDT.Txt_Sign.Visible = True
@@ -393,7 +393,7 @@ Partial Public Class Frm_HoaDon
                             For Each xmlNode As XmlNode In xmlNodeList
                                 Try
                                     ngay = Replace(Trim(xmlNode("SigningTime").InnerText), "T", " ")
-                                    ngay = Day(CDate(ngay)).ToString("00") & "/" & Month(CDate(ngay)).ToString("00") & "/" & Year(CDate(ngay)).ToString("0000")
+                                    ngay = DateAndTime.Day(CDate(ngay)).ToString("00") & "/" & Month(CDate(ngay)).ToString("00") & "/" & Year(CDate(ngay)).ToString("0000")
                                     ' The "Ký bởi" line in sMsg comes from the certificate block
                                     ' above, so that block must run first. If it found no subject,
                                     ' sMsg still holds whatever text was left in it earlier.

@@ -141,12 +141,12 @@ Partial Public Class Frm_HoaDon
 
                         ' Day, Month and Year convert the string to a Date. "2024-03-05" gives
                         ' "05/03/2024".
-                        Ngay_Lap = Day(Str).ToString("00") & "/" & Month(Str).ToString("00") & "/" & Year(Str).ToString("0000")
+                        Ngay_Lap = DateAndTime.Day(Str).ToString("00") & "/" & Month(Str).ToString("00") & "/" & Year(Str).ToString("0000")
                         TenNghiQuyet_GiamThue_HKD(Ngay_Lap)
 
-                        View_HoaDon_1.NGAY_HOADON.Text = "Ngày " & Day(Str).ToString("00") & " tháng " & Month(Str).ToString("00") & " năm " & Year(Str).ToString("0000")
+                        View_HoaDon_1.NGAY_HOADON.Text = "Ngày " & DateAndTime.Day(Str).ToString("00") & " tháng " & Month(Str).ToString("00") & " năm " & Year(Str).ToString("0000")
 
-                        QRCODE_DATA_1 = QRCODE_DATA_1 & "-NGAY:" & Day(Str).ToString("00") & "/" & Month(Str).ToString("00") & "/" & Year(Str).ToString("0000")
+                        QRCODE_DATA_1 = QRCODE_DATA_1 & "-NGAY:" & DateAndTime.Day(Str).ToString("00") & "/" & Month(Str).ToString("00") & "/" & Year(Str).ToString("0000")
 
                         '=================Don Vi Tien Te
                         Try
@@ -390,7 +390,7 @@ Partial Public Class Frm_HoaDon
                             ' leaving the title label unchanged.
                             Str = Trim(TTHDLQuan.Item("NLHDCLQuan").InnerText)
 
-                            Str = Day(Str).ToString("00") & "/" & Month(Str).ToString("00") & "/" & Year(Str).ToString("0000")
+                            Str = DateAndTime.Day(Str).ToString("00") & "/" & Month(Str).ToString("00") & "/" & Year(Str).ToString("0000")
                             TenNghiQuyet_GiamThue_HKD(Str)
 
                             Dim So_Hoadon_QuanHe As String = ""
@@ -1230,9 +1230,9 @@ Partial Public Class Frm_HoaDon
                                 NgayKy = Replace(Trim(Item_Map_Node("SigningTime").InnerText), "T", " ")
 
                                 If GIOKY = 0 Then
-                                    NgayKy = Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000") & Strings.Right(NgayKy, 9)
+                                    NgayKy = DateAndTime.Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000") & Strings.Right(NgayKy, 9)
                                 Else
-                                    NgayKy = Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000")
+                                    NgayKy = DateAndTime.Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000")
                                 End If
 
                                 Str = Str & "Ký ngày : " & NgayKy
@@ -1258,9 +1258,9 @@ Partial Public Class Frm_HoaDon
                                 NgayKy = Replace(Trim(Item_Map_Node("SigningTime").InnerText), "T", " ")
 
                                 If GIOKY = 0 Then
-                                    NgayKy = Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000") & Strings.Right(NgayKy, 9)
+                                    NgayKy = DateAndTime.Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000") & Strings.Right(NgayKy, 9)
                                 Else
-                                    NgayKy = Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000")
+                                    NgayKy = DateAndTime.Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000")
                                 End If
 
                                 Str = Str & "Ký ngày : " & NgayKy
@@ -1286,9 +1286,9 @@ Partial Public Class Frm_HoaDon
                                 NgayKy = Replace(Trim(Item_Map_Node("SigningTime").InnerText), "T", " ")
 
                                 If GIOKY = 0 Then
-                                    NgayKy = Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000") & Strings.Right(NgayKy, 9)
+                                    NgayKy = DateAndTime.Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000") & Strings.Right(NgayKy, 9)
                                 Else
-                                    NgayKy = Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000")
+                                    NgayKy = DateAndTime.Day(NgayKy).ToString("00") & "/" & Month(NgayKy).ToString("00") & "/" & Year(NgayKy).ToString("0000")
                                 End If
 
                                 View_HoaDon_1.Txt_Sign_CQT.Text = "Ký ngày : " & NgayKy
@@ -1647,7 +1647,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_1.Lbl_Ky_NguoiChuyenDoi.Visible = True
 
                 View_HoaDon_1.Lbl_NgayChuyenDoi.Visible = True
-                View_HoaDon_1.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
+                View_HoaDon_1.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
             End If
             PrintControl1.PrintingSystem = View_HoaDon_1.PrintingSystem
             View_HoaDon_1.CreateDocument()

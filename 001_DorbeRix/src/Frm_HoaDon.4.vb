@@ -118,10 +118,10 @@ Partial Public Class Frm_HoaDon
                         NgayCT = Trim(node("NLap").InnerText)
                         ' Day, Month and Year convert the text to a Date using the current
                         ' culture.
-                        TenNghiQuyet_GiamThue_HKD(Day(NgayCT).ToString("00") & "/" & Month(NgayCT).ToString("00") & "/" & Year(NgayCT).ToString("0000"))
+                        TenNghiQuyet_GiamThue_HKD(DateAndTime.Day(NgayCT).ToString("00") & "/" & Month(NgayCT).ToString("00") & "/" & Year(NgayCT).ToString("0000"))
 
-                        View_HoaDon_3.NGAY_HOADON.Text = "Ngày " & Day(NgayCT).ToString("00") & " tháng " & Month(NgayCT).ToString("00") & " năm " & Year(NgayCT).ToString("0000")
-                        ThongTin += "-NGAY:" & Day(NgayCT).ToString("00") & "/" & Month(NgayCT).ToString("00") & "/" & Year(NgayCT).ToString("0000")
+                        View_HoaDon_3.NGAY_HOADON.Text = "Ngày " & DateAndTime.Day(NgayCT).ToString("00") & " tháng " & Month(NgayCT).ToString("00") & " năm " & Year(NgayCT).ToString("0000")
+                        ThongTin += "-NGAY:" & DateAndTime.Day(NgayCT).ToString("00") & "/" & Month(NgayCT).ToString("00") & "/" & Year(NgayCT).ToString("0000")
 
                         Try
                             View_HoaDon_3.Txt_DV_TIENTE.Text = Trim(node("DVTTe").InnerText)
@@ -386,7 +386,7 @@ Partial Public Class Frm_HoaDon
                         Try
                             Ngay = Trim(node("NLHDCLQuan").InnerText)
 
-                            Ngay = Day(Ngay).ToString("00") & "/" & Month(Ngay).ToString("00") & "/" & Year(Ngay).ToString("0000")
+                            Ngay = DateAndTime.Day(Ngay).ToString("00") & "/" & Month(Ngay).ToString("00") & "/" & Year(Ngay).ToString("0000")
 
                             ' Called again with the related invoice's date, so that date is the
                             ' last one passed before layout continues.
@@ -1251,9 +1251,9 @@ Partial Public Class Frm_HoaDon
                                     ' With GIOKY 0 the time is kept. After "T" becomes a space,
                                     ' the last 9 characters are " HH:mm:ss", so "…T14:05:09" gives
                                     ' " 14:05:09" after the date.
-                                    Thoi_Gian_KyHD = Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000") & Strings.Right(Thoi_Gian_KyHD, 9)
+                                    Thoi_Gian_KyHD = DateAndTime.Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000") & Strings.Right(Thoi_Gian_KyHD, 9)
                                 Else
-                                    Thoi_Gian_KyHD = Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000")
+                                    Thoi_Gian_KyHD = DateAndTime.Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000")
                                 End If
 
                                 ThongTin_Ky = ThongTin_Ky & "Ký ngày : " & Thoi_Gian_KyHD
@@ -1285,9 +1285,9 @@ Partial Public Class Frm_HoaDon
                                 Thoi_Gian_KyHD = Replace(Trim(node("SigningTime").InnerText), "T", " ")
 
                                 If GIOKY = 0 Then
-                                    Thoi_Gian_KyHD = Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000") & Strings.Right(Thoi_Gian_KyHD, 9)
+                                    Thoi_Gian_KyHD = DateAndTime.Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000") & Strings.Right(Thoi_Gian_KyHD, 9)
                                 Else
-                                    Thoi_Gian_KyHD = Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000")
+                                    Thoi_Gian_KyHD = DateAndTime.Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000")
                                 End If
 
                                 ThongTin_Ky = ThongTin_Ky & "Ký ngày : " & Thoi_Gian_KyHD
@@ -1315,9 +1315,9 @@ Partial Public Class Frm_HoaDon
                                 Thoi_Gian_KyHD = Replace(Trim(node("SigningTime").InnerText), "T", " ")
 
                                 If GIOKY = 0 Then
-                                    Thoi_Gian_KyHD = Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000") & Strings.Right(Thoi_Gian_KyHD, 9)
+                                    Thoi_Gian_KyHD = DateAndTime.Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000") & Strings.Right(Thoi_Gian_KyHD, 9)
                                 Else
-                                    Thoi_Gian_KyHD = Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000")
+                                    Thoi_Gian_KyHD = DateAndTime.Day(Thoi_Gian_KyHD).ToString("00") & "/" & Month(Thoi_Gian_KyHD).ToString("00") & "/" & Year(Thoi_Gian_KyHD).ToString("0000")
                                 End If
                                 ' The CQT date is written first, and the subject name is put in
                                 ' front of it in the X509Data block below.
@@ -1686,7 +1686,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_3.Lbl_Ky_NguoiChuyenDoi.Visible = True
                 View_HoaDon_3.Lbl_NgayChuyenDoi.Visible = True
 
-                View_HoaDon_3.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
+                View_HoaDon_3.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
 
             End If
 

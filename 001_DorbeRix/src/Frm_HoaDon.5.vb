@@ -143,10 +143,10 @@ Partial Public Class Frm_HoaDon
 
                         'Ngày tháng năm
                         N_Lap_ThayThe = Trim(nod("NLap").InnerText)
-                        TenNghiQuyet_GiamThue_HKD(Day(N_Lap_ThayThe).ToString("00") & "/" & Month(N_Lap_ThayThe).ToString("00") & "/" & Year(N_Lap_ThayThe).ToString("0000"))
+                        TenNghiQuyet_GiamThue_HKD(DateAndTime.Day(N_Lap_ThayThe).ToString("00") & "/" & Month(N_Lap_ThayThe).ToString("00") & "/" & Year(N_Lap_ThayThe).ToString("0000"))
 
-                        View_HoaDon_4.NGAY_HOADON.Text = "Ngày (date) " & Day(N_Lap_ThayThe).ToString("00") & " tháng (month) " & Month(N_Lap_ThayThe).ToString("00") & " năm (year) " & Year(N_Lap_ThayThe).ToString("0000")
-                        BarCode = BarCode & "-NGAY:" & Day(N_Lap_ThayThe).ToString("00") & "/" & Month(N_Lap_ThayThe).ToString("00") & "/" & Year(N_Lap_ThayThe).ToString("0000")
+                        View_HoaDon_4.NGAY_HOADON.Text = "Ngày (date) " & DateAndTime.Day(N_Lap_ThayThe).ToString("00") & " tháng (month) " & Month(N_Lap_ThayThe).ToString("00") & " năm (year) " & Year(N_Lap_ThayThe).ToString("0000")
+                        BarCode = BarCode & "-NGAY:" & DateAndTime.Day(N_Lap_ThayThe).ToString("00") & "/" & Month(N_Lap_ThayThe).ToString("00") & "/" & Year(N_Lap_ThayThe).ToString("0000")
 
                         'Đơn vị tiền tệ
                         Try
@@ -421,7 +421,7 @@ Partial Public Class Frm_HoaDon
                             ' The related invoice date is rewritten as dd/MM/yyyy by parsing it
                             ' with the current culture. The same text is passed to
                             ' TenNghiQuyet_GiamThue_HKD and used in the title.
-                            N_Lap_ThayThe = Day(N_Lap_ThayThe).ToString("00") & "/" & Month(N_Lap_ThayThe).ToString("00") & "/" & Year(N_Lap_ThayThe).ToString("0000")
+                            N_Lap_ThayThe = DateAndTime.Day(N_Lap_ThayThe).ToString("00") & "/" & Month(N_Lap_ThayThe).ToString("00") & "/" & Year(N_Lap_ThayThe).ToString("0000")
 
                             ' This runs after the call at 125, so for a replacement or adjustment
                             ' invoice the last call gets the related invoice's date.
@@ -1353,9 +1353,9 @@ Partial Public Class Frm_HoaDon
                                 ' "T" was replaced by a space, so the last 9 characters are the
                                 ' time part, for example " 14:05:09".
                                 If GIOKY = 0 Then
-                                    GIO_KY = Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000") & Strings.Right(GIO_KY, 9)
+                                    GIO_KY = DateAndTime.Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000") & Strings.Right(GIO_KY, 9)
                                 Else
-                                    GIO_KY = Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000")
+                                    GIO_KY = DateAndTime.Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000")
 
                                 End If
 
@@ -1383,9 +1383,9 @@ Partial Public Class Frm_HoaDon
                                 GIO_KY = Replace(Trim(nod("SigningTime").InnerText), "T", " ")
 
                                 If GIOKY = 0 Then
-                                    GIO_KY = Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000") & Strings.Right(GIO_KY, 9)
+                                    GIO_KY = DateAndTime.Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000") & Strings.Right(GIO_KY, 9)
                                 Else
-                                    GIO_KY = Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000")
+                                    GIO_KY = DateAndTime.Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000")
 
                                 End If
 
@@ -1414,9 +1414,9 @@ Partial Public Class Frm_HoaDon
                                 GIO_KY = Replace(Trim(nod("SigningTime").InnerText), "T", " ")
 
                                 If GIOKY = 0 Then
-                                    GIO_KY = Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000") & Strings.Right(GIO_KY, 9)
+                                    GIO_KY = DateAndTime.Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000") & Strings.Right(GIO_KY, 9)
                                 Else
-                                    GIO_KY = Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000")
+                                    GIO_KY = DateAndTime.Day(GIO_KY).ToString("00") & "/" & Month(GIO_KY).ToString("00") & "/" & Year(GIO_KY).ToString("0000")
 
                                 End If
 
@@ -1774,7 +1774,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_4.Lbl_Ky_NguoiChuyenDoi.Visible = True
                 View_HoaDon_4.Lbl_NgayChuyenDoi.Visible = True
                 ' The conversion date is the current local date, not a date from the file.
-                View_HoaDon_4.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(Now.ToString()).ToString("00") & " tháng " & Month(Now.ToString()).ToString("00") & " năm " & Year(Now.ToString()).ToString("0000")
+                View_HoaDon_4.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(Now.ToString()).ToString("00") & " tháng " & Month(Now.ToString()).ToString("00") & " năm " & Year(Now.ToString()).ToString("0000")
 
             End If
 

@@ -160,11 +160,11 @@ Partial Public Class Frm_HoaDon
 
                         ' Day/Month/Year convert NLap with the current culture's date parsing. A
                         ' value it cannot read throws and ends the whole TTChung block as invalid.
-                        TenNghiQuyet_GiamThue_HKD(Day(sTempt).ToString("00") & "/" & Month(sTempt).ToString("00") & "/" & Year(sTempt).ToString("0000"))
+                        TenNghiQuyet_GiamThue_HKD(DateAndTime.Day(sTempt).ToString("00") & "/" & Month(sTempt).ToString("00") & "/" & Year(sTempt).ToString("0000"))
 
-                        View_HoaDon_5.NGAY_HOADON.Text = "Ngày (date) " & Day(sTempt).ToString("00") & " tháng (month) " & Month(sTempt).ToString("00") & " năm (year) " & Year(sTempt).ToString("0000")
+                        View_HoaDon_5.NGAY_HOADON.Text = "Ngày (date) " & DateAndTime.Day(sTempt).ToString("00") & " tháng (month) " & Month(sTempt).ToString("00") & " năm (year) " & Year(sTempt).ToString("0000")
 
-                        Str_BangKeXuatHang = Str_BangKeXuatHang & "-NGAY:" & Day(sTempt).ToString("00") & "/" & Month(sTempt).ToString("00") & "/" & Year(sTempt).ToString("0000")
+                        Str_BangKeXuatHang = Str_BangKeXuatHang & "-NGAY:" & DateAndTime.Day(sTempt).ToString("00") & "/" & Month(sTempt).ToString("00") & "/" & Year(sTempt).ToString("0000")
 
                         Try
                             View_HoaDon_5.Txt_DV_TIENTE.Text = Trim(Tagname("DVTTe").InnerText)
@@ -368,7 +368,7 @@ Partial Public Class Frm_HoaDon
                         Try
 
                             sTempt = Trim(Tagname("NLHDCLQuan").InnerText)
-                            sTempt = Day(sTempt).ToString("00") & "/" & Month(sTempt).ToString("00") & "/" & Year(sTempt).ToString("0000")
+                            sTempt = DateAndTime.Day(sTempt).ToString("00") & "/" & Month(sTempt).ToString("00") & "/" & Year(sTempt).ToString("0000")
                             TenNghiQuyet_GiamThue_HKD(sTempt)
 
                             Dim SHDCLQuan As String = ""
@@ -1226,9 +1226,9 @@ Partial Public Class Frm_HoaDon
                                 ' fraction or zone suffix. GIOKY other than 0 keeps the date only.
                                 sGioKy = Replace(Trim(Tagname("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    sGioKy = Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000") & Strings.Right(sGioKy, 9)
+                                    sGioKy = DateAndTime.Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000") & Strings.Right(sGioKy, 9)
                                 Else
-                                    sGioKy = Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000")
+                                    sGioKy = DateAndTime.Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000")
                                 End If
                                 sTempt = sTempt & "Ký ngày : " & sGioKy
 
@@ -1255,9 +1255,9 @@ Partial Public Class Frm_HoaDon
 
                                 sGioKy = Replace(Trim(Tagname("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    sGioKy = Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000") & Strings.Right(sGioKy, 9)
+                                    sGioKy = DateAndTime.Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000") & Strings.Right(sGioKy, 9)
                                 Else
-                                    sGioKy = Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000")
+                                    sGioKy = DateAndTime.Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000")
                                 End If
                                 sTempt = sTempt & "Ký ngày : " & sGioKy
 
@@ -1284,9 +1284,9 @@ Partial Public Class Frm_HoaDon
                             Try
                                 sGioKy = Replace(Trim(Tagname("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    sGioKy = Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000") & Strings.Right(sGioKy, 9)
+                                    sGioKy = DateAndTime.Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000") & Strings.Right(sGioKy, 9)
                                 Else
-                                    sGioKy = Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000")
+                                    sGioKy = DateAndTime.Day(sGioKy).ToString("00") & "/" & Month(sGioKy).ToString("00") & "/" & Year(sGioKy).ToString("0000")
                                 End If
 
                                 ' This loop must run before the X509Data loop for CQT. That loop
@@ -1648,7 +1648,7 @@ Partial Public Class Frm_HoaDon
 
                 ' Now is turned into text and read back by Day/Month/Year with the same culture,
                 ' giving today's date.
-                View_HoaDon_5.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
+                View_HoaDon_5.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
             End If
 
             PrintControl1.PrintingSystem = View_HoaDon_5.PrintingSystem

@@ -38,7 +38,7 @@ Partial Public Class Frm_HoaDon
 
             Try
                 Dim Vbfile As System.Xml.XmlDocument
-                Vbfile = New Xml.XmlDocument
+                Vbfile = New System.Xml.XmlDocument
                 ' With no resolver, DTDs or entities referenced by the file are not fetched.
                 Vbfile.XmlResolver = Nothing
                 Vbfile.Load(File_XML)
@@ -54,7 +54,7 @@ Partial Public Class Frm_HoaDon
 
                 Dim Tong_Cong As Double
 
-                Dim XmlNode_NVu As Xml.XmlElement
+                Dim XmlNode_NVu As System.Xml.XmlElement
 
                 Dim Node_XMLData As XmlNodeList
 
@@ -145,9 +145,9 @@ Partial Public Class Frm_HoaDon
                         ' The date string is converted by the current culture before Day, Month
                         ' and Year are taken. A value that cannot be converted throws and rejects
                         ' the slip.
-                        View_HoaDon_7.NGAY_HOADON.Text = "Ngày " + Day(Chuoi_DaGiaiMa).ToString("00") + " tháng " + Month(Chuoi_DaGiaiMa).ToString("00") + " năm " + Year(Chuoi_DaGiaiMa).ToString("0000")
+                        View_HoaDon_7.NGAY_HOADON.Text = "Ngày " + DateAndTime.Day(Chuoi_DaGiaiMa).ToString("00") + " tháng " + Month(Chuoi_DaGiaiMa).ToString("00") + " năm " + Year(Chuoi_DaGiaiMa).ToString("0000")
 
-                        RiChtext &= "-NGAY:" & Day(Chuoi_DaGiaiMa).ToString("00") + "/" + Month(Chuoi_DaGiaiMa).ToString("00") + "/" + Year(Chuoi_DaGiaiMa).ToString("0000")
+                        RiChtext &= "-NGAY:" & DateAndTime.Day(Chuoi_DaGiaiMa).ToString("00") + "/" + Month(Chuoi_DaGiaiMa).ToString("00") + "/" + Year(Chuoi_DaGiaiMa).ToString("0000")
 
 
                         Try
@@ -312,7 +312,7 @@ Partial Public Class Frm_HoaDon
 
                             Chuoi_DaGiaiMa = Trim(Entry1("NLHDCLQuan").InnerText)
 
-                            SHD = Day(Chuoi_DaGiaiMa).ToString("00") + "/" + Month(Chuoi_DaGiaiMa).ToString("00") + "/" + Year(Chuoi_DaGiaiMa).ToString("0000")
+                            SHD = DateAndTime.Day(Chuoi_DaGiaiMa).ToString("00") + "/" + Month(Chuoi_DaGiaiMa).ToString("00") + "/" + Year(Chuoi_DaGiaiMa).ToString("0000")
                             ' ==========V1.5.5
                             TenNghiQuyet_GiamThue_HKD(SHD)
                             ' ===============
@@ -623,7 +623,7 @@ Partial Public Class Frm_HoaDon
                         XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("NBan")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("SignatureProperty")
 
-                        For Each Entry1 As Xml.XmlNode In Node_XMLData
+                        For Each Entry1 As System.Xml.XmlNode In Node_XMLData
                             Try
                                 Ky_Boi = "Ký bởi : " & View_HoaDon_7.TEN_CONGTY.Text & vbCrLf
                                 NgayKy_ChuKySo = Replace(Trim(Entry1("SigningTime").InnerText), "T", " ")
@@ -634,10 +634,10 @@ Partial Public Class Frm_HoaDon
                                     ' the time with its leading space. "...T10:15:30" gives "
                                     ' 10:15:30", appended to dd/MM/yyyy. A nonzero GIOKY prints
                                     ' the date only.
-                                    NgayKy_ChuKySo = Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000") + Microsoft.VisualBasic.Right(NgayKy_ChuKySo, 9)
+                                    NgayKy_ChuKySo = DateAndTime.Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000") + Microsoft.VisualBasic.Right(NgayKy_ChuKySo, 9)
 
                                 Else
-                                    NgayKy_ChuKySo = Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000")
+                                    NgayKy_ChuKySo = DateAndTime.Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000")
 
                                 End If
 
@@ -660,7 +660,7 @@ Partial Public Class Frm_HoaDon
                         XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("NMua")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("SignatureProperty")
 
-                        For Each Entry1 As Xml.XmlNode In Node_XMLData
+                        For Each Entry1 As System.Xml.XmlNode In Node_XMLData
                             Try
                                 ' The buyer signature shows the unit name (TEN_KHACHHANG), not the
                                 ' buyer-person name.
@@ -669,11 +669,11 @@ Partial Public Class Frm_HoaDon
 
 
                                 If GIOKY = 0 Then
-                                    NgayKy_ChuKySo = Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000") + Microsoft.VisualBasic.Right(NgayKy_ChuKySo, 9)
+                                    NgayKy_ChuKySo = DateAndTime.Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000") + Microsoft.VisualBasic.Right(NgayKy_ChuKySo, 9)
 
 
                                 Else
-                                    NgayKy_ChuKySo = Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000")
+                                    NgayKy_ChuKySo = DateAndTime.Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000")
 
                                 End If
 
@@ -696,17 +696,17 @@ Partial Public Class Frm_HoaDon
                         XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("CQT")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("SignatureProperty")
 
-                        For Each Entry1 As Xml.XmlNode In Node_XMLData
+                        For Each Entry1 As System.Xml.XmlNode In Node_XMLData
                             Try
 
                                 NgayKy_ChuKySo = Replace(Trim(Entry1("SigningTime").InnerText), "T", " ")
 
 
                                 If GIOKY = 0 Then
-                                    NgayKy_ChuKySo = Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000") + Microsoft.VisualBasic.Right(NgayKy_ChuKySo, 9)
+                                    NgayKy_ChuKySo = DateAndTime.Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000") + Microsoft.VisualBasic.Right(NgayKy_ChuKySo, 9)
 
                                 Else
-                                    NgayKy_ChuKySo = Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000")
+                                    NgayKy_ChuKySo = DateAndTime.Day(NgayKy_ChuKySo).ToString("00") + "/" + Month(NgayKy_ChuKySo).ToString("00") + "/" + Year(NgayKy_ChuKySo).ToString("0000")
 
                                 End If
 
@@ -722,7 +722,7 @@ Partial Public Class Frm_HoaDon
                         XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("NBan")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("X509Data")
 
-                        For Each Entry1 As Xml.XmlNode In Node_XMLData
+                        For Each Entry1 As System.Xml.XmlNode In Node_XMLData
                             Try
                                 View_HoaDon_7.Lbl_Key_CKSo_CTy.Text = Trim(Entry1("X509Certificate").InnerText)
                             Catch ex As Exception
@@ -736,7 +736,7 @@ Partial Public Class Frm_HoaDon
                         XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("NMua")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("X509Data")
 
-                        For Each Entry1 As Xml.XmlNode In Node_XMLData
+                        For Each Entry1 As System.Xml.XmlNode In Node_XMLData
                             Try
                                 View_HoaDon_7.Lbl_Key_CKSo_KH.Text = Trim(Entry1("X509Certificate").InnerText)
                             Catch ex As Exception
@@ -750,7 +750,7 @@ Partial Public Class Frm_HoaDon
                         XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("CQT")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("X509Data")
 
-                        For Each Entry1 As Xml.XmlNode In Node_XMLData
+                        For Each Entry1 As System.Xml.XmlNode In Node_XMLData
                             Try
                                 ' Keeps only the CN value of the subject, in upper case.
                                 ' "CN=Abc,O=X" becomes "ABC". With no "CN=", the whole subject is

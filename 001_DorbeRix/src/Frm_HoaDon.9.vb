@@ -132,9 +132,9 @@ Partial Public Class Frm_HoaDon
 
                         Tam_Gia = Trim(Nod_Tmp("NLap").InnerText)
 
-                        TenNghiQuyet_GiamThue_HKD(Day(Tam_Gia).ToString("00") & "/" & Month(Tam_Gia).ToString("00") & "/" & Year(Tam_Gia).ToString("0000"))
-                        View_HoaDon_8.NGAY_HOADON.Text = "Ngày (date) " & Day(Tam_Gia).ToString("00") & " tháng (month) " & Month(Tam_Gia).ToString("00") & " năm (year) " & Year(Tam_Gia).ToString("0000")
-                        NgayBienBan_TTHDon &= "-NGAY:" & Day(Tam_Gia).ToString("00") & "/" & Month(Tam_Gia).ToString("00") & "/" & Year(Tam_Gia).ToString("0000")
+                        TenNghiQuyet_GiamThue_HKD(DateAndTime.Day(Tam_Gia).ToString("00") & "/" & Month(Tam_Gia).ToString("00") & "/" & Year(Tam_Gia).ToString("0000"))
+                        View_HoaDon_8.NGAY_HOADON.Text = "Ngày (date) " & DateAndTime.Day(Tam_Gia).ToString("00") & " tháng (month) " & Month(Tam_Gia).ToString("00") & " năm (year) " & Year(Tam_Gia).ToString("0000")
+                        NgayBienBan_TTHDon &= "-NGAY:" & DateAndTime.Day(Tam_Gia).ToString("00") & "/" & Month(Tam_Gia).ToString("00") & "/" & Year(Tam_Gia).ToString("0000")
 
                         Try
                             View_HoaDon_8.Txt_DV_TIENTE.Text = Trim(Nod_Tmp("DVTTe").InnerText)
@@ -365,7 +365,7 @@ Partial Public Class Frm_HoaDon
                     For Each Nod_Tmp As Object In OtherNode
                         Try
                             Tam_Gia = Trim(Nod_Tmp("NLHDCLQuan").InnerText)
-                            Tam_Gia = Day(Tam_Gia).ToString("00") & "/" & Month(Tam_Gia).ToString("00") & "/" & Year(Tam_Gia).ToString("0000")
+                            Tam_Gia = DateAndTime.Day(Tam_Gia).ToString("00") & "/" & Month(Tam_Gia).ToString("00") & "/" & Year(Tam_Gia).ToString("0000")
 
                             TenNghiQuyet_GiamThue_HKD(Tam_Gia)
 
@@ -1084,9 +1084,9 @@ Partial Public Class Frm_HoaDon
                                 ' non-zero GIOKY shows the date only.
                                 Str_SigningTime = Replace(Trim(Child_node.Item("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    Str_SigningTime = Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000") & Microsoft.VisualBasic.Right(Str_SigningTime, 9)
+                                    Str_SigningTime = DateAndTime.Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000") & Microsoft.VisualBasic.Right(Str_SigningTime, 9)
                                 Else
-                                    Str_SigningTime = Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000")
+                                    Str_SigningTime = DateAndTime.Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000")
                                 End If
                                 Tam_Gia = Tam_Gia & "Ký ngày : " & Str_SigningTime
                                 View_HoaDon_8.Txt_Sign.Text = Tam_Gia
@@ -1112,9 +1112,9 @@ Partial Public Class Frm_HoaDon
                                 Tam_Gia = "Ký bởi : " & View_HoaDon_8.TEN_KHACHHANG.Text & vbNewLine
                                 Str_SigningTime = Replace(Trim(Child_node.Item("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    Str_SigningTime = Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000") & Microsoft.VisualBasic.Right(Str_SigningTime, 9)
+                                    Str_SigningTime = DateAndTime.Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000") & Microsoft.VisualBasic.Right(Str_SigningTime, 9)
                                 Else
-                                    Str_SigningTime = Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000")
+                                    Str_SigningTime = DateAndTime.Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000")
                                 End If
                                 Tam_Gia = Tam_Gia & "Ký ngày : " & Str_SigningTime
                                 View_HoaDon_8.Txt_Sign_KH.Text = Tam_Gia
@@ -1135,9 +1135,9 @@ Partial Public Class Frm_HoaDon
                             Try
                                 Str_SigningTime = Replace(Trim(Child_node.Item("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
-                                    Str_SigningTime = Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000") & Microsoft.VisualBasic.Right(Str_SigningTime, 9)
+                                    Str_SigningTime = DateAndTime.Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000") & Microsoft.VisualBasic.Right(Str_SigningTime, 9)
                                 Else
-                                    Str_SigningTime = Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000")
+                                    Str_SigningTime = DateAndTime.Day(Str_SigningTime).ToString("00") & "/" & Month(Str_SigningTime).ToString("00") & "/" & Year(Str_SigningTime).ToString("0000")
                                 End If
                                 View_HoaDon_8.Txt_Sign_CQT.Text = "Ký ngày : " & Str_SigningTime
                             Catch ex As Exception
@@ -1416,7 +1416,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_8.Lbl_Ky_NguoiChuyenDoi.Visible = True
                 View_HoaDon_8.Lbl_NgayChuyenDoi.Visible = True
                 ' The conversion date is the current local date at the time of printing.
-                View_HoaDon_8.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
+                View_HoaDon_8.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
 
             End If
             ' The print control must be bound to the report's printing system before the

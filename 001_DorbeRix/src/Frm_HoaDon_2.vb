@@ -116,12 +116,12 @@ Partial Public Class Frm_HoaDon
                     ' Day, Month and Year convert the string to a date using the current culture,
                     ' so yyyy-MM-dd becomes dd/MM/yyyy. An unparseable NLap throws and ends this
                     ' block with the invalid-invoice message.
-                    TuNgay = Day(Ngay_HoaDon).ToString("00") & "/" & Month(Ngay_HoaDon).ToString("00") & "/" & Year(Ngay_HoaDon).ToString("0000")
+                    TuNgay = DateAndTime.Day(Ngay_HoaDon).ToString("00") & "/" & Month(Ngay_HoaDon).ToString("00") & "/" & Year(Ngay_HoaDon).ToString("0000")
 
                     TenNghiQuyet_GiamThue_HKD(TuNgay)
 
-                    View_HoaDon_2.NGAY_HOADON.Text = "Ngày " & Day(Ngay_HoaDon).ToString("00") & " tháng " & Month(Ngay_HoaDon).ToString("00") & " năm " & Year(Ngay_HoaDon).ToString("0000")
-                    ds_number &= "-NGAY:" & Day(Ngay_HoaDon).ToString("00") & "/" & Month(Ngay_HoaDon).ToString("00") & "/" & Year(Ngay_HoaDon).ToString("0000")
+                    View_HoaDon_2.NGAY_HOADON.Text = "Ngày " & DateAndTime.Day(Ngay_HoaDon).ToString("00") & " tháng " & Month(Ngay_HoaDon).ToString("00") & " năm " & Year(Ngay_HoaDon).ToString("0000")
+                    ds_number &= "-NGAY:" & DateAndTime.Day(Ngay_HoaDon).ToString("00") & "/" & Month(Ngay_HoaDon).ToString("00") & "/" & Year(Ngay_HoaDon).ToString("0000")
 
                     Try
                         View_HoaDon_2.Txt_DV_TIENTE.Text = Trim(obj("DVTTe").InnerText)
@@ -353,7 +353,7 @@ Partial Public Class Frm_HoaDon
                 For Each obj As Object In nodelist
                     Ngay_HoaDon = Trim(obj("NLHDCLQuan").InnerText)
 
-                    Ngay_HoaDon = Day(Ngay_HoaDon).ToString("00") & "/" & Month(Ngay_HoaDon).ToString("00") & "/" & Year(Ngay_HoaDon).ToString("0000")
+                    Ngay_HoaDon = DateAndTime.Day(Ngay_HoaDon).ToString("00") & "/" & Month(Ngay_HoaDon).ToString("00") & "/" & Year(Ngay_HoaDon).ToString("0000")
 
                     TenNghiQuyet_GiamThue_HKD(Ngay_HoaDon)
 
@@ -1123,9 +1123,9 @@ Partial Public Class Frm_HoaDon
                             ' GIOKY 0 keeps the time; any other value prints the date only. Only a
                             ' TTin entry sets GIOKY, and this method never resets it.
                             If GIOKY = 0 Then
-                                Thoi_diem_ky = Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000") & Microsoft.VisualBasic.Right(Thoi_diem_ky, 9)
+                                Thoi_diem_ky = DateAndTime.Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000") & Microsoft.VisualBasic.Right(Thoi_diem_ky, 9)
                             Else
-                                Thoi_diem_ky = Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000")
+                                Thoi_diem_ky = DateAndTime.Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000")
                             End If
 
                             Thu_tu_biptA = Thu_tu_biptA & "Ký ngày : " & Thoi_diem_ky
@@ -1154,9 +1154,9 @@ Partial Public Class Frm_HoaDon
                             Thoi_diem_ky = Replace(Thoi_diem_ky, "T", " ")
 
                             If GIOKY = 0 Then
-                                Thoi_diem_ky = Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000") & Microsoft.VisualBasic.Right(Thoi_diem_ky, 9)
+                                Thoi_diem_ky = DateAndTime.Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000") & Microsoft.VisualBasic.Right(Thoi_diem_ky, 9)
                             Else
-                                Thoi_diem_ky = Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000")
+                                Thoi_diem_ky = DateAndTime.Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000")
                             End If
 
                             Thu_tu_biptA = Thu_tu_biptA & "Ký ngày : " & Thoi_diem_ky
@@ -1187,9 +1187,9 @@ Partial Public Class Frm_HoaDon
                             Thoi_diem_ky = Trim(objNode("SigningTime").InnerText)
                             Thoi_diem_ky = Replace(Thoi_diem_ky, "T", " ")
                             If GIOKY = 0 Then
-                                Thoi_diem_ky = Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000") & Microsoft.VisualBasic.Right(Thoi_diem_ky, 9)
+                                Thoi_diem_ky = DateAndTime.Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000") & Microsoft.VisualBasic.Right(Thoi_diem_ky, 9)
                             Else
-                                Thoi_diem_ky = Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000")
+                                Thoi_diem_ky = DateAndTime.Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000")
                             End If
 
                             View_HoaDon_2.Txt_Sign_CQT.Text = "Ký ngày : " & Thoi_diem_ky
@@ -1425,7 +1425,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_2.Lbl_NgayChuyenDoi.Visible = True
                 ' Now goes to text and back, so the date depends on the current culture parsing
                 ' its own format.
-                View_HoaDon_2.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
+                View_HoaDon_2.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(Now.ToString).ToString("00") & " tháng " & Month(Now.ToString).ToString("00") & " năm " & Year(Now.ToString).ToString("0000")
             End If
 
             ' The print control takes the report's printing system before CreateDocument so the

@@ -96,7 +96,7 @@ Partial Public Class Frm_HoaDon
                         End If
                         '----------------------------------
                         Ngay_HD = Trim(ZRow("NLap").InnerText)
-                        View_HoaDon_Nuoc_1.Txt_NgayHoadon.Text = "Ngày " & Day(CDate(Ngay_HD)).ToString("00") & " tháng " _
+                        View_HoaDon_Nuoc_1.Txt_NgayHoadon.Text = "Ngày " & DateAndTime.Day(CDate(Ngay_HD)).ToString("00") & " tháng " _
                      & Month(CDate(Ngay_HD)).ToString("00") & " năm " & Year(CDate(Ngay_HD)).ToString("0000")
                     Next
                 Catch ex As Exception
@@ -215,7 +215,7 @@ Partial Public Class Frm_HoaDon
                     For Each ZRow As Object In retNodeList
                         Try
                             Temp = Trim(ZRow("NLHDCLQuan").InnerText)
-                            Ngay_HD = Day(CDate(Temp)).ToString("00") & "/" & _
+                            Ngay_HD = DateAndTime.Day(CDate(Temp)).ToString("00") & "/" & _
                             Month(CDate(Temp)).ToString("00") & "/" & _
                             Year(CDate(Temp)).ToString("0000")
                             TenNghiQuyet_GiamThue_HKD(Ngay_HD)
@@ -701,7 +701,7 @@ Partial Public Class Frm_HoaDon
                                     Ten_Sign = "Ký bởi : " & View_HoaDon_Nuoc_1.TEN_CONGTY.Text & vbNewLine
 
                                     Sign_Name = Replace(Trim(ZRow("SigningTime").InnerText), "T", " ")
-                                    Sign_Name = Day(CDate(Sign_Name)).ToString("00") & "/" & _
+                                    Sign_Name = DateAndTime.Day(CDate(Sign_Name)).ToString("00") & "/" & _
                                         Month(CDate(Sign_Name)).ToString("00") & "/" & _
                                         Year(CDate(Sign_Name)).ToString("0000")
 
@@ -714,7 +714,7 @@ Partial Public Class Frm_HoaDon
                                     If ZRow.Attributes("Id").InnerText = "NMua_TimeStamp" Then
                                         Ten_Sign = "Ký bởi : " & View_HoaDon_Nuoc_1.TEN_KHACHHANG.Text & vbNewLine
                                         Sign_Name = Replace(Trim(ZRow("SigningTime").InnerText), "T", " ")
-                                        Sign_Name = Day(CDate(Sign_Name)).ToString("00") & "/" & _
+                                        Sign_Name = DateAndTime.Day(CDate(Sign_Name)).ToString("00") & "/" & _
                                             Month(CDate(Sign_Name)).ToString("00") & "/" & _
                                             Year(CDate(Sign_Name)).ToString("0000")
 
@@ -896,7 +896,7 @@ Partial Public Class Frm_HoaDon
                     View_HoaDon_Nuoc_1.Lbl_Ky_NguoiChuyenDoi.Visible = True
                     View_HoaDon_Nuoc_1.Lbl_NgayChuyenDoi.Visible = True
 
-                    View_HoaDon_Nuoc_1.Lbl_NgayChuyenDoi.Text = "Ngày " & Day(Now.ToString()).ToString("00") & " tháng " _
+                    View_HoaDon_Nuoc_1.Lbl_NgayChuyenDoi.Text = "Ngày " & DateAndTime.Day(Now.ToString()).ToString("00") & " tháng " _
                          & Month(Now.ToString()).ToString("00") & " năm " & Year(Now.ToString()).ToString("0000")
                 End If
             End If
