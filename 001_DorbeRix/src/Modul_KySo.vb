@@ -79,9 +79,10 @@ FINISH_CERTIFICATE:
             Dim appearance As PdfSignatureAppearance = stamper.SignatureAppearance
 
             Dim objImage As iTextSharp.text.Image
-            objImage = iTextSharp.text.Image.GetInstance(My.Resources.Check_Sign, System.Drawing.Imaging.ImageFormat.Png)
+            Dim Png As New MemoryStream() : My.Resources.Check_Sign.Save(Png, System.Drawing.Imaging.ImageFormat.Png)
+            objImage = iTextSharp.text.Image.GetInstance(Png.ToArray())
             appearance.SignatureGraphic = objImage
-            appearance.SignatureRenderingMode = PdfSignatureAppearance.RenderingMode.DESCRIPTION
+            appearance.Render = PdfSignatureAppearance.SignatureRender.Description
             appearance.SignatureGraphic.SetAbsolutePosition(10, 15)
             Dim tp As PdfTemplate = PdfTemplate.CreateTemplate(stamper.Writer, Width, Width)
             tp.AddImage(objImage)
@@ -197,7 +198,7 @@ FINISH_CERTIFICATE:
             Dim Reference As Reference = Nothing
             Dim KeyInfo As KeyInfo = Nothing
             Dim xmlSignature As XmlElement = Nothing
-            Dim password As Security.SecureString = Nothing
+            Dim password As System.Security.SecureString = Nothing
             ' GET CERT FROM USB
             Chung_thu_KS = GetCertificateFromStore(Masothue)
             ' The private key must be an RSACryptoServiceProvider. Any other key type throws and
@@ -246,7 +247,7 @@ FINISH_CERTIFICATE:
             Dim Ngay_Thang_Str As String = ""
             ' This gives yyyy-MM-ddTHH:mm:ss in local time with no offset, so 9:05:07 becomes
             ' 09:05:07.
-            Ngay_Thang_Str = Year(CDate(Ngay_Thang)) & "-" & Month(CDate(Ngay_Thang)).ToString("00") & "-" & Day(CDate(Ngay_Thang)).ToString("00") & "T" & Hour(CDate(Ngay_Thang)).ToString("00") & ":" & Minute(CDate(Ngay_Thang)).ToString("00") & ":" & Second(CDate(Ngay_Thang)).ToString("00")
+            Ngay_Thang_Str = Year(CDate(Ngay_Thang)) & "-" & Month(CDate(Ngay_Thang)).ToString("00") & "-" & DateAndTime.Day(CDate(Ngay_Thang)).ToString("00") & "T" & Hour(CDate(Ngay_Thang)).ToString("00") & ":" & Minute(CDate(Ngay_Thang)).ToString("00") & ":" & Second(CDate(Ngay_Thang)).ToString("00")
 
             signedXML.KeyInfo = KeyInfo
             Dim URI As String = xmlDoc.DocumentElement.NamespaceURI
