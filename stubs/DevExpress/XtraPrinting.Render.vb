@@ -45,8 +45,9 @@ Namespace DevExpress.XtraPrinting
             Return ((size * 1.15F - ascent - descent) / 2 + ascent) * 100.0F / 72.0F
         End Function
 
-        ''' <summary>The lines of an item's text: its own line breaks and, when it wraps, the words that fit in the
-        ''' padded width (a word wider than that is broken between characters).</summary>
+        ''' <summary>The lines of an item's text: its own line breaks (a label that isn't Multiline shows them as
+        ''' spaces) and, when it wraps, the words that fit in the padded width (a word wider than that is broken
+        ''' between characters).</summary>
         Friend Shared Function Lines(item As PageItem) As List(Of String)
             Dim result As New List(Of String)
             If String.IsNullOrEmpty(item.Text) Then Return result
@@ -54,7 +55,9 @@ Namespace DevExpress.XtraPrinting
             Dim size = item.Font.SizeInPoints
             Dim width = item.Padding.Deflate(item.Bounds).Width * 0.72F
             Dim fits = Function(s As String) bf.GetWidthPoint(s, size) <= width
-            For Each paragraph In item.Text.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).Split(CChar(vbLf))
+            Dim text = item.Text.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf)
+            If Not item.Multiline Then text = text.Replace(vbLf, " ")
+            For Each paragraph In text.Split(CChar(vbLf))
                 If Not item.WordWrap Then
                     result.Add(paragraph)
                     Continue For

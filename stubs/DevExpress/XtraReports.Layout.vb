@@ -302,7 +302,7 @@ Namespace DevExpress.XtraReports.UI
         Private Shared Function TextItem(c As XRLabel, rect As RectangleF, row As DataRow) As PageItem
             Dim binding = c.DataBindings.FirstOrDefault(Function(b) b.PropertyName = "Text")
             Dim item As New PageItem With {.Kind = ItemKind.Text, .Text = If(binding IsNot Nothing, binding.Format(row), c.Text),
-                .Font = c.Font, .Alignment = c.TextAlignment, .Padding = c.Padding, .WordWrap = c.WordWrap}
+                .Font = c.Font, .Alignment = c.TextAlignment, .Padding = c.Padding, .WordWrap = c.WordWrap, .Multiline = c.Multiline}
             Describe(item, c, rect)
             Return item
         End Function

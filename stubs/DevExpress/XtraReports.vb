@@ -111,8 +111,9 @@ Namespace DevExpress.XtraReports.UI
         Public Property ImageTransparency As Integer
     End Class
 
-    Public Class XRControlCollection
-        Inherits Collection(Of XRControl)
+    ''' <summary>Child controls, rows, cells or bands: what is added gets its owner as parent.</summary>
+    Public Class XRCollection(Of T As XRControl)
+        Inherits Collection(Of T)
 
         Private ReadOnly _owner As XRControl
 
@@ -120,15 +121,23 @@ Namespace DevExpress.XtraReports.UI
             _owner = owner
         End Sub
 
-        Public Sub AddRange(controls As XRControl())
-            For Each c In controls
-                Add(c)
+        Public Sub AddRange(items As T())
+            For Each element In items
+                Add(element)
             Next
         End Sub
 
-        Protected Overrides Sub InsertItem(index As Integer, item As XRControl)
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
             item.Parent = _owner
             MyBase.InsertItem(index, item)
+        End Sub
+    End Class
+
+    Public Class XRControlCollection
+        Inherits XRCollection(Of XRControl)
+
+        Friend Sub New(owner As XRControl)
+            MyBase.New(owner)
         End Sub
     End Class
 
@@ -362,23 +371,10 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class XRTableCellCollection
-        Inherits Collection(Of XRTableCell)
-
-        Private ReadOnly _row As XRTableRow
+        Inherits XRCollection(Of XRTableCell)
 
         Friend Sub New(row As XRTableRow)
-            _row = row
-        End Sub
-
-        Public Sub AddRange(cells As XRTableCell())
-            For Each c In cells
-                Add(c)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As XRTableCell)
-            item.Parent = _row
-            MyBase.InsertItem(index, item)
+            MyBase.New(row)
         End Sub
     End Class
 
@@ -415,23 +411,10 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class XRTableRowCollection
-        Inherits Collection(Of XRTableRow)
-
-        Private ReadOnly _table As XRTable
+        Inherits XRCollection(Of XRTableRow)
 
         Friend Sub New(table As XRTable)
-            _table = table
-        End Sub
-
-        Public Sub AddRange(rows As XRTableRow())
-            For Each r In rows
-                Add(r)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As XRTableRow)
-            item.Parent = _table
-            MyBase.InsertItem(index, item)
+            MyBase.New(table)
         End Sub
     End Class
 
@@ -478,23 +461,10 @@ Namespace DevExpress.XtraReports.UI
     End Class
 
     Public Class BandCollection
-        Inherits Collection(Of Band)
-
-        Private ReadOnly _owner As XRControl
+        Inherits XRCollection(Of Band)
 
         Friend Sub New(owner As XRControl)
-            _owner = owner
-        End Sub
-
-        Public Sub AddRange(bands As Band())
-            For Each b In bands
-                Add(b)
-            Next
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As Band)
-            item.Parent = _owner
-            MyBase.InsertItem(index, item)
+            MyBase.New(owner)
         End Sub
     End Class
 
@@ -536,9 +506,31 @@ Namespace DevExpress.XtraReports.UI
     Public Class XtraReportBase
         Inherits Band
 
+        Private _dataSource As Object
+        Private _dataMember As String = ""
+
         Public ReadOnly Property Bands As BandCollection
+
+        ''' <summary>New data makes the report's document out of date: export and print then create it again.</summary>
         Public Property DataSource As Object
-        Public Property DataMember As String = ""
+            Get
+                Return _dataSource
+            End Get
+            Set(value As Object)
+                _dataSource = value
+                If Report IsNot Nothing Then Report.Outdated = True
+            End Set
+        End Property
+
+        Public Property DataMember As String
+            Get
+                Return _dataMember
+            End Get
+            Set(value As String)
+                _dataMember = value
+                If Report IsNot Nothing Then Report.Outdated = True
+            End Set
+        End Property
 
         Public Sub New()
             Bands = New BandCollection(Me)
@@ -555,6 +547,7 @@ Namespace DevExpress.XtraReports.UI
         Implements ISupportInitialize
 
         Private ReadOnly _printingSystem As New PrintingSystemBase
+        Friend Outdated As Boolean
 
         Public Property Margins As New System.Drawing.Printing.Margins(100, 100, 100, 100)
         Public Property PageWidth As Integer = 850
@@ -582,6 +575,7 @@ Namespace DevExpress.XtraReports.UI
         ''' <summary>Lays the pages out from the current bands, controls and data, then raises PrintOnPage for each
         ''' printed control on each page; what the handlers leave is what the pages show.</summary>
         Public Sub CreateDocument()
+            Outdated = False
             Dim pages = New DocumentBuilder(Me).Build()
             _printingSystem.SetPages(pages)
             DocumentBuilder.RaisePrintOnPage(pages)
@@ -589,7 +583,7 @@ Namespace DevExpress.XtraReports.UI
         End Sub
 
         Private Sub EnsureDocument()
-            If Pages.Count = 0 Then CreateDocument()
+            If Pages.Count = 0 OrElse Outdated Then CreateDocument()
         End Sub
 
         ''' <summary>Writes the pages as a PDF file.</summary>
