@@ -227,6 +227,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly AutoFilters As New Dictionary(Of GridColumn, TextBox)
         Private Syncing As Boolean
         Private EditStart As Object
+        Private FindShown As Boolean
 
         Public Event CellValueChanged As CellValueChangedEventHandler
 
@@ -308,6 +309,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Public Sub ShowFindPanel()
+            FindShown = True
             Host.FindPanel.Visible = True
             Host.FindBox.Focus()
         End Sub
@@ -365,7 +367,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim Parts As New List(Of String)
             If FilterString.Trim() <> "" Then Parts.Add("(" & FilterString & ")")
             Dim Find = Host.FindBox.Text.Trim()
-            If Host.FindPanel.Visible AndAlso Find <> "" Then
+            If FindShown AndAlso Find <> "" Then
                 Dim AnyColumn = ShownColumns().ConvertAll(Function(c) TextOf(c) & " LIKE '%" & LikeText(Find) & "%'")
                 If AnyColumn.Count > 0 Then Parts.Add("(" & String.Join(" OR ", AnyColumn) & ")")
             End If
