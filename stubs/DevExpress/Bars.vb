@@ -184,7 +184,7 @@ Namespace DevExpress.XtraBars
         End Property
 
         Friend Overrides Function CreateLinkControl(ByVal large As Boolean) As Control
-            Dim Box As New TextBox With {.Text = CStr(EditValue), .Enabled = Enabled, .Visible = Visibility = BarItemVisibility.Always, .Width = Width * 2, .Margin = New Padding(2, 4, 2, 2)}
+            Dim Box As New TextBox With {.Text = CStr(EditValue), .Enabled = Enabled, .Visible = Visibility = BarItemVisibility.Always, .Width = Width, .Margin = New Padding(2, 4, 2, 2)}
             AddHandler Box.TextChanged, Sub() EditValue = Box.Text
             Return Box
         End Function
