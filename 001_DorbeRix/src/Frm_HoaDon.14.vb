@@ -2,6 +2,7 @@ Partial Public Class Frm_HoaDon
     Inherits DevExpress.XtraEditors.XtraForm
 #Region "Hiệu ứng màn che Form"
     Sub Hien_NgatTrang()
+        Is_Hien_NgatTrang = True
     End Sub
 
 
