@@ -267,13 +267,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         ' The filter in DevExpress criteria syntax; the simple comparisons the program writes ([COL] = 'x' joined
-        ' with and/or) read the same as a DataView RowFilter, so it is applied as it is, at once.
+        ' with and/or) read the same as a DataView RowFilter, so it is applied as it is, at once. It replaces the
+        ' auto filter row's conditions, which are part of the view's filter.
         Public Property ActiveFilterString As String
             Get
                 Return FilterString
             End Get
             Set(ByVal value As String)
                 FilterString = If(value, "")
+                For Each Entry In AutoFilters
+                    Entry.Value.Text = ""
+                Next
                 ApplyFilter()
             End Set
         End Property
