@@ -299,6 +299,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return Shown(rowHandle)(fieldName)
         End Function
 
+        ' The table row behind a row handle.
+        Public Function GetDataRow(ByVal rowHandle As Integer) As DataRow
+            If Shown Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= Shown.Count Then Return Nothing
+            Return Shown(rowHandle).Row
+        End Function
+
         Public Sub MoveBy(ByVal delta As Integer)
             FocusedRowHandle = Math.Max(Focused, 0) + delta
         End Sub
