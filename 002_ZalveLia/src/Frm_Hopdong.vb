@@ -86,7 +86,7 @@ Public Class Frm_Hopdong
         Try
             ' The whole table is rewritten after each edit. Only GHI_CHU can be edited: the other
             ' columns are ReadOnly, and DA_KY has AllowEdit off.
-            Tbl_HD.Rows(GridView1.FocusedRowHandle).Item(e.Column.FieldName) = e.Value
+            GridView1.GetDataRow(GridView1.FocusedRowHandle).Item(e.Column.FieldName) = e.Value
             Tbl_HD.WriteXml(File_HopDong)
         Catch ex As Exception
 
@@ -102,7 +102,7 @@ Public Class Frm_Hopdong
             ' Keeps the old position so focus can be moved back near the deleted row after
             ' rebinding.
             Tmp = CInt(GridView1.FocusedRowHandle)
-            Tbl_HD.Rows(GridView1.FocusedRowHandle).Delete()
+            GridView1.GetDataRow(GridView1.FocusedRowHandle).Delete()
             Tbl_HD.WriteXml(File_HopDong)
             GridControl1.DataSource = Tbl_HD
             GridView1.MoveBy(Tmp)
