@@ -267,13 +267,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         ' The filter in DevExpress criteria syntax; the simple comparisons the program writes ([COL] = 'x' joined
-        ' with and/or) read the same as a DataView RowFilter, so it is applied as it is, at once.
+        ' with and/or) read the same as a DataView RowFilter, so it is applied as it is, at once. It replaces the
+        ' auto filter row's conditions, which are part of the view's filter.
         Public Property ActiveFilterString As String
             Get
                 Return FilterString
             End Get
             Set(ByVal value As String)
                 FilterString = If(value, "")
+                For Each Entry In AutoFilters
+                    Entry.Value.Text = ""
+                Next
                 ApplyFilter()
             End Set
         End Property
@@ -298,6 +302,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Public Function GetRowCellValue(ByVal rowHandle As Integer, ByVal fieldName As String) As Object
             If Shown Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= Shown.Count OrElse Not Data.Columns.Contains(fieldName) Then Return Nothing
             Return Shown(rowHandle)(fieldName)
+        End Function
+
+        ' The table row behind a row handle.
+        Public Function GetDataRow(ByVal rowHandle As Integer) As DataRow
+            If Shown Is Nothing OrElse rowHandle < 0 OrElse rowHandle >= Shown.Count Then Return Nothing
+            Return Shown(rowHandle).Row
         End Function
 
         Public Sub MoveBy(ByVal delta As Integer)
