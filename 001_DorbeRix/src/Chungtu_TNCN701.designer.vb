@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Chungtu_TNCN701
     Inherits DevExpress.XtraReports.UI.XtraReport
 
