@@ -199,7 +199,7 @@ Hien_Form:
             Rib_Dulieu.Text = Language(834)
 
             Button_Open.Caption = Language(1282)
-            Cmd_Close.Caption = Language(1282)
+            Cmd_Close.Caption = Language(1283)
             Cmd_Print_HDDT.Caption = Language(1188)
             Cmd_View_PDF.Caption = Language(1179)
             Cmd_Xuat_PDF.Caption = Language(1284)
