@@ -140,6 +140,7 @@ Public Class Main_Hoadon
                 KhongHien_So_0000_GOC = False
                 Frm_HoaDon.MdiParent = Me
                 Frm_HoaDon.Tham_So(File_XML, Pin)
+                If Pin = 11 Then Frm_HoaDon.Xuat_PDF(Replace(Replace(File_XML, ".XML", ""), ".ACP", "") & ".PDF", 11)
                 Frm_ScreenProgessBar.Dispose()
                 Try
                     Kill(File_Config_VAT)
