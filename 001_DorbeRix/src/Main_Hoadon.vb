@@ -73,6 +73,11 @@ Public Class Main_Hoadon
         End Try
 
       
+        MyConnectString_BQ = Trim(Getini_Str("CONECTDATA", "MyConnectString_BQ", File_Config))
+        MyConnectString_HoaDonDT = Trim(Getini_Str("CONECTDATA", "MyConnectString_HoaDonDT", File_Config))
+        FTP_SERVER_HD = Trim(Getini_Str("CONECTDATA", "FTP_SERVER_HD", File_Config))
+        DANGNHAP_FTP_SERVER = Trim(Getini_Str("CONECTDATA", "DANGNHAP_FTP_SERVER", File_Config))
+        MATKHAU_FTP_SERVER = Trim(Getini_Str("CONECTDATA", "MATKHAU_FTP_SERVER", File_Config))
         If Trim(MyConnectString_BQ) = "" Then
             Dim C As New Class_Encrypt_Decrypt
             Dim Text1 As String = "WWtIgq9oZk6+bt+ggxQM/A0mv3D18cziVQPYliLv17z4j9YsorjsoTYdAtx+pKeUGRNPhgHPatorWENWcn9fYvbL/fvUStBdv4osgqpYjaBhiHPOKYVK5sqBwqlVbff4XMXkvBNP4Jk="
