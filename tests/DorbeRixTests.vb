@@ -34,7 +34,11 @@ Public Class DorbeRixTests
 
     ' The text of a PDF as pdftotext gives it (layout kept).
     Private Shared Function PdfText(ByVal Pdf As String) As String
-        Dim Info As New ProcessStartInfo("pdftotext", "-layout """ & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+        Return Run("pdftotext", "-layout """ & Pdf & """ -")
+    End Function
+
+    Private Shared Function Run(ByVal Program As String, ByVal Arguments As String) As String
+        Dim Info As New ProcessStartInfo(Program, Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
         Using P = Process.Start(Info)
             Dim Text = P.StandardOutput.ReadToEnd()
             P.WaitForExit()
@@ -72,6 +76,27 @@ Public Class DorbeRixTests
         For Each Value In Expected.Split("|"c)
             Assert.Contains(Value, Text)
         Next
+    End Sub
+
+    ' Job 2, the QR codes: with MA_QRCODE the invoice's own QR code, with the seller's bank fields the VietQR payment
+    ' code (Create_Img_QRCode, drawn as <file>_QRCode.PNG beside it), both printed on the invoice.
+    <Fact>
+    Public Sub Open_PutsTheQrCodesOnTheInvoice()
+        Dim Xml = Sample("HD_LAYOUT01_SHD1101.XML")
+        Dim Doc As New Xml.XmlDocument
+        Doc.Load(Xml)
+        Dim TTKhac = Doc.SelectSingleNode("//TTKhac")
+        For Each Field In {"MA_QRCODE=1", "TK_QRCODE=1101202509", "NH_QRCODE=970436", "NH_NAME_QRCODE=Vietcombank", "TEN_TK_QRCODE=CONG TY TNHH THUONG MAI SEN VANG"}
+            Dim TTin = Doc.CreateElement("TTin")
+            TTin.AppendChild(Doc.CreateElement("TTruong")).InnerText = Field.Split("="c)(0)
+            TTin.AppendChild(Doc.CreateElement("DLieu")).InnerText = Field.Split("="c)(1)
+            TTKhac.AppendChild(TTin)
+        Next
+        Doc.Save(Xml)
+        Open(Xml)
+        Assert.True(File.Exists(Path.Combine(Folder, "HD_LAYOUT01_SHD1101_QRCode.PNG")))
+        Dim Images = Run("pdfimages", "-list """ & Path.ChangeExtension(Xml, ".PDF") & """")
+        Assert.Matches("\bimage +128 +128\b", Images)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -174,10 +174,10 @@ Partial Public Class Frm_HoaDon
         ' This is one shared image per seller tax code, used when the invoice's own image is
         ' missing.
         File_Root = My.Application.Info.DirectoryPath & "\Rep_Form\SO_BAOCAO_DIENTU\" & MST_Ban & "\MaQR_Code.PNG"
-        ' File_XML here is the parameter, which hides the field of the same name. The whole path
-        ' is upper-cased, so C:\hd\a1.xml becomes C:\HD\A1_QRCODE.PNG.
-        File_QRCode = Replace(UCase(File_XML), ".XML", "_QRCode.PNG")
-        File_QRCode = Replace(UCase(File_QRCode), ".ACP", "_QRCode.PNG")
+        ' File_XML here is the parameter, which hides the field of the same name. The extension is
+        ' matched without regard to case, so C:\hd\a1.xml becomes C:\hd\a1_QRCode.PNG.
+        File_QRCode = Replace(File_XML, ".XML", "_QRCode.PNG", , , CompareMethod.Text)
+        File_QRCode = Replace(File_QRCode, ".ACP", "_QRCode.PNG", , , CompareMethod.Text)
         Create_Dir(File_Root)
         If Dir(File_Root) = "" Then
             CheckFile_QR = True
