@@ -99,6 +99,104 @@ Public Class DorbeRixTests
         Assert.Matches("\bimage +128 +128\b", Images)
     End Sub
 
+    ' Job 3: "Xuất PDF" writes the invoice's PDF at the path chosen in the save dialog.
+    <Fact>
+    Public Sub ExportPdf_WritesTheInvoiceWhereChosen()
+        Open(Sample("HD_LAYOUT03_SHD3303.XML"))
+        Dim Target = Path.Combine(Folder, "Chosen.PDF")
+        Boxes.Files.Enqueue(Target)
+        Main.Cmd_Xuat_PDF.PerformClick()
+        Assert.Contains("Ghế xoay lưng lưới cao cấp", PdfText(Target))
+        Assert.Equal("Đã thực hiện xong.", Boxes.Messages.Last())
+    End Sub
+
+    ' Job 4: "Xuất PDF chuyển đổi" shows the converted copy (Pin 11) and exports it where chosen; the "không hiển thị
+    ' số 000000" toggle shows the number without its leading zeros, and a second click brings them back.
+    <Fact>
+    Public Sub ConvertedCopy_AndTheZerosToggle()
+        Dim Xml = Sample("HD_LAYOUT01_SHD1101.XML")
+        Open(Xml)
+        Dim Target = Path.Combine(Folder, "Converted.PDF")
+        Boxes.Files.Enqueue(Target)
+        Main.Cmd_Xuat_PDF_ChuyenDoi.PerformClick()
+        Assert.Contains("(Hóa đơn chuyển đổi từ hóa đơn điện tử)", PdfText(Target))
+
+        Main.Cmd_Xuat_PDF_KhongSoKhong.PerformClick()
+        Assert.Matches("Số hóa đơn: +1101\b", PdfText(Path.ChangeExtension(Xml, ".PDF")))
+        Assert.Equal("Số hóa đơn hiển thị số 000000", Main.Cmd_Xuat_PDF_KhongSoKhong.Caption)
+        Main.Cmd_Xuat_PDF_KhongSoKhong.PerformClick()
+        Assert.Matches("Số hóa đơn: +00001101\b", PdfText(Path.ChangeExtension(Xml, ".PDF")))
+    End Sub
+
+    ' Job 5: "In hóa đơn": Frm_Print lists the installed printers, and the invoice prints on the one chosen (the CUPS PDF
+    ' printer of .ci/services, whose output lands in ~/PDF, its text partly as glyphs).
+    <Fact>
+    Public Sub Print_GoesToTheChosenPrinter()
+        Open(Sample("HD_LAYOUT04_SHD4404.XML"))
+        Dim Printers As New List(Of String)
+        Boxes.OnForm(Of Frm_Print)(Sub(F)
+                                       Printers.AddRange(F.Cb_Print.Items.Cast(Of String))
+                                       F.Cb_Print.SelectedItem = "PDF"
+                                       F.BeginInvoke(New Action(AddressOf F.Cmd_In.PerformClick))
+                                   End Sub)
+        Dim Output = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Before = If(Directory.Exists(Output), Directory.GetFiles(Output), {})
+        Main.Cmd_Print_HDDT.PerformClick()
+        Assert.Contains("PDF", Printers)
+        ' CUPS-PDF writes the job a little later; its text is compared where it stays ASCII (the seller's MST).
+        Dim Printed = Function() If(Directory.Exists(Output), Directory.GetFiles(Output).Except(Before).FirstOrDefault(Function(F) PdfText(F).Contains("0109004404")), Nothing)
+        Assert.True(Dialogs.Pump(Function() Printed() IsNot Nothing, 60))
+        File.Delete(Printed())
+    End Sub
+
+    ' Job 6: "View PDF" opens the PDF beside the XML in the system viewer (xdg-open, here one that notes what it is
+    ' asked to open), "Xuất XML" copies the XML where chosen, "Đóng" closes the invoice and disables its buttons.
+    <Fact>
+    Public Sub ViewPdf_ExportXml_AndClose()
+        Dim Xml = Sample("HD_LAYOUT06_SHD6606.XML")
+        Open(Xml)
+        Dim Viewer = Path.Combine(Folder, "xdg-open"), Asked = Path.Combine(Folder, "asked.txt")
+        File.WriteAllText(Viewer, "#!/bin/sh" & vbLf & "echo ""$1"" > '" & Asked & "'" & vbLf)
+        Run("chmod", "+x """ & Viewer & """")
+        Dim OldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Folder & ":" & OldPath)
+        Try
+            Main.Cmd_View_PDF.PerformClick()
+            Assert.True(Dialogs.Pump(Function() File.Exists(Asked), 10))
+            Assert.Equal(Path.ChangeExtension(Xml, ".PDF"), File.ReadAllText(Asked).Trim())
+        Finally
+            Environment.SetEnvironmentVariable("PATH", OldPath)
+        End Try
+
+        Dim Copy = Path.Combine(Folder, "Copy.XML")
+        Boxes.Files.Enqueue(Copy)
+        Main.Cmd_Xuat_XML.PerformClick()
+        Assert.Equal(File.ReadAllBytes(Xml), File.ReadAllBytes(Copy))
+
+        Main.Cmd_Close.PerformClick()
+        Assert.Empty(Main.MdiChildren.Where(Function(F) Not F.IsDisposed))
+        Assert.False(Main.Cmd_Print_HDDT.Enabled Or Main.Cmd_Xuat_PDF.Enabled Or Main.Cmd_View_PDF.Enabled Or Main.Cmd_Close.Enabled)
+    End Sub
+
+    ' Job 8: "Cập nhật" writes the [ELROREX] update keys to CONFIG.INI and starts CapNhat_Exe_ElroRex.exe beside the exe
+    ' (here one that notes it ran).
+    <Fact>
+    Public Sub Update_WritesTheKeysAndStartsTheUpdater()
+        Dim Updater = Path.Combine(Bin, "CapNhat_Exe_ElroRex.exe"), Ran = Path.Combine(Folder, "ran.txt")
+        File.WriteAllText(Updater, "#!/bin/sh" & vbLf & "echo ran > '" & Ran & "'" & vbLf)
+        Run("chmod", "+x """ & Updater & """")
+        Try
+            Main.Cmd_CapNhat.PerformClick()
+            Assert.True(Dialogs.Pump(Function() File.Exists(Ran), 10))
+        Finally
+            File.Delete(Updater)
+        End Try
+        Dim Ini = File.ReadAllText(Path.Combine(Bin, "CONFIG.INI"))
+        For Each Line In {"CAPNHAT_PHANMEM_TIEUDE=HOA DON DIEN TU TT78", "CAPNHAT_PHANMEM=OK", "CAPNHAT_PHANMEM_VERSION=ELROREX9.1", "LOAI_PM=HOADONDIENTU78"}
+            Assert.Contains(Line, Ini)
+        Next
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         DorbeRix.My.MyProject.Forms.Frm_HoaDon = Nothing
         DorbeRix.My.MyProject.Forms.Main_Hoadon = Nothing

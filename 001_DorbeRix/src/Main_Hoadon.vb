@@ -843,7 +843,7 @@ Hien_Form:
                 System.Diagnostics.Process.Start(File_PDF)
             Catch ex As Exception
                 Try
-                    Shell("EXPLORER.EXE  " & File_PDF, vbNormalFocus)
+                    Shell(If(Environment.OSVersion.Platform = PlatformID.Unix, "xdg-open """ & File_PDF & """", "EXPLORER.EXE  " & File_PDF), vbNormalFocus)
                 Catch ex1 As Exception
                 End Try
             End Try
