@@ -1,6 +1,7 @@
 ' Issue 4: DorbeRix's jobs from its ribbon window Main_Hoadon, driven as a user does: its ribbon items are clicked,
 ' Dialogs answers the file dialogs, message boxes and Frm_Print; the PDFs written are read with pdftotext.
 Imports System.IO
+Imports System.Security.Cryptography.Xml
 Imports DorbeRix
 
 <Collection("DorbeRix")>
@@ -195,6 +196,53 @@ Public Class DorbeRixTests
         For Each Line In {"CAPNHAT_PHANMEM_TIEUDE=HOA DON DIEN TU TT78", "CAPNHAT_PHANMEM=OK", "CAPNHAT_PHANMEM_VERSION=ELROREX9.1", "LOAI_PM=HOADONDIENTU78"}
             Assert.Contains(Line, Ini)
         Next
+    End Sub
+
+    ' Job 7: a seller-signed invoice shows its signature box; a click on it in the preview shows that signature's
+    ' certificate (the stand-in for the Windows certificate dialog).
+    <Fact>
+    Public Sub SignatureClick_ShowsTheCertificate()
+        Using Cert As New TestCert("0109001101", "CONG TY TNHH THUONG MAI SEN VANG")
+            Dim Xml = Sample("HD_LAYOUT01_SHD1101.XML")
+            Dim Doc As New Xml.XmlDocument With {.PreserveWhitespace = True}
+            Doc.Load(Xml)
+            Dim Signer As New SignedXml(Doc) With {.SigningKey = Cert.Certificate.PrivateKey}
+            Signer.Signature.Id = "NBan"
+            Signer.AddReference(New Reference("#InvoiceData"))
+            Signer.KeyInfo.AddClause(New KeyInfoX509Data(Cert.Certificate))
+            Dim Properties = Doc.CreateElement("SignatureProperties", SignedXml.XmlDsigNamespaceUrl)
+            Properties.AppendChild(Doc.CreateElement("SignatureProperty", SignedXml.XmlDsigNamespaceUrl)).AppendChild(Doc.CreateElement("SigningTime")).InnerText = "2025-09-09T10:15:30"
+            Signer.AddObject(New DataObject With {.Data = Properties.SelectNodes(".")})
+            Signer.ComputeSignature()
+            Doc.SelectSingleNode("/HDon/DSCKS/NBan").AppendChild(Doc.ImportNode(Signer.GetXml(), True))
+            Doc.Save(Xml)
+            Open(Xml)
+            Assert.Empty(Boxes.Messages)
+            Assert.Contains("Ký ngày : 09/09/2025 10:15:30", PdfText(Path.ChangeExtension(Xml, ".PDF")))
+
+            Dim Shown = ""
+            Boxes.Handlers.Add(Function(F)
+                                   If F.Text <> "Certificate" Then Return False
+                                   Shown = F.Controls("Details").Text
+                                   F.Close()
+                                   Return True
+                               End Function)
+            ClickInPreview(Main.MdiChildren.OfType(Of Frm_HoaDon).Single().PrintControl1, "Txt_Sign")
+            Assert.Contains("CN=CONG TY TNHH THUONG MAI SEN VANG", Shown)
+            Assert.Contains(Cert.Certificate.Thumbprint, Shown)
+        End Using
+    End Sub
+
+    ' A mouse click on the middle of the named report control as the preview shows it on its first page.
+    Private Shared Sub ClickInPreview(ByVal Preview As DevExpress.XtraPrinting.Control.PrintControl, ByVal Name As String)
+        Const Hidden = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim Field = Function(O As Object, F As String) O.GetType().GetField(F, Hidden).GetValue(O)
+        Dim Page = CType(Field(Field(Preview.PrintingSystem, "Pages"), "Items"), IList)(0)
+        Dim Item = CType(Field(Page, "Items"), IEnumerable).Cast(Of Object).First(Function(I) CType(Field(I, "Control"), DevExpress.XtraReports.UI.XRControl).Name = Name AndAlso CBool(Field(I, "Visible")))
+        Dim Bounds = CType(Field(Item, "Bounds"), RectangleF)
+        Dim K = Preview.CreateGraphics().DpiX / 100.0F
+        Dim At As New MouseEventArgs(MouseButtons.Left, 1, CInt(12 + (Bounds.X + Bounds.Width / 2) * K), CInt(12 + (Bounds.Y + Bounds.Height / 2) * K), 0)
+        Preview.GetType().GetMethod("OnMouseClick", Hidden).Invoke(Preview, {At})
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
