@@ -229,9 +229,9 @@ Module Module1
             xmlDigitalSignature = xmlDoc.DocumentElement.Item("DSCKS")
             Keyused = xmlDigitalSignature.GetElementsByTagName("Signature")
             For Each Lapke As XmlNode In Keyused
-                If Lapke.Attributes.Item("Id").InnerText = "NBan" Or Lapke.Attributes.Item("Id").InnerText = "NMua" Then
+                If Lapke.Attributes.ItemOf("Id").InnerText = "NBan" Or Lapke.Attributes.ItemOf("Id").InnerText = "NMua" Then
                     Try
-                        MyKey = Lapke.Attributes.Item("Id").InnerText
+                        MyKey = Lapke.Attributes.ItemOf("Id").InnerText
                         signedXml = New SignedXml(xmlDoc)
                         signedXml.LoadXml(CType(Lapke, XmlElement))
                         If signedXml.CheckSignature() Then
