@@ -778,6 +778,7 @@ Partial Public Class Frm_HoaDon
             File_PDF_Out = Replace(File_PDF_Out, Val(File_22_ACP_Dang1).ToString("00000000") + ".XML", "BB_" + Val(File_22_ACP_Dang1).ToString("00000000") + ".PDF")
 
             ' Tạo thư mục chứa PDF biên bản hủy nếu ko tồn tại 
+            File_BienBan_Hoadon = File_PDF_Out : File_BB_Online = Strings.Left(Path_FTP_Online, InStrRev(Path_FTP_Online, "/")) & System.IO.Path.GetFileName(File_PDF_Out)
             Create_Dir(File_BienBan_Hoadon)
             ' An existing PDF is deleted before export. Export errors are ignored, so the caller
             ' gets no sign that a file was not written.

@@ -490,6 +490,7 @@ Partial Public Class Frm_HoaDon
             ' "...\BB_00000123.PDF". An ".ACP" file name is handled the same way.
             FileName_BB = File_XML : FileName_BB = Replace(FileName_BB, Val(So_HD).ToString("00000000") & ".ACP", "BB_" & Val(So_HD).ToString("00000000") & ".PDF")
             FileName_BB = Replace(FileName_BB, Val(So_HD).ToString("00000000") & ".XML", "BB_" & Val(So_HD).ToString("00000000") & ".PDF")
+            File_BienBan_Hoadon = FileName_BB : File_BB_Online = Strings.Left(Path_FTP_Online, InStrRev(Path_FTP_Online, "/")) & System.IO.Path.GetFileName(FileName_BB)
             Create_Dir(File_BienBan_Hoadon)
             If Pin = 100 Or Pin = 101 Then
                 Try

@@ -680,6 +680,7 @@ Partial Public Class Frm_HoaDon
             ' "...\BB_00000123.PDF". Both the .ACP and .XML forms are covered.
             FileTemp = Replace(FileTemp, "" & Val(So_Hoa_Don).ToString("00000000") & ".ACP", "BB_" & Val(So_Hoa_Don).ToString("00000000") & ".PDF")
             FileTemp = Replace(FileTemp, "" & Val(So_Hoa_Don).ToString("00000000") & ".XML", "BB_" & Val(So_Hoa_Don).ToString("00000000") & ".PDF")
+            File_BienBan_Hoadon = FileTemp : File_BB_Online = Strings.Left(Path_FTP_Online, InStrRev(Path_FTP_Online, "/")) & System.IO.Path.GetFileName(FileTemp)
             Create_Dir(File_BienBan_Hoadon)
             ' Pin 1 prints to TenMayIn, and Pin 2 exports to File_PDF_BB. Any other Pin value
             ' builds the document without output.
