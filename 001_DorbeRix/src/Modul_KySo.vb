@@ -42,7 +42,7 @@ Module Modul_KySo
         ' Callers get Nothing here. Both signing functions then throw on the first use of the
         ' certificate, and their outer Try handles it.
         If Not B_Tim_Thay Then
-            MsgBox("K" & ChrW(244) & "ng t" & ChrW(236) & "m th" & ChrW(7845) & "y USB ch" & ChrW(7919) & " k" & ChrW(253) & " s" & ChrW(7889) & " " & Ma_so_Thue, MsgBoxStyle.Exclamation, "ElroRex K" & ChrW(253) & " " & ChrW(273) & ChrW(7879) & " t" & ChrW(7917))
+            MsgBox("Kh" & ChrW(244) & "ng t" & ChrW(236) & "m th" & ChrW(7845) & "y USB ch" & ChrW(7919) & " k" & ChrW(253) & " s" & ChrW(7889) & " " & Ma_so_Thue, MsgBoxStyle.Exclamation, "ElroRex K" & ChrW(253) & " " & ChrW(273) & ChrW(7879) & " t" & ChrW(7917))
             Chung_Thu_Num = Nothing
         End If
 FINISH_CERTIFICATE:
