@@ -227,6 +227,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly AutoFilters As New Dictionary(Of GridColumn, TextBox)
         Private Syncing As Boolean
         Private EditStart As Object
+        Private FindShown As Boolean
 
         Public Event CellValueChanged As CellValueChangedEventHandler
 
@@ -266,13 +267,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Property
 
         ' The filter in DevExpress criteria syntax; the simple comparisons the program writes ([COL] = 'x' joined
-        ' with and/or) read the same as a DataView RowFilter, so it is applied as it is, at once.
+        ' with and/or) read the same as a DataView RowFilter, so it is applied as it is, at once. It replaces the
+        ' auto filter row's conditions, which are part of the view's filter.
         Public Property ActiveFilterString As String
             Get
                 Return FilterString
             End Get
             Set(ByVal value As String)
                 FilterString = If(value, "")
+                For Each Entry In AutoFilters
+                    Entry.Value.Text = ""
+                Next
                 ApplyFilter()
             End Set
         End Property
@@ -314,6 +319,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Function
 
         Public Sub ShowFindPanel()
+            FindShown = True
             Host.FindPanel.Visible = True
             Host.FindBox.Focus()
         End Sub
@@ -371,7 +377,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim Parts As New List(Of String)
             If FilterString.Trim() <> "" Then Parts.Add("(" & FilterString & ")")
             Dim Find = Host.FindBox.Text.Trim()
-            If Host.FindPanel.Visible AndAlso Find <> "" Then
+            If FindShown AndAlso Find <> "" Then
                 Dim AnyColumn = ShownColumns().ConvertAll(Function(c) TextOf(c) & " LIKE '%" & LikeText(Find) & "%'")
                 If AnyColumn.Count > 0 Then Parts.Add("(" & String.Join(" OR ", AnyColumn) & ")")
             End If
