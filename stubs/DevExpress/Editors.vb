@@ -28,6 +28,13 @@ Namespace DevExpress.XtraEditors
             Next
             Return MyBase.ProcessCmdKey(msg, keyData)
         End Function
+
+        ' A form shown with ShowDialog that disposes itself is closed first: under Mono the other forms would stay
+        ' disabled otherwise (Windows ends the modal loop either way).
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing AndAlso Modal AndAlso Not IsDisposed Then Close()
+            MyBase.Dispose(disposing)
+        End Sub
     End Class
 
     Public Class SimpleButton
