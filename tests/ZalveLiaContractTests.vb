@@ -4,6 +4,7 @@
 Imports System.IO
 Imports ZalveLia
 
+<Collection("ZalveLia")>
 Public Class ZalveLiaContractTests
     Inherits ZalveLiaCase
 

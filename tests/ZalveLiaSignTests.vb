@@ -6,6 +6,7 @@ Imports System.IO.Packaging
 Imports System.Security.Cryptography.Xml
 Imports ZalveLia
 
+<Collection("ZalveLia")>
 Public Class ZalveLiaSignTests
     Inherits ZalveLiaCase
 

@@ -5,7 +5,6 @@ Imports ZalveLia
 
 ' What every ZalveLia test shares: a clean program folder (CONFIG.INI, DATABASE\) and registry, message boxes and
 ' modal forms answered by Dialogs, and the program's forms closed at the end.
-<Collection("ZalveLia")>
 Public MustInherit Class ZalveLiaCase
     Implements IDisposable
 
@@ -70,6 +69,7 @@ Public MustInherit Class ZalveLiaCase
     End Sub
 End Class
 
+<Collection("ZalveLia")>
 Public Class ZalveLiaStartTests
     Inherits ZalveLiaCase
 
