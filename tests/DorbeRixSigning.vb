@@ -129,11 +129,12 @@ Public Class DorbeRixSigning
         Assert.True(Main.Cmd_KyDienTu.Enabled)
     End Sub
 
-    ' The invoice's own FTP folder refuses the upload after the test file went through: "Không Upload hóa đơn điện tử
-    ' được.", the signed XML is deleted, the invoice's commands turn off and nothing is recorded.
+    ' A PATH naming another FTP host (here the same server under the name localhost) is refused: nothing goes there,
+    ' "Không Upload hóa đơn điện tử được." shows, the signed XML is deleted, the invoice's commands turn off and
+    ' nothing is recorded.
     <Fact>
-    Public Sub Sign_InvoiceFolderRefused_DropsTheSignedInvoice()
-        Unsigned(Function(T) T.Replace(Base64("HOADON_DIENTU/0106000007/1/C26TAA/00000123"), Base64("HOADON_DIENTU/0106000007/1/C26TAA/KHONG_CO/00000123")))
+    Public Sub Sign_PathOnAnotherHost_IsNotUploaded()
+        Unsigned(Function(T) T.Replace(Base64("HOADON_DIENTU/0106000007/1/C26TAA/00000123"), Base64("ftp://localhost:2121/HOADON_DIENTU/0106000007/1/C26TAA/00000123")))
         Using New TestCert("0316000007")
             Start()
             Main.Cmd_KyDienTu.PerformClick()

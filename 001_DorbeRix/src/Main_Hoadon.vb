@@ -352,6 +352,7 @@ Hien_Form:
         Frm_ScreenProgessBar.Show(Me)
         Frm_ScreenProgessBar.TopMost = True
         Application.DoEvents()
+        Path_FTP_Online = DuongDan_FTP_HoaDon(Path_FTP_Online)
         Dim UP_LOAD_OK As Boolean = FTP_UploadFile(File_XML, Path_FTP_Online & ".XML", DANGNHAP_FTP_SERVER, MATKHAU_FTP_SERVER, True)
         If UP_LOAD_OK = True Then
             Dim UP_LOAD_PDF_OK As Boolean = False
