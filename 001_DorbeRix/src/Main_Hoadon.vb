@@ -73,6 +73,11 @@ Public Class Main_Hoadon
         End Try
 
       
+        MyConnectString_BQ = Trim(Getini_Str("CONECTDATA", "MyConnectString_BQ", File_Config))
+        MyConnectString_HoaDonDT = Trim(Getini_Str("CONECTDATA", "MyConnectString_HoaDonDT", File_Config))
+        FTP_SERVER_HD = Trim(Getini_Str("CONECTDATA", "FTP_SERVER_HD", File_Config))
+        DANGNHAP_FTP_SERVER = Trim(Getini_Str("CONECTDATA", "DANGNHAP_FTP_SERVER", File_Config))
+        MATKHAU_FTP_SERVER = Trim(Getini_Str("CONECTDATA", "MATKHAU_FTP_SERVER", File_Config))
         If Trim(MyConnectString_BQ) = "" Then
             Dim C As New Class_Encrypt_Decrypt
             Dim Text1 As String = "WWtIgq9oZk6+bt+ggxQM/A0mv3D18cziVQPYliLv17z4j9YsorjsoTYdAtx+pKeUGRNPhgHPatorWENWcn9fYvbL/fvUStBdv4osgqpYjaBhiHPOKYVK5sqBwqlVbff4XMXkvBNP4Jk="
@@ -348,6 +353,7 @@ Hien_Form:
         Frm_ScreenProgessBar.Show(Me)
         Frm_ScreenProgessBar.TopMost = True
         Application.DoEvents()
+        Path_FTP_Online = DuongDan_FTP_HoaDon(Path_FTP_Online)
         Dim UP_LOAD_OK As Boolean = FTP_UploadFile(File_XML, Path_FTP_Online & ".XML", DANGNHAP_FTP_SERVER, MATKHAU_FTP_SERVER, True)
         If UP_LOAD_OK = True Then
             Dim UP_LOAD_PDF_OK As Boolean = False
@@ -839,7 +845,7 @@ Hien_Form:
                 System.Diagnostics.Process.Start(File_PDF)
             Catch ex As Exception
                 Try
-                    Shell("EXPLORER.EXE  " & File_PDF, vbNormalFocus)
+                    Shell(If(Environment.OSVersion.Platform = PlatformID.Unix, "xdg-open """ & File_PDF & """", "EXPLORER.EXE  " & File_PDF), vbNormalFocus)
                 Catch ex1 As Exception
                 End Try
             End Try
