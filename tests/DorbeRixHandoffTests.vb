@@ -1,11 +1,12 @@
 ' Issue 5: DorbeRix's hand-off start. As the launching program does, each test writes CONFIG_VAT.INI (and CONFIG.INI
 ' where it needs one) beside DorbeRix.exe in the test bin folder, then starts the program: in this process
 ' (Main_Hoadon's default instance, shown) for the pins that leave the window open, through AppRunner for those that
-' end with End. The XML files are copies of tests/Data samples in a scratch folder; printing goes to the CUPS PDF
+' end with End. The XML files are copies of tests/Data/DorbeRix samples in a scratch folder; printing goes to the CUPS PDF
 ' printer "PDF" of .ci/services, whose output lands in ~/PDF.
 Imports System.IO
 Imports DorbeRix
 
+<Collection("DorbeRix")>
 Public Class DorbeRixHandoffTests
     Implements IDisposable
 
@@ -20,11 +21,11 @@ Public Class DorbeRixHandoffTests
     ' Copies the samples into the scratch folder and writes CONFIG_VAT.INI for the first of them.
     Private Function HandOff(ByVal Pin As Integer, ByVal Xml As String, Optional ByVal View As String = "", Optional ByVal Language As String = "", Optional ByVal Others() As String = Nothing) As String
         Dim Data = New DirectoryInfo(Bin)
-        While Not Directory.Exists(Path.Combine(Data.FullName, "tests", "Data"))
+        While Not Directory.Exists(Path.Combine(Data.FullName, "tests", "Data", "DorbeRix"))
             Data = Data.Parent
         End While
         For Each Name In {Xml}.Concat(If(Others, {}))
-            File.Copy(Path.Combine(Data.FullName, "tests", "Data", Name), Path.Combine(Work, Name), True)
+            File.Copy(Path.Combine(Data.FullName, "tests", "Data", "DorbeRix", Name), Path.Combine(Work, Name), True)
         Next
         File.WriteAllLines(Path.Combine(Bin, "CONFIG_VAT.INI"), {"[ELROREX]", "CAPNHAT_PHANMEM_VERSION=ELROREX_TEST", "[ELROREX_TEST]",
             "FILE_XML=" & Path.Combine(Work, Xml), "PIN=" & Pin, "LOAI_VIEW_PM=" & View, "TEN_MAY_IN=PDF"})
@@ -223,6 +224,19 @@ Public Class DorbeRixHandoffTests
             Dim Pdf = Text(Path.ChangeExtension(Xml, ".PDF"))
             Assert.Contains("(THU TIỀN ĐIỆN)", Pdf)
             Assert.DoesNotContain("(THU TIỀN NƯỚC)", Pdf)
+        End Using
+    End Sub
+
+    ' Job 5: a FILE_XML that does not exist leaves CONFIG_VAT.INI in place, and the program starts as usual: the full
+    ' ribbon and no document.
+    <Fact>
+    Public Sub MissingFileXml_LeavesTheNormalStart()
+        File.Delete(HandOff(0, "HD_LAYOUT01_SHD1101.XML"))
+        Using Boxes As New Dialogs
+            Dim Main = Start()
+            Assert.True(File.Exists(Path.Combine(Bin, "CONFIG_VAT.INI")))
+            Assert.Equal({True, True, True, False}, {Main.Rib_Open.Visible, Main.Rib_CapNhat.Visible, Main.Rib_KyDienTu.Visible, Main.Cmd_Print_HDDT.Enabled})
+            Assert.Empty(Main.MdiChildren)
         End Using
     End Sub
 
