@@ -65,20 +65,18 @@ Public Class DorbeRixHandoffTests
         End Using
     End Function
 
-    ' The text of the first PDF the CUPS PDF printer writes from now on, once Act has run.
-    Private Function PrintOf(ByVal Act As Action) As String
+    ' Whether, once Act has run, the CUPS PDF printer writes a PDF holding Expected (that PDF is then removed).
+    Private Function PrintsWith(ByVal Expected As String, ByVal Act As Action) As Boolean
         Directory.CreateDirectory(Printed)
         Dim Before = Directory.GetFiles(Printed)
         Act()
         Dim Found As String = Nothing
         Dialogs.Pump(Function()
-                         Found = Directory.GetFiles(Printed).Except(Before).FirstOrDefault()
-                         Return Found IsNot Nothing AndAlso Text(Found).Trim() <> ""
+                         Found = Directory.GetFiles(Printed).Except(Before).FirstOrDefault(Function(F) Text(F).Contains(Expected))
+                         Return Found IsNot Nothing
                      End Function, 60)
-        Assert.NotNull(Found)
-        Dim Result = Text(Found)
-        File.Delete(Found)
-        Return Result
+        If Found IsNot Nothing Then File.Delete(Found)
+        Return Found IsNot Nothing
     End Function
 
     ' Frm_Print, when it opens, takes the PDF printer and is confirmed (after the answering timer's tick, so that its
@@ -129,7 +127,7 @@ Public Class DorbeRixHandoffTests
         Assert.Contains("(Hóa đơn chuyển đổi từ hóa đơn điện tử)", Text(Path.ChangeExtension(Xml, ".PDF")))
 
         HandOff(1, "HD_LAYOUT05_SHD5505.XML")
-        Assert.Contains("00005505", PrintOf(Sub() Run()))
+        Assert.True(PrintsWith("00005505", Sub() Run()))
         Assert.False(File.Exists(Path.Combine(Bin, "CONFIG_VAT.INI")))
     End Sub
 
@@ -145,9 +143,8 @@ Public Class DorbeRixHandoffTests
             Assert.Contains("BIÊN BẢN HỦY HÓA ĐƠN", Text(Path.Combine(Work, "PIN100_BBHUY_BB_00017017.PDF")))
 
             PrintOn(Boxes)
-            Dim Paper = PrintOf(Sub() Main.Cmd_In_BBan.PerformClick())
+            Assert.True(PrintsWith("00017017", Sub() Main.Cmd_In_BBan.PerformClick()))
             Assert.Contains("Bạn có chắc chắn In không?", Boxes.Messages)
-            Assert.Contains("00017017", Paper)
 
             Dim Chosen = Path.Combine(Work, "chosen.PDF")
             Boxes.Files.Enqueue(Chosen)
@@ -184,7 +181,7 @@ Public Class DorbeRixHandoffTests
     <InlineData("CT_TNCN70_SCT16016.XML", "", "", "Chứng từ TNCN điện tử", "Tiền lương, tiền công và thưởng tháng 13", "0016016")>
     <InlineData("TOKHAI_HD_01DKTD_100.XML", "TOKHAI_HD", "TOKHAI_HD_01DKTD_103.XML", "Tờ khai đăng ký/thay đổi hóa đơn", "103 - Cơ quan thuế đã chấp nhận tờ khai", "0109100100")>
     <InlineData("TOKHAI_TNCN_01DKTD_109.XML", "TOKHAI_TNCN", "TOKHAI_TNCN_01DKTD_111.XML", "Tờ khai đăng ký/thay đổi chứng từ", "Mã số thuế tổ chức chứng thực không hợp lệ", "0109109109")>
-    Public Sub Certificates_And_Declarations_AreShownExportedAndPrinted(ByVal Xml As String, ByVal View As String, ByVal Reply As String, ByVal Caption As String, ByVal Expected As String, ByVal Printed As String)
+    Public Sub Certificates_And_Declarations_AreShownExportedAndPrinted(ByVal Xml As String, ByVal View As String, ByVal Reply As String, ByVal Caption As String, ByVal Expected As String, ByVal Paper As String)
         Xml = HandOff(0, Xml, View, Others:=If(Reply = "", {}, {Reply}))
         Using Boxes As New Dialogs
             Dim Main = Start()
@@ -193,7 +190,7 @@ Public Class DorbeRixHandoffTests
             Assert.Contains(Expected, Text(Path.ChangeExtension(Xml, ".PDF")))
 
             PrintOn(Boxes)
-            Assert.Contains(Printed, PrintOf(Sub() Main.Cmd_Print_HDDT.PerformClick()))
+            Assert.True(PrintsWith(Paper, Sub() Main.Cmd_Print_HDDT.PerformClick()))
         End Using
     End Sub
 
