@@ -38,8 +38,7 @@ Partial Public Class Frm_HoaDon
     ''' certificate after the dialog closes.
     ''' </summary>
     Sub Hien_ChuKySo(ByVal Chuoi1 As String)
-        Dim EmplCert_sign As New X509Certificate2
-        EmplCert_sign.Import(giaimaBase64(Chuoi1))
+        Dim EmplCert_sign As New X509Certificate2(giaimaBase64(Chuoi1))
         X509Certificate2UI.DisplayCertificate(EmplCert_sign, Me.Handle)
         EmplCert_sign.Reset()
     End Sub
