@@ -245,6 +245,39 @@ Public Class DorbeRixTests
         Preview.GetType().GetMethod("OnMouseClick", Hidden).Invoke(Preview, {At})
     End Sub
 
+    ' Issue 6 job 1, the update check at start against the SQL Server stand-in (CONFIG.INI [CONECTDATA] points at it):
+    ' with no CAPNHAT_PHANMEM row (LOAI_PM 8) newer than the program's date, the program opens without a word ...
+    <Fact>
+    Public Sub UpdateCheck_NoNewerUpdate_TheProgramOpens()
+        Using Sql As New SqlStandIn("Sql_Seed.sql")
+            Main.Dispose()
+            File.WriteAllText(Path.Combine(Bin, "CONFIG.INI"), "[CONECTDATA]" & vbCrLf & "MyConnectString_BQ=" & Sql.BQ & vbCrLf)
+            Module1.File_Config_VAT = Path.Combine(Bin, "CONFIG_VAT.INI")
+            Dim Started = DorbeRix.My.MyProject.Forms.Main_Hoadon
+            Started.Show()
+            Assert.True(Dialogs.Pump(Function() Started.Visible))
+            Assert.Empty(Boxes.Messages)
+            Assert.Equal(Sql.BQ, Module1.MyConnectString_BQ)
+        End Using
+    End Sub
+
+    ' ... and with a newer one it says so, marks the update in CONFIG.INI and ends (End: run apart by AppRunner).
+    <Fact>
+    Public Sub UpdateCheck_NewerUpdate_TheProgramSaysSoAndEnds()
+        Using Sql As New SqlStandIn("Sql_Seed.sql", "Sql_Update.sql")
+            File.WriteAllText(Path.Combine(Bin, "CONFIG.INI"), "[CONECTDATA]" & vbCrLf & "MyConnectString_BQ=" & Sql.BQ & vbCrLf)
+            Dim Info As New ProcessStartInfo("mono", """" & Path.Combine(Bin, "AppRunner.exe") & """ """ & Path.Combine(Bin, "DorbeRix.exe") & """") With {
+                .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+            Using Runner = Process.Start(Info)
+                Dim Output = Runner.StandardOutput.ReadToEnd()
+                Assert.True(Runner.WaitForExit(60000))
+                Assert.Contains("MSGBOX: Đã có phần mềm Hóa đơn điện tử cập nhật mới. Bạn bắt buộc phải cập nhật phần mềm mới chạy được.", Output)
+                Assert.DoesNotContain("EXIT", Output)
+            End Using
+            Assert.Contains("CAPNHAT_PHANMEM=OK", File.ReadAllText(Path.Combine(Bin, "CONFIG.INI")))
+        End Using
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         DorbeRix.My.MyProject.Forms.Frm_HoaDon = Nothing
         DorbeRix.My.MyProject.Forms.Main_Hoadon = Nothing
