@@ -278,6 +278,47 @@ Public Class DorbeRixTests
         End Using
     End Sub
 
+    ' KiemTra_Hoadon's refusal: a TTChung without its invoice number, or invoice data without DLHDon, is refused with
+    ' its message and nothing is shown or written.
+    <Theory>
+    <InlineData("BROKEN_TTCHUNG_NO_SHDON.XML", "Hóa đơn điện tử không hợp lệ. Thông tin hóa đơn.")>
+    <InlineData("BROKEN_NO_DLHDON.XML", "Hóa đơn điện tử không hợp lệ. Thông tin người bán.")>
+    Public Sub Open_RefusesAnInvalidInvoice(ByVal Name As String, ByVal Message As String)
+        Dim Xml = Sample(Name)
+        Open(Xml)
+        Assert.Equal({Message}, Boxes.Messages)
+        Assert.False(File.Exists(Path.ChangeExtension(Xml, ".PDF")))
+        Assert.Empty(Main.MdiChildren)
+        Assert.False(Main.Cmd_Xuat_PDF.Enabled)
+    End Sub
+
+    ' KiemTra_Hoadon's warning: a file with no DSCKS says it has no digital signature, and still opens.
+    <Fact>
+    Public Sub Open_WarnsOfAnUnsignedInvoiceAndStillShowsIt()
+        Dim Xml = Sample("HD_LAYOUT01_NO_DSCKS_SHD1102.XML")
+        Open(Xml)
+        Assert.Equal({"Dữ liệu của hóa đơn điện tử không có chữ ký số."}, Boxes.Messages)
+        Assert.Contains("Công ty TNHH Không Chữ Ký", PdfText(Path.ChangeExtension(Xml, ".PDF")))
+        Assert.True(Main.Cmd_Xuat_PDF.Enabled)
+    End Sub
+
+    ' Nam_Trong_ThuMuc: the seller's cache folder (logo, watermark) is made under Rep_Form\SO_BAOCAO_DIENTU only when the
+    ' path built from the XML's MST stays inside it; an MST that climbs out of it makes no folder.
+    <Theory>
+    <InlineData("0109001101", "Rep_Form/SO_BAOCAO_DIENTU/0109001101/HOADON_DIENTU/1/C25TAB", True)>
+    <InlineData("../../Outside", "Outside/HOADON_DIENTU/1/C25TAB", False)>
+    Public Sub Open_MakesTheSellersFolderOnlyInsideTheReportFolder(ByVal Mst As String, ByVal Folder As String, ByVal Made As Boolean)
+        Dim Xml = Sample("HD_LAYOUT01_SHD1101.XML")
+        File.WriteAllText(Xml, File.ReadAllText(Xml).Replace("<MST>0109001101</MST>", "<MST>" & Mst & "</MST>"))
+        Open(Xml)
+        Try
+            Assert.Equal(Made, Directory.Exists(Path.Combine(Bin, Folder)))
+            Assert.True(File.Exists(Path.ChangeExtension(Xml, ".PDF")))
+        Finally
+            If Directory.Exists(Path.Combine(Bin, "Outside")) Then Directory.Delete(Path.Combine(Bin, "Outside"), True)
+        End Try
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         DorbeRix.My.MyProject.Forms.Frm_HoaDon = Nothing
         DorbeRix.My.MyProject.Forms.Main_Hoadon = Nothing
