@@ -319,6 +319,14 @@ Public Class DorbeRixTests
         End Try
     End Sub
 
+    ' Job 8: "Thoát" ends the program: its window closes.
+    <Fact>
+    Public Sub Exit_ClosesTheProgram()
+        Open(Sample("HD_LAYOUT02_SHD2202.XML"))
+        Main.Button_Thoat.PerformClick()
+        Assert.True(Dialogs.Pump(Function() Main.IsDisposed))
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         DorbeRix.My.MyProject.Forms.Frm_HoaDon = Nothing
         DorbeRix.My.MyProject.Forms.Main_Hoadon = Nothing
