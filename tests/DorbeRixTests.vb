@@ -53,6 +53,17 @@ Public Class DorbeRixTests
         Main.Button_Open.PerformClick()
     End Sub
 
+    ' Job 1: with no CONFIG_VAT.INI and no server set, the ribbon window opens; the update check finds no server and
+    ' says nothing; only "Mở hóa đơn" and the others that need no invoice can be used.
+    <Fact>
+    Public Sub Start_OpensTheRibbonWindow()
+        Assert.True(Main.Visible)
+        Assert.Equal("ElroRex Hóa đơn điện tử - TT78", Main.Text)
+        Assert.Empty(Boxes.Messages)
+        Assert.True(Main.Button_Open.Enabled)
+        Assert.False(Main.Cmd_Xuat_PDF.Enabled Or Main.Cmd_Print_HDDT.Enabled Or Main.Cmd_Close.Enabled)
+    End Sub
+
     ' Job 2: "Mở hóa đơn" shows the invoice in the layout its LOAI_HOADON78 / LOAI_PM selects and writes its PDF beside
     ' it: seller, buyer, an item, the total and the amount in words (xml-formats.md).
     <Theory>
