@@ -53,6 +53,17 @@ Public Class DorbeRixTests
         Main.Button_Open.PerformClick()
     End Sub
 
+    ' Job 1: with no CONFIG_VAT.INI and no server set, the ribbon window opens; the update check finds no server and
+    ' says nothing; only "Mở hóa đơn" and the others that need no invoice can be used.
+    <Fact>
+    Public Sub Start_OpensTheRibbonWindow()
+        Assert.True(Main.Visible)
+        Assert.Equal("ElroRex Hóa đơn điện tử - TT78", Main.Text)
+        Assert.Empty(Boxes.Messages)
+        Assert.True(Main.Button_Open.Enabled)
+        Assert.False(Main.Cmd_Xuat_PDF.Enabled Or Main.Cmd_Print_HDDT.Enabled Or Main.Cmd_Close.Enabled)
+    End Sub
+
     ' Job 2: "Mở hóa đơn" shows the invoice in the layout its LOAI_HOADON78 / LOAI_PM selects and writes its PDF beside
     ' it: seller, buyer, an item, the total and the amount in words (xml-formats.md).
     <Theory>
@@ -243,6 +254,88 @@ Public Class DorbeRixTests
         Dim K = Preview.CreateGraphics().DpiX / 100.0F
         Dim At As New MouseEventArgs(MouseButtons.Left, 1, CInt(12 + (Bounds.X + Bounds.Width / 2) * K), CInt(12 + (Bounds.Y + Bounds.Height / 2) * K), 0)
         Preview.GetType().GetMethod("OnMouseClick", Hidden).Invoke(Preview, {At})
+    End Sub
+
+    ' Issue 6 job 1, the update check at start against the SQL Server stand-in (CONFIG.INI [CONECTDATA] points at it):
+    ' with no CAPNHAT_PHANMEM row (LOAI_PM 8) newer than the program's date, the program opens without a word ...
+    <Fact>
+    Public Sub UpdateCheck_NoNewerUpdate_TheProgramOpens()
+        Using Sql As New SqlStandIn("Sql_Seed.sql")
+            Main.Dispose()
+            File.WriteAllText(Path.Combine(Bin, "CONFIG.INI"), "[CONECTDATA]" & vbCrLf & "MyConnectString_BQ=" & Sql.BQ & vbCrLf)
+            Module1.File_Config_VAT = Path.Combine(Bin, "CONFIG_VAT.INI")
+            Dim Started = DorbeRix.My.MyProject.Forms.Main_Hoadon
+            Started.Show()
+            Assert.True(Dialogs.Pump(Function() Started.Visible))
+            Assert.Empty(Boxes.Messages)
+            Assert.Equal(Sql.BQ, Module1.MyConnectString_BQ)
+        End Using
+    End Sub
+
+    ' ... and with a newer one it says so, marks the update in CONFIG.INI and ends (End: run apart by AppRunner).
+    <Fact>
+    Public Sub UpdateCheck_NewerUpdate_TheProgramSaysSoAndEnds()
+        Using Sql As New SqlStandIn("Sql_Seed.sql", "Sql_Update.sql")
+            File.WriteAllText(Path.Combine(Bin, "CONFIG.INI"), "[CONECTDATA]" & vbCrLf & "MyConnectString_BQ=" & Sql.BQ & vbCrLf)
+            Dim Info As New ProcessStartInfo("mono", """" & Path.Combine(Bin, "AppRunner.exe") & """ """ & Path.Combine(Bin, "DorbeRix.exe") & """") With {
+                .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8}
+            Using Runner = Process.Start(Info)
+                Dim Output = Runner.StandardOutput.ReadToEnd()
+                Assert.True(Runner.WaitForExit(60000))
+                Assert.Contains("MSGBOX: Đã có phần mềm Hóa đơn điện tử cập nhật mới. Bạn bắt buộc phải cập nhật phần mềm mới chạy được.", Output)
+                Assert.DoesNotContain("EXIT", Output)
+            End Using
+            Assert.Contains("CAPNHAT_PHANMEM=OK", File.ReadAllText(Path.Combine(Bin, "CONFIG.INI")))
+        End Using
+    End Sub
+
+    ' KiemTra_Hoadon's refusal: a TTChung without its invoice number, or invoice data without DLHDon, is refused with
+    ' its message and nothing is shown or written.
+    <Theory>
+    <InlineData("BROKEN_TTCHUNG_NO_SHDON.XML", "Hóa đơn điện tử không hợp lệ. Thông tin hóa đơn.")>
+    <InlineData("BROKEN_NO_DLHDON.XML", "Hóa đơn điện tử không hợp lệ. Thông tin người bán.")>
+    Public Sub Open_RefusesAnInvalidInvoice(ByVal Name As String, ByVal Message As String)
+        Dim Xml = Sample(Name)
+        Open(Xml)
+        Assert.Equal({Message}, Boxes.Messages)
+        Assert.False(File.Exists(Path.ChangeExtension(Xml, ".PDF")))
+        Assert.Empty(Main.MdiChildren)
+        Assert.False(Main.Cmd_Xuat_PDF.Enabled)
+    End Sub
+
+    ' KiemTra_Hoadon's warning: a file with no DSCKS says it has no digital signature, and still opens.
+    <Fact>
+    Public Sub Open_WarnsOfAnUnsignedInvoiceAndStillShowsIt()
+        Dim Xml = Sample("HD_LAYOUT01_NO_DSCKS_SHD1102.XML")
+        Open(Xml)
+        Assert.Equal({"Dữ liệu của hóa đơn điện tử không có chữ ký số."}, Boxes.Messages)
+        Assert.Contains("Công ty TNHH Không Chữ Ký", PdfText(Path.ChangeExtension(Xml, ".PDF")))
+        Assert.True(Main.Cmd_Xuat_PDF.Enabled)
+    End Sub
+
+    ' Nam_Trong_ThuMuc: the seller's cache folder (logo, watermark) is made under Rep_Form\SO_BAOCAO_DIENTU only when the
+    ' path built from the XML's MST stays inside it; an MST that climbs out of it makes no folder.
+    <Theory>
+    <InlineData("0109001101", "Rep_Form/SO_BAOCAO_DIENTU/0109001101/HOADON_DIENTU/1/C25TAB", True)>
+    <InlineData("../../Outside", "Outside/HOADON_DIENTU/1/C25TAB", False)>
+    Public Sub Open_MakesTheSellersFolderOnlyInsideTheReportFolder(ByVal Mst As String, ByVal Folder As String, ByVal Made As Boolean)
+        Dim Xml = Sample("HD_LAYOUT01_SHD1101.XML")
+        File.WriteAllText(Xml, File.ReadAllText(Xml).Replace("<MST>0109001101</MST>", "<MST>" & Mst & "</MST>"))
+        Open(Xml)
+        Try
+            Assert.Equal(Made, Directory.Exists(Path.Combine(Bin, Folder)))
+            Assert.True(File.Exists(Path.ChangeExtension(Xml, ".PDF")))
+        Finally
+            If Directory.Exists(Path.Combine(Bin, "Outside")) Then Directory.Delete(Path.Combine(Bin, "Outside"), True)
+        End Try
+    End Sub
+
+    ' Job 8: "Thoát" ends the program: its window closes.
+    <Fact>
+    Public Sub Exit_ClosesTheProgram()
+        Open(Sample("HD_LAYOUT02_SHD2202.XML"))
+        Main.Button_Thoat.PerformClick()
+        Assert.True(Dialogs.Pump(Function() Main.IsDisposed))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
