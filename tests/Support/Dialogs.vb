@@ -12,6 +12,8 @@ Public Class Dialogs
     Public ReadOnly Handlers As New List(Of Func(Of Form, Boolean))
     Public Event Shown(ByVal Text As String)
     Private WithEvents Clock As New Timer With {.Interval = 150}
+    Private Done As Boolean
+    Private Seen As Form
 
     Public Sub New()
         Clock.Start()
@@ -27,6 +29,11 @@ Public Class Dialogs
     End Sub
 
     Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
+        ' A timer stopped from another thread than its own keeps ticking on its own: it stops itself here.
+        If Done Then
+            Clock.Stop()
+            Exit Sub
+        End If
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Visible OrElse f.IsDisposed Then Continue For
             Dim Name = f.GetType().FullName
@@ -37,7 +44,13 @@ Public Class Dialogs
                 Dim Answer = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.None)
                 If Answer = DialogResult.None Then Answer = If(f.Controls.OfType(Of Button).Any(Function(b) b.Text = "Yes"), DialogResult.Yes, DialogResult.OK)
                 f.DialogResult = Answer
-            ElseIf Name = "System.Windows.Forms.CommonDialog+DialogForm" AndAlso Files.Count > 0 Then
+            ElseIf Name = "System.Windows.Forms.CommonDialog+DialogForm" Then
+                ' The file dialog is answered on the tick after the one that first sees it, once it has settled.
+                If Files.Count = 0 OrElse Seen IsNot f Then
+                    Seen = f
+                    Continue For
+                End If
+                Seen = Nothing
                 Dim Path = Files.Dequeue()
                 Dim Box = f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown AndAlso Not c.Text.Contains("("))
                 Box.Text = Path
@@ -65,6 +78,7 @@ Public Class Dialogs
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Done = True
         Clock.Stop()
         Clock.Dispose()
     End Sub
