@@ -1,4 +1,4 @@
-' Issue 5: DorbeRix's hand-off start. As the launching program does, each test writes CONFIG_VAT.INI (and CONFIG.INI
+' DorbeRix's hand-off start. As the launching program does, each test writes CONFIG_VAT.INI (and CONFIG.INI
 ' where it needs one) beside DorbeRix.exe in the test bin folder, then starts the program: in this process
 ' (Main_Hoadon's default instance, shown) for the pins that leave the window open, through AppRunner for those that
 ' end with End. The XML files are copies of tests/Data/DorbeRix samples in a scratch folder; printing goes to the CUPS PDF

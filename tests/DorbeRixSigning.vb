@@ -1,4 +1,4 @@
-' Issue 7: the buyer signs an opened invoice and uploads it ("Ký điện tử"), driven from Main_Hoadon as a user does,
+' The buyer signs an opened invoice and uploads it ("Ký điện tử"), driven from Main_Hoadon as a user does,
 ' against the FTP server of .ci/services (vsftpd on 127.0.0.1:2121, its files under /srv/hddt-ftp) and the SQL Server
 ' stand-in. tests/Data/DorbeRixSigning_00000123.XML is signed by its seller 0106000007 for buyer 0316000007.
 Imports System.Data.SqlClient
@@ -73,9 +73,9 @@ Public Class DorbeRixSigning
         Return Directory.GetFiles(Ftp).Select(Function(F) Path.GetFileName(F)).OrderBy(Function(F) F).ToArray()
     End Function
 
-    ' TRANGTHAI_KY of the invoice's status row.
+    ' TRANGTHAI_KY of the invoice's status row (the only row of DorbeRixSigning.sql).
     Private Function Status() As Integer
-        Using Connection As New SqlConnection(Sql.HoaDonDT), Command As New SqlCommand("SELECT TRANGTHAI_KY FROM HOADON_DOANHNGHIEP WHERE MST_NHAN_HD = '0316000007'", Connection)
+        Using Connection As New SqlConnection(Sql.HoaDonDT), Command As New SqlCommand("SELECT TRANGTHAI_KY FROM HOADON_DOANHNGHIEP", Connection)
             Connection.Open()
             Return CInt(Command.ExecuteScalar())
         End Using

@@ -1,4 +1,4 @@
-' Issue 4: DorbeRix's jobs from its ribbon window Main_Hoadon, driven as a user does: its ribbon items are clicked,
+' DorbeRix's jobs from its ribbon window Main_Hoadon, driven as a user does: its ribbon items are clicked,
 ' Dialogs answers the file dialogs, message boxes and Frm_Print; the PDFs written are read with pdftotext.
 Imports System.IO
 Imports System.Security.Cryptography.Xml
@@ -65,7 +65,7 @@ Public Class DorbeRixTests
     End Sub
 
     ' Job 2: "Mở hóa đơn" shows the invoice in the layout its LOAI_HOADON78 / LOAI_PM selects and writes its PDF beside
-    ' it: seller, buyer, an item, the total and the amount in words (xml-formats.md).
+    ' it: seller, buyer, an item, the total and the amount in words.
     <Theory>
     <InlineData("HD_LAYOUT01_SHD1101.XML", "Công ty TNHH Thương mại Sen Vàng|Công ty Cổ phần Cơ khí Cầu Rồng|Gạo ST25 Sóc Trăng bao 25kg|5.502.200|Năm triệu năm trăm linh hai nghìn hai trăm đồng")>
     <InlineData("HD_LAYOUT02_SHD2202.XML", "Công ty Cổ phần Dược phẩm Hồng Hà|Bệnh viện Đa khoa Tâm Đức Phú Thọ|Găng tay cao su không bột|6.852.800|Sáu triệu tám trăm năm mươi hai nghìn tám trăm đồng")>
@@ -256,7 +256,7 @@ Public Class DorbeRixTests
         Preview.GetType().GetMethod("OnMouseClick", Hidden).Invoke(Preview, {At})
     End Sub
 
-    ' Issue 6 job 1, the update check at start against the SQL Server stand-in (CONFIG.INI [CONECTDATA] points at it):
+    ' The update check at start against the SQL Server stand-in (CONFIG.INI [CONECTDATA] points at it):
     ' with no CAPNHAT_PHANMEM row (LOAI_PM 8) newer than the program's date, the program opens without a word ...
     <Fact>
     Public Sub UpdateCheck_NoNewerUpdate_TheProgramOpens()

@@ -1,4 +1,4 @@
-' ZalveLia, issue 8: the contract list of "Thông tin hợp đồng điện tử" (Frm_Hopdong) from the main window: the
+' ZalveLia: the contract list of "Thông tin hợp đồng điện tử" (Frm_Hopdong) from the main window: the
 ' cached list, reloading it from the central server and the seller's contract databases (the SQL Server stand-in with
 ' tests/Data/ZalveLia_Seed.sql), details, delete, notes and search.
 Imports System.IO

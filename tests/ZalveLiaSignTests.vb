@@ -1,4 +1,4 @@
-' ZalveLia, issue 8 job 7 and the signing it rests on: "Ký file PDF" (Frm_Test) signs contract PDFs, and
+' ZalveLia, the signing of contract files: "Ký file PDF" (Frm_Test) signs contract PDFs, and
 ' KySo_File_Excel_Doc_KhachHang signs Office files, with the certificate whose subject carries the login MST
 ' (tests/Support/TestCert.vb puts one into Mono's store).
 Imports System.IO

@@ -1,4 +1,4 @@
-' ZalveLia, issue 2: the start, registering an MST, logging in, changing the password and the main window's buttons,
+' ZalveLia: the start, registering an MST, logging in, changing the password and the main window's buttons,
 ' driven through the program's own forms (default instances, as the program joins them); then the rules they rest on.
 Imports System.IO
 Imports ZalveLia

@@ -47,7 +47,7 @@ Public Module Engine
     Public Sub RunScript(ByVal Text As String)
         Dim Db As String = "master"
         For Each Batch In Regex.Split(Text, "^[ \t]*GO[ \t]*\r?$", RegexOptions.Multiline Or RegexOptions.IgnoreCase)
-            Execute(Batch, Db, Nothing)
+            Execute(Batch, Db)
         Next
     End Sub
 
@@ -63,8 +63,8 @@ Public Module Engine
         End SyncLock
     End Function
 
-    ' Runs a batch in database Db (USE changes it); Params are the @names a procedure body or sp_executesql binds.
-    Public Function Execute(ByVal Batch As String, ByRef Db As String, ByVal Params As Dictionary(Of String, Object)) As List(Of Result)
+    ' Runs a batch in database Db (USE changes it).
+    Public Function Execute(ByVal Batch As String, ByRef Db As String) As List(Of Result)
         SyncLock Lock
             Dim Results As New List(Of Result)
             Dim Statements = Split(Batch)
@@ -77,7 +77,7 @@ Public Module Engine
                 Current(Db).Procedures(M.Groups(1).Value) = P
             Else
                 For Each S In Statements
-                    Run(S, Db, Params, Results)
+                    Run(S, Db, Nothing, Results)
                 Next
             End If
             Return Results

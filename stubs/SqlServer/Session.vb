@@ -1,6 +1,6 @@
 ' The TDS side of the SQL Server stand-in: one Session per client connection, speaking TDS 7.4 as
 ' System.Data.SqlClient does (MS-TDS): PRELOGIN (answered "encryption not supported"), LOGIN7, SQL batches, RPC calls
-' (a stored procedure by name, or sp_executesql) with NVARCHAR/VARCHAR/INT parameters, attention; it answers with
+' (a stored procedure by name) with NVARCHAR/VARCHAR/INT parameters, attention; it answers with
 ' LOGINACK, ENVCHANGE, COLMETADATA, ROW, DONE / DONEINPROC / DONEPROC, RETURNSTATUS and ERROR tokens.
 Imports System.Globalization
 Imports System.IO
@@ -138,7 +138,7 @@ Public Class Session
         Dim Start = BitConverter.ToInt32(Data, 0) ' ALL_HEADERS
         Dim Text = Encoding.Unicode.GetString(Data, Start, Data.Length - Start)
         Try
-            Results(Engine.Execute(Text, Db, Nothing), &HFD)
+            Results(Engine.Execute(Text, Db), &HFD)
             Done(&HFD, 0, 0, 0)
         Catch E As TdsError
             ErrorToken(E)
@@ -150,7 +150,7 @@ Public Class Session
         Dim P = BitConverter.ToInt32(Data, 0) ' ALL_HEADERS
         Dim Name As String, Size = BitConverter.ToUInt16(Data, P)
         If Size = &HFFFF Then
-            Name = If(BitConverter.ToUInt16(Data, P + 2) = 10, "sp_executesql", "#" & BitConverter.ToUInt16(Data, P + 2))
+            Name = "#" & BitConverter.ToUInt16(Data, P + 2)
             P += 4
         Else
             Name = Encoding.Unicode.GetString(Data, P + 2, Size * 2)
@@ -165,15 +165,10 @@ Public Class Session
         End While
         Try
             Dim Args As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
-            Dim First = If(Name = "sp_executesql", 2, 0) ' sp_executesql: the statement, its parameter list, the parameters
-            For K = First To Names.Count - 1
+            For K = 0 To Names.Count - 1
                 Args(Names(K)) = Values(K)
             Next
-            If Name = "sp_executesql" Then
-                Results(Engine.Execute(CStr(Values(0)), Db, Args), &HFF)
-            Else
-                Results(Engine.CallProcedure(Db, Name, Args), &HFF)
-            End If
+            Results(Engine.CallProcedure(Db, Name, Args), &HFF)
             W.Write(CByte(&H79))
             W.Write(0)
             Done(&HFE, 0, 0, 0)

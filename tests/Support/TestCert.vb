@@ -1,6 +1,6 @@
 ' Test helper: a self-signed RSA certificate with its private key, whose subject carries a given MST
 ' ("CN=<name>, UID=MST:<mst>"), put into Mono's CurrentUser\My store the way a user's token would be, so that the
-' programs' X509Store lookups find it (notes/signing.md §2: legacy PBE PFX, certmgr -add -c -p, the MY -> My link).
+' programs' X509Store lookups find it (a PFX with legacy PBE that Mono reads, certmgr -add -c -p, and the folder MY linked to My).
 ' Dispose takes the certificate and its key out of the store again.
 Imports System.IO
 Imports System.Security.Cryptography.X509Certificates
