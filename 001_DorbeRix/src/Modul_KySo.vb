@@ -206,8 +206,8 @@ FINISH_CERTIFICATE:
             rsaKey = Chung_thu_KS.PrivateKey
             ' Load the passed XML file into the document.
             xmlDoc = New XmlDocument()
-            xmlDoc.Load(File_XML)
             xmlDoc.PreserveWhitespace = True
+            xmlDoc.Load(File_XML)
             ' ---- Sign 
 
             ' Create a SignedXml object.
