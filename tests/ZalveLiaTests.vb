@@ -35,10 +35,10 @@ Public MustInherit Class ZalveLiaCase
     End Sub
 
     ' Types the MST and password into the login window and clicks "Đăng nhập"; gives the main window when it opens.
-    Protected Function Login(Optional ByVal Password As String = Pass) As Main_Hoadon
+    Protected Function Login(Optional ByVal Password As String = Pass, Optional ByVal User As String = Mst) As Main_Hoadon
         Dim F = Forms.Frm_Login
         F.Show()
-        F.Txt_Username.Text = Mst
+        F.Txt_Username.Text = User
         F.Txt_Password.Text = Password
         F.Cmd_OK.PerformClick()
         Dialogs.Pump(Function() Shown(Of Main_Hoadon)() IsNot Nothing, 1)
@@ -141,19 +141,27 @@ Public Class ZalveLiaStartTests
         Assert.Equal({Mst, Cccd, "Công ty Khách Hàng"}, {MST_CongTy, MaCCCD_CongTy, Ten_CongTy})
     End Sub
 
-    ' Job 4: "Thay đổi mật khẩu" sets a new password for the registered MST; the old one no longer logs in.
+    ' Job 4: "Thay đổi mật khẩu" sets a new password for the logged-in MST, also when another was registered after it
+    ' and when it is a 12-digit CCCD; the old one no longer logs in.
     <Fact>
     Public Sub ChangePassword_NewPasswordLogsIn()
         Registered()
-        Dim Main = Login()
-        Boxes.OnForm(Of Frm_Thaydoi_MK)(Sub(F)
-                                           F.Txt_MK_DangKy.Text = "moi456"
-                                           F.Txt_MK_GoLai.Text = "moi456"
-                                           F.Cmd_DangKy.PerformClick()
-                                       End Sub)
-        Main.Cmd_Doi_MK.PerformClick()
-        Assert.Equal(MaHoa_MD5("moi456"), Config("ELROREX_HOPDONG_DIENTU", "MK_" & Mst))
-        Main.Cmd_Chuyen_MST.PerformClick()
+        Write_Str("ELROREX_HOPDONG_DIENTU", "MK_" & Cccd, MaHoa_MD5(Pass), File_Config)
+        Write_Str("ELROREX_HOPDONG_DIENTU", "MST_DANGNHAP", Cccd, File_Config)
+        For Each User In {Mst, Cccd}
+            Dim Main = Login(Pass, User)
+            Boxes.OnForm(Of Frm_Thaydoi_MK)(Sub(F)
+                                               F.Txt_MK_DangKy.Text = "moi456"
+                                               F.Txt_MK_GoLai.Text = "moi456"
+                                               F.BeginInvoke(New Action(Sub()
+                                                                            F.Cmd_DangKy.PerformClick()
+                                                                            F.Dispose()
+                                                                        End Sub))
+                                           End Sub)
+            Main.Cmd_Doi_MK.PerformClick()
+            Assert.Equal(MaHoa_MD5("moi456"), Config("ELROREX_HOPDONG_DIENTU", "MK_" & User))
+            Main.Cmd_Chuyen_MST.PerformClick()
+        Next
         Assert.Null(Login(Pass))
         Assert.NotNull(Login("moi456"))
     End Sub

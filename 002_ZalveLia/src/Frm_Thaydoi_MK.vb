@@ -16,7 +16,7 @@ Public Class Frm_Thaydoi_MK
         Try
 
             Txt_MST_DangKy.Enabled = False
-            Txt_MST_DangKy.Text = Trim(Getini_Str("ELROREX_HOPDONG_DIENTU", "MST_DANGNHAP", File_Config))
+            Txt_MST_DangKy.Text = Trim(MST_CongTy)
             Txt_Ten_DangKy.Text = Trim(GetSetting("HOPDONG_DIENTU_", "THONGTIN_DONVI", Txt_MST_DangKy.Text, ""))
 
             Panel_DangKy.Visible = True
@@ -42,9 +42,11 @@ Public Class Frm_Thaydoi_MK
             Txt_MST_DangKy.Text = Trim(Replace(Txt_MST_DangKy.Text, ".", ""))
             Txt_MST_DangKy.Text = Trim(Replace(Txt_MST_DangKy.Text, "_", "-"))
 
-            If KiemTra_MaSoThue(Trim(Txt_MST_DangKy.Text), True) = False Then
-                Txt_MST_DangKy.Focus()
-                Exit Sub
+            If Len(Trim(Txt_MST_DangKy.Text)) = 10 Or Len(Trim(Txt_MST_DangKy.Text)) = 14 Then
+                If KiemTra_MaSoThue(Trim(Txt_MST_DangKy.Text), True) = False Then
+                    Txt_MST_DangKy.Focus()
+                    Exit Sub
+                End If
             End If
         End If
 
