@@ -1,6 +1,7 @@
 ' The buyer signs an opened invoice and uploads it ("Ký điện tử"), driven from Main_Hoadon as a user does,
 ' against the FTP server of .ci/services (vsftpd on 127.0.0.1:2121, its files under /srv/hddt-ftp) and the SQL Server
-' stand-in. tests/Data/DorbeRixSigning_00000123.XML, laid out on indented lines, is signed by its seller 0106000007 for buyer 0316000007.
+' stand-in. tests/Data/DorbeRixSigning_00000123.XML, laid out on indented lines, is signed by its seller 0106000007
+' for buyer 0316000007.
 Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Security.Cryptography.Xml
