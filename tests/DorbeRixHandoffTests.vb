@@ -59,8 +59,8 @@ Public Class DorbeRixHandoffTests
         Return F.Visible AndAlso F.PrintControl1.AutoScrollMinSize.Height > 0
     End Function
 
-    Private Shared Function Text(ByVal Pdf As String) As String
-        Using P = Process.Start(New ProcessStartInfo("pdftotext", "-enc UTF-8 """ & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = System.Text.Encoding.UTF8})
+    Private Shared Function Text(ByVal Pdf As String, Optional ByVal Options As String = "") As String
+        Using P = Process.Start(New ProcessStartInfo("pdftotext", Options & "-enc UTF-8 """ & Pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = System.Text.Encoding.UTF8})
             Return P.StandardOutput.ReadToEnd()
         End Using
     End Function
@@ -209,6 +209,8 @@ Public Class DorbeRixHandoffTests
             Assert.True(Main.Rib_XemBienBan.Visible)
             Assert.True(Shown())
             Assert.Contains(Expected, Text(Path.Combine(Work, Pdf)))
+            ' The notice's rows are numbered 1, 2, 3: each row's number leads the line of its date.
+            If Pin = 300 Then Assert.Equal({"1", "2", "3"}, Text(Path.Combine(Work, Pdf), "-layout ").Split(ChrW(10)).Where(Function(L) L.Contains("/2025 ")).Select(Function(L) L.Trim().Split(" "c)(0)))
         End Using
     End Sub
 

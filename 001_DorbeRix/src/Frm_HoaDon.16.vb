@@ -246,6 +246,7 @@ Partial Public Class Frm_HoaDon
                             newRow_NSD("LDo") = Trim(Matches("LDo").InnerText)
 
                             Tb_SaiSot.Rows.Add(newRow_NSD)
+                            Index = Index + 1
                         Next
 
                     Catch ex As Exception
