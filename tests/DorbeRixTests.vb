@@ -111,15 +111,23 @@ Public Class DorbeRixTests
         Assert.Matches("\bimage +128 +128\b", Images)
     End Sub
 
-    ' Job 3: "Xuất PDF" writes the invoice's PDF at the path chosen in the save dialog.
+    ' Job 3: "Xuất PDF" writes the invoice's PDF at the path chosen in the save dialog. Its texts start at the page's
+    ' left margin (34, 0.72 pt each), and layout 5's amount in words, on two lines, stays in its row: above the row
+    ' under it, whose "ĐƠN VỊ MUA HÀNG" stands 9.2 (6.6 pt) under that row's top.
     <Fact>
     Public Sub ExportPdf_WritesTheInvoiceWhereChosen()
-        Open(Sample("HD_LAYOUT03_SHD3303.XML"))
+        Dim Xml = Sample("HD_LAYOUT05_SHD5505.XML")
+        File.WriteAllText(Xml, File.ReadAllText(Xml).Replace("Sáu mươi chín triệu hai trăm hai mươi ba nghìn bảy trăm năm mươi đồng", "Chín trăm chín mươi chín triệu chín trăm chín mươi chín nghìn chín trăm chín mươi chín đồng chẵn"))
+        Open(Xml)
         Dim Target = Path.Combine(Folder, "Chosen.PDF")
         Boxes.Files.Enqueue(Target)
         Main.Cmd_Xuat_PDF.PerformClick()
-        Assert.Contains("Ghế xoay lưng lưới cao cấp", PdfText(Target))
+        Assert.Contains("Sách hướng dẫn sử dụng in màu", PdfText(Target))
         Assert.Equal("Đã thực hiện xong.", Boxes.Messages.Last())
+        Dim Words = Text.RegularExpressions.Regex.Matches(Run("pdftotext", "-bbox """ & Target & """ -"), "xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""[\d.]+"" yMax=""([\d.]+)"">([^<]*)<").Cast(Of Text.RegularExpressions.Match)()
+        Dim At = Function(Word As String, Group As Integer) Words.Where(Function(W) Word = "" Or W.Groups(4).Value = Word).Min(Function(W) Double.Parse(W.Groups(Group).Value, Globalization.CultureInfo.InvariantCulture))
+        Assert.InRange(At("", 1), 34 * 0.72, 827 * 0.72)
+        Assert.InRange(At("chẵn", 3), 0, At("MUA", 2) - 6.6)
     End Sub
 
     ' Job 4: "Xuất PDF chuyển đổi" shows the converted copy (Pin 11) and exports it where chosen; the "không hiển thị

@@ -168,7 +168,7 @@ Namespace DevExpress.XtraReports.UI
 
         Private Sub Put(items As IEnumerable(Of PageItem), dy As Single)
             For Each i In items.ToList()
-                i.Bounds.Offset(0, dy)
+                i.Bounds.Offset(_report.Margins.Left, dy)
                 _page.Items.Add(i)
             Next
         End Sub

@@ -378,7 +378,8 @@ Namespace DevExpress.XtraReports.UI
         End Sub
     End Class
 
-    ''' <summary>A table row; rows share the table's height by Weight, cells share its width by Weight.</summary>
+    ''' <summary>A table row; rows share the table's height by Weight (the height its designer code gives it: one
+    ''' the program sets later leaves the rows as they are), cells share its width by Weight.</summary>
     Public Class XRTableRow
         Inherits XRControl
 
@@ -398,7 +399,7 @@ Namespace DevExpress.XtraReports.UI
         Public Overrides Property HeightF As Single
             Get
                 If Table Is Nothing Then Return _height
-                Return CSng(Table.HeightF * Weight / Table.TotalWeight)
+                Return CSng(Table.RowsHeight * Weight / Table.TotalWeight)
             End Get
             Set(value As Single)
                 If Table Is Nothing Then
@@ -423,10 +424,18 @@ Namespace DevExpress.XtraReports.UI
         Implements ISupportInitialize
 
         Public ReadOnly Property Rows As XRTableRowCollection
+        Private _rowsHeight As Single?
 
         Public Sub New()
             Rows = New XRTableRowCollection(Me)
         End Sub
+
+        ''' <summary>The height the rows share: the table's, as it is when its designer code ends (EndInit).</summary>
+        Friend ReadOnly Property RowsHeight As Single
+            Get
+                Return If(_rowsHeight, HeightF)
+            End Get
+        End Property
 
         Friend ReadOnly Property TotalWeight As Double
             Get
@@ -445,12 +454,14 @@ Namespace DevExpress.XtraReports.UI
                 Rows(i).Weight = heights(i)
             Next
             _height = heights.Sum()
+            If _rowsHeight.HasValue Then _rowsHeight = _height
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _rowsHeight = HeightF
         End Sub
     End Class
 
