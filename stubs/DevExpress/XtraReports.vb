@@ -378,8 +378,8 @@ Namespace DevExpress.XtraReports.UI
         End Sub
     End Class
 
-    ''' <summary>A table row; rows share the table's height by Weight (the height its designer code gives it: one
-    ''' the program sets later leaves the rows as they are), cells share its width by Weight.</summary>
+    ''' <summary>A table row; rows share the table's height as its designer code gives it by Weight (a height the
+    ''' program sets later leaves the rows as they are), cells share its width by Weight.</summary>
     Public Class XRTableRow
         Inherits XRControl
 
