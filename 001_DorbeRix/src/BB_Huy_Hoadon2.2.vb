@@ -69,9 +69,12 @@ Partial Public Class BB_Huy_Hoadon2
     ''' </summary>
     Private Sub Txt_Sign_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
+        Da_Co_TrangKy = True
         LanChay = LanChay + 1
         Ngat_TrangKy()
     End Sub
+
+    Private Da_Co_TrangKy As Boolean = False
 
     ''' <summary>
     ''' Compares the page of the seller's signature (Trang_ky) with the page of the signer's title
@@ -80,8 +83,9 @@ Partial Public Class BB_Huy_Hoadon2
     ''' </summary>
     Private Sub Ngat_TrangKy()
         ' Before two of the print handlers have run, at most one of the two page indexes has been
-        ' recorded, so no comparison is made.
-        If LanChay < 2 Then Exit Sub
+        ' recorded, so no comparison is made. No comparison is made either until the signature
+        ' page has been recorded.
+        If LanChay < 2 OrElse Not Da_Co_TrangKy Then Exit Sub
         If Trang_ky <> Trang_nguoiky Then Frm_HoaDon.Hien_NgatTrang()
     End Sub
 
