@@ -907,7 +907,7 @@ Partial Class BB_SS04_Hoadon
         Me.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
             Or DevExpress.XtraPrinting.BorderSide.Right) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
-        Me.DataMember = "DM_HANGHOA"
+        Me.DataMember = "DM_SAISOT"
         Me.DataSource = Me.DataSet11
         Me.Font = New System.Drawing.Font("Times New Roman", 9.75!)
         Me.Margins = New System.Drawing.Printing.Margins(34, 34, 34, 36)
