@@ -164,12 +164,16 @@ Public Class CData_HoadonDT
 
     Public Function ExecuteProcedure_DataTable1(ByVal strSelect As String) As DataTable
         'HÀM NÀY DÙNG ĐỂ THỰC HIỆN TRUY VẤN DỮ LIỆU
-        Return ExecuteProcedure_Dataset1(strSelect).Tables(0)
+        Dim ds As DataSet = ExecuteProcedure_Dataset1(strSelect)
+        If ds.Tables.Count = 0 Then Return New DataTable
+        Return ds.Tables(0)
     End Function
 
     Public Function ExecuteQuery_DataTable(ByVal strSelect As String) As DataTable
         'HÀM NÀY DÙNG ĐỂ THỰC HIỆN TRUY VẤN DỮ LIỆU
-        Return ExecuteQuery_Dataset(strSelect).Tables(0)
+        Dim ds As DataSet = ExecuteQuery_Dataset(strSelect)
+        If ds.Tables.Count = 0 Then Return New DataTable
+        Return ds.Tables(0)
     End Function
 
     Public Function ExecuteNonQuerry(ByVal Sql As String) As Integer
