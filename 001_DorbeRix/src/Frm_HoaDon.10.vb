@@ -456,6 +456,8 @@ Partial Public Class Frm_HoaDon
                                 LogoPath_Online = Trim(Encoding.UTF8.GetString(giaimaBase64(LogoPath_Online)))
                                 If InStr(UCase(LogoPath_Online), UCase("Ftp://")) = 0 Then
                                     LogoPath_Online = "Ftp://" & FTP_SERVER_HD & "/" & LogoPath_Online
+                                ElseIf InStr(UCase(LogoPath_Online), UCase("Ftp://" & FTP_SERVER_HD & "/")) <> 1 Then
+                                    LogoPath_Online = ""
                                 End If
                             End If
                         End If
@@ -468,6 +470,8 @@ Partial Public Class Frm_HoaDon
                                 WATER_MARK_Online = Trim(Encoding.UTF8.GetString(giaimaBase64(WATER_MARK_Online)))
                                 If InStr(UCase(WATER_MARK_Online), UCase("Ftp://")) = 0 Then
                                     WATER_MARK_Online = "Ftp://" & FTP_SERVER_HD & "/" & WATER_MARK_Online
+                                ElseIf InStr(UCase(WATER_MARK_Online), UCase("Ftp://" & FTP_SERVER_HD & "/")) <> 1 Then
+                                    WATER_MARK_Online = ""
                                 End If
                             End If
                         End If
@@ -668,14 +672,12 @@ Partial Public Class Frm_HoaDon
                             StrValue = Trim(mNode("TTruong").InnerText)
                             If Trim(StrValue) = "NMua_DChi" Then
                                 Data1 = Convert_XMLData_Text(Trim(mNode("DLieu").InnerText))
-                                ' For addresses of 100 to 104 characters, only the padding changes
-                                ' and the address read from NMua stays. Other lengths replace it
-                                ' with this value.
+                                ' This value replaces the address read from NMua. Addresses of 100
+                                ' to 104 characters also get extra padding.
                                 If Len(Data1) >= 100 And Len(Data1) <= 104 Then
                                     View_HoaDon_9.DIACHI_KHACHHANG.Padding = New PaddingInfo(1, 10, 1, 1)
-                                Else
-                                    View_HoaDon_9.DIACHI_KHACHHANG.Text = Data1
                                 End If
+                                View_HoaDon_9.DIACHI_KHACHHANG.Text = Data1
                             End If
                         Catch ex As Exception
 
@@ -740,15 +742,15 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
                     View_HoaDon_9.Img_Logo.Visible = False
                     Try
                         If Trim(LogoPath_Online) <> "" Then
                             If Dir(LogoPath, FileAttribute.Normal) <> "" Then
-                                ' Image.FromFile keeps the file open for as long as the image is
-                                ' alive, so the cached logo stays locked while the report holds
-                                ' it.
-                                View_HoaDon_9.Img_Logo.Image = Image.FromFile(LogoPath)
+                                ' The image is read into memory, so the cached logo file is not
+                                ' kept open while the report holds it.
+                                View_HoaDon_9.Img_Logo.Image = Doc_Anh(LogoPath)
                                 View_HoaDon_9.Img_Logo.Visible = True
                             Else
                                 MsgBox("Hóa đơn điện tử không tải được Logo.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
@@ -770,13 +772,14 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
                     ' The background is applied only when the file names one online. Otherwise any
                     ' earlier image is cleared, even if a local file exists.
                     If Trim(WATER_MARK_Online) <> "" Then
                         If Dir(Water_Mark, FileAttribute.Normal) <> "" Then
                             File_Anh_Nen = Water_Mark
-                            View_HoaDon_9.Watermark.Image = Image.FromFile(Water_Mark)
+                            View_HoaDon_9.Watermark.Image = Doc_Anh(Water_Mark)
                             View_HoaDon_9.Watermark.ImageViewMode = DevExpress.XtraPrinting.Drawing.ImageViewMode.Zoom
                             View_HoaDon_9.Watermark.ImageTransparency = 0
                         Else
@@ -1330,7 +1333,11 @@ Partial Public Class Frm_HoaDon
                             End Try
 
 
-                            Mydr2("COL_MA_VT") = Convert_XMLData_Text(Trim(Node1("MHHDVu").InnerText))
+                            Try
+                                Mydr2("COL_MA_VT") = Convert_XMLData_Text(Trim(Node1("MHHDVu").InnerText))
+                            Catch ex As Exception
+                                Mydr2("COL_MA_VT") = ""
+                            End Try
                             Mydr2("COL_TEN_VT") = Convert_XMLData_Text(Trim(Node1("THHDVu").InnerText))
                             Try
                                 Mydr2("COL_DV_TINH") = Convert_XMLData_Text(Trim(Node1("DVTinh").InnerText))
@@ -1338,7 +1345,8 @@ Partial Public Class Frm_HoaDon
                                 Mydr2("COL_DV_TINH") = ""
                             End Try
 
-                            StrValue = Trim(Node1("DGia").InnerText)
+                            StrValue = "0"
+                            If Node1("DGia") IsNot Nothing Then StrValue = Trim(Node1("DGia").InnerText)
                             ' And binds tighter than Or, so the condition reads as StrValue <> "0"
                             ' Or (TIEN_TINHCHAT2 = 1 And TChat = "2"). A zero price is printed
                             ' only for lines of kind 2 when that option is set. Otherwise a zero
@@ -1350,7 +1358,8 @@ Partial Public Class Frm_HoaDon
                                 Mydr2("COL_DON_GIA") = ""
                             End If
 
-                            StrValue = Trim(Node1("SLuong").InnerText)
+                            StrValue = "0"
+                            If Node1("SLuong") IsNot Nothing Then StrValue = Trim(Node1("SLuong").InnerText)
                             If StrValue <> "0" Then
                                 StrValue = Replace(StrValue, ".", ",")
                                 Mydr2("COL_SO_LUONG") = FormatNumber(Double.Parse(StrValue), FLuong)
@@ -1359,7 +1368,8 @@ Partial Public Class Frm_HoaDon
                             End If
                             TongTien = 0
 
-                            StrValue = Trim(Node1("ThTien").InnerText)
+                            StrValue = "0"
+                            If Node1("ThTien") IsNot Nothing Then StrValue = Trim(Node1("ThTien").InnerText)
                             If StrValue <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(Node1("TChat").InnerText) = "2" Then
                                 StrValue = Replace(StrValue, ".", ",")
                                 Mydr2("COL_THANH_TIEN") = FormatNumber(Double.Parse(StrValue), FTien)
@@ -1402,7 +1412,7 @@ Partial Public Class Frm_HoaDon
                                     ' stripped first, so "KHAC:5.26%" is parsed as 5.26. If the
                                     ' rate cannot be parsed, both the rate and tax cells are
                                     ' cleared.
-                                    TienTHue = TongTien * Double.Parse(Tethang7) / 100
+                                    TienTHue = TongTien * Double.Parse(Replace(Tethang7, ".", ",")) / 100
                                     If TienTHue <> 0 Then
                                         Mydr2("COL_TIEN_THUE") = FormatNumber(TienTHue, FTien)
                                     Else
@@ -1450,7 +1460,7 @@ Partial Public Class Frm_HoaDon
                             Mydt_1.Rows.Add(Mydr2)
                         Next
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
                 Catch ex As Exception
@@ -1534,8 +1544,7 @@ Partial Public Class Frm_HoaDon
             ''IN 3
             If Pin = 3 Then
 
-                ' This checks the displayed text, which is blank only when it is not padded.
-                If View_HoaDon_9.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_9.So_HoaDon.Text) = 0 Then
                     View_HoaDon_9.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
 
@@ -1576,7 +1585,7 @@ Partial Public Class Frm_HoaDon
                     Me.View_HoaDon_9.ExportToPdf(StrValue)
 
                 Catch ex As Exception
-
+                    MsgBox("Không xuất được file PDF hóa đơn: " & ex.Message, MsgBoxStyle.Information, TieuDe_ElroRexPro)
                 End Try
             ElseIf Pin = 1 Then
                 Me.View_HoaDon_9.Print(TenMayIn)
@@ -1607,5 +1616,9 @@ KetThuc:
         Catch ex As Exception
             Return False
         End Try
+    End Function
+
+    Private Function Doc_Anh(ByVal Duong_Dan As String) As Image
+        Return Image.FromStream(New MemoryStream(File.ReadAllBytes(Duong_Dan)))
     End Function
 End Class
