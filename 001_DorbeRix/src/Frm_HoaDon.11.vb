@@ -332,6 +332,8 @@ Partial Public Class Frm_HoaDon
                                 LogoPath_Online = Trim(Encoding.UTF8.GetString(giaimaBase64(LogoPath_Online)))
                                 If InStr(UCase(LogoPath_Online), UCase("Ftp://")) = 0 Then
                                     LogoPath_Online = "Ftp://" & FTP_SERVER_HD & "/" & LogoPath_Online
+                                ElseIf Not UCase(LogoPath_Online).StartsWith(UCase("Ftp://" & FTP_SERVER_HD & "/")) Then
+                                    LogoPath_Online = ""
                                 End If
                             End If
                         End If
@@ -343,6 +345,8 @@ Partial Public Class Frm_HoaDon
                                 WATER_MARK_Online = Trim(Encoding.UTF8.GetString(giaimaBase64(WATER_MARK_Online)))
                                 If InStr(UCase(WATER_MARK_Online), UCase("Ftp://")) = 0 Then
                                     WATER_MARK_Online = "Ftp://" & FTP_SERVER_HD & "/" & WATER_MARK_Online
+                                ElseIf Not UCase(WATER_MARK_Online).StartsWith(UCase("Ftp://" & FTP_SERVER_HD & "/")) Then
+                                    WATER_MARK_Online = ""
                                 End If
                             End If
                         End If
@@ -604,6 +608,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
 
                     End If
@@ -634,6 +639,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
                     If Not Trim(WATER_MARK_Online) = "" Then
@@ -814,7 +820,7 @@ Partial Public Class Frm_HoaDon
                         View_HoaDon_10.ThanhTien_Text.Text = Convert_XMLData_Text(Trim(row("TgTTTBChu").InnerText))
                         Try
                             STKNHang = Trim(row("TTCKTMai").InnerText)
-                            If Not STKNHang = "0" And Chietkhau_Themtruong <= 0 Then
+                            If Not STKNHang = "0" Then
                                 STKNHang = Replace(STKNHang, ".", ",")
                                 ThanhTien_ChietKhau = Double.Parse(STKNHang)
                                 If Chietkhau_Themtruong <= 0 Then
@@ -1095,7 +1101,11 @@ Partial Public Class Frm_HoaDon
                                 Catch ex As Exception
                                     Dr("STT") = ""
                                 End Try
-                                Dr("COL_MA_VT") = Convert_XMLData_Text(Trim(row("MHHDVu").InnerText))
+                                Try
+                                    Dr("COL_MA_VT") = Convert_XMLData_Text(Trim(row("MHHDVu").InnerText))
+                                Catch ex As Exception
+                                    Dr("COL_MA_VT") = ""
+                                End Try
                                 Dr("COL_TEN_VT") = Convert_XMLData_Text(Trim(row("THHDVu").InnerText))
                                 Try
                                     Dr("COL_DV_TINH") = Convert_XMLData_Text(Trim(row("DVTinh").InnerText))
@@ -1103,14 +1113,16 @@ Partial Public Class Frm_HoaDon
                                     Dr("COL_DV_TINH") = ""
                                 End Try
 
-                                STKNHang = Trim(row("DGia").InnerText)
+                                STKNHang = "0"
+                                If row("DGia") IsNot Nothing Then STKNHang = Trim(row("DGia").InnerText)
                                 If Not STKNHang = "0" Or TIEN_TINHCHAT2 = 1 And Trim(row("TChat").InnerText) = "2" Then
                                     STKNHang = Replace(STKNHang, ".", ",")
                                     Dr("COL_DON_GIA") = FormatNumber(Double.Parse(STKNHang), FGia)
                                 Else
                                     Dr("COL_DON_GIA") = ""
                                 End If
-                                STKNHang = Trim(row("SLuong").InnerText)
+                                STKNHang = "0"
+                                If row("SLuong") IsNot Nothing Then STKNHang = Trim(row("SLuong").InnerText)
                                 If Not STKNHang = "0" Then
                                     STKNHang = Replace(STKNHang, ".", ",")
                                     Dr("COL_SO_LUONG") = FormatNumber(Double.Parse(STKNHang), FLuong)
@@ -1118,7 +1130,8 @@ Partial Public Class Frm_HoaDon
                                     Dr("COL_SO_LUONG") = ""
                                 End If
                                 Tong_ChietKhau_v2 = 0
-                                STKNHang = Trim(row("ThTien").InnerText)
+                                STKNHang = "0"
+                                If row("ThTien") IsNot Nothing Then STKNHang = Trim(row("ThTien").InnerText)
                                 If Not STKNHang = "0" Or TIEN_TINHCHAT2 = 1 And Trim(row("TChat").InnerText) = "2" Then
                                     STKNHang = Replace(STKNHang, ".", ",")
                                     Dr("COL_THANH_TIEN") = FormatNumber(Double.Parse(STKNHang), FTien)
@@ -1147,7 +1160,7 @@ Partial Public Class Frm_HoaDon
                                     If Mang_TSuat = "KCT" Or Mang_TSuat = "KKKNT" Then
                                         Dr("COL_TIEN_THUE") = ""
                                     Else
-                                        Mang_TienChietKhau = Tong_ChietKhau_v2 * Double.Parse(Mang_TSuat) / 100
+                                        Mang_TienChietKhau = Tong_ChietKhau_v2 * Double.Parse(Replace(Mang_TSuat, ".", ",")) / 100
 
                                         If Not Mang_TienChietKhau = 0 Then
                                             Dr("COL_TIEN_THUE") = FormatNumber(Mang_TienChietKhau, FTien)
@@ -1193,7 +1206,7 @@ Partial Public Class Frm_HoaDon
                             End If
                         Next
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 Catch ex As Exception
                     MsgBox("Hóa đơn điện tử không hợp lệ.HH" & vbCrLf & ex.ToString, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, TieuDe_ElroRexPro)
@@ -1282,7 +1295,7 @@ Partial Public Class Frm_HoaDon
 
             End If
             If Pin = 3 Then
-                If View_HoaDon_10.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_10.So_HoaDon.Text) = 0 Then
                     Me.View_HoaDon_10.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
             ElseIf Pin = 1 Or Pin = 11 Then
