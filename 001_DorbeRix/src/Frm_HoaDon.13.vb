@@ -490,10 +490,10 @@ Partial Public Class Frm_HoaDon
 
                     Next
                     ' Downloading happens only when there is no local copy, the XML names an
-                    ' online file and an FTP login is configured. A file already on disk is reused
+                    ' online file on the configured FTP server and an FTP login is configured. A file already on disk is reused
                     ' as is and never refreshed. The loop makes up to 5 attempts and stops at the
                     ' first success.
-                    If Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                         Me.Cursor = Cursors.WaitCursor
                         Application.DoEvents()
 
@@ -507,6 +507,7 @@ Partial Public Class Frm_HoaDon
                             Is_DowndloadOK = False
                         Catch ex As Exception
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
 
                     View_HoaDon_Nuoc_2.Img_Logo.Visible = False
@@ -523,7 +524,7 @@ Partial Public Class Frm_HoaDon
                         End If
                     End If
 
-                    If Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                         Me.Cursor = Cursors.WaitCursor
                         Application.DoEvents()
 
@@ -534,6 +535,7 @@ Partial Public Class Frm_HoaDon
                             Next
                         Catch ex As Exception
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
                     If Trim(WATER_MARK_Online) <> "" Then
                         If Dir(Water_Mark) <> "" Then
@@ -873,10 +875,13 @@ Partial Public Class Frm_HoaDon
                             Catch
                                 Rw_BaoCao("STT") = ""
                             End Try
-                            ' MHHDVu, THHDVu, DGia, SLuong and ThTien are required. If any is
-                            ' missing, item reading stops there through the Catch below and keeps
-                            ' the rows already added, with no message.
-                            Rw_BaoCao("COL_MA_VT") = Convert_XMLData_Text(Trim(row("MHHDVu").InnerText))
+                            ' THHDVu is required. A line without it, or with a number that cannot be
+                            ' read, ends item reading and the invoice is reported as not valid.
+                            Try
+                                Rw_BaoCao("COL_MA_VT") = Convert_XMLData_Text(Trim(row("MHHDVu").InnerText))
+                            Catch ex As Exception
+                                Rw_BaoCao("COL_MA_VT") = ""
+                            End Try
                             Rw_BaoCao("COL_TEN_VT") = Convert_XMLData_Text(Trim(row("THHDVu").InnerText))
                             Try
 
@@ -885,7 +890,8 @@ Partial Public Class Frm_HoaDon
                                 Rw_BaoCao("COL_DV_TINH") = ""
                             End Try
 
-                            S_1 = Trim(row("DGia").InnerText)
+                            S_1 = "0"
+                            If row("DGia") IsNot Nothing Then S_1 = Trim(row("DGia").InnerText)
 
                             If S_1 <> "0" Then
                                 S_1 = Replace(S_1, ".", ",")
@@ -895,7 +901,8 @@ Partial Public Class Frm_HoaDon
                                 Rw_BaoCao("COL_DON_GIA") = ""
                             End If
 
-                            S_1 = Trim(row("SLuong").InnerText)
+                            S_1 = "0"
+                            If row("SLuong") IsNot Nothing Then S_1 = Trim(row("SLuong").InnerText)
 
                             If S_1 <> "0" Then
                                 S_1 = Replace(S_1, ".", ",")
@@ -905,7 +912,8 @@ Partial Public Class Frm_HoaDon
                                 Rw_BaoCao("COL_SO_LUONG") = ""
                             End If
                             S_value = 0
-                            S_1 = Trim(row("ThTien").InnerText)
+                            S_1 = "0"
+                            If row("ThTien") IsNot Nothing Then S_1 = Trim(row("ThTien").InnerText)
 
                             If S_1 <> "0" Then
                                 S_1 = Replace(S_1, ".", ",")
@@ -940,6 +948,7 @@ Partial Public Class Frm_HoaDon
                                 Rw_BaoCao("COL_THUE_SUAT") = Thue_Suat
                                 Thue_Suat = Replace(Thue_Suat, "KHAC:", "")
                                 Thue_Suat = Replace(Thue_Suat, "%", "")
+                                Thue_Suat = Replace(Thue_Suat, ".", ",")
                                 ' KCT and KKKNT carry no tax amount, and C_per stays 0, so the
                                 ' total with VAT equals the amount.
                                 If Thue_Suat = "KCT" Or Thue_Suat = "KKKNT" Then
@@ -976,7 +985,7 @@ Partial Public Class Frm_HoaDon
 
                         Next
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 Catch ex As Exception
 
@@ -1013,7 +1022,7 @@ Partial Public Class Frm_HoaDon
             ' the converted-invoice note and the converter's signature block with today's date.
             ' Pins 0 and 2 export a PDF, and pins 1 and 4 print to TenMayIn.
             If Pin = 3 Then
-                If View_HoaDon_Nuoc_2.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_Nuoc_2.So_HoaDon.Text) = 0 Then
                     View_HoaDon_Nuoc_2.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
             ElseIf Pin = 1 Or Pin = 11 Then
