@@ -141,7 +141,7 @@ Partial Public Class Frm_HoaDon
                         Mau_Full_HD = Trim(FNode.Item("KHMSHDon").InnerText)
                         KyHieu_Full_HD = Trim(FNode.Item("KHHDon").InnerText)
                         File_22_ACP_Dang1 = Trim(FNode.Item("SHDon").InnerText)
-                        So_HD = Dleu
+                        So_HD = File_22_ACP_Dang1
 
                         ' The invoice number is shown as 8 digits, so "123" becomes "00000123".
                         ' The issue date is appended to this text further down.
@@ -243,6 +243,7 @@ Partial Public Class Frm_HoaDon
                 ' and loaded only when its full path stays under Rep_Form\SO_BAOCAO_DIENTU.
                 Dim Water_Mark_TrongThuMuc As Boolean = Nam_Trong_ThuMuc(Water_Mark, My.Application.Info.DirectoryPath + "\Rep_Form\SO_BAOCAO_DIENTU\")
                 If Water_Mark_TrongThuMuc Then Create_Dir(Water_Mark)
+                Dim Water_Mark_DaNap As Boolean = False
                 Path_FTP_Online = ""
                 WATER_MARK_Online = ""
                 Try
@@ -287,7 +288,7 @@ Partial Public Class Frm_HoaDon
                         ' been read and an FTP login is set. There are at most two tries, and
                         ' Lap_BienBan is reused as the success flag. This is checked for every
                         ' TTin node, so once the file exists later nodes skip the download.
-                        If Water_Mark_TrongThuMuc AndAlso Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                        If Water_Mark_TrongThuMuc AndAlso Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" AndAlso UCase(WATER_MARK_Online).StartsWith(UCase("Ftp://" + FTP_SERVER_HD + "/")) Then
                             Cursor = Cursors.WaitCursor
                             Application.DoEvents()
                             Try
@@ -298,11 +299,13 @@ Partial Public Class Frm_HoaDon
                             Catch ex As Exception
 
                             End Try
+                            Cursor = Cursors.Default
                         End If
                         ' The watermark is decided again for each TTin node. Nodes before the
                         ' WATER_MARK entry clear the image, and nodes after it keep it loaded.
                         If Trim(WATER_MARK_Online) <> "" Then
-                            If Water_Mark_TrongThuMuc AndAlso Dir(Water_Mark) <> "" Then
+                            If Water_Mark_TrongThuMuc AndAlso Not Water_Mark_DaNap AndAlso Dir(Water_Mark) <> "" Then
+                                Water_Mark_DaNap = True
                                 File_Anh_Nen = Water_Mark
                                 View_BB_Huy.Watermark.Image = Image.FromFile(Water_Mark)
                                 View_BB_Huy.Watermark.ImageViewMode = DevExpress.XtraPrinting.Drawing.ImageViewMode.Zoom
@@ -473,7 +476,7 @@ Partial Public Class Frm_HoaDon
                         View_BB_Huy.ThanhTien_Text.Text = Convert_XMLData_Text(Trim(FNode.Item("TgTTTBChu").InnerText)) 'Bang chữ
                         Try
                             Dleu = Trim(FNode.Item("TTCKTMai").InnerText)
-                            If Dleu <> "0" And ChietKhau_TinhChat3 <= 0 Then
+                            If Dleu <> "0" Then
                                 Dleu = Replace(Dleu, ".", ",")
                                 TTCKTM_HangHoa = Double.Parse(Dleu)
                                 If ChietKhau_TinhChat3 <= 0 Then
@@ -721,7 +724,7 @@ Partial Public Class Frm_HoaDon
                                 Else
                                     ' The line tax is the amount times the rate divided by 100.
                                     ' For example, 1,000,000 at 10% gives 100,000.
-                                    Tien_VAT = (Gia_tri * Double.Parse(TSuat)) / 100
+                                    Tien_VAT = (Gia_tri * Double.Parse(Replace(TSuat, ".", ","))) / 100
                                     If Tien_VAT <> 0 Then
                                         DrNew.Item("COL_TIEN_THUE") = FormatNumber(Tien_VAT, FTien)
                                     Else
@@ -772,22 +775,22 @@ Partial Public Class Frm_HoaDon
             View_BB_Huy.CreateDocument()
             File_PDF_Out = File_XML
             ' This swaps the invoice file name for the record name. For example,
-            ' "...\00000123.XML" becomes "...\BB_00000123.PDF". Replace is case-sensitive and
-            ' needs the 8-digit number followed by ".ACP" or ".XML".
-            File_PDF_Out = Replace(File_PDF_Out, Val(File_22_ACP_Dang1).ToString("00000000") + ".ACP", "BB_" + Val(File_22_ACP_Dang1).ToString("00000000") + ".PDF")
-            File_PDF_Out = Replace(File_PDF_Out, Val(File_22_ACP_Dang1).ToString("00000000") + ".XML", "BB_" + Val(File_22_ACP_Dang1).ToString("00000000") + ".PDF")
+            ' "...\00000123.XML" becomes "...\BB_00000123.PDF". A name without the 8-digit number
+            ' followed by ".ACP" or ".XML" gets "BB_<number>.PDF" in the same folder.
+            File_PDF_Out = Replace(File_PDF_Out, Val(File_22_ACP_Dang1).ToString("00000000") + ".ACP", "BB_" + Val(File_22_ACP_Dang1).ToString("00000000") + ".PDF", 1, -1, CompareMethod.Text)
+            File_PDF_Out = Replace(File_PDF_Out, Val(File_22_ACP_Dang1).ToString("00000000") + ".XML", "BB_" + Val(File_22_ACP_Dang1).ToString("00000000") + ".PDF", 1, -1, CompareMethod.Text)
+            If String.Equals(File_PDF_Out, File_XML, StringComparison.OrdinalIgnoreCase) Then File_PDF_Out = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(File_XML), "BB_" + Val(File_22_ACP_Dang1).ToString("00000000") + ".PDF")
 
             ' Tạo thư mục chứa PDF biên bản hủy nếu ko tồn tại 
             File_BienBan_Hoadon = File_PDF_Out : File_BB_Online = Strings.Left(Path_FTP_Online, InStrRev(Path_FTP_Online, "/")) & System.IO.Path.GetFileName(File_PDF_Out)
             Create_Dir(File_BienBan_Hoadon)
-            ' An existing PDF is deleted before export. Export errors are ignored, so the caller
-            ' gets no sign that a file was not written.
+            ' An existing PDF is deleted before export. Export errors are reported with a message.
             If Pin = 100 Or Pin = 101 Then
                 Try
                     If Dir(File_PDF_Out) <> "" Then Kill(File_PDF_Out)
                     View_BB_Huy.ExportToPdf(File_PDF_Out)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Information, TieuDe_ElroRexPro)
                 End Try
             ElseIf Pin = 1 Then
                 View_BB_Huy.Print(TenMayIn)
@@ -796,7 +799,7 @@ Partial Public Class Frm_HoaDon
                     If Dir(File_PDF_BB) <> "" Then Kill(File_PDF_BB)
                     View_BB_Huy.ExportToPdf(File_PDF_BB)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Information, TieuDe_ElroRexPro)
                 End Try
             End If
             Dt_HangHoa = Nothing
