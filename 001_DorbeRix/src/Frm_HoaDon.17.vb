@@ -127,6 +127,7 @@ Partial Public Class Frm_HoaDon
                 Water_Mark = My.Application.Info.DirectoryPath & "\Rep_Form\SO_BAOCAO_DIENTU\" & View_BB_Huy2.MST_CONGTY.Text & "\HOADON_DIENTU\" & Mau_Full_HD & "\" & Replace(KyHieu_Full_HD, "/", "_") & "\Water_Mark.png" : Resault = False : Create_Dir(Water_Mark)
                 ' These are reset so FTP values from a previously shown invoice are not reused.
                 Path_FTP_Online = "" : WATER_MARK_Online = ""
+                Dim Da_Nap_WaterMark As Boolean = False
                 Try
                     tmpNode = XmlDoc.DocumentElement("DLHDon") : nMang = tmpNode.GetElementsByTagName("TTin")
                     For Each nItem In nMang
@@ -156,7 +157,7 @@ Partial Public Class Frm_HoaDon
                             End If
                         End If
                         'TU FTP NEU CON NAM TREN WEBSERVER
-                        If Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                        If Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                             Me.Cursor = Cursors.WaitCursor : Application.DoEvents()
                             Try
                                 ' Up to two attempts are made, stopping at the first success.
@@ -165,11 +166,12 @@ Partial Public Class Frm_HoaDon
                                     If Resault = True Then Exit For
                                 Next
                             Catch ex As Exception : End Try
+                            Me.Cursor = Cursors.Default
                         End If
                         ' Image.FromFile keeps the file open while the image is in use, so
                         ' Water_Mark cannot be deleted or replaced while the report holds it.
                         If Trim(WATER_MARK_Online) <> "" Then
-                            If Dir(Water_Mark) <> "" Then File_Anh_Nen = Water_Mark : View_BB_Huy2.Watermark.Image = Image.FromFile(Water_Mark) : View_BB_Huy2.Watermark.ImageViewMode = DevExpress.XtraPrinting.Drawing.ImageViewMode.Zoom : View_BB_Huy2.Watermark.ImageTransparency = 0
+                            If Dir(Water_Mark) <> "" And Not Da_Nap_WaterMark Then File_Anh_Nen = Water_Mark : View_BB_Huy2.Watermark.Image = Image.FromFile(Water_Mark) : View_BB_Huy2.Watermark.ImageViewMode = DevExpress.XtraPrinting.Drawing.ImageViewMode.Zoom : View_BB_Huy2.Watermark.ImageTransparency = 0 : Da_Nap_WaterMark = True
                         Else
                             ' This runs for each TTin item before any WATER_MARK entry may appear.
                             ' It clears the watermark only while no online watermark has been seen
@@ -468,7 +470,7 @@ Partial Public Class Frm_HoaDon
                                 Else
                                     ' For example, 2,000,000 at 8 gives 2,000,000 * 8 / 100 =
                                     ' 160,000.
-                                    Tmp_Thue = (Gia_Tri_N * Double.Parse(T1)) / 100
+                                    Tmp_Thue = (Gia_Tri_N * Double.Parse(Replace(T1, ".", ","))) / 100
                                     If Tmp_Thue <> 0 Then Dr("COL_TIEN_THUE") = FormatNumber(Tmp_Thue, FTien) Else Dr("COL_TIEN_THUE") = ""
                                 End If
                             Catch ex As Exception : Dr("COL_THUE_SUAT") = "" : Dr("COL_TIEN_THUE") = "" : End Try
@@ -488,17 +490,18 @@ Partial Public Class Frm_HoaDon
             PrintControl1.PrintingSystem = View_BB_Huy2.PrintingSystem : View_BB_Huy2.CreateDocument()
             ' The PDF name comes from the XML name, e.g. "...\00000123.XML" becomes
             ' "...\BB_00000123.PDF". An ".ACP" file name is handled the same way.
-            FileName_BB = File_XML : FileName_BB = Replace(FileName_BB, Val(So_HD).ToString("00000000") & ".ACP", "BB_" & Val(So_HD).ToString("00000000") & ".PDF")
-            FileName_BB = Replace(FileName_BB, Val(So_HD).ToString("00000000") & ".XML", "BB_" & Val(So_HD).ToString("00000000") & ".PDF")
+            FileName_BB = File_XML : FileName_BB = Replace(FileName_BB, Val(So_HD).ToString("00000000") & ".ACP", "BB_" & Val(So_HD).ToString("00000000") & ".PDF", 1, -1, CompareMethod.Text)
+            FileName_BB = Replace(FileName_BB, Val(So_HD).ToString("00000000") & ".XML", "BB_" & Val(So_HD).ToString("00000000") & ".PDF", 1, -1, CompareMethod.Text)
+            If String.Equals(FileName_BB, File_XML, StringComparison.OrdinalIgnoreCase) Then FileName_BB = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(File_XML), "BB_" & Val(So_HD).ToString("00000000") & ".PDF")
             File_BienBan_Hoadon = FileName_BB : File_BB_Online = Strings.Left(Path_FTP_Online, InStrRev(Path_FTP_Online, "/")) & System.IO.Path.GetFileName(FileName_BB)
             Create_Dir(File_BienBan_Hoadon)
             If Pin = 100 Or Pin = 101 Then
                 Try
                     ' Any existing file is deleted first. Failures in the delete or the export are
-                    ' swallowed silently.
+                    ' reported with a message.
                     If Dir(FileName_BB) <> "" Then Kill(FileName_BB)
                     View_BB_Huy2.ExportToPdf(FileName_BB)
-                Catch ex As Exception : End Try
+                Catch ex As Exception : MsgBox(ex.Message, vbInformation + vbOKOnly, TieuDe_ElroRexPro) : End Try
             Else
                 If Pin = 1 Then
                     View_BB_Huy2.Print(TenMayIn)
@@ -507,7 +510,7 @@ Partial Public Class Frm_HoaDon
                         Try
                             If Dir(File_PDF_BB) <> "" Then Kill(File_PDF_BB)
                             View_BB_Huy2.ExportToPdf(File_PDF_BB)
-                        Catch ex As Exception : End Try
+                        Catch ex As Exception : MsgBox(ex.Message, vbInformation + vbOKOnly, TieuDe_ElroRexPro) : End Try
                     End If
                 End If
             End If
