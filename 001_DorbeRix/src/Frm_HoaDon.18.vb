@@ -249,7 +249,7 @@ Partial Public Class Frm_HoaDon
                         ' AndAlso binds looser than And, so Dir is only called once the path check
                         ' has passed. The download only runs when the png is not already on disk,
                         ' so later runs reuse the local copy.
-                        If Water_Mark_HopLe AndAlso Dir(Water_Mark, FileAttribute.Normal) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                        If Water_Mark_HopLe AndAlso Dir(Water_Mark, FileAttribute.Normal) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" AndAlso WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                             Me.Cursor = Cursors.WaitCursor
                             Application.DoEvents()
                             Try
@@ -264,6 +264,7 @@ Partial Public Class Frm_HoaDon
                             Catch ex As Exception
 
                             End Try
+                            Me.Cursor = Cursors.Default
 
                         End If
                         ' This runs for every TTin entry. Until the WATER_MARK entry has been
@@ -273,6 +274,7 @@ Partial Public Class Frm_HoaDon
                         If Trim(WATER_MARK_Online) <> "" Then
                             If Water_Mark_HopLe AndAlso Dir(Water_Mark, FileAttribute.Normal) <> "" Then
                                 File_Anh_Nen = Water_Mark
+                                If View_BB_DC.Watermark.Image IsNot Nothing Then View_BB_DC.Watermark.Image.Dispose()
                                 View_BB_DC.Watermark.Image = Image.FromFile(Water_Mark)
                                 View_BB_DC.Watermark.ImageViewMode = ImageViewMode.Zoom
                                 View_BB_DC.Watermark.ImageTransparency = 0
@@ -562,16 +564,24 @@ Partial Public Class Frm_HoaDon
                             Catch ex As Exception
                                 NewRow("STT") = ""
                             End Try
-                            ' MHHDVu and THHDVu are required. A line missing either one ends the
-                            ' loop through the catch below; lines already added stay in the table.
-                            NewRow("COL_MA_VT") = Me.Convert_XMLData_Text(Trim([ON]("MHHDVu").InnerText))
+                            ' THHDVu is required. A line without it, or with a number that cannot be
+                            ' read, ends item reading and the record is reported as not valid.
+                            Try
+                                NewRow("COL_MA_VT") = Me.Convert_XMLData_Text(Trim([ON]("MHHDVu").InnerText))
+                            Catch ex As Exception
+                                NewRow("COL_MA_VT") = ""
+                            End Try
                             NewRow("COL_TEN_VT") = Me.Convert_XMLData_Text(Trim([ON]("THHDVu").InnerText))
                             Try
                                 NewRow("COL_DV_TINH") = Me.Convert_XMLData_Text(Trim([ON]("DVTinh").InnerText))
                             Catch ex As Exception
                                 NewRow("COL_DV_TINH") = ""
                             End Try
-                            Temp = Trim([ON]("DGia").InnerText)
+                            Try
+                                Temp = Trim([ON]("DGia").InnerText)
+                            Catch ex As Exception
+                                Temp = "0"
+                            End Try
 
                             If Temp <> "0" Then
                                 Temp = Replace(Temp, ".", ",")
@@ -579,7 +589,11 @@ Partial Public Class Frm_HoaDon
                             Else
                                 NewRow("COL_DON_GIA") = ""
                             End If
-                            Temp = Trim([ON]("SLuong").InnerText)
+                            Try
+                                Temp = Trim([ON]("SLuong").InnerText)
+                            Catch ex As Exception
+                                Temp = "0"
+                            End Try
                             If Temp <> "0" Then
                                 Temp = Replace(Temp, ".", ",")
                                 NewRow("COL_SO_LUONG") = FormatNumber(Double.Parse(Temp), FLuong)
@@ -591,7 +605,11 @@ Partial Public Class Frm_HoaDon
                             ' decimals and read back from the formatted text. When ThTien is "0"
                             ' it stays 0, so the tax and VAT total cells stay blank.
                             Tong_Tien_HD = 0
-                            Temp = Trim([ON]("ThTien").InnerText)
+                            Try
+                                Temp = Trim([ON]("ThTien").InnerText)
+                            Catch ex As Exception
+                                Temp = "0"
+                            End Try
                             If Temp <> "0" Then
                                 Temp = Replace(Temp, ".", ",")
                                 NewRow("COL_THANH_TIEN") = FormatNumber(Double.Parse(Temp), FTien)
@@ -620,6 +638,7 @@ Partial Public Class Frm_HoaDon
                                 NewRow("COL_THUE_SUAT") = Str_Tong_Trang
                                 Str_Tong_Trang = Replace(Str_Tong_Trang, "KHAC:", "")
                                 Str_Tong_Trang = Replace(Str_Tong_Trang, "%", "")
+                                Str_Tong_Trang = Replace(Str_Tong_Trang, ".", ",")
 
                                 If Str_Tong_Trang = "KCT" Or Str_Tong_Trang = "KKKNT" Then
                                     NewRow("COL_TIEN_THUE") = ""
@@ -649,7 +668,7 @@ Partial Public Class Frm_HoaDon
                             DT_BB_DC.Rows.Add(NewRow)
                         Next
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
                 Catch ex As Exception
@@ -678,8 +697,11 @@ Partial Public Class Frm_HoaDon
             FileTemp = File_XML
             ' The PDF goes beside the XML, for example "...\00000123.XML" becomes
             ' "...\BB_00000123.PDF". Both the .ACP and .XML forms are covered.
-            FileTemp = Replace(FileTemp, "" & Val(So_Hoa_Don).ToString("00000000") & ".ACP", "BB_" & Val(So_Hoa_Don).ToString("00000000") & ".PDF")
-            FileTemp = Replace(FileTemp, "" & Val(So_Hoa_Don).ToString("00000000") & ".XML", "BB_" & Val(So_Hoa_Don).ToString("00000000") & ".PDF")
+            FileTemp = Replace(FileTemp, "" & Val(So_Hoa_Don).ToString("00000000") & ".ACP", "BB_" & Val(So_Hoa_Don).ToString("00000000") & ".PDF", Compare:=CompareMethod.Text)
+            FileTemp = Replace(FileTemp, "" & Val(So_Hoa_Don).ToString("00000000") & ".XML", "BB_" & Val(So_Hoa_Don).ToString("00000000") & ".PDF", Compare:=CompareMethod.Text)
+            If String.Equals(FileTemp, File_XML, StringComparison.OrdinalIgnoreCase) Then
+                FileTemp = Path.Combine(Path.GetDirectoryName(File_XML), "BB_" & Val(So_Hoa_Don).ToString("00000000") & ".PDF")
+            End If
             File_BienBan_Hoadon = FileTemp : File_BB_Online = Strings.Left(Path_FTP_Online, InStrRev(Path_FTP_Online, "/")) & System.IO.Path.GetFileName(FileTemp)
             Create_Dir(File_BienBan_Hoadon)
             ' Pin 1 prints to TenMayIn, and Pin 2 exports to File_PDF_BB. Any other Pin value
