@@ -267,7 +267,7 @@ Partial Public Class Frm_HoaDon
                             If iI = 1 Then
                                 View_ChungTu_TNCN.MST_NT_0.Text = Strings.Left(MST_HienThi, 1)
 
-                                View_ChungTu_TNCN.MST_0.Visible = True
+                                View_ChungTu_TNCN.MST_NT_0.Visible = True
                             End If
 
                             If iI = 2 Then
@@ -645,10 +645,11 @@ Partial Public Class Frm_HoaDon
 
                     Next
 
-                    ' A download happens only when the local file is missing, an online path is
-                    ' given and an FTP login is set. It tries at most 5 times and stops at the
-                    ' first success. Errors are ignored, and the check below decides the outcome.
-                    If Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    ' A download happens only when the local file is missing, an online path on
+                    ' the configured FTP server is given and an FTP login is set. It tries at most
+                    ' 5 times and stops at the first success. Errors are ignored, and the check
+                    ' below decides the outcome.
+                    If Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & Module1.FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
 
                         Dim J1 As Integer
                         Me.Cursor = Cursors.WaitCursor : Application.DoEvents()
@@ -660,6 +661,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
                     'Them hoa van nen
                     If Trim(WATER_MARK_Online) <> "" Then
