@@ -104,8 +104,8 @@ Partial Public Class Frm_HoaDon
         ElseIf Loai_PM = "TOKHAI_TNCN" Then
             View_ToKhai_CTDT.ExportToPdf(Ten_File)
         Else
-            ' Only this branch catches exceptions. A failed export of a general invoice returns
-            ' silently, while the other branches pass the error to the caller.
+            ' Only this branch catches exceptions. A failed export of a general invoice is reported
+            ' with a message, while the other branches pass the error to the caller.
             Try
                 If Loai_HoaDon <= 1 Then
                     View_HoaDon_1.ExportToPdf(Ten_File)
@@ -131,7 +131,7 @@ Partial Public Class Frm_HoaDon
                     View_HoaDon_11.ExportToPdf(Ten_File)
                 End If
             Catch ex As Exception
-
+                MsgBox("Không xuất được file PDF: " & ex.Message, MsgBoxStyle.Information, TieuDe_ElroRexPro)
             End Try
         End If
 
