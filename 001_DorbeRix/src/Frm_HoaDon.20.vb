@@ -245,11 +245,12 @@ Partial Public Class Frm_HoaDon
                         End Try
                     Next
                     ''---------------------------------------------------------------------------------------------------------------------------------------------
-                    If Is_ThuMuc_HopLe = True AndAlso Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Is_ThuMuc_HopLe = True AndAlso Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" AndAlso UCase(WATER_MARK_Online).StartsWith(UCase("Ftp://" + FTP_SERVER_HD + "/")) Then
                         Cursor = Cursors.WaitCursor : Application.DoEvents()
                         Try : For d = 1 To 5 : Is_DownFTP = FTP_DowndloadFile(Water_Mark, WATER_MARK_Online, DANGNHAP_FTP_SERVER, MATKHAU_FTP_SERVER, True, 0, False) : If Is_DownFTP = True Then Exit For
                             Next
                         Catch ex As Exception : End Try
+                        Cursor = Cursors.Default
                     End If
                     ''''---------------------------------------------------------------------------------------------------------------------------------------
                     If Trim(WATER_MARK_Online) <> "" Then
@@ -331,6 +332,7 @@ Partial Public Class Frm_HoaDon
                     If Dir(FT) <> "" Then Kill(FT)
                     View_ChungTu_TNCN701.ExportToPdf(FT)
                 Catch ex As Exception
+                    MsgBox("Không thể tạo file PDF: " + ex.Message, MsgBoxStyle.Information, TieuDe_ElroRexPro)
                 End Try
             Else
                 If Pin = 1 Then
