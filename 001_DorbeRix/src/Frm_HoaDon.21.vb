@@ -302,7 +302,11 @@ Partial Public Class Frm_HoaDon
 
                     ' This reloads the same XmlDocument with the tax authority's reply, so
                     ' every read from the declaration itself has to happen above this line.
-                    Xml_Hoadon.Load(Chap_Nhan)
+                    Try
+                        Xml_Hoadon.Load(Chap_Nhan)
+                    Catch ex As Exception
+                        Xml_Hoadon.RemoveAll()
+                    End Try
 
                     Try
                         nit = Xml_Hoadon.DocumentElement.Item("DLieu")
@@ -401,8 +405,9 @@ Partial Public Class Frm_HoaDon
                             nit = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TBao").Item("DSCKS").Item("CQT")
                             xn = nit.GetElementsByTagName("SignatureProperty")
 
-                            View_BB_SS.Txt_Sign_Thue.Visible = False
-                            View_BB_SS.Img_Sign_Thue.Visible = False
+                            View_ToKhai.Txt_Sign_CQT.Visible = False
+                            View_ToKhai.Img_Sign_CQT.Visible = False
+                            Dim sKyBoi As String = Ten_Cong_Ty
                             For Each nd As XmlNode In xn
                                 Try
                                     NgayThangNam = Replace(Trim(nd("SigningTime").InnerText), "T", " ")
@@ -410,7 +415,7 @@ Partial Public Class Frm_HoaDon
                                     ' This appends to the "Ký bởi" text left by the X509Data
                                     ' loop instead of starting fresh, so it depends on that
                                     ' loop having run first.
-                                    Ten_Cong_Ty = Ten_Cong_Ty & "Ký ngày : " & NgayThangNam
+                                    Ten_Cong_Ty = sKyBoi & "Ký ngày : " & NgayThangNam
                                     View_ToKhai.Txt_Sign_CQT.Text = Ten_Cong_Ty
                                     View_ToKhai.Txt_Sign_CQT.Visible = True
                                     View_ToKhai.Img_Sign_CQT.Visible = True
@@ -439,7 +444,10 @@ Partial Public Class Frm_HoaDon
             Try
                 If Dir(Water_Mark) <> "" Then
                     File_Anh_Nen = Water_Mark
-                    View_ToKhai.Watermark.Image = System.Drawing.Image.FromFile(Water_Mark)
+                    If View_ToKhai.Watermark.Image IsNot Nothing Then View_ToKhai.Watermark.Image.Dispose()
+                    Using img As System.Drawing.Image = System.Drawing.Image.FromFile(Water_Mark)
+                        View_ToKhai.Watermark.Image = New Bitmap(img)
+                    End Using
                     View_ToKhai.Watermark.ImageViewMode = DevExpress.XtraPrinting.Drawing.ImageViewMode.Zoom
                     ' A transparency of 0 keeps the image fully opaque.
                     View_ToKhai.Watermark.ImageTransparency = 0
@@ -477,11 +485,11 @@ Partial Public Class Frm_HoaDon
             If Pin = 2 Or Pin = 0 Then
                 Try
                     ' The old PDF is removed before exporting. If it is locked, Kill throws
-                    ' and the export is skipped without a message.
+                    ' and the export is skipped with a message.
                     If Dir(Ten_Cong_Ty) <> "" Then Kill(Ten_Cong_Ty)
                     View_ToKhai.ExportToPdf(Ten_Cong_Ty)
                 Catch ex As Exception
-
+                    MsgBox(ex.Message, MsgBoxStyle.Information, TieuDe_ElroRexPro)
                 End Try
             ElseIf Pin = 1 Then
                 View_ToKhai.Print(TenMayIn)
