@@ -152,7 +152,7 @@ Partial Public Class Frm_HoaDon
                         Try
                             View_ToKhai_CTDT.Chk_CDLQCCQT.Text = IIf(Strings.Trim(xmlNode("CDLQCCQT").InnerText) = "1", "x", "")
                             View_ToKhai_CTDT.Chk_CDLQTCTN.Text = IIf(Strings.Trim(xmlNode("CDLQTCTN").InnerText) = "1", "x", "")
-                            View_ToKhai_CTDT.Chk_CDLQTCTN.Text = IIf(Strings.Trim(xmlNode("CDLQTCTNUT").InnerText) = "1", "x", "")
+                            View_ToKhai_CTDT.Chk_CDLQTCTNUT.Text = IIf(Strings.Trim(xmlNode("CDLQTCTNUT").InnerText) = "1", "x", "")
                         Catch ex As Exception
 
                         End Try
@@ -274,7 +274,11 @@ Partial Public Class Frm_HoaDon
                     Ly_Do1 = ""
                     ' This reuses xmlDoc, so the declaration is gone from here on; every read from
                     ' the declaration file must come before this load.
-                    xmlDoc.Load(File_TB_text)
+                    Try
+                        xmlDoc.Load(File_TB_text)
+                    Catch ex As Exception
+                        xmlDoc.RemoveAll()
+                    End Try
                     Try
                         xmlElement = xmlDoc.DocumentElement("DLieu")
                         xmlNodeList = xmlElement.GetElementsByTagName("DLTBao")
@@ -388,8 +392,9 @@ Partial Public Class Frm_HoaDon
                         Try
                             xmlElement = xmlDoc.DocumentElement("DLieu")("TBao")("DSCKS")("CQT")
                             xmlNodeList = xmlElement.GetElementsByTagName("SignatureProperty")
-                            View_BB_SS.Txt_Sign_Thue.Visible = False
-                            View_BB_SS.Img_Sign_Thue.Visible = False
+                            View_ToKhai_CTDT.Txt_Sign_CQT.Visible = False
+                            View_ToKhai_CTDT.Img_Sign_CQT.Visible = False
+                            Dim sKyBoi As String = sMsg
                             For Each xmlNode As XmlNode In xmlNodeList
                                 Try
                                     ngay = Replace(Trim(xmlNode("SigningTime").InnerText), "T", " ")
@@ -397,7 +402,7 @@ Partial Public Class Frm_HoaDon
                                     ' The "Ký bởi" line in sMsg comes from the certificate block
                                     ' above, so that block must run first. If it found no subject,
                                     ' sMsg still holds whatever text was left in it earlier.
-                                    sMsg = sMsg & "Ký ngày : " & ngay
+                                    sMsg = sKyBoi & "Ký ngày : " & ngay
                                     View_ToKhai_CTDT.Txt_Sign_CQT.Text = sMsg
                                     View_ToKhai_CTDT.Txt_Sign_CQT.Visible = True
                                     View_ToKhai_CTDT.Img_Sign_CQT.Visible = True
@@ -426,7 +431,10 @@ Partial Public Class Frm_HoaDon
                     File_Anh_Nen = Water_Mark
                     ' The watermark is applied only when the image file exists next to the
                     ' executable. Any error loading it leaves the report without a background.
-                    View_ToKhai_CTDT.Watermark.Image = Image.FromFile(Water_Mark)
+                    If View_ToKhai_CTDT.Watermark.Image IsNot Nothing Then View_ToKhai_CTDT.Watermark.Image.Dispose()
+                    Using img As Image = Image.FromFile(Water_Mark)
+                        View_ToKhai_CTDT.Watermark.Image = New Bitmap(img)
+                    End Using
                     View_ToKhai_CTDT.Watermark.ImageViewMode = DevExpress.XtraPrinting.Drawing.ImageViewMode.Zoom
                     View_ToKhai_CTDT.Watermark.ImageTransparency = 0
                 End If
