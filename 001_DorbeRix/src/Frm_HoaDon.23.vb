@@ -53,11 +53,11 @@ Partial Public Class Frm_HoaDon
         Else
             Dim Chuoi_Temp As String
             Chuoi_Temp = objResult.ToString()
-            Chuoi_Temp = Chuoi_Temp.Replace("&amp;", "&")
             Chuoi_Temp = Chuoi_Temp.Replace("&gt;", ">")
             Chuoi_Temp = Chuoi_Temp.Replace("&lt;", "<")
             Chuoi_Temp = Chuoi_Temp.Replace("&apos;", "'")
             Chuoi_Temp = Chuoi_Temp.Replace("&quot;", """")
+            Chuoi_Temp = Chuoi_Temp.Replace("&amp;", "&")
             Convert_XMLData_Text = Chuoi_Temp
         End If
     End Function
@@ -203,6 +203,7 @@ Partial Public Class Frm_HoaDon
                 If Dir(LogoPath) <> "" Then
                     File_Img_Logo = System.Drawing.Image.FromFile(LogoPath)
                     LogoBase64 = Module1.ImageToBase64(File_Img_Logo, "PNG")
+                    File_Img_Logo.Dispose()
                 Else
                     File_Img_Logo = My.Resources.ElroRex_48
                     LogoBase64 = Module1.ImageToBase64(File_Img_Logo, "PNG")
@@ -220,7 +221,9 @@ Partial Public Class Frm_HoaDon
                 ' Reading through a stream that is closed right away leaves the file unlocked, so
                 ' the Save below can overwrite the same path.
                 Using imgFile As New FileStream(File_QRCode, FileMode.Open, FileAccess.Read)
-                    File_Img_Logo = System.Drawing.Image.FromStream(imgFile)
+                    Using imgTmp As System.Drawing.Image = System.Drawing.Image.FromStream(imgFile)
+                        File_Img_Logo = New Bitmap(imgTmp)
+                    End Using
                 End Using
 
                 ' Whatever size the generator returns is scaled to 128x128, so a non-square image
@@ -258,7 +261,9 @@ Partial Public Class Frm_HoaDon
 GT2:
                 '---Chèn File_QR vào---------------------
                 Using imgFile As New FileStream(File_Show, FileMode.Open, FileAccess.Read)
-                    File_Img_Logo = System.Drawing.Image.FromStream(imgFile)
+                    Using imgTmp As System.Drawing.Image = System.Drawing.Image.FromStream(imgFile)
+                        File_Img_Logo = New Bitmap(imgTmp)
+                    End Using
                 End Using
 
                 ' Any other LoaiHD value, including "7", loads the image but shows nothing.
