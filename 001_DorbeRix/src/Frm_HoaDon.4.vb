@@ -759,7 +759,7 @@ Partial Public Class Frm_HoaDon
                         End Try
 
                     Next
-                    If Is_DuongDan_TrongThuMuc And Dir(LogoPath, FileAttribute.Normal) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Is_DuongDan_TrongThuMuc And Dir(LogoPath, FileAttribute.Normal) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                         ' The wait cursor and DoEvents let the form repaint before the blocking
                         ' FTP calls.
                         Me.Cursor = Cursors.WaitCursor
@@ -778,6 +778,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
 
 
@@ -801,7 +802,7 @@ Partial Public Class Frm_HoaDon
                         View_HoaDon_3.Img_Logo.Image = Nothing
                     End Try
 
-                    If Is_DuongDan_TrongThuMuc And Dir(Water_Mark, FileAttribute.Normal) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Is_DuongDan_TrongThuMuc And Dir(Water_Mark, FileAttribute.Normal) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                         Me.Cursor = Cursors.WaitCursor
                         Application.DoEvents()
 
@@ -815,6 +816,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
 
@@ -1073,7 +1075,7 @@ Partial Public Class Frm_HoaDon
                             ' The discount row is shown only when CHIETKHAU_TINHCHAT3 was absent
                             ' (-1) or ≤ 0. dagiamgia comes from the TTin loop, so that loop must
                             ' run before this one.
-                            If gt <> "0" And dagiamgia <= 0 Then
+                            If gt <> "0" Then
                                 gt = Replace(gt, ".", ",")
                                 TongTienGiamGia = Double.Parse(gt)
                                 If dagiamgia <= 0 Then
@@ -1446,7 +1448,11 @@ Partial Public Class Frm_HoaDon
                                     Dong("STT") = ""
                                 End Try
 
-                                Dong("COL_MA_VT") = Convert_XMLData_Text(Trim(node("MHHDVu").InnerText))
+                                Try
+                                    Dong("COL_MA_VT") = Convert_XMLData_Text(Trim(node("MHHDVu").InnerText))
+                                Catch ex As Exception
+                                    Dong("COL_MA_VT") = ""
+                                End Try
 
                                 Dong("COL_TEN_VT") = Convert_XMLData_Text(Trim(node("THHDVu").InnerText))
 
@@ -1456,7 +1462,11 @@ Partial Public Class Frm_HoaDon
                                     Dong("COL_DV_TINH") = ""
                                 End Try
 
-                                _Category = Trim(node("DGia").InnerText)
+                                Try
+                                    _Category = Trim(node("DGia").InnerText)
+                                Catch ex As Exception
+                                    _Category = "0"
+                                End Try
 
                                 ' And binds tighter than Or, so this reads as: price is not "0",
                                 ' or (TIEN_TINHCHAT2 is 1 and TChat is "2"). Both sides are
@@ -1468,7 +1478,11 @@ Partial Public Class Frm_HoaDon
                                 Else
                                     Dong("COL_DON_GIA") = ""
                                 End If
-                                _Category = Trim(node("SLuong").InnerText)
+                                Try
+                                    _Category = Trim(node("SLuong").InnerText)
+                                Catch ex As Exception
+                                    _Category = "0"
+                                End Try
 
                                 If _Category <> "0" Then
                                     _Category = Replace(_Category, ".", ",")
@@ -1477,7 +1491,11 @@ Partial Public Class Frm_HoaDon
                                     Dong("COL_SO_LUONG") = ""
                                 End If
                                 GiaTri_ThanhTien = 0
-                                _Category = Trim(node("ThTien").InnerText)
+                                Try
+                                    _Category = Trim(node("ThTien").InnerText)
+                                Catch ex As Exception
+                                    _Category = "0"
+                                End Try
                                 ' Uses the same precedence as the unit price test: the amount is
                                 ' shown when it is non-zero, or when the TIEN_TINHCHAT2 flag is 1
                                 ' and the line has TChat "2".
@@ -1511,6 +1529,7 @@ Partial Public Class Frm_HoaDon
                                     Dong("COL_THUE_SUAT") = Thue_xuat_txt
                                     Thue_xuat_txt = Replace(Thue_xuat_txt, "KHAC:", "")
                                     Thue_xuat_txt = Replace(Thue_xuat_txt, "%", "")
+                                    Thue_xuat_txt = Replace(Thue_xuat_txt, ".", ",")
 
 
                                     If Thue_xuat_txt = "KCT" Or Thue_xuat_txt = "KKKNT" Then
@@ -1567,7 +1586,7 @@ Partial Public Class Frm_HoaDon
                     'Thue 0
                     If So_Tra0 = 0 And Thue_Max = "0" Then
                         ' Undoes the 24 counted when this row was hidden above.
-                        View_HoaDon_3.XrRow_VAT0.Visible = False
+                        View_HoaDon_3.XrRow_VAT0.Visible = True
                         SoDong_BoTrong -= 24
                     End If
                     'Thue 5
@@ -1674,7 +1693,7 @@ Partial Public Class Frm_HoaDon
 
             If Pin = 3 Then
                 '3. Xem trước động
-                If View_HoaDon_3.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_3.So_HoaDon.Text) = 0 Then
                     View_HoaDon_3.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
 
