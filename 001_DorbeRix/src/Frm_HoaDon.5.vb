@@ -787,11 +787,12 @@ Partial Public Class Frm_HoaDon
                             'NMua_DChi
                             If Trim(TruongThongTin) = "NMua_DChi" Then
                                 a = Convert_XMLData_Text(Trim(nod("DLieu").InnerText))
-                                ' An NMua_DChi value of 97 to 100 characters only changes the
-                                ' padding and keeps the DChi address read earlier. Any other
-                                ' length replaces the address.
+                                ' An NMua_DChi value of 97 to 100 characters also gets extra
+                                ' right padding. Any length replaces the DChi address read
+                                ' earlier.
                                 If Len(a) >= 97 And Len(a) <= 100 Then
                                     View_HoaDon_4.DIACHI_KHACHHANG.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 10, 1, 1)
+                                    View_HoaDon_4.DIACHI_KHACHHANG.Text = a
                                 Else
                                     View_HoaDon_4.DIACHI_KHACHHANG.Text = a
                                 End If
@@ -848,7 +849,7 @@ Partial Public Class Frm_HoaDon
 
                     ' A logo already on disk is reused and not downloaded again. A download needs
                     ' the online path and an FTP login name.
-                    If DuongDan_TrongThuMuc And Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If DuongDan_TrongThuMuc And Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                         Me.Cursor = Cursors.WaitCursor
                         Application.DoEvents()
 
@@ -863,6 +864,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
                     View_HoaDon_4.Img_Logo.Visible = False
 
@@ -882,7 +884,7 @@ Partial Public Class Frm_HoaDon
                     End Try
 
 
-                    If DuongDan_TrongThuMuc And Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If DuongDan_TrongThuMuc And Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                         Me.Cursor = Cursors.WaitCursor
                         Application.DoEvents()
 
@@ -894,6 +896,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
 
                     ' Without an online background path, any background image is removed. A failed
@@ -1166,10 +1169,10 @@ Partial Public Class Frm_HoaDon
 
                         Try
                             a = Trim(nod("TTCKTMai").InnerText)
-                            ' The discount total is used only while CHIETKHAU_TINHCHAT3 is 0 or
-                            ' less. It starts at -1 and only a CHIETKHAU_TINHCHAT3 entry in TTin
-                            ' can change it.
-                            If (a <> "0") And CHIETKHAU_TINHCHAT3 <= 0 Then
+                            ' The discount total is shown in its own row only while
+                            ' CHIETKHAU_TINHCHAT3 is 0 or less. It starts at -1 and only a
+                            ' CHIETKHAU_TINHCHAT3 entry in TTin can change it.
+                            If (a <> "0") Then
                                 a = Replace(a, ".", ",")
                                 Tong_Dieu_Chinh = Double.Parse(a)
                                 If CHIETKHAU_TINHCHAT3 <= 0 Then
@@ -1533,7 +1536,11 @@ Partial Public Class Frm_HoaDon
                                         dt_Row.Item("STT") = ""
                                     End Try
 
-                                    dt_Row.Item("COL_MA_VT") = Convert_XMLData_Text(Trim(nod("MHHDVu").InnerText))
+                                    Try
+                                        dt_Row.Item("COL_MA_VT") = Convert_XMLData_Text(Trim(nod("MHHDVu").InnerText))
+                                    Catch ex As Exception
+                                        dt_Row.Item("COL_MA_VT") = ""
+                                    End Try
                                     dt_Row.Item("COL_TEN_VT") = Convert_XMLData_Text(Trim(nod("THHDVu").InnerText))
 
                                     Try
@@ -1542,7 +1549,11 @@ Partial Public Class Frm_HoaDon
                                         dt_Row.Item("COL_DV_TINH") = ""
                                     End Try
 
-                                    a = Trim(nod("DGia").InnerText)
+                                    Try
+                                        a = Trim(nod("DGia").InnerText)
+                                    Catch ex As Exception
+                                        a = "0"
+                                    End Try
 
 
                                     ' And binds tighter than Or, so this is the same test as the
@@ -1558,7 +1569,11 @@ Partial Public Class Frm_HoaDon
                                     End If
 
 
-                                    a = Trim(nod("SLuong").InnerText)
+                                    Try
+                                        a = Trim(nod("SLuong").InnerText)
+                                    Catch ex As Exception
+                                        a = "0"
+                                    End Try
                                     If a <> "0" Then
                                         a = Replace(a, ".", ",")
                                         dt_Row.Item("COL_SO_LUONG") = FormatNumber(Double.Parse(a), FLuong)
@@ -1568,7 +1583,11 @@ Partial Public Class Frm_HoaDon
                                     End If
                                     Dim ThanhTien As Double = 0
                                     ThanhTien = 0
-                                    a = Trim(nod("ThTien").InnerText)
+                                    Try
+                                        a = Trim(nod("ThTien").InnerText)
+                                    Catch ex As Exception
+                                        a = "0"
+                                    End Try
 
                                     If (a <> "0") Or (TIEN_TINHCHAT2 = 1 And Trim(nod("TChat").InnerText) = "2") Then
                                         a = Replace(a, ".", ",")
@@ -1613,7 +1632,7 @@ Partial Public Class Frm_HoaDon
                                             ' first, so "KHAC:7%" uses 7. A rate that does not
                                             ' parse jumps to the Catch and leaves both tax columns
                                             ' blank.
-                                            GiaTri_Thue = ThanhTien * Double.Parse(TenNweb) / 100
+                                            GiaTri_Thue = ThanhTien * Double.Parse(Replace(TenNweb, ".", ",")) / 100
                                             If GiaTri_Thue <> 0 Then
                                                 dt_Row.Item("COL_TIEN_THUE") = FormatNumber(GiaTri_Thue, FTien)
                                             Else
@@ -1762,7 +1781,7 @@ Partial Public Class Frm_HoaDon
 
             'Nếu là sao y chuyển đổi
             If Pin = 3 Then
-                If View_HoaDon_4.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_4.So_HoaDon.Text) = 0 Then
                     View_HoaDon_4.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
 
                 End If
