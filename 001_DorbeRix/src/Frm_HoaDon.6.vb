@@ -451,6 +451,8 @@ Partial Public Class Frm_HoaDon
 
                                 If InStr(UCase(LogoPath_Online), UCase("Ftp://")) = 0 Then
                                     LogoPath_Online = "Ftp://" & FTP_SERVER_HD & "/" & LogoPath_Online
+                                ElseIf InStr(UCase(LogoPath_Online), UCase("Ftp://" & FTP_SERVER_HD & "/")) <> 1 Then
+                                    LogoPath_Online = ""
                                 End If
 
                             End If
@@ -467,6 +469,8 @@ Partial Public Class Frm_HoaDon
 
                                 If InStr(UCase(WATER_MARK_Online), UCase("Ftp://")) = 0 Then
                                     WATER_MARK_Online = "Ftp://" & FTP_SERVER_HD & "/" & WATER_MARK_Online
+                                ElseIf InStr(UCase(WATER_MARK_Online), UCase("Ftp://" & FTP_SERVER_HD & "/")) <> 1 Then
+                                    WATER_MARK_Online = ""
                                 End If
 
                             End If
@@ -773,6 +777,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
                     ' The logo shows only when the XML names one and the local file exists. A
@@ -783,7 +788,7 @@ Partial Public Class Frm_HoaDon
                         If Trim(LogoPath_Online) <> "" Then
                             If Dir(LogoPath, FileAttribute.Normal) <> "" Then
                                 'Nếu tải được logo ở trên máy
-                                View_HoaDon_5.Img_Logo.Image = Image.FromFile(LogoPath)
+                                View_HoaDon_5.Img_Logo.Image = Doc_Anh(LogoPath)
                                 View_HoaDon_5.Img_Logo.Visible = True
                             Else
                                 MsgBox("Hóa đơn điện tử không tải được Logo.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
@@ -813,6 +818,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
 
@@ -821,8 +827,8 @@ Partial Public Class Frm_HoaDon
                     If Trim(WATER_MARK_Online) <> "" Then
                         If Dir(Water_Mark, FileAttribute.Normal) <> "" Then
                             File_Anh_Nen = Water_Mark
-                            ' The same Image.FromFile file lock applies to the background image.
-                            View_HoaDon_5.Watermark.Image = Image.FromFile(Water_Mark)
+                            ' The background image is copied the same way, so the file is not kept locked.
+                            View_HoaDon_5.Watermark.Image = Doc_Anh(Water_Mark)
                             View_HoaDon_5.Watermark.ImageViewMode = DevExpress.XtraPrinting.Drawing.ImageViewMode.Zoom
                             View_HoaDon_5.Watermark.ImageTransparency = 0
 
@@ -1415,7 +1421,11 @@ Partial Public Class Frm_HoaDon
                                     DR("STT") = ""
                                 End Try
 
-                                DR("COL_MA_VT") = Convert_XMLData_Text(Trim(Tagname("MHHDVu").InnerText))
+                                Try
+                                    DR("COL_MA_VT") = Convert_XMLData_Text(Trim(Tagname("MHHDVu").InnerText))
+                                Catch ex As Exception
+                                    DR("COL_MA_VT") = ""
+                                End Try
                                 DR("COL_TEN_VT") = Convert_XMLData_Text(Trim(Tagname("THHDVu").InnerText))
 
                                 Try
@@ -1424,20 +1434,26 @@ Partial Public Class Frm_HoaDon
                                     DR("COL_DV_TINH") = ""
                                 End Try
 
-                                sTempt = Trim(Tagname("DGia").InnerText)
-                                ' And binds tighter than Or, so this reads as DGia <> "0" Or
-                                ' (TIEN_TINHCHAT2 = 1 And TChat = "2"). VB's And/Or do not
-                                ' short-circuit, so TChat is read for every line. A line without
-                                ' TChat throws, and the catch below then silently drops that line
-                                ' and every line after it.
-                                If sTempt <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(Tagname("TChat").InnerText) = "2" Then
+                                Try
+                                    sTempt = Trim(Tagname("DGia").InnerText)
+                                Catch ex As Exception
+                                    sTempt = "0"
+                                End Try
+                                ' AndAlso binds tighter than OrElse, so this reads as DGia <> "0" OrElse
+                                ' (TIEN_TINHCHAT2 = 1 AndAlso TChat = "2"). TChat is read only when
+                                ' needed, and a line without TChat is treated as not "2".
+                                If sTempt <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Tagname("TChat") IsNot Nothing AndAlso Trim(Tagname("TChat").InnerText) = "2" Then
                                     sTempt = Replace(sTempt, ".", ",")
                                     DR("COL_DON_GIA") = FormatNumber(Double.Parse(sTempt), FGia)
                                 Else
                                     DR("COL_DON_GIA") = ""
                                 End If
 
-                                sTempt = Trim(Tagname("SLuong").InnerText)
+                                Try
+                                    sTempt = Trim(Tagname("SLuong").InnerText)
+                                Catch ex As Exception
+                                    sTempt = "0"
+                                End Try
 
                                 If sTempt <> "0" Then
                                     sTempt = Replace(sTempt, ".", ",")
@@ -1447,8 +1463,12 @@ Partial Public Class Frm_HoaDon
                                 End If
 
                                 ThanhTien = 0
-                                sTempt = Trim(Tagname("ThTien").InnerText)
-                                If sTempt <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(Tagname("TChat").InnerText) = "2" Then
+                                Try
+                                    sTempt = Trim(Tagname("ThTien").InnerText)
+                                Catch ex As Exception
+                                    sTempt = "0"
+                                End Try
+                                If sTempt <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Tagname("TChat") IsNot Nothing AndAlso Trim(Tagname("TChat").InnerText) = "2" Then
 
                                     sTempt = Replace(sTempt, ".", ",")
 
@@ -1494,7 +1514,7 @@ Partial Public Class Frm_HoaDon
                                         ' with "KHAC:" and "%" already stripped. For example, 1000
                                         ' at "8%" gives 80. A rate text that is not numeric after
                                         ' stripping throws, and both tax cells are blanked.
-                                        Tien_Thue_MH = ThanhTien * Double.Parse(Thue_Suat_MH) / 100
+                                        Tien_Thue_MH = ThanhTien * Double.Parse(Replace(Thue_Suat_MH, ".", ",")) / 100
                                         If Tien_Thue_MH <> 0 Then
                                             DR("COL_TIEN_THUE") = FormatNumber(Tien_Thue_MH, FTien)
                                         Else
@@ -1631,7 +1651,7 @@ Partial Public Class Frm_HoaDon
             End If
 
             If Pin = 3 Then
-                If View_HoaDon_5.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_5.So_HoaDon.Text) = 0 Then
                     View_HoaDon_5.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
 
