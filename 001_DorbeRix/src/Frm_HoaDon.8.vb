@@ -394,6 +394,7 @@ Partial Public Class Frm_HoaDon
                                 If InStr(UCase(LogoPath_Online), UCase("Ftp://")) = 0 Then
                                     LogoPath_Online = "Ftp://" & FTP_SERVER_HD & "/" & LogoPath_Online
                                 End If
+                                If Not LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then LogoPath_Online = ""
                             End If
 
                         End If
@@ -408,6 +409,7 @@ Partial Public Class Frm_HoaDon
                                 If InStr(UCase(WATER_MARK_Online), UCase("Ftp://")) = 0 Then
                                     WATER_MARK_Online = "Ftp://" & FTP_SERVER_HD & "/" & WATER_MARK_Online
                                 End If
+                                If Not WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then WATER_MARK_Online = ""
                             End If
                         End If
                         '-------------------------
@@ -528,6 +530,7 @@ Partial Public Class Frm_HoaDon
                             KQ_DowndL = False
                         Catch ex As Exception
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
 
@@ -560,6 +563,7 @@ Partial Public Class Frm_HoaDon
                             Next
                         Catch ex As Exception
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
 
@@ -822,10 +826,10 @@ Partial Public Class Frm_HoaDon
                             '---------------------------------
                             SHD = Trim(Entry1("DGia").InnerText)
 
-                            ' In VB And binds tighter than Or, so a unit price is shown when it is
+                            ' In VB AndAlso binds tighter than OrElse, so a unit price is shown when it is
                             ' not "0", or when TIEN_TINHCHAT2 is 1 and the line's TChat is "2". A
                             ' missing TChat only matters when DGia is "0".
-                            If SHD <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(Entry1("TChat").InnerText) = "2" Then
+                            If SHD <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(Entry1("TChat").InnerText) = "2" Then
                                 SHD = Replace(SHD, ".", ",")
                                 rowView("COL_DON_GIA") = FormatNumber(Double.Parse(SHD), FGia)
                             Else
@@ -849,7 +853,7 @@ Partial Public Class Frm_HoaDon
                             ' Same precedence as the unit price: the amount is shown when nonzero,
                             ' or when TIEN_TINHCHAT2 is 1 and TChat is "2". Only shown amounts are
                             ' added to Tong_Cong.
-                            If SHD <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(Entry1("TChat").InnerText) = "2" Then
+                            If SHD <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(Entry1("TChat").InnerText) = "2" Then
                                 SHD = Replace(SHD, ".", ",")
                                 rowView("COL_THANH_TIEN") = FormatNumber(Double.Parse(SHD), FTien)
                                 ' The sum adds each amount as rounded by FormatNumber to FTien
@@ -975,10 +979,10 @@ Partial Public Class Frm_HoaDon
 
             End If
 
-            ' Pin 3 with an empty number gets the slip-type watermark. Pin 2 or 0 exports a PDF,
+            ' Pin 3 with number 0 gets the slip-type watermark. Pin 2 or 0 exports a PDF,
             ' and 1 or 4 prints to TenMayIn. Other values only build the preview.
             If Pin = 3 Then
-                If View_HoaDon_7.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_7.So_HoaDon.Text) = 0 Then
                     View_HoaDon_7.Watermark.Text = "PHIẾU XUẤT KHO " & Loai_HoaDon
                 End If
             ElseIf Pin = 1 Or Pin = 11 Then
