@@ -450,6 +450,7 @@ Partial Public Class Frm_HoaDon
                                 If InStr(UCase(LogoPath_Online), UCase("Ftp://")) = 0 Then
                                     LogoPath_Online = "Ftp://" & FTP_SERVER_HD & "/" & LogoPath_Online
                                 End If
+                                If Not LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then LogoPath_Online = ""
 
                             End If
                         End If
@@ -463,6 +464,7 @@ Partial Public Class Frm_HoaDon
                                 If InStr(UCase(WATER_MARK_Online), UCase("Ftp://")) = 0 Then
                                     WATER_MARK_Online = "Ftp://" & FTP_SERVER_HD & "/" & WATER_MARK_Online
                                 End If
+                                If Not WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then WATER_MARK_Online = ""
 
                             End If
                         End If
@@ -676,9 +678,8 @@ Partial Public Class Frm_HoaDon
 
                                 If Len(DiaChi_Mua) >= 96 And Len(DiaChi_Mua) <= 100 Then
                                     View_HoaDon_8.DIACHI_KHACHHANG.Padding = New PaddingInfo(1, 10, 1, 1)
-                                Else
-                                    View_HoaDon_8.DIACHI_KHACHHANG.Text = DiaChi_Mua
                                 End If
+                                View_HoaDon_8.DIACHI_KHACHHANG.Text = DiaChi_Mua
 
                             End If
                         Catch ex As Exception
@@ -733,6 +734,7 @@ Partial Public Class Frm_HoaDon
                             w = False
                         Catch ex As Exception
                         End Try
+                        Cursor = Cursors.Default
 
                     End If
 
@@ -763,6 +765,7 @@ Partial Public Class Frm_HoaDon
                             Next
                         Catch ex As Exception
                         End Try
+                        Cursor = Cursors.Default
                     End If
                     ' Without a WATER_MARK field the image watermark is cleared. The text
                     ' watermark set for cancelled invoices is kept.
@@ -941,7 +944,7 @@ Partial Public Class Frm_HoaDon
                             ' Deploy_DichVu starts at -1 and is set only by
                             ' CHIETKHAU_TINHCHAT3. While it is 0 or below, the trade discount
                             ' is shown in its own row, and Is_GiamGia keeps that row visible.
-                            If Tam_Gia <> "0" And Deploy_DichVu <= 0 Then
+                            If Tam_Gia <> "0" Then
                                 Tam_Gia = Replace(Tam_Gia, ".", ",")
                                 Tien_TruocChietKhau = Double.Parse(Tam_Gia)
 
@@ -1231,7 +1234,11 @@ Partial Public Class Frm_HoaDon
                             Catch ex As Exception
                                 NewRow("STT") = ""
                             End Try
-                            NewRow("COL_MA_VT") = Convert_XMLData_Text(Trim((Nod_Tmp("MHHDVu").InnerText)))
+                            Try
+                                NewRow("COL_MA_VT") = Convert_XMLData_Text(Trim((Nod_Tmp("MHHDVu").InnerText)))
+                            Catch ex As Exception
+                                NewRow("COL_MA_VT") = ""
+                            End Try
                             NewRow("COL_TEN_VT") = Convert_XMLData_Text(Trim((Nod_Tmp("THHDVu").InnerText)))
 
                             Try
@@ -1241,11 +1248,14 @@ Partial Public Class Frm_HoaDon
                             End Try
 
                             '-- Đơn giá
-                            Tam_Gia = Trim(Nod_Tmp("DGia").InnerText)
+                            Try
+                                Tam_Gia = Trim(Nod_Tmp("DGia").InnerText)
+                            Catch ex As Exception
+                                Tam_Gia = "0"
+                            End Try
                             ' VB Or evaluates both sides, so TChat is read for every line even
                             ' when DGia is non-zero. A line without TChat throws, and the
-                            ' catch ends the whole item loop. Rows added before that line are
-                            ' kept.
+                            ' invoice is reported as invalid.
                             If Tam_Gia <> "0" Or (TIEN_TINHCHAT2 = 1 And Trim(Nod_Tmp("TChat").InnerText) = "2") Then
                                 Tam_Gia = Replace(Tam_Gia, ".", ",")
                                 NewRow("COL_DON_GIA") = FormatNumber(Double.Parse(Tam_Gia), FGia)
@@ -1254,7 +1264,11 @@ Partial Public Class Frm_HoaDon
                             End If
 
                             '-- Số lượng
-                            Tam_Gia = Trim(Nod_Tmp("SLuong").InnerText)
+                            Try
+                                Tam_Gia = Trim(Nod_Tmp("SLuong").InnerText)
+                            Catch ex As Exception
+                                Tam_Gia = "0"
+                            End Try
                             If Tam_Gia <> "0" Then
                                 Tam_Gia = Replace(Tam_Gia, ".", ",")
                                 NewRow("COL_SO_LUONG") = FormatNumber(Double.Parse(Tam_Gia), FLuong)
@@ -1264,7 +1278,11 @@ Partial Public Class Frm_HoaDon
 
                             '-- Thanh tien
                             Thanh_Tien = 0
-                            Tam_Gia = Trim(Nod_Tmp("ThTien").InnerText)
+                            Try
+                                Tam_Gia = Trim(Nod_Tmp("ThTien").InnerText)
+                            Catch ex As Exception
+                                Tam_Gia = "0"
+                            End Try
                             If Tam_Gia <> "0" Or (TIEN_TINHCHAT2 = 1 And Trim(Nod_Tmp("TChat").InnerText) = "2") Then
                                 Tam_Gia = Replace(Tam_Gia, ".", ",")
                                 NewRow("COL_THANH_TIEN") = FormatNumber(Double.Parse(Tam_Gia), FTien)
@@ -1305,7 +1323,7 @@ Partial Public Class Frm_HoaDon
                                     ' from the XML. For example 1,000,000 × 10 / 100 =
                                     ' 100,000. A rate text that does not parse throws, and
                                     ' both tax columns are left blank with Thue_Xuat at 0.
-                                    Thue_Xuat = Thanh_Tien * Double.Parse(Tien_Thue) / 100
+                                    Thue_Xuat = Thanh_Tien * Double.Parse(Replace(Tien_Thue, ".", ",")) / 100
                                     If Thue_Xuat <> 0 Then
                                         NewRow("COL_TIEN_THUE") = FormatNumber(Thue_Xuat, FTien)
                                     Else
@@ -1329,6 +1347,7 @@ Partial Public Class Frm_HoaDon
                             Datatable_Parent.Rows.Add(NewRow) ' add new row  
                         Next
                     Catch ex As Exception
+                        Throw
                     End Try
 
                 Catch ex As Exception
@@ -1405,7 +1424,7 @@ Partial Public Class Frm_HoaDon
             End If
             '------------
             If Pin = 3 Then
-                If View_HoaDon_8.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_8.So_HoaDon.Text) = 0 Then
                     View_HoaDon_8.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
             ElseIf Pin = 1 Or Pin = 11 Then
