@@ -279,6 +279,8 @@ Partial Public Class Frm_HoaDon
                                 LogoPath_Online = Trim(System.Text.Encoding.UTF8.GetString(giaimaBase64(LogoPath_Online)))
                                 If InStr(UCase(LogoPath_Online), UCase("Ftp://")) = 0 Then
                                     LogoPath_Online = "Ftp://" & FTP_SERVER_HD & "/" & LogoPath_Online
+                                ElseIf Not LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
+                                    LogoPath_Online = ""
                                 End If
                             End If
                         End If
@@ -290,6 +292,8 @@ Partial Public Class Frm_HoaDon
                                 WATER_MARK_Online = Trim(System.Text.Encoding.UTF8.GetString(giaimaBase64(WATER_MARK_Online)))
                                 If InStr(UCase(WATER_MARK_Online), UCase("Ftp://")) = 0 Then
                                     WATER_MARK_Online = "Ftp://" & FTP_SERVER_HD & "/" & WATER_MARK_Online
+                                ElseIf Not WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
+                                    WATER_MARK_Online = ""
                                 End If
                             End If
                         End If
@@ -454,6 +458,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
                     View_HoaDon_Nuoc_1.Img_Logo.Visible = False
                     If Trim(LogoPath_Online) <> "" Then
@@ -478,6 +483,7 @@ Partial Public Class Frm_HoaDon
                             Next
                         Catch ex As Exception
                         End Try
+                        Me.Cursor = Cursors.Default
                     End If
                     If Trim(WATER_MARK_Online) <> "" Then
                         If Is_ThuMuc_HopLe AndAlso Dir(Water_Mark, Microsoft.VisualBasic.FileAttribute.Normal) <> "" Then
@@ -517,7 +523,11 @@ Partial Public Class Frm_HoaDon
                             Temp = Trim(ZRow("TSuat").InnerText)
                             If Trim(Temp) = "0%" Then
                                 View_HoaDon_Nuoc_1.Lbl_Tile_Thue.Text = "Thuế suất GTGT : 0%"
-                                View_HoaDon_Nuoc_1.Txt_Tien_ThueVAT.Text = FormatNumber(Double.Parse(Temp), FTien)
+                                Temp = Trim(ZRow("TThue").InnerText)
+                                Temp = Replace(Temp, ".", ",")
+                                If Temp <> "0" Then
+                                    View_HoaDon_Nuoc_1.Txt_Tien_ThueVAT.Text = FormatNumber(Double.Parse(Temp), FTien)
+                                End If
 
                                 TThue_0 = 1
                                 CountColumn = CountColumn + 1
@@ -777,7 +787,11 @@ Partial Public Class Frm_HoaDon
                                 D_DataRow("STT") = ""
                             End Try
 
-                            D_DataRow("COL_MA_VT") = Convert_XMLData_Text(Trim(ZRow("MHHDVu").InnerText))
+                            Try
+                                D_DataRow("COL_MA_VT") = Convert_XMLData_Text(Trim(ZRow("MHHDVu").InnerText))
+                            Catch ex As Exception
+                                D_DataRow("COL_MA_VT") = ""
+                            End Try
                             D_DataRow("COL_TEN_VT") = Convert_XMLData_Text(Trim(ZRow("THHDVu").InnerText))
                             Try
                                 D_DataRow("COL_DV_TINH") = Convert_XMLData_Text(Trim(ZRow("DVTinh").InnerText))
@@ -785,14 +799,22 @@ Partial Public Class Frm_HoaDon
                                 D_DataRow("COL_DV_TINH") = ""
                             End Try
 
-                            Temp = Trim(ZRow("DGia").InnerText)
+                            Try
+                                Temp = Trim(ZRow("DGia").InnerText)
+                            Catch ex As Exception
+                                Temp = "0"
+                            End Try
                             If Temp <> "0" Then
                                 Temp = Replace(Temp, ".", ",")
                                 D_DataRow("COL_DON_GIA") = FormatNumber(Double.Parse(Temp), FGia)
                             Else
                                 D_DataRow("COL_DON_GIA") = ""
                             End If
-                            Temp = Trim(ZRow("SLuong").InnerText)
+                            Try
+                                Temp = Trim(ZRow("SLuong").InnerText)
+                            Catch ex As Exception
+                                Temp = "0"
+                            End Try
                             If Temp <> "0" Then
                                 Temp = Replace(Temp, ".", ",")
                                 D_DataRow("COL_SO_LUONG") = FormatNumber(Double.Parse(Temp), FLuong)
@@ -800,7 +822,11 @@ Partial Public Class Frm_HoaDon
                                 D_DataRow("COL_SO_LUONG") = ""
                             End If
                             TongThanhTien = 0
-                            Temp = Trim(ZRow("ThTien").InnerText)
+                            Try
+                                Temp = Trim(ZRow("ThTien").InnerText)
+                            Catch ex As Exception
+                                Temp = "0"
+                            End Try
                             If Temp <> "0" Then
                                 Temp = Replace(Temp, ".", ",")
                                 D_DataRow("COL_THANH_TIEN") = FormatNumber(Double.Parse(Temp), FTien)
@@ -831,7 +857,7 @@ Partial Public Class Frm_HoaDon
                                 If TS_Thue = "KCT" Or TS_Thue = "KKKNT" Then
                                     D_DataRow("COL_TIEN_THUE") = ""
                                 Else
-                                    TThue = TongThanhTien * Double.Parse(TS_Thue) / 100
+                                    TThue = TongThanhTien * Double.Parse(Replace(TS_Thue, ".", ",")) / 100
                                     If TThue <> 0 Then
                                         D_DataRow("COL_TIEN_THUE") = FormatNumber(TThue, FTien)
                                     Else
@@ -853,6 +879,7 @@ Partial Public Class Frm_HoaDon
                             N = N + 1
                         Next
                     Catch ex As Exception
+                        Throw
                     End Try
                 Catch ex As Exception
                     MsgBox("Hóa đơn điện tử không hợp lệ.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
@@ -883,7 +910,7 @@ Partial Public Class Frm_HoaDon
             End If
             '------------Chuyen doi tu hoa don dien tu-------------
             If Pin = 3 Then
-                If View_HoaDon_Nuoc_1.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_Nuoc_1.So_HoaDon.Text) = 0 Then
                     View_HoaDon_Nuoc_1.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
             Else
@@ -930,6 +957,7 @@ Partial Public Class Frm_HoaDon
                     End If
                     View_HoaDon_Nuoc_1.ExportToPdf(Temp)
                 Catch ex As Exception
+                    MsgBox("Không xuất được file PDF: " & ex.Message, MsgBoxStyle.Information, TieuDe_ElroRexPro)
                 End Try
             Else
                 If Pin = 1 Then
