@@ -360,8 +360,9 @@ Hien_Form:
             Dim UP_LOAD_BIENBAN_OK As Boolean = False
             Frm_ScreenProgessBar.Dispose()
 
-            Dim File_Temp As String = Replace(File_XML, ".ACP", ".PDF")
-            File_Temp = Replace(File_Temp, ".XML", ".PDF")
+            ' The PDF has the name Frm_HoaDon gives it, so a lower-case ".xml" gives "name.xml.PDF",
+            ' never the invoice's own path.
+            Dim File_Temp As String = Replace(Replace(File_XML, ".XML", ""), ".ACP", "") & ".PDF"
             Try
                 If Dir(File_Temp, FileAttribute.Normal) <> "" Then
                     Kill(File_Temp)
@@ -393,7 +394,11 @@ Hien_Form:
             If UP_LOAD_OK = True And UP_LOAD_PDF_OK = True Then
                 UP_LOAD_OK = Send_TT_HoaDonDT()
                 Cmd_KyDienTu.Enabled = False
-                MsgBox("Đã thực hiện ký hóa đơn điện tử xong.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
+                If UP_LOAD_OK = True Then
+                    MsgBox("Đã thực hiện ký hóa đơn điện tử xong.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
+                Else
+                    MsgBox("Đã ký hóa đơn điện tử nhưng không cập nhật được trạng thái ký lên máy chủ.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
+                End If
                 Exit Sub
             End If
         End If
