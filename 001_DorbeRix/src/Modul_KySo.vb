@@ -12,8 +12,8 @@ Module Modul_KySo
     Function GetCertificateFromStore(ByVal Ma_so_Thue As String) As System.Security.Cryptography.X509Certificates.X509Certificate2
         Dim Chung_Thu_Num As System.Security.Cryptography.X509Certificates.X509Certificate2
         Dim B_Tim_Thay As Boolean = False
+        Dim x509Store As X509Store = New X509Store(StoreName.My, StoreLocation.CurrentUser)
         Try
-            Dim x509Store As X509Store = New X509Store(StoreName.My, StoreLocation.CurrentUser)
             x509Store.Open(OpenFlags.OpenExistingOnly)
             Dim AllCerts As X509Certificate2Collection = x509Store.Certificates
             ' Certificates valid now are filtered again by subject name. That match also hits
@@ -38,6 +38,8 @@ Module Modul_KySo
 
             End If
         Catch ex As Exception
+        Finally
+            x509Store.Close()
         End Try
         ' Callers get Nothing here. Both signing functions then throw on the first use of the
         ' certificate, and their outer Try handles it.
@@ -53,6 +55,8 @@ FINISH_CERTIFICATE:
         Dim Height As Integer = 20
         Dim Width As Integer = 70
         Dim x_Pos As Integer = 0
+        Dim reader As PdfReader = Nothing
+        Dim outStream As FileStream = Nothing
         Try
             Dim File_PDF_Temp As String = File_PDF
             ' The temp file sits in the invoice's own folder and is always named Temp.PDF, so any
@@ -71,8 +75,8 @@ FINISH_CERTIFICATE:
             Dim pks As IExternalSignature = New iTextSharp.text.pdf.security.X509Certificate2Signature(x509Cert, "SHA-256")
 
             'Ky so
-            Dim reader As PdfReader = New PdfReader(File_PDF)
-            Dim outStream As FileStream = New FileStream(File_PDF_Temp, FileMode.Create)
+            reader = New PdfReader(File_PDF)
+            outStream = New FileStream(File_PDF_Temp, FileMode.Create)
             ' Append mode keeps the original bytes and adds the signature as an incremental
             ' update.
             Dim stamper As PdfStamper = PdfStamper.CreateSignature(reader, outStream, "\"c, Nothing, True)
@@ -123,9 +127,9 @@ FINISH_CERTIFICATE:
             End Try
 
 
-            ' Now is turned into a string with the current culture. Cutting it to 10 characters
-            ' keeps only the date when that culture writes dates like dd/MM/yyyy.
-            ngay_Hien_tai = Now
+            ' Now is written as dd/MM/yyyy whatever the current culture, so cutting it to 10
+            ' characters keeps exactly the date.
+            ngay_Hien_tai = Now.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
             ngay_Hien_tai = Left(ngay_Hien_tai, 10)
 
             appearance.Layer2Text = "Ký bởi   : " + Masothue + " - " + UCase(Chuky_Name) + vbCrLf + "Ký ngày : " + ngay_Hien_tai
@@ -174,11 +178,15 @@ FINISH_CERTIFICATE:
             reader.Close()
             outStream.Close()
             ' The reader and stream are closed first, otherwise both files are still held open.
-            System.IO.File.Delete(File_PDF)
-            System.IO.File.Copy(File_PDF_Temp, File_PDF)
-            System.IO.File.Delete(File_PDF_Temp)
+            If Bo_thanhcong Then
+                System.IO.File.Delete(File_PDF)
+                System.IO.File.Copy(File_PDF_Temp, File_PDF)
+                System.IO.File.Delete(File_PDF_Temp)
+            End If
         Catch ex As Exception
             Bo_thanhcong = False
+            If reader IsNot Nothing Then reader.Close()
+            If outStream IsNot Nothing Then outStream.Close()
         End Try
         Return Bo_thanhcong
     End Function
