@@ -4,6 +4,7 @@ Partial Public Class Report_Hoadon1
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
+    Private Da_GhiTrangKy As Boolean
 
     Public Sub ThamSo(ByVal Filexml1 As String, ByVal Pin1 As Integer)
         FileXml = Filexml1
@@ -71,14 +72,15 @@ Partial Public Class Report_Hoadon1
         ' Recording the signature page also counts a call, so the comparison can run whichever of
         ' the two prints first.
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay += 1
         Ngat_TrangKy()
 
     End Sub
     Private Sub Ngat_TrangKy()
-        ' With fewer than two recorded positions, one of the two pages still holds its default 0
-        ' and would give a false match or mismatch.
-        If LanChay < 2 Then Exit Sub
+        ' With fewer than two recorded positions, or no signature page recorded yet, one of the two
+        ' pages still holds its default 0 and would give a false match or mismatch.
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then Exit Sub
         ' A signature on a different page from its title triggers the page-break warning.
         If Trang_ky <> Trang_nguoiky Then
             Frm_HoaDon.Hien_NgatTrang()
