@@ -2,6 +2,7 @@ Partial Public Class Report_Hoadon10
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
+    Private Da_In_ChuKy As Boolean
 
     Public Sub ThamSo(ByVal Filexml1 As String, ByVal Pin1 As Integer)
         FileXml = Filexml1
@@ -70,6 +71,7 @@ Partial Public Class Report_Hoadon10
     Private Sub Txt_Sign_PrintOnPage(sender As System.Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         ' Page of the seller's signature, compared against Trang_nguoiky in Ngat_TrangKy.
         Trang_ky = e.PageIndex
+        Da_In_ChuKy = True
         LanChay = LanChay + 1
         Ngat_TrangKy()
     End Sub
@@ -80,8 +82,8 @@ Partial Public Class Report_Hoadon10
     Private Sub Ngat_TrangKy()
         ' Every title or signature print adds one to LanChay, so the first call returns early.
         ' Until two prints have happened, one of the two page fields may still hold its default 0,
-        ' and comparing would give a false warning.
-        If LanChay < 2 Then Exit Sub
+        ' and comparing would give a false warning. The seller's signature must also have printed.
+        If LanChay < 2 OrElse Not Da_In_ChuKy Then Exit Sub
         If Trang_ky <> Trang_nguoiky Then
             Frm_HoaDon.Hien_NgatTrang()
         End If
