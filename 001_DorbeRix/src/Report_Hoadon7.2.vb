@@ -3,6 +3,8 @@ Partial Public Class Report_Hoadon7
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
 
+    Private Da_InChuKy As Boolean = False
+
     ''' <summary>
     ''' Stores the XML file path and the number passed in for later use by the report.
     ''' </summary>
@@ -76,6 +78,7 @@ Partial Public Class Report_Hoadon7
     ''' </summary>
     Private Sub Txt_Sign_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
+        Da_InChuKy = True
         LanChay = LanChay + 1
         Ngat_TrangKy()
     End Sub
@@ -85,9 +88,9 @@ Partial Public Class Report_Hoadon7
     ''' because before that one of the two page indexes may still hold its starting value.
     ''' </summary>
     Private Sub Ngat_TrangKy()
-        ' The counter is shared by all the title and signature handlers, so any two of them
-        ' reaching this point is enough to start the comparison.
-        If LanChay < 2 Then
+        ' The counter is shared by all the title and signature handlers; the comparison also
+        ' waits until the signature box itself has printed.
+        If LanChay < 2 OrElse Not Da_InChuKy Then
         Else
             If Trang_ky <> Trang_nguoiky Then
                 Frm_HoaDon.Hien_NgatTrang()
