@@ -36,6 +36,9 @@ Public Class Frm_Test
         Ky_ThanhCong = 0
         I1 = 0
         Lbl_TenFile.Visible = True
+        Cmd_XemPDF.Enabled = False
+        Cmd_KySo_HopDong.Enabled = False
+        Cmd_Nhom.Enabled = False
         For Each FileDat In FileArr
             I1 = I1 + 1
 
@@ -49,6 +52,9 @@ Public Class Frm_Test
                 Ky_ThanhCong = Ky_ThanhCong + 1
             End If
         Next
+        Cmd_XemPDF.Enabled = True
+        Cmd_KySo_HopDong.Enabled = True
+        Cmd_Nhom.Enabled = True
         ' I1 counts every file tried and Ky_ThanhCong only those that returned True. For example,
         ' 3 of 5 means two files failed.
         Lbl_TenFile.Text = "Đã ký xong [" & Ky_ThanhCong & " of " & I1 & "]"
