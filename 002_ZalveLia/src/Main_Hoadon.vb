@@ -116,8 +116,11 @@ Public Class Main_Hoadon
             FieldsValue(5) = 1
 
             If cData.Connect = True Then
-                cData.ExecuteProcedure_Dataset("UPDATE_KY_HOADON_DOANHNGHIEP", FieldsName, FieldsValue, 5)
-                cData.CloseConnect()
+                Try
+                    cData.ExecuteProcedure_Dataset("UPDATE_KY_HOADON_DOANHNGHIEP", FieldsName, FieldsValue, 5)
+                Finally
+                    cData.CloseConnect()
+                End Try
             Else
                 Send_TT_HoaDonDT = False
             End If
