@@ -24,6 +24,7 @@ Module Modul_KySo
             store.Open(OpenFlags.OpenExistingOnly)
             Dim Certs As X509Certificate2Collection = store.Certificates
             Dim fcollection As X509Certificate2Collection = Certs.Find(X509FindType.FindByTimeValid, Date.Now, False)
+            store.Close()
             Dim scollection_selected As X509Certificate2Collection = X509Certificate2UI.SelectFromCollection(fcollection, "Danh sách chữ ký số", "Chọn chữ ký số để thực hiện ký", X509SelectionFlag.SingleSelection)
             ' Cancelling the dialog gives an empty collection. Throwing sends it through the same
             ' message path, so the caller gets Nothing.
@@ -68,6 +69,7 @@ a1:
             Dim Certs As X509Certificate2Collection = store.Certificates
             Dim Ngay_Hien_tai As Date = Date.Now
             Dim fcollection As X509Certificate2Collection = Certs.Find(X509FindType.FindByTimeValid, Ngay_Hien_tai, False)
+            store.Close()
             ' FindBySubjectName matches a substring of the subject, so the tax code need not be a
             ' whole RDN.
             fcollection = fcollection.Find(X509FindType.FindBySubjectName, Ma_so_Thue, False)
@@ -100,6 +102,8 @@ a1:
     ''' any step throws.
     ''' </summary>
     Public Function Sign_Pdf_LeTrai_Phai(ByVal File_PDF As String, ByVal Masothue As String, ByVal Left1 As Boolean) As Boolean
+        Dim rdr As PdfReader = Nothing
+        Dim fsfsdfsdf As FileStream = Nothing
         '' Hàm ký PDF 
         Dim Result As Boolean = True
         Dim Y As Integer = 20 '' Toạa độ ảnh khóng đổi
@@ -127,8 +131,8 @@ a1:
             cp(0) = certParser.ReadCertificate(card.RawData)
             Dim chain As Org.BouncyCastle.X509.X509Certificate() = cp
             Dim pks As IExternalSignature = New X509Certificate2Signature(card, "SHA-256")
-            Dim rdr As New PdfReader(File_PDF)
-            Dim fsfsdfsdf As New FileStream(TempPDF, FileMode.Create)
+            rdr = New PdfReader(File_PDF)
+            fsfsdfsdf = New FileStream(TempPDF, FileMode.Create)
             ' Append mode writes an incremental update, so earlier signatures in the file stay
             ' valid.
             Dim stp As PdfStamper = PdfStamper.CreateSignature(rdr, fsfsdfsdf, "\"c, Nothing, True)
@@ -208,6 +212,7 @@ a1:
             ' Reader and stream must be closed before the original can be deleted and overwritten.
             rdr.Close()
             fsfsdfsdf.Close()
+            If Result = False Then Return Result
             File.Delete(File_PDF)
             File.Copy(TempPDF, File_PDF)
             File.Delete(TempPDF)
@@ -216,6 +221,8 @@ a1:
             Dim Gtri2 As String = "OK"
             Write_Str(Section2, Key2, Gtri2, File_Config)
         Catch ex As Exception
+            If rdr IsNot Nothing Then rdr.Close()
+            If fsfsdfsdf IsNot Nothing Then fsfsdfsdf.Close()
             MsgBox(ex.ToString, MsgBoxStyle.Critical, TieuDe_ElroRexPro)
             Result = False
         End Try
@@ -226,6 +233,8 @@ a1:
     ''' looked up by tax code, without the picker.
     ''' </summary>
     Public Function Sign_Pdf_All_Page(ByVal File_PDF As String, ByVal Masothue As String, ByVal Left1 As Boolean) As Boolean
+        Dim rdr As PdfReader = Nothing
+        Dim fsfsdfsdf As FileStream = Nothing
         '' Hàm ký PDF 
         Dim Result As Boolean = True
         Dim Y As Integer = 20 '' Toạa độ ảnh khóng đổi
@@ -245,8 +254,8 @@ a1:
             cp(0) = certParser.ReadCertificate(card.RawData)
             Dim chain As Org.BouncyCastle.X509.X509Certificate() = cp
             Dim pks As IExternalSignature = New X509Certificate2Signature(card, "SHA-256")
-            Dim rdr As New PdfReader(File_PDF)
-            Dim fsfsdfsdf As New FileStream(TempPDF, FileMode.Create)
+            rdr = New PdfReader(File_PDF)
+            fsfsdfsdf = New FileStream(TempPDF, FileMode.Create)
             Dim stp As PdfStamper = PdfStamper.CreateSignature(rdr, fsfsdfsdf, "\"c, Nothing, True)
             Dim sap As PdfSignatureAppearance = stp.SignatureAppearance
 
@@ -264,8 +273,12 @@ a1:
             Dim rec As New Rectangle(KC_Bat_Dau, Y, KC_Bat_Dau + X - 10, X - 15)
             Dim Stamp As PdfAnnotation = PdfAnnotation.CreateStamp(stp.Writer, rec, Nothing, Guid.NewGuid.ToString)
             Stamp.SetAppearance(PdfName.N, n2)
-            ' One stamp annotation object is added to each page.
+            ' A separate stamp annotation object is added to each page.
             For ii As Integer = 1 To rdr.NumberOfPages
+                If ii > 1 Then
+                    Stamp = PdfAnnotation.CreateStamp(stp.Writer, rec, Nothing, Guid.NewGuid.ToString)
+                    Stamp.SetAppearance(PdfName.N, n2)
+                End If
                 stp.AddAnnotation(Stamp, ii)
             Next
             Dim bf As BaseFont = BaseFont.CreateFont(Application.StartupPath.ToString & "\times.ttf", BaseFont.IDENTITY_H, True)
@@ -320,6 +333,7 @@ a1:
             End Try
             rdr.Close()
             fsfsdfsdf.Close()
+            If Result = False Then Return Result
             File.Delete(File_PDF)
             File.Copy(TempPDF, File_PDF)
             File.Delete(TempPDF)
@@ -328,6 +342,8 @@ a1:
             Dim Gtri2 As String = "OK"
             Write_Str(Section2, Key2, Gtri2, File_Config)
         Catch ex As Exception
+            If rdr IsNot Nothing Then rdr.Close()
+            If fsfsdfsdf IsNot Nothing Then fsfsdfsdf.Close()
             MsgBox(ex.ToString, MsgBoxStyle.Critical, TieuDe_ElroRexPro)
             Result = False
         End Try
@@ -353,7 +369,7 @@ a1:
             Dim Ss As SecureString = Nothing
             myCert = Modul_KySo.GetCertificateFromStore(Masothue, True)
             Dim SUBJECT As String = "Thông tin chữ ký số : " & vbCrLf & myCert.Subject
-            SUBJECT = "Ngày hết hạn : " & myCert.GetExpirationDateString
+            SUBJECT = SUBJECT & vbCrLf & "Ngày hết hạn : " & myCert.GetExpirationDateString
             ' A key that is not an RSACryptoServiceProvider fails this conversion and ends in the
             ' outer Catch.
             Rsa_Key = myCert.PrivateKey
