@@ -138,6 +138,7 @@ Module Module1
     End Sub
     Public Function Check_Xml_Sign(ByVal FileXml As String, ByVal Check_Auto As Boolean, ByVal TT As String) As Boolean
         Dim result As Boolean = True
+        Dim DaKiem As Boolean = False
         Try
             ' Nạp file XML cần kiểm tra
             Dim doc As New XmlDocument()
@@ -173,6 +174,7 @@ Module Module1
                         signedXml.LoadXml(CType(signatureNode, XmlElement))
                     End If
 
+                    DaKiem = True
                     If signedXml.CheckSignature() Then
                         If Not Check_Auto Then
                             MsgBox("Chữ ký hợp lệ.", MsgBoxStyle.Information, "ElroRex Hóa đơn điện tử")
@@ -203,7 +205,7 @@ Module Module1
             Check_Xml_Sign = False
             Exit Function
         End Try
-        Check_Xml_Sign = result
+        Check_Xml_Sign = result And DaKiem
     End Function
     Public Function Show_Xml_Sign(ByVal FileXml As String, ByVal MST As String) As Boolean
         Dim result As Boolean = True
@@ -326,6 +328,7 @@ Module Module1
             _FTPRequest.Timeout = 1000
             _FTPRequest.Method = WebRequestMethods.Ftp.MakeDirectory
             Dim _FTPResponse As FtpWebResponse = DirectCast(_FTPRequest.GetResponse, FtpWebResponse)
+            _FTPResponse.Close()
         Catch ex As Exception
             FTP_CreateFolder = False
         End Try
@@ -342,6 +345,7 @@ Module Module1
             _FTPRequest.Timeout = 1000
             _FTPRequest.Method = WebRequestMethods.Ftp.DeleteFile
             Dim _FTPResponse As FtpWebResponse = DirectCast(_FTPRequest.GetResponse, FtpWebResponse)
+            _FTPResponse.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             FTP_DeleteFile = False
@@ -362,10 +366,11 @@ Module Module1
             request.Method = WebRequestMethods.Ftp.DownloadFile
 
             ' Thực thiện câu lệnh và đưa kết quả trả về vào Stream
-            Dim reader As Stream = request.GetResponse().GetResponseStream()
+            Using response As WebResponse = request.GetResponse()
+            Dim reader As Stream = response.GetResponseStream()
 
             ' Đưa luông dữ liệu byte từ Stream đến Ouput file trong thư mục OUTPUT DIR
-            Dim fileStream As FileStream = File.Create(_FileName)
+            Using fileStream As FileStream = File.Create(_FileName)
             ReadCount = 1
             ' Ghi dữ liệu vào file
 
@@ -387,6 +392,8 @@ Module Module1
             ' Sau khi di chuyển được file đóng luồng dữ liệu lại
             fileStream.Close()
             reader.Close()
+            End Using
+            End Using
 
         Catch ex As Exception
             If Tb Then MessageBox.Show(ex.Message)
@@ -396,9 +403,9 @@ Module Module1
     Public Function FTP_UploadFile(ByVal _FileName As String, ByVal _UploadPath As String, ByVal _FTPUser As String, ByVal _FTPPass As String, ByVal ShowTile As Boolean) As Boolean
         FTP_UploadFile = True
         Dim _FileInfo As New System.IO.FileInfo(_FileName)
-        Dim _FtpWebRequest As System.Net.FtpWebRequest
+        Dim _FtpWebRequest As System.Net.FtpWebRequest = Nothing
         Dim _FtpWebStream As System.IO.Stream
-        Dim _FileStream As System.IO.FileStream
+        Dim _FileStream As System.IO.FileStream = Nothing
         Dim _FTPBuffer As Byte()
         Dim _ContentLen As Integer
         Dim _PageCount As Double
@@ -439,6 +446,8 @@ Module Module1
             _FileStream.Close()
             _FileStream.Dispose()
         Catch ex As Exception
+            If _FileStream IsNot Nothing Then _FileStream.Close()
+            If _FtpWebRequest IsNot Nothing Then _FtpWebRequest.Abort()
             MessageBox.Show(ex.Message, "Upload Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             FTP_UploadFile = False
 
@@ -517,6 +526,7 @@ Module Module1
         bien = ChuoiMST
         bien = Left(bien, 10)
 
+        If Not bien Like "##########" Then GoTo 2
         'B2: Tính C
         'Biến đếm vị trí 
         tong = 0
