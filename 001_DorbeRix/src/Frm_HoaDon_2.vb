@@ -627,13 +627,12 @@ Partial Public Class Frm_HoaDon
 
                         If Trim(iValue) = "NMua_DChi" Then
                             iTen_NguoiBan = Convert_XMLData_Text(Trim(obj("DLieu").InnerText))
-                            ' Texts of 100 to 104 characters only add padding and keep the NMua
-                            ' DChi address. Any other length replaces the address with this value.
+                            ' Texts of 100 to 104 characters also get extra right padding. Any
+                            ' length replaces the NMua DChi address with this value.
                             If Len(iTen_NguoiBan) >= 100 And Len(iTen_NguoiBan) <= 104 Then
                                 View_HoaDon_2.DIACHI_KHACHHANG.Padding = New PaddingInfo(1, 10, 1, 1)
-                            Else
-                                View_HoaDon_2.DIACHI_KHACHHANG.Text = iTen_NguoiBan
                             End If
+                            View_HoaDon_2.DIACHI_KHACHHANG.Text = iTen_NguoiBan
 
                         End If
                     Catch ex As Exception
@@ -686,10 +685,10 @@ Partial Public Class Frm_HoaDon
                 Next
 
                 ' Downloads only when both paths passed the folder check, no cached file exists,
-                ' the XML names a logo and an FTP login is set. It makes up to five attempts and
+                ' the XML names a logo on the configured FTP server and an FTP login is set. It makes up to five attempts and
                 ' stops at the first success. DoEvents lets the wait cursor appear before the
                 ' download calls.
-                If Duongdan_HopLe AndAlso Dir(LogoPath, FileAttribute.Normal) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                If Duongdan_HopLe AndAlso Dir(LogoPath, FileAttribute.Normal) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                     Me.Cursor = Cursors.WaitCursor
                     Application.DoEvents()
                     Try
@@ -703,6 +702,7 @@ Partial Public Class Frm_HoaDon
                         Tai_anh = False
                     Catch ex As Exception
                     End Try
+                    Me.Cursor = Cursors.Default
                 End If
                 View_HoaDon_2.Img_Logo.Visible = False
                 Try
@@ -722,7 +722,7 @@ Partial Public Class Frm_HoaDon
                 End Try
 
                 'Them xu ly lay thong tin hoa van nen
-                If Duongdan_HopLe AndAlso Dir(Water_Mark, FileAttribute.Normal) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                If Duongdan_HopLe AndAlso Dir(Water_Mark, FileAttribute.Normal) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                     Me.Cursor = Cursors.WaitCursor
                     Application.DoEvents()
                     Try
@@ -736,6 +736,7 @@ Partial Public Class Frm_HoaDon
                         Next
                     Catch ex As Exception
                     End Try
+                    Me.Cursor = Cursors.Default
                 End If
                 If Trim(WATER_MARK_Online) <> "" Then
                     If Duongdan_HopLe AndAlso Dir(Water_Mark, FileAttribute.Normal) <> "" Then
@@ -1256,15 +1257,16 @@ Partial Public Class Frm_HoaDon
                         newrow = dt.NewRow
                         Try : newrow("STT") = Trim(obj("STT").InnerText) : Catch ex As Exception : newrow("STT") = "" : End Try
                         Try : newrow("COL_MA_VT") = Convert_XMLData_Text(Trim(obj("MHHDVu").InnerText)) : Catch ex As Exception : newrow("COL_MA_VT") = "" : End Try
-                        ' THHDVu has no fallback. An item without it throws and ends the item
-                        ' loop; the rows already added are kept.
+                        ' THHDVu has no fallback. An item without it throws, and the invoice is
+                        ' reported as not valid.
                         newrow("COL_TEN_VT") = Convert_XMLData_Text(Trim(obj("THHDVu").InnerText))
                         Try : newrow("COL_DV_TINH") = Convert_XMLData_Text(Trim(obj("DVTinh").InnerText)) : Catch ex As Exception : newrow("COL_DV_TINH") = "" : End Try
-                        Dim sDonGia As String = Trim(obj("DGia").InnerText)
+                        Dim sDonGia As String = "0"
+                        Try : sDonGia = Trim(obj("DGia").InnerText) : Catch ex As Exception : sDonGia = "0" : End Try
                         ' And binds tighter than Or, so a price prints when it is not "0", or when
                         ' TIEN_TINHCHAT2 is 1 and TChat is "2". Or does not short-circuit, so
-                        ' TChat is read for every item. An item without TChat throws, the empty
-                        ' catch below swallows it, and no later items are added.
+                        ' TChat is read for every item. An item without TChat throws, and the
+                        ' invoice is reported as not valid.
                         If sDonGia <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(obj("TChat").InnerText) = "2" Then
                             sDonGia = Replace(sDonGia, ".", ",")
                             newrow("COL_DON_GIA") = FormatNumber(Double.Parse(sDonGia), FGia)
@@ -1272,7 +1274,8 @@ Partial Public Class Frm_HoaDon
                             newrow("COL_DON_GIA") = ""
                         End If
 
-                        Dim sSoLuong As String = Trim(obj("SLuong").InnerText)
+                        Dim sSoLuong As String = "0"
+                        Try : sSoLuong = Trim(obj("SLuong").InnerText) : Catch ex As Exception : sSoLuong = "0" : End Try
                         If sSoLuong <> "0" Then
                             sSoLuong = Replace(sSoLuong, ".", ",")
                             newrow("COL_SO_LUONG") = FormatNumber(Double.Parse(sSoLuong), FLuong)
@@ -1281,7 +1284,8 @@ Partial Public Class Frm_HoaDon
                         End If
 
                         Tong_ThanhTien = 0
-                        Dim sThanhTien As String = Trim(obj("ThTien").InnerText)
+                        Dim sThanhTien As String = "0"
+                        Try : sThanhTien = Trim(obj("ThTien").InnerText) : Catch ex As Exception : sThanhTien = "0" : End Try
                         If sThanhTien <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(obj("TChat").InnerText) = "2" Then
                             sThanhTien = Replace(sThanhTien, ".", ",")
                             newrow("COL_THANH_TIEN") = FormatNumber(Double.Parse(sThanhTien), FTien)
@@ -1316,6 +1320,7 @@ Partial Public Class Frm_HoaDon
                             ' shows 2 200 000.
                             iTEN_DVTINH = Replace(iTEN_DVTINH, "KHAC:", "")
                             iTEN_DVTINH = Replace(iTEN_DVTINH, "%", "")
+                            iTEN_DVTINH = Replace(iTEN_DVTINH, ".", ",")
                             ' KCT and KKKNT leave the tax cell blank and Tien_VAT at 0. Any other
                             ' non-numeric rate throws and blanks both the rate and tax cells.
                             If iTEN_DVTINH = "KCT" Or iTEN_DVTINH = "KKKNT" Then
@@ -1343,7 +1348,7 @@ Partial Public Class Frm_HoaDon
 
                     Next
                 Catch ex As Exception
-
+                    Throw
                 End Try
 
             Catch ex As Exception
@@ -1412,7 +1417,7 @@ Partial Public Class Frm_HoaDon
             ' Pin chooses the output. 2 or 0 saves a PDF, 1 and 4 print to TenMayIn, 3 marks a
             ' sample, and 1 and 11 add the conversion captions.
             If Pin = 3 Then
-                If View_HoaDon_2.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_2.So_HoaDon.Text) = 0 Then
                     View_HoaDon_2.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
             ElseIf Pin = 1 Or Pin = 11 Then
