@@ -700,7 +700,7 @@ Partial Public Class Frm_HoaDon
 
                     Next
 
-                    If Duong_Dan_HopLe And Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Duong_Dan_HopLe And Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
 
                         'Tải logo
                         Cursor = Cursors.WaitCursor
@@ -719,6 +719,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Cursor = Cursors.Default
                     End If
                     View_HoaDon_11.Img_Logo.Visible = False
                     Try
@@ -739,7 +740,7 @@ Partial Public Class Frm_HoaDon
                     Catch ex As Exception
                         View_HoaDon_11.Img_Logo.Image = Nothing
                     End Try
-                    If Duong_Dan_HopLe And Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Duong_Dan_HopLe And Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
 
                         Cursor = Cursors.WaitCursor
                         System.Windows.Forms.Application.DoEvents()
@@ -755,6 +756,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Cursor = Cursors.Default
 
                     End If
                     If Trim(WATER_MARK_Online) <> "" Then
@@ -980,7 +982,7 @@ Partial Public Class Frm_HoaDon
                             Chuoi = Trim(ChildNode11("TTCKTMai").InnerText)
                             'Truong TTCKTMai
 
-                            If Chuoi <> "0" And Tien_GiamTru <= 0 Then
+                            If Chuoi <> "0" Then
                                 Chuoi = Replace(Chuoi, ".", ",")
                                 TienGiamGia_Taingoai = Double.Parse(Chuoi)
                                 If Tien_GiamTru <= 0 Then
@@ -1300,7 +1302,11 @@ Partial Public Class Frm_HoaDon
                                     drHH11("STT") = ""
                                 End Try
 
-                                drHH11("COL_MA_VT") = Convert_XMLData_Text(Trim(ChildNode11("MHHDVu").InnerText))
+                                Try
+                                    drHH11("COL_MA_VT") = Convert_XMLData_Text(Trim(ChildNode11("MHHDVu").InnerText))
+                                Catch ex As Exception
+                                    drHH11("COL_MA_VT") = ""
+                                End Try
 
 
                                 drHH11("COL_TEN_VT") = Convert_XMLData_Text(Trim(ChildNode11("THHDVu").InnerText))
@@ -1311,7 +1317,11 @@ Partial Public Class Frm_HoaDon
                                 End Try
 
                                 '
-                                Chuoi = Trim(ChildNode11("DGia").InnerText)
+                                Try
+                                    Chuoi = Trim(ChildNode11("DGia").InnerText)
+                                Catch ex As Exception
+                                    Chuoi = "0"
+                                End Try
                                 If Chuoi <> "0" Or (TIEN_TINHCHAT2 = 1 And Trim(ChildNode11("TChat").InnerText) = "2") Then
                                     Chuoi = Replace(Chuoi, ".", ",")
 
@@ -1321,7 +1331,11 @@ Partial Public Class Frm_HoaDon
                                 End If
 
                                 'Số lượng
-                                Chuoi = Trim(ChildNode11("SLuong").InnerText)
+                                Try
+                                    Chuoi = Trim(ChildNode11("SLuong").InnerText)
+                                Catch ex As Exception
+                                    Chuoi = "0"
+                                End Try
                                 If Chuoi <> "0" Then
                                     Chuoi = Replace(Chuoi, ".", ",")
 
@@ -1334,7 +1348,11 @@ Partial Public Class Frm_HoaDon
                                 'thêm cột tiền chưa thuế ngày 1/5/2022
                                 fThanhTien1 = 0
 
-                                Chuoi = Trim(ChildNode11("ThTien").InnerText)
+                                Try
+                                    Chuoi = Trim(ChildNode11("ThTien").InnerText)
+                                Catch ex As Exception
+                                    Chuoi = "0"
+                                End Try
                                 If Chuoi <> "0" Or (TIEN_TINHCHAT2 = 1 And Trim(ChildNode11("TChat").InnerText) = "2") Then
                                     Chuoi = Replace(Chuoi, ".", ",")
 
@@ -1372,6 +1390,7 @@ Partial Public Class Frm_HoaDon
                                     drHH11("COL_THUE_SUAT") = Thuesuat
                                     Thuesuat = Replace(Thuesuat, "KHAC:", "")
                                     Thuesuat = Replace(Thuesuat, "%", "")
+                                    Thuesuat = Replace(Thuesuat, ".", ",")
                                     'Xử lý chổ tiền thuế
                                     If Thuesuat = "KCT" Or Thuesuat = "KKKNT" Then
                                         drHH11("COL_TIEN_THUE") = ""
@@ -1430,7 +1449,7 @@ Partial Public Class Frm_HoaDon
                             End If
                         Next
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 Catch ex As Exception
                     MsgBox("Hóa đơn điện tử không hợp lệ.HH" & vbCrLf & ex.ToString, MsgBoxStyle.Information, TieuDe_ElroRexPro)
@@ -1448,7 +1467,7 @@ Partial Public Class Frm_HoaDon
                     End If
 
                     If TSUAT_VAT0 = 0 And Chuoi_TThue = "0" Then
-                        View_HoaDon_11.XrRow_VAT0.Visible = False
+                        View_HoaDon_11.XrRow_VAT0.Visible = True
                         Dong_DePhong_Them = Dong_DePhong_Them - 24
 
                     End If
@@ -1547,7 +1566,7 @@ Partial Public Class Frm_HoaDon
             If Pin = 3 Then
 
 
-                If View_HoaDon_11.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_11.So_HoaDon.Text) = 0 Then
                     View_HoaDon_11.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
 
