@@ -716,14 +716,12 @@ Partial Public Class Frm_HoaDon
                             Str = Trim(Thong_Tin.Item("TTruong").InnerText)
                             If Trim(Str) = "NMua_DChi" Then
                                 Str1 = Convert_XMLData_Text(Trim(Thong_Tin.Item("DLieu").InnerText))
-                                ' A replacement address 102 to 104 characters long is not shown;
-                                ' only the padding changes and the NMua address stays. Any other
-                                ' length replaces the text.
+                                ' A replacement address 102 to 104 characters long also gets
+                                ' extra right padding. Any length replaces the NMua address.
                                 If Len(Str1) >= 102 And Len(Str1) <= 104 Then
                                     View_HoaDon_1.DIACHI_KHACHHANG.Padding = New DevExpress.XtraPrinting.PaddingInfo(1, 10, 1, 1)
-                                Else
-                                    View_HoaDon_1.DIACHI_KHACHHANG.Text = Str1
                                 End If
+                                View_HoaDon_1.DIACHI_KHACHHANG.Text = Str1
                             End If
 
                         Catch ex As Exception
@@ -771,10 +769,10 @@ Partial Public Class Frm_HoaDon
                     Next
 
                     ' The download is attempted only if the path is in range, no local copy
-                    ' exists, an online path was given and an FTP login is set. A cached Logo.png
+                    ' exists, an online path on the configured FTP server was given and an FTP login is set. A cached Logo.png
                     ' is reused as is, so a new logo on the server is not picked up while the old
                     ' file exists.
-                    If Duong_Dan_HopLe AndAlso Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Duong_Dan_HopLe AndAlso Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
 
                         Me.Cursor = Cursors.WaitCursor
                         System.Windows.Forms.Application.DoEvents()
@@ -793,6 +791,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
                     ' The logo shows only when an online path was given and the local file exists.
@@ -817,7 +816,7 @@ Partial Public Class Frm_HoaDon
 
                     End Try
 
-                    If Duong_Dan_HopLe AndAlso Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Duong_Dan_HopLe AndAlso Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
 
                         Me.Cursor = Cursors.WaitCursor
                         System.Windows.Forms.Application.DoEvents()
@@ -833,6 +832,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
 
@@ -1068,7 +1068,7 @@ Partial Public Class Frm_HoaDon
                             ' The TTCKTMai discount is shown only when CHIETKHAU_TINHCHAT3 is
                             ' absent (-1) or 0 or less. Showing it sets Is_TinhChatChietKhau_1,
                             ' which keeps the discount row visible.
-                            If Str <> "0" And ChietKhau_TonTrang <= 0 Then
+                            If Str <> "0" Then
                                 Str = Replace(Str, ".", ",")
                                 Tienso = Double.Parse(Str)
 
@@ -1409,8 +1409,7 @@ Partial Public Class Frm_HoaDon
                                 oRow.Item("COL_MA_VT") = ""
                             End Try
                             ' This read has no Try of its own. An item without THHDVu ends the
-                            ' whole item loop through the empty catch below, and rows already
-                            ' added stay.
+                            ' item loop, and the invoice is reported as not valid.
                             oRow.Item("COL_TEN_VT") = Convert_XMLData_Text(VB.Strings.Trim(Hang_Hoa.Item("THHDVu").InnerText))
                             Try
                                 oRow.Item("COL_DV_TINH") = Convert_XMLData_Text(VB.Strings.Trim(Hang_Hoa.Item("DVTinh").InnerText))
@@ -1504,6 +1503,7 @@ Partial Public Class Frm_HoaDon
                                 ' at 10 gives 200,000. KCT and KKKNT lines get no tax amount.
                                 Vat_at = Replace(Vat_at, "KHAC:", "")
                                 Vat_at = Replace(Vat_at, "%", "")
+                                Vat_at = Replace(Vat_at, ".", ",")
 
                                 If Vat_at = "KCT" Or Vat_at = "KKKNT" Then
                                     oRow.Item("COL_TIEN_THUE") = ""
@@ -1539,7 +1539,7 @@ Partial Public Class Frm_HoaDon
                             oDS.Rows.Add(oRow)
                         Next
                     Catch ex As Exception
-
+                        Throw
                     End Try
                 Catch ex As Exception
                     MsgBox("Hóa đơn điện tử không hợp lệ.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, TieuDe_ElroRexPro)
@@ -1636,7 +1636,7 @@ Partial Public Class Frm_HoaDon
                 View_HoaDon_1.Watermark.Font = New System.Drawing.Font("TAHOMA", 36)
             End If
             If Pin = 3 Then
-                If View_HoaDon_1.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_1.So_HoaDon.Text) = 0 Then
                     View_HoaDon_1.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
             ElseIf Pin = 1 Or Pin = 11 Then
