@@ -697,14 +697,12 @@ Partial Public Class Frm_HoaDon
                             Tam = Trim(oNode("TTruong").InnerText)
                             If Trim(Tam) = "NMua_DChi" Then
                                 Tam = Me.Convert_XMLData_Text(Trim(oNode("DLieu").InnerText))
-                                ' For an address of 100 to 104 characters, only the padding
-                                ' changes and the address from NMua stays. Any other length
-                                ' replaces the address.
+                                ' An address of 100 to 104 characters also gets extra right
+                                ' padding. Any length replaces the address from NMua.
                                 If Len(Tam) >= 100 And Len(Tam) <= 104 Then
                                     View_HoaDon_6.DIACHI_KHACHHANG.Padding = New PaddingInfo(1, 10, 1, 1)
-                                Else
-                                    View_HoaDon_6.DIACHI_KHACHHANG.Text = Tam
                                 End If
+                                View_HoaDon_6.DIACHI_KHACHHANG.Text = Tam
 
                             End If
                         Catch ex As Exception
@@ -754,10 +752,10 @@ Partial Public Class Frm_HoaDon
                     Next
 
                     ' A download is attempted only when the path is valid, no local file exists
-                    ' yet, an online path was given and an FTP user is set. There are up to five
+                    ' yet, an online path on the configured FTP server was given and an FTP user is set. There are up to five
                     ' attempts, stopping at the first success. A logo already saved locally is
                     ' reused on later runs.
-                    If Duong_Dan_HopLe AndAlso Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Duong_Dan_HopLe AndAlso Dir(LogoPath) = "" And Trim(LogoPath_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And LogoPath_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
 
                         Me.Cursor = Cursors.WaitCursor
                         Application.DoEvents()
@@ -772,6 +770,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
 
@@ -793,7 +792,7 @@ Partial Public Class Frm_HoaDon
 
                     End Try
 
-                    If Duong_Dan_HopLe AndAlso Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" Then
+                    If Duong_Dan_HopLe AndAlso Dir(Water_Mark) = "" And Trim(WATER_MARK_Online) <> "" And Trim(DANGNHAP_FTP_SERVER) <> "" And WATER_MARK_Online.StartsWith("Ftp://" & FTP_SERVER_HD & "/", StringComparison.OrdinalIgnoreCase) Then
                         Me.Cursor = Cursors.WaitCursor
                         Application.DoEvents()
                         Try
@@ -804,6 +803,7 @@ Partial Public Class Frm_HoaDon
                         Catch ex As Exception
 
                         End Try
+                        Me.Cursor = Cursors.Default
 
                     End If
 
@@ -991,7 +991,7 @@ Partial Public Class Frm_HoaDon
                             ' The invoice-level discount row is filled only when
                             ' CHIETKHAU_TINHCHAT3 was absent (-1) or not above 0. CO_TL_CK marks
                             ' the row to be kept visible.
-                            If Tam <> "0" And Chiet_khau_3 <= 0 Then
+                            If Tam <> "0" Then
                                 Tam = Replace(Tam, ".", ",")
                                 Tien_CK = CDbl(Tam)
                                 If Chiet_khau_3 <= 0 Then
@@ -1316,7 +1316,11 @@ Partial Public Class Frm_HoaDon
 
                                 End Try
 
-                                REP_MH("COL_MA_VT") = Me.Convert_XMLData_Text(Trim(oNode("MHHDVu").InnerText))
+                                Try
+                                    REP_MH("COL_MA_VT") = Me.Convert_XMLData_Text(Trim(oNode("MHHDVu").InnerText))
+                                Catch ex As Exception
+                                    REP_MH("COL_MA_VT") = ""
+                                End Try
                                 REP_MH("COL_TEN_VT") = Me.Convert_XMLData_Text(Trim(oNode("THHDVu").InnerText))
 
                                 Try
@@ -1327,13 +1331,15 @@ Partial Public Class Frm_HoaDon
                                 End Try
 
                                 'DON GIA VA SO LUONG
-                                Tam = Trim(oNode("DGia").InnerText)
+                                Try
+                                    Tam = Trim(oNode("DGia").InnerText)
+                                Catch ex As Exception
+                                    Tam = "0"
+                                End Try
                                 ' VB's Or and And do not short-circuit, and And binds tighter than
                                 ' Or. This reads as "price is not "0", or (flag is 1 and TChat is
-                                ' "2")", and TChat is read on every line. A line missing TChat,
-                                ' MHHDVu, DGia, SLuong or ThTien throws to the catch below the
-                                ' loop. That ends reading the remaining items with no message, and
-                                ' the rows added so far are kept.
+                                ' "2")", and TChat is read on every line. A line missing TChat
+                                ' throws, and the invoice is reported as not valid.
                                 If Tam <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(oNode("TChat").InnerText) = "2" Then
                                     Tam = Replace(Tam, ".", ",")
                                     REP_MH("COL_DON_GIA") = FormatNumber(CDbl(Tam), FGia)
@@ -1342,7 +1348,11 @@ Partial Public Class Frm_HoaDon
                                     REP_MH("COL_DON_GIA") = ""
                                 End If
 
-                                Tam = Trim(oNode("SLuong").InnerText)
+                                Try
+                                    Tam = Trim(oNode("SLuong").InnerText)
+                                Catch ex As Exception
+                                    Tam = "0"
+                                End Try
                                 If Tam <> "0" Then
                                     Tam = Replace(Tam, ".", ",")
                                     REP_MH("COL_SO_LUONG") = FormatNumber(CDbl(Tam), FLuong)
@@ -1352,7 +1362,11 @@ Partial Public Class Frm_HoaDon
 
 
                                 ThTien_0 = 0
-                                Tam = Trim(oNode("ThTien").InnerText)
+                                Try
+                                    Tam = Trim(oNode("ThTien").InnerText)
+                                Catch ex As Exception
+                                    Tam = "0"
+                                End Try
 
                                 If Tam <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(oNode("TChat").InnerText) = "2" Then
                                     Tam = Replace(Tam, ".", ",")
@@ -1392,6 +1406,7 @@ Partial Public Class Frm_HoaDon
 
                                         Tsuat_0 = Replace(Tsuat_0, "KHAC:", "")
                                         Tsuat_0 = Replace(Tsuat_0, "%", "")
+                                        Tsuat_0 = Replace(Tsuat_0, ".", ",")
 
                                         If Tsuat_0 = "KCT" Or Tsuat_0 = "KKKNT" Then
                                             REP_MH("COL_TIEN_THUE") = ""
@@ -1468,7 +1483,7 @@ Partial Public Class Frm_HoaDon
                         Next
 
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
                 Catch ex As Exception
@@ -1576,7 +1591,7 @@ Partial Public Class Frm_HoaDon
             End If
 
             If Pin = 3 Then
-                If View_HoaDon_6.So_HoaDon.Text = "" Then
+                If Val(View_HoaDon_6.So_HoaDon.Text) = 0 Then
                     View_HoaDon_6.Watermark.Text = "HÓA ĐƠN MẪU " & Loai_HoaDon
                 End If
             ElseIf Pin = 1 Or Pin = 11 Then
