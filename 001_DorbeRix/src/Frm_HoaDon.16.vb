@@ -369,9 +369,9 @@ Partial Public Class Frm_HoaDon
 
             File_XML_04SaiSot = File_XML
             ' The PDF path is the XML path with ".XML" replaced by ".PDF", for example
-            ' "A_SS300.XML" becomes "A_SS300.PDF". Like the suffix swap above, this replace is
-            ' case-sensitive.
-            File_XML_04SaiSot = Replace(File_XML_04SaiSot, ".XML", ".PDF")
+            ' "A_SS300.XML" becomes "A_SS300.PDF". Unlike the suffix swap above, this replace
+            ' ignores case.
+            File_XML_04SaiSot = Replace(File_XML_04SaiSot, ".XML", ".PDF", 1, -1, CompareMethod.Text)
 
             Create_Dir(File_XML_04SaiSot)
 
