@@ -421,7 +421,7 @@ Partial Class Chungtu_TNCN
         Me.XrLabel44.StylePriority.UseFont = False
         Me.XrLabel44.StylePriority.UseForeColor = False
         Me.XrLabel44.StylePriority.UseTextAlignment = False
-        Me.XrLabel44.Text = "(Resident individual) :"
+        Me.XrLabel44.Text = "(Non-resident individual) :"
         Me.XrLabel44.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         Me.XrLabel44.WordWrap = False
         Me.XrLabel43.Font = New System.Drawing.Font("Times New Roman", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
