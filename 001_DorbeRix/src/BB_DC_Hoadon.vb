@@ -5,6 +5,7 @@ Public Class BB_DC_Hoadon
     Dim Trang_nguoiky_Chuyendoi As Integer
     Dim Pin As Integer
     Dim LanChay As Integer = 0
+    Dim Da_GhiTrangKy As Boolean
 
     Sub ThamSo(ByVal Filexml1 As String, ByVal Pin1 As Integer)
         FileXml = Filexml1
@@ -59,18 +60,19 @@ Public Class BB_DC_Hoadon
     End Sub
     Private Sub Txt_Sign_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay = LanChay + 1
         Ngat_TrangKy()
     End Sub
 
     ''' <summary>
-    ''' Runs after each tracked label prints. Below two events one page index may still be unset at
-    ''' 0, so nothing is compared. LanChay is never reset, so repeated print passes of this instance
-    ''' always compare.
+    ''' Runs after each tracked label prints. Below two events, or before Txt_Sign has printed, one
+    ''' page index may still be unset at 0, so nothing is compared. LanChay is never reset, so
+    ''' repeated print passes of this instance always compare.
     ''' </summary>
     Private Sub Ngat_TrangKy()
         '----------TĂNG LÊN ĐÚNG Ở BẢN IN CHUYỂN ĐỔI -1 (In nhiều hơn 1 lần, trang vùng ký thay đổi)
-        If LanChay < 2 Then Exit Sub
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then Exit Sub
         ' Differing page indexes for Txt_Sign and the last title label mean the signing area spans
         ' two pages.
         If Not Trang_ky = Trang_nguoiky Then
