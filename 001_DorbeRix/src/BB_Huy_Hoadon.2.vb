@@ -1,6 +1,7 @@
 Imports DevExpress.XtraReports.UI
 Partial Public Class BB_Huy_Hoadon
     Inherits DevExpress.XtraReports.UI.XtraReport
+    Private Da_GhiTrangKy As Boolean
 
     Sub ThamSo(ByVal Filexml1 As String, ByVal Pin1 As Integer)
         FileXml = Filexml1
@@ -63,17 +64,19 @@ Partial Public Class BB_Huy_Hoadon
     Private Sub Txt_Sign_PrintOnPage(ByVal sender As Object, _
         ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay = LanChay + 1
         Ngat_TrangKy()
 
     End Sub
     ''' <summary>
-    ''' Called after each title or signature box prints. It waits until at least two prints have set
-    ''' both page indexes, then warns if the signature lands on a different page from the signer's
-    ''' title. LanChay is never reset, so every later print compares again.
+    ''' Called after each title or signature box prints. It waits until at least two prints, the
+    ''' signature box among them, have set both page indexes, then warns if the signature lands on
+    ''' a different page from the signer's title. LanChay is never reset, so every later print
+    ''' compares again.
     ''' </summary>
     Private Sub Ngat_TrangKy()
-        If LanChay < 2 Then Exit Sub
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then Exit Sub
         If Trang_ky = Trang_nguoiky Then Exit Sub
         Frm_HoaDon.Hien_NgatTrang()
         Exit Sub
