@@ -2,6 +2,7 @@ Partial Public Class Report_Hoadon11
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
+    Private Da_GhiTrangKy As Boolean
 
     ''' <summary>
     ''' Stores the XML file path and Pin for later use by this report.
@@ -59,6 +60,7 @@ Partial Public Class Report_Hoadon11
     Private Sub Txt_Sign_PrintOnPage(ByVal sender As Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         ' PageIndex is zero-based, so a signature on the second page stores 1.
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay = LanChay + 1
         Ngat_TrangKy()
     End Sub
@@ -67,10 +69,10 @@ Partial Public Class Report_Hoadon11
     ''' page indexes on different pages.
     ''' </summary>
     Private Sub Ngat_TrangKy()
-        ' Fewer than two print events means at most one of the two page indexes has been recorded,
-        ' so a comparison against the default 0 could give a false warning. The counter is not
-        ' reset here, so every later print event compares again.
-        If LanChay < 2 Then Exit Sub
+        ' Fewer than two print events, or none from the signature, means at most one of the two page
+        ' indexes has been recorded, so a comparison against the default 0 could give a false
+        ' warning. The counter is not reset here, so every later print event compares again.
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then Exit Sub
         If Trang_ky <> Trang_nguoiky Then
             Frm_HoaDon.Hien_NgatTrang()
         End If
