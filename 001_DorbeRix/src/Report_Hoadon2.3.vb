@@ -4,6 +4,7 @@ Partial Public Class Report_Hoadon2
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
+    Private Da_GhiTrangKy As Boolean
 
     ''' <summary>
     ''' Stores the XML file path and Pin given by the caller in the report's fields.
@@ -81,6 +82,7 @@ Partial Public Class Report_Hoadon2
     Private Sub Txt_Sign_PrintOnPage(ByVal sender As Object, ByVal e As PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         ' Page index of the seller's signature, compared with Trang_nguoiky in Ngat_TrangKy.
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay = LanChay + 1
         Ngat_TrangKy()
     End Sub
@@ -91,8 +93,8 @@ Partial Public Class Report_Hoadon2
     ''' </summary>
     Private Sub Ngat_TrangKy()
         ' A single print event leaves the other page index unset, so no comparison is made until
-        ' at least two events have run.
-        If LanChay < 2 Then
+        ' at least two events, the signature's among them, have run.
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then
             Return
         End If
         ' Once LanChay reaches 2, every later print event compares again, so the warning can be
