@@ -4,6 +4,7 @@ Partial Public Class Report_Hoadon3
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
+    Private Da_GhiTrangKy As Boolean
 
     Sub ThamSo(ByVal Filexml1 As String,
                ByVal Pin1 As Integer)
@@ -72,15 +73,17 @@ Partial Public Class Report_Hoadon3
     ''' </summary>
     Private Sub Txt_Sign_PrintOnPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay += 1
         Ngat_TrangKy()
     End Sub
     ''' <summary>
-    ''' Waits until at least two positions have been recorded so that it does not compare against an
-    ''' unset page. It then warns when the signature and signer block sit on different pages.
+    ''' Waits until at least two positions, the signature's among them, have been recorded so that it
+    ''' does not compare against an unset page. It then warns when the signature and signer block
+    ''' sit on different pages.
     ''' </summary>
     Private Sub Ngat_TrangKy()
-        If LanChay < 2 Then Exit Sub
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then Exit Sub
         If Trang_ky <> Trang_nguoiky Then
             Frm_HoaDon.Hien_NgatTrang()
         End If
