@@ -5,6 +5,7 @@ Imports DevExpress.XtraPrinting.KeepTogether
 
 Partial Public Class Report_Hoadon4
     Inherits DevExpress.XtraReports.UI.XtraReport
+    Private Da_GhiTrangKy As Boolean
 
     Public Sub ThamSo(ByVal Filexml1 As String, ByVal Pin1 As Integer)
         FileXml = Filexml1
@@ -71,15 +72,16 @@ Partial Public Class Report_Hoadon4
         ' Records the page of the signature box, which Ngat_TrangKy compares with the signer title
         ' page.
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay += 1
         Ngat_TrangKy()
     End Sub
 
     Private Sub Ngat_TrangKy()
         ' Both page indexes start at 0, so no comparison is made until at least two position
-        ' handlers have run. Otherwise an index that was never set could raise a false page-break
-        ' warning.
-        If LanChay < 2 Then Exit Sub
+        ' handlers, the signature's among them, have run. Otherwise an index that was never set
+        ' could raise a false page-break warning.
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then Exit Sub
         ' Warns when the signature box and the seller or replacement title printed on different
         ' pages.
         If Trang_ky <> Trang_nguoiky Then
