@@ -8,6 +8,7 @@ Partial Public Class Report_Hoadon5
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
+    Private Da_GhiTrangKy As Boolean
 
     Sub ThamSo(ByVal Filexml1 As String, ByVal Pin1 As Integer)
         FileXml = Filexml1
@@ -64,6 +65,7 @@ Partial Public Class Report_Hoadon5
     ''' </summary>
     Private Sub Txt_Sign_PrintOnPage(sender As System.Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay += 1
         Ngat_TrangKy()
     End Sub
@@ -73,9 +75,10 @@ Partial Public Class Report_Hoadon5
     ''' fixed.
     ''' </summary>
     Private Sub Ngat_TrangKy()
-        ' With fewer than two recorded print events, only one of the two page indexes is current.
+        ' With fewer than two recorded print events, or before the signature has printed, only one
+        ' of the two page indexes is current.
         ' Comparing then could warn falsely, because the other index still holds its prior value.
-        If LanChay < 2 Then
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then
             Return
         End If
 
