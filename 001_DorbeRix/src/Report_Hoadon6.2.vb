@@ -2,6 +2,7 @@ Partial Public Class Report_Hoadon6
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
+    Private Da_GhiTrangKy As Boolean
 
    Sub ThamSo(ByVal Filexml1 As String, ByVal Pin1 As Integer)
       FileXml = Filexml1
@@ -62,6 +63,7 @@ Partial Public Class Report_Hoadon6
    Private Sub Txt_Sign_PrintOnPage(ByVal sender As System.Object, ByVal e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
       ' Records the seller signature page, which is compared against the signer title page.
       Trang_ky = e.PageIndex
+      Da_GhiTrangKy = True
       LanChay = LanChay + 1
       Ngat_TrangKy()
    End Sub
@@ -72,9 +74,9 @@ Partial Public Class Report_Hoadon6
    ''' </summary>
    Private Sub Ngat_TrangKy()
       ' LanChay counts every PrintOnPage call that feeds this check and is not reset here, so the
-      ' comparison begins at the second call; after a single call one of the two page indexes
-      ' would still hold its default.
-      If LanChay < 2 Then Exit Sub
+      ' comparison begins at the second call once the signature has printed; before that one of
+      ' the two page indexes would still hold its default.
+      If LanChay < 2 OrElse Not Da_GhiTrangKy Then Exit Sub
       If Trang_ky <> Trang_nguoiky Then
          Frm_HoaDon.Hien_NgatTrang()
       End If
