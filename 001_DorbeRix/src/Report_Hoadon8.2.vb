@@ -4,6 +4,7 @@ Partial Public Class Report_Hoadon8
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public WithEvents Img_Sign_CQT As DevExpress.XtraReports.UI.XRPictureBox
+    Private Da_GhiTrangKy As Boolean
 
     ''' <summary>
     ''' This stores the XML file path and PIN for the report to use after it is created.
@@ -78,14 +79,16 @@ Partial Public Class Report_Hoadon8
     ''' </summary>
     Private Sub Txt_Sign_PrintOnPage(sender As Object, e As PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay = LanChay + 1
         Ngat_TrangKy()
     End Sub
 
     Private Sub Ngat_TrangKy()
-        ' The comparison waits until at least two page-recording handlers have run, so one side's
-        ' page is never checked against an index that has not been set yet.
-        If LanChay < 2 Then Return
+        ' The comparison waits until at least two page-recording handlers, the signature's among
+        ' them, have run, so one side's page is never checked against an index that has not been
+        ' set yet.
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then Return
         ' A warning is shown when the signature and the seller or replacement block fall on
         ' different pages, e.g. signature on page index 1 and seller title on index 0.
         If Trang_ky <> Trang_nguoiky Then
