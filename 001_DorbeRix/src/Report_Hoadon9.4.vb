@@ -1,5 +1,6 @@
 Partial Public Class Report_Hoadon9
     Inherits DevExpress.XtraReports.UI.XtraReport
+    Private Da_GhiTrangKy As Boolean
 
 
 #Region "2. Ngat trang chu ky khong la nguoi ky"
@@ -12,6 +13,7 @@ Partial Public Class Report_Hoadon9
 
     Private Sub Txt_Sign_PrintOnPage(sender As Object, e As DevExpress.XtraReports.UI.PrintOnPageEventArgs) Handles Txt_Sign.PrintOnPage
         Trang_ky = e.PageIndex
+        Da_GhiTrangKy = True
         LanChay += 1
         Ngat_TrangKy()
     End Sub
@@ -20,7 +22,7 @@ Partial Public Class Report_Hoadon9
     Private Sub Ngat_TrangKy()
         ' Both signature pages must be recorded first; before that, one index still holds its
         ' default zero and could give a false mismatch.
-        If LanChay < 2 Then Exit Sub
+        If LanChay < 2 OrElse Not Da_GhiTrangKy Then Exit Sub
         If Trang_ky <> Trang_nguoiky Then Frm_HoaDon.Hien_NgatTrang()
     End Sub
 
