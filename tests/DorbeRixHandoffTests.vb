@@ -214,6 +214,40 @@ Public Class DorbeRixHandoffTests
         End Using
     End Sub
 
+    ' A minutes or notice file named in lower case, or without its invoice number, stays as it was; its PDF is written
+    ' beside it.
+    <Theory>
+    <InlineData(100, "PIN100_BBHUY_00017017.XML", "", "PIN100_BBHUY_00017017.xml")>
+    <InlineData(100, "PIN100_BBHUY2_00018018.XML", "", "PIN100_BBHUY2_00018018.xml")>
+    <InlineData(200, "PIN200_BBDC_00019019.XML", "", "bbdc.xml")>
+    <InlineData(300, "PIN300_TB04SS_SS300.XML", "PIN300_TB04SS_SS301.XML", "PIN300_TB04SS_SS300.xml")>
+    Public Sub Minutes_OtherFileNames_KeepTheXml(ByVal Pin As Integer, ByVal Xml As String, ByVal Reply As String, ByVal Renamed As String)
+        Dim Given = HandOff(Pin, Xml, Others:=If(Reply = "", {}, {Reply}))
+        Dim Content = File.ReadAllText(Given)
+        File.Delete(Given)
+        Renamed = Path.Combine(Work, Renamed)
+        File.WriteAllText(Renamed, Content)
+        Dim Ini = Path.Combine(Bin, "CONFIG_VAT.INI")
+        File.WriteAllText(Ini, File.ReadAllText(Ini).Replace(Given, Renamed))
+        Using Boxes As New Dialogs
+            Start()
+            Assert.True(Shown())
+            Assert.Equal(Content, File.ReadAllText(Renamed))
+            Assert.NotEmpty(Directory.GetFiles(Work, "*.PDF"))
+        End Using
+    End Sub
+
+    ' A damaged reply of the tax office beside a valid declaration: the declaration is still written as PDF.
+    <Theory>
+    <InlineData("TOKHAI_HD_01DKTD_100.XML", "TOKHAI_HD", "TOKHAI_HD_01DKTD_103.XML", "0109100100")>
+    <InlineData("TOKHAI_TNCN_01DKTD_109.XML", "TOKHAI_TNCN", "TOKHAI_TNCN_01DKTD_111.XML", "0109109109")>
+    Public Sub Declaration_WithDamagedReply_IsStillWritten(ByVal Xml As String, ByVal View As String, ByVal Reply As String, ByVal Paper As String)
+        Xml = HandOff(2, Xml, View)
+        File.WriteAllText(Path.Combine(Work, Reply), "<?xml version=""1.0""?><TBao><DLieu>")
+        Assert.DoesNotContain("MSGBOX", Run())
+        Assert.Contains(Paper, Text(Path.ChangeExtension(Xml, ".PDF")))
+    End Sub
+
     ' Job 5: LOAI_VIEW_PM replaces the file's LOAI_PM: a water invoice handed off as DIEN is shown as electricity.
     <Fact>
     Public Sub LoaiViewPm_ReplacesTheFilesLoaiPm()

@@ -104,6 +104,21 @@ Public Class DorbeRixSigning
         Assert.Single(Boxes.Messages)
     End Sub
 
+    ' An invoice file named with a lower-case ".xml" is signed like any other, and the signed file stays.
+    <Fact>
+    Public Sub Sign_LowerCaseExtension_KeepsTheSignedInvoice()
+        Dim Lower = Path.Combine(Folder, "00000123.xml")
+        File.Delete(Xml)
+        File.WriteAllText(Lower, Original)
+        Boxes.Files.Enqueue(Lower)
+        Using New TestCert("0316000007", "CONG TY CO PHAN BEN MUA")
+            Start()
+            Main.Cmd_KyDienTu.PerformClick()
+        End Using
+        Assert.Equal("Đã thực hiện ký hóa đơn điện tử xong.", Boxes.Messages.Last())
+        Assert.Equal({"NBan", "NMua"}, ValidSignatures(Lower))
+    End Sub
+
     ' Job 2: no certificate for the buyer's MST: the message names it, nothing is signed, uploaded or recorded.
     <Fact>
     Public Sub Sign_WithoutCertificate_SaysSoAndDoesNothing()

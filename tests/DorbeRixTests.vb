@@ -90,6 +90,26 @@ Public Class DorbeRixTests
         Next
     End Sub
 
+    ' An item line without its optional code, quantity and unit price is shown, and so are the lines after it.
+    <Theory>
+    <InlineData("HD_LAYOUT04_SHD4404.XML", "Tiêu đen Phú Quốc (bao 5kg)")>
+    <InlineData("HD_LAYOUT08_SHD8808.XML", "Thuê xe 45 chỗ đưa đón Hà Nội - Hạ Long")>
+    <InlineData("HD_LAYOUT10_SHD10010.XML", "Mũ bảo hiểm 3/4 đầu")>
+    <InlineData("HD_NUOC1_SHD12012.XML", "Nước sinh hoạt bậc 3 (trên 20 đến 30 m3)")>
+    Public Sub Open_ShowsItemsWithoutTheOptionalCodeQuantityAndPrice(ByVal Name As String, ByVal LaterItem As String)
+        Dim Xml = Sample(Name)
+        Dim Doc As New Xml.XmlDocument
+        Doc.Load(Xml)
+        Dim Item = Doc.SelectSingleNode("//HHDVu")
+        For Each Element In {"MHHDVu", "SLuong", "DGia"}
+            If Item(Element) IsNot Nothing Then Item.RemoveChild(Item(Element))
+        Next
+        Doc.Save(Xml)
+        Open(Xml)
+        Assert.Empty(Boxes.Messages)
+        Assert.Contains(LaterItem, PdfText(Path.ChangeExtension(Xml, ".PDF")))
+    End Sub
+
     ' Job 2, the QR codes: with MA_QRCODE the invoice's own QR code, with the seller's bank fields the VietQR payment
     ' code (Create_Img_QRCode, drawn as <file>_QRCode.PNG beside it), both printed on the invoice.
     <Fact>

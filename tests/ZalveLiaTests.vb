@@ -213,5 +213,6 @@ Public Class ZalveLiaRuleTests
         Assert.False(KiemTra_MaSoThue("0312345673-0A1", False))
         Assert.False(KiemTra_MaSoThue("031234567", False))
         Assert.False(KiemTra_MaSoThue("03123456730", False))
+        Assert.False(KiemTra_MaSoThue("03123A5673", False))
     End Sub
 End Class
