@@ -97,7 +97,7 @@ Public Class DorbeRixHandoffTests
         Directory.Delete(Work, True)
     End Sub
 
-    ' Job 1: PIN=0 shows the invoice in the window with the reduced ribbon, writes its PDF beside the XML and deletes
+    ' PIN=0 shows the invoice in the window with the reduced ribbon, writes its PDF beside the XML and deletes
     ' CONFIG_VAT.INI.
     <Fact>
     Public Sub Pin0_ShowsTheInvoice_WritesItsPdf_DeletesTheIni()
@@ -113,7 +113,7 @@ Public Class DorbeRixHandoffTests
         End Using
     End Sub
 
-    ' Job 2: PIN=2 writes the PDF, PIN=11 the converted invoice's PDF, PIN=1 prints the converted invoice on
+    ' PIN=2 writes the PDF, PIN=11 the converted invoice's PDF, PIN=1 prints the converted invoice on
     ' TEN_MAY_IN; each time the program ends by itself.
     <Fact>
     Public Sub Pin2_11_1_WriteOrPrint_AndEnd()
@@ -131,7 +131,7 @@ Public Class DorbeRixHandoffTests
         Assert.False(File.Exists(Path.Combine(Bin, "CONFIG_VAT.INI")))
     End Sub
 
-    ' Job 3: PIN=100 shows the cancellation minutes with only the minutes' group ("In biên bản", "Xuất PDF biên bản")
+    ' PIN=100 shows the cancellation minutes with only the minutes' group ("In biên bản", "Xuất PDF biên bản")
     ' on the ribbon and writes them beside the invoice as BB_<number>.PDF; both buttons then work.
     <Fact>
     Public Sub Pin100_ShowsTheMinutes_PrintAndExportFromTheRibbon()
@@ -154,7 +154,7 @@ Public Class DorbeRixHandoffTests
         End Using
     End Sub
 
-    ' Job 3: after an adjusting invoice is shown, "Xem biên bản" opens its adjustment minutes in their own window.
+    ' After an adjusting invoice is shown, "Xem biên bản" opens its adjustment minutes in their own window.
     <Fact>
     Public Sub XemBienBan_ShowsTheMinutesOfTheShownInvoice()
         HandOff(0, "PIN200_BBDC_00019019.XML")
@@ -174,7 +174,7 @@ Public Class DorbeRixHandoffTests
         End Using
     End Sub
 
-    ' Job 4: tax certificates and registration declarations (with the tax office's reply beside them) are shown with
+    ' Tax certificates and registration declarations (with the tax office's reply beside them) are shown with
     ' their captions, written as PDF beside the file and printed from the ribbon.
     <Theory>
     <InlineData("CT_TNCN_SHD15015.XML", "", "", "Hóa đơn điện tử", "Công ty TNHH Kiểm toán Minh Bạch", "00015015")>
@@ -194,7 +194,7 @@ Public Class DorbeRixHandoffTests
         End Using
     End Sub
 
-    ' Job 3 and its routing: PIN=100 takes the second cancellation layout when LOAI_HOADON78 is 2, PIN=200 the
+    ' PIN=100 takes the second cancellation layout when LOAI_HOADON78 is 2, PIN=200 the
     ' adjustment minutes, PIN=300 the error notice 04/SS (with the tax office's reply beside it); each is shown in the
     ' window and written as PDF under its own rule for the name.
     <Theory>
@@ -248,7 +248,7 @@ Public Class DorbeRixHandoffTests
         Assert.Contains(Paper, Text(Path.ChangeExtension(Xml, ".PDF")))
     End Sub
 
-    ' Job 5: LOAI_VIEW_PM replaces the file's LOAI_PM: a water invoice handed off as DIEN is shown as electricity.
+    ' LOAI_VIEW_PM replaces the file's LOAI_PM: a water invoice handed off as DIEN is shown as electricity.
     <Fact>
     Public Sub LoaiViewPm_ReplacesTheFilesLoaiPm()
         Dim Xml = HandOff(0, "HD_NUOC1_SHD12012.XML", "DIEN")
@@ -260,7 +260,7 @@ Public Class DorbeRixHandoffTests
         End Using
     End Sub
 
-    ' Job 5: a FILE_XML that does not exist leaves CONFIG_VAT.INI in place, and the program starts as usual: the full
+    ' A FILE_XML that does not exist leaves CONFIG_VAT.INI in place, and the program starts as usual: the full
     ' ribbon and no document.
     <Fact>
     Public Sub MissingFileXml_LeavesTheNormalStart()
@@ -273,7 +273,7 @@ Public Class DorbeRixHandoffTests
         End Using
     End Sub
 
-    ' Job 6: with [CONECTDATA] NGONNGU set to another language, the captions come from CONFIG\Ngongu.xml.
+    ' With [CONECTDATA] NGONNGU set to another language, the captions come from CONFIG\Ngongu.xml.
     <Fact>
     Public Sub OtherLanguage_TakesTheCaptionsFromNgongu()
         HandOff(0, "HD_LAYOUT01_SHD1101.XML", Language:="ENGLISH")

@@ -82,7 +82,7 @@ Public Class DorbeRixSigning
         End Using
     End Function
 
-    ' Job 1: the XML gains the buyer's signature beside the seller's, the XML and its PDF reach the invoice's folder on
+    ' The XML gains the buyer's signature beside the seller's, the XML and its PDF reach the invoice's folder on
     ' the FTP server, the status row is set, the message shows and the button turns off; opened again, it stays off.
     <Fact>
     Public Sub Sign_SignsUploadsAndRecordsTheInvoice()
@@ -119,7 +119,7 @@ Public Class DorbeRixSigning
         Assert.Equal({"NBan", "NMua"}, ValidSignatures(Lower))
     End Sub
 
-    ' Job 2: no certificate for the buyer's MST: the message names it, nothing is signed, uploaded or recorded.
+    ' No certificate for the buyer's MST: the message names it, nothing is signed, uploaded or recorded.
     <Fact>
     Public Sub Sign_WithoutCertificate_SaysSoAndDoesNothing()
         Start()
@@ -130,7 +130,7 @@ Public Class DorbeRixSigning
         Assert.Equal(0, Status())
     End Sub
 
-    ' Job 3: the FTP server refuses the login: the test upload fails (the server's error, both tries) before anything
+    ' The FTP server refuses the login: the test upload fails (the server's error, both tries) before anything
     ' is signed, so the invoice stays as it was, nothing is uploaded or recorded and the button stays on.
     <Fact>
     Public Sub Sign_FtpRefusesTheLogin_LeavesTheInvoiceUnsigned()

@@ -53,7 +53,7 @@ Public Class DorbeRixTests
         Main.Button_Open.PerformClick()
     End Sub
 
-    ' Job 1: with no CONFIG_VAT.INI and no server set, the ribbon window opens; the update check finds no server and
+    ' With no CONFIG_VAT.INI and no server set, the ribbon window opens; the update check finds no server and
     ' says nothing; only "Mở hóa đơn" and the others that need no invoice can be used.
     <Fact>
     Public Sub Start_OpensTheRibbonWindow()
@@ -64,7 +64,7 @@ Public Class DorbeRixTests
         Assert.False(Main.Cmd_Xuat_PDF.Enabled Or Main.Cmd_Print_HDDT.Enabled Or Main.Cmd_Close.Enabled)
     End Sub
 
-    ' Job 2: "Mở hóa đơn" shows the invoice in the layout its LOAI_HOADON78 / LOAI_PM selects and writes its PDF beside
+    ' "Mở hóa đơn" shows the invoice in the layout its LOAI_HOADON78 / LOAI_PM selects and writes its PDF beside
     ' it: seller, buyer, an item, the total and the amount in words.
     <Theory>
     <InlineData("HD_LAYOUT01_SHD1101.XML", "Công ty TNHH Thương mại Sen Vàng|Công ty Cổ phần Cơ khí Cầu Rồng|Gạo ST25 Sóc Trăng bao 25kg|5.502.200|Năm triệu năm trăm linh hai nghìn hai trăm đồng")>
@@ -110,7 +110,7 @@ Public Class DorbeRixTests
         Assert.Contains(LaterItem, PdfText(Path.ChangeExtension(Xml, ".PDF")))
     End Sub
 
-    ' Job 2, the QR codes: with MA_QRCODE the invoice's own QR code, with the seller's bank fields the VietQR payment
+    ' The QR codes: with MA_QRCODE the invoice's own QR code, with the seller's bank fields the VietQR payment
     ' code (Create_Img_QRCode, drawn as <file>_QRCode.PNG beside it), both printed on the invoice.
     <Fact>
     Public Sub Open_PutsTheQrCodesOnTheInvoice()
@@ -131,7 +131,7 @@ Public Class DorbeRixTests
         Assert.Matches("\bimage +128 +128\b", Images)
     End Sub
 
-    ' Job 3: "Xuất PDF" writes the invoice's PDF at the path chosen in the save dialog. Its texts start at the page's
+    ' "Xuất PDF" writes the invoice's PDF at the path chosen in the save dialog. Its texts start at the page's
     ' left margin (34, 0.72 pt each), and layout 5's amount in words, on two lines, stays in its row: above the row
     ' under it, whose "ĐƠN VỊ MUA HÀNG" stands 9.2 (6.6 pt) under that row's top.
     <Fact>
@@ -150,7 +150,7 @@ Public Class DorbeRixTests
         Assert.InRange(At("chẵn", 3), 0, At("MUA", 2) - 6.6)
     End Sub
 
-    ' Job 4: "Xuất PDF chuyển đổi" shows the converted copy (Pin 11) and exports it where chosen; the "không hiển thị
+    ' "Xuất PDF chuyển đổi" shows the converted copy (Pin 11) and exports it where chosen; the "không hiển thị
     ' số 000000" toggle shows the number without its leading zeros, and a second click brings them back.
     <Fact>
     Public Sub ConvertedCopy_AndTheZerosToggle()
@@ -168,7 +168,7 @@ Public Class DorbeRixTests
         Assert.Matches("Số hóa đơn: +00001101\b", PdfText(Path.ChangeExtension(Xml, ".PDF")))
     End Sub
 
-    ' Job 5: "In hóa đơn": Frm_Print lists the installed printers, and the invoice prints on the one chosen (the CUPS PDF
+    ' "In hóa đơn": Frm_Print lists the installed printers, and the invoice prints on the one chosen (the CUPS PDF
     ' printer of .ci/services, whose output lands in ~/PDF, its text partly as glyphs).
     <Fact>
     Public Sub Print_GoesToTheChosenPrinter()
@@ -189,7 +189,7 @@ Public Class DorbeRixTests
         File.Delete(Printed())
     End Sub
 
-    ' Job 6: "View PDF" opens the PDF beside the XML in the system viewer (xdg-open, here one that notes what it is
+    ' "View PDF" opens the PDF beside the XML in the system viewer (xdg-open, here one that notes what it is
     ' asked to open), "Xuất XML" copies the XML where chosen, "Đóng" closes the invoice and disables its buttons.
     <Fact>
     Public Sub ViewPdf_ExportXml_AndClose()
@@ -218,7 +218,7 @@ Public Class DorbeRixTests
         Assert.False(Main.Cmd_Print_HDDT.Enabled Or Main.Cmd_Xuat_PDF.Enabled Or Main.Cmd_View_PDF.Enabled Or Main.Cmd_Close.Enabled)
     End Sub
 
-    ' Job 8: "Cập nhật" writes the [ELROREX] update keys to CONFIG.INI and starts CapNhat_Exe_ElroRex.exe beside the exe
+    ' "Cập nhật" writes the [ELROREX] update keys to CONFIG.INI and starts CapNhat_Exe_ElroRex.exe beside the exe
     ' (here one that notes it ran).
     <Fact>
     Public Sub Update_WritesTheKeysAndStartsTheUpdater()
@@ -237,7 +237,7 @@ Public Class DorbeRixTests
         Next
     End Sub
 
-    ' Job 7: a seller-signed invoice shows its signature box; a click on it in the preview shows that signature's
+    ' A seller-signed invoice shows its signature box; a click on it in the preview shows that signature's
     ' certificate (the stand-in for the Windows certificate dialog).
     <Fact>
     Public Sub SignatureClick_ShowsTheCertificate()
@@ -358,7 +358,7 @@ Public Class DorbeRixTests
         End Try
     End Sub
 
-    ' Job 8: "Thoát" ends the program: its window closes.
+    ' "Thoát" ends the program: its window closes.
     <Fact>
     Public Sub Exit_ClosesTheProgram()
         Open(Sample("HD_LAYOUT02_SHD2202.XML"))

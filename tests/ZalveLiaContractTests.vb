@@ -53,7 +53,7 @@ Public Class ZalveLiaContractTests
         Return Cache("05/03/2026 HD01/2026 OK", "21/04/2026 HD03/2026", "21/04/2026 HD02/2026")
     End Function
 
-    ' Job 1: the list shows the cache of the seller in CONFIG.INI's BENBAN (0123456789 without one); typing another
+    ' The list shows the cache of the seller in CONFIG.INI's BENBAN (0123456789 without one); typing another
     ' seller MST shows that seller's cache, empty when it has none.
     <Fact>
     Public Sub List_ShowsTheCacheOfTheSellerInTheBox()
@@ -72,7 +72,7 @@ Public Class ZalveLiaContractTests
         Assert.Equal("0123456789", Shown(Of Frm_Hopdong).Txt_MST_Ban.EditValue)
     End Sub
 
-    ' Job 2: "Tải hợp đồng mới" reads, from every contract database the central server lists for the seller, the
+    ' "Tải hợp đồng mới" reads, from every contract database the central server lists for the seller, the
     ' contracts of kinds 1 and 2 whose customer is the login MST or its CCCD; one with the same date and number in
     ' two databases is kept once, under the later database; "Đã ký" from KH_KYSO; the cache is rewritten. A seller
     ' the server does not know gives an empty list and no cache.
@@ -112,7 +112,7 @@ Public Class ZalveLiaContractTests
         End Using
     End Sub
 
-    ' Job 3: "Chi tiết hợp đồng" shows the focused contract in the detail dialog; with no row nothing opens.
+    ' "Chi tiết hợp đồng" shows the focused contract in the detail dialog; with no row nothing opens.
     <Fact>
     Public Sub Details_ShowTheFocusedContract()
         ThreeContracts()
@@ -137,7 +137,7 @@ Public Class ZalveLiaContractTests
         Assert.Null(Seen)
     End Sub
 
-    ' Job 4: "Xóa hợp đồng" asks first; No keeps the contract, Yes takes it out of the list and the cache.
+    ' "Xóa hợp đồng" asks first; No keeps the contract, Yes takes it out of the list and the cache.
     <Fact>
     Public Sub Delete_AfterYesRemovesTheFocusedContract()
         Dim File = ThreeContracts()
@@ -152,7 +152,7 @@ Public Class ZalveLiaContractTests
         Assert.Equal({"HD01/2026 ", "HD03/2026 "}, CachedRows(File))
     End Sub
 
-    ' Job 5: a note typed into "Ghi chú" is saved to that contract in the cache, and shows when the list reopens.
+    ' A note typed into "Ghi chú" is saved to that contract in the cache, and shows when the list reopens.
     <Fact>
     Public Sub Note_IsSavedToTheCacheAndShownAgain()
         Dim File = ThreeContracts()
@@ -169,7 +169,7 @@ Public Class ZalveLiaContractTests
         Assert.Equal({"Đã nhận bản gốc", "", ""}, Column(Shown(Of Frm_Hopdong), "GHI_CHU"))
     End Sub
 
-    ' Job 6: "Tìm kiếm" shows the find panel, whose text filters the rows.
+    ' "Tìm kiếm" shows the find panel, whose text filters the rows.
     <Fact>
     Public Sub Search_FiltersTheRows()
         ThreeContracts()

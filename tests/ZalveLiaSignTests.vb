@@ -57,7 +57,7 @@ Public Class ZalveLiaSignTests
         Return Signing
     End Function
 
-    ' Job 7: a picked PDF is signed with the login MST's certificate (a valid visible signature over the whole
+    ' A picked PDF is signed with the login MST's certificate (a valid visible signature over the whole
     ' file); "Ký tất cả file PDF" signs every PDF of its folder and reports how many.
     <Fact>
     Public Sub SignPdf_PickedFileThenTheWholeFolder()

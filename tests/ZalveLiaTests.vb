@@ -73,7 +73,7 @@ End Class
 Public Class ZalveLiaStartTests
     Inherits ZalveLiaCase
 
-    ' Job 1: the login window shows the last registered MST and the unit name saved for it.
+    ' The login window shows the last registered MST and the unit name saved for it.
     <Fact>
     Public Sub Start_ShowsLastMstAndItsUnitName()
         Registered()
@@ -83,7 +83,7 @@ Public Class ZalveLiaStartTests
         Assert.Equal("Công ty Khách Hàng", F.Lbl_DVSD.Text)
     End Sub
 
-    ' Job 2: "Đăng ký MST mới" then "Chấp nhận" writes the password's MD5, the MST and the CCCD to CONFIG.INI and the
+    ' "Đăng ký MST mới" then "Chấp nhận" writes the password's MD5, the MST and the CCCD to CONFIG.INI and the
     ' unit name to the registry, and goes back to the login panel with that MST.
     <Fact>
     Public Sub Register_WritesPasswordHashMstAndCccd()
@@ -130,7 +130,7 @@ Public Class ZalveLiaStartTests
         Assert.Equal(Cccd, Config("ELROREX_HOPDONG_DIENTU", "MST_DANGNHAP"))
     End Sub
 
-    ' Job 3: the right password opens the main window with the unit's MST, CCCD and name; a wrong one is refused.
+    ' The right password opens the main window with the unit's MST, CCCD and name; a wrong one is refused.
     <Fact>
     Public Sub Login_OpensMainWindowOnlyWithTheRightPassword()
         Registered()
@@ -141,7 +141,7 @@ Public Class ZalveLiaStartTests
         Assert.Equal({Mst, Cccd, "Công ty Khách Hàng"}, {MST_CongTy, MaCCCD_CongTy, Ten_CongTy})
     End Sub
 
-    ' Job 4: "Thay đổi mật khẩu" sets a new password for the logged-in MST, also when another was registered after it
+    ' "Thay đổi mật khẩu" sets a new password for the logged-in MST, also when another was registered after it
     ' and when it is a 12-digit CCCD; the old one no longer logs in.
     <Fact>
     Public Sub ChangePassword_NewPasswordLogsIn()
@@ -166,7 +166,7 @@ Public Class ZalveLiaStartTests
         Assert.NotNull(Login("moi456"))
     End Sub
 
-    ' Job 5: "Chuyển MST khác" goes back to the login window; "Cập nhật Exe mới" writes the updater's keys and starts
+    ' "Chuyển MST khác" goes back to the login window; "Cập nhật Exe mới" writes the updater's keys and starts
     ' CapNhat_Exe_ElroRex.exe when it is there; "Thoát" closes the program.
     <Fact>
     Public Sub MainButtons_SwitchUpdateAndExit()
