@@ -1,4 +1,4 @@
-' Stand-in for QRCodeLib, the VietQR generator that Frm_HoaDon.23.vb (Create_Img_QRCode) calls, which can't be had.
+' Stand-in for QRCodeLib, the VietQR generator that Frm_HoaDon.Create_Img_QRCode.vb calls, which can't be had.
 ' GenerateQR builds the VietQR payment payload (EMVCo fields: NAPAS account transfer to the bank's BIN, given as the
 ' bank code, and the account; currency VND, amount, purpose, CRC-16) and draws it with QRCoder, the logo in the
 ' middle; the picture comes back as a base64 PNG.
