@@ -69,7 +69,7 @@ Partial Public Class Frm_HoaDon
                     xtable = Node_CT.GetElementsByTagName("DLTBao")
 
                     ' Each DLTBao overwrites the header fields, so the last one wins. A missing
-                    ' child element throws and jumps to ThoaVa, which skips binding and output.
+                    ' child element throws and jumps to Thoat_Ham, which skips binding and output.
                     For Each Matches In xtable
                         View_BB_SS.TEN_CONGTY.Text = UCase(Convert_XMLData_Text(Trim(Matches("TNNT").InnerText)))
                         View_BB_SS.MST_CONGTY.Text = Trim(Matches("MST").InnerText)
@@ -89,7 +89,7 @@ Partial Public Class Frm_HoaDon
                     Next
                 Catch ex As Exception
                     MsgBox("Thông báo sai sót không hợp lệ. Thông tin người nộp thuế.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                    GoTo ThoaVa
+                    GoTo Thoat_Ham
                 End Try
 
                 Dim Index As Integer = 0
@@ -338,11 +338,11 @@ Partial Public Class Frm_HoaDon
                     End If
                 Catch ex As Exception
                     MsgBox("Thông báo sai sót không hợp lệ.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                    GoTo ThoaVa
+                    GoTo Thoat_Ham
                 End Try
             Catch ex As Exception
                 MsgBox("Thông báo sai sót không hợp lệ.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                GoTo ThoaVa
+                GoTo Thoat_Ham
             End Try
             ' The watermark is applied only when the image exists beside the executable. A load
             ' failure is ignored.
@@ -396,7 +396,7 @@ Partial Public Class Frm_HoaDon
             End If
 
 ' This is reached after an invalid notice, and the report is neither bound, printed nor exported.
-ThoaVa:
+Thoat_Ham:
 
 
             Tb_SaiSot = Nothing

@@ -33,10 +33,10 @@ Partial Public Class Frm_HoaDon
         Dim BodyNode As XmlNodeList
         Dim So_Trang As Integer
         Dim Dem_Trang As Integer
-        Dim Str_Tong_Trang As String
+        Dim Chuoi_Tam As String
         Dim ChiTietNode As XmlNode
         Dim ChuKy As String
-        Dim Xmln As XmlNamespaceManager
+        Dim nsmgr As XmlNamespaceManager
         Dim NodeRoot As XmlElement
         Dim Lenght As Integer
         Try
@@ -54,9 +54,9 @@ Partial Public Class Frm_HoaDon
                 XmlDoc.XmlResolver = Nothing
                 XmlDoc.Load(File_XML)
                 ' khởi tạo namespace (Để truy vấn)
-                Xmln = New XmlNamespaceManager(XmlDoc.NameTable)
+                nsmgr = New XmlNamespaceManager(XmlDoc.NameTable)
 
-                Xmln.AddNamespace("HDon", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
+                nsmgr.AddNamespace("HDon", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
 
                 ' lấy node gốc
                 Temp4 = XmlDoc.DocumentElement.NamespaceURI
@@ -215,8 +215,8 @@ Partial Public Class Frm_HoaDon
                     RootNode = XmlDoc.DocumentElement("DLHDon")
                     BodyNode = RootNode.GetElementsByTagName("TTin")
                     For Each [ON] In BodyNode
-                        Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                        If Trim(Str_Tong_Trang) = "LOGO" Then
+                        Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                        If Trim(Chuoi_Tam) = "LOGO" Then
                             LogoPath_Online = Me.Convert_XMLData_Text(Trim([ON]("DLieu").InnerText))
                             If Trim(LogoPath_Online) <> "" Then
                                 LogoPath_Online = Trim(System.Text.Encoding.UTF8.GetString(giaimaBase64(LogoPath_Online)))
@@ -225,8 +225,8 @@ Partial Public Class Frm_HoaDon
                                 End If
                             End If
                         End If
-                        Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                        If Trim(Str_Tong_Trang) = "WATER_MARK" Then
+                        Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                        If Trim(Chuoi_Tam) = "WATER_MARK" Then
                             WATER_MARK_Online = Me.Convert_XMLData_Text(Trim([ON]("DLieu").InnerText))
                             If Trim(WATER_MARK_Online) <> "" Then
                                 WATER_MARK_Online = Trim(System.Text.Encoding.UTF8.GetString(giaimaBase64(WATER_MARK_Online)))
@@ -236,8 +236,8 @@ Partial Public Class Frm_HoaDon
                             End If
                         End If
 
-                        Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                        If Trim(Str_Tong_Trang) = "PATH" Then
+                        Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                        If Trim(Chuoi_Tam) = "PATH" Then
                             Path_FTP_Online = Me.Convert_XMLData_Text(Trim([ON]("DLieu").InnerText))
                             If Trim(Path_FTP_Online) <> "" Then
                                 Path_FTP_Online = Trim(System.Text.Encoding.UTF8.GetString(giaimaBase64(Path_FTP_Online)))
@@ -283,15 +283,15 @@ Partial Public Class Frm_HoaDon
                             View_BB_DC.Watermark.Image = Nothing
                         End If
 
-                        Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                        If Trim(Str_Tong_Trang) = "DC_HOADON78" Then
-                            Str_Tong_Trang = Me.Convert_XMLData_Text(Trim([ON]("DLieu").InnerText))
-                            View_BB_DC.Lbl_Title_ThayTheHD.Text = Str_Tong_Trang
+                        Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                        If Trim(Chuoi_Tam) = "DC_HOADON78" Then
+                            Chuoi_Tam = Me.Convert_XMLData_Text(Trim([ON]("DLieu").InnerText))
+                            View_BB_DC.Lbl_Title_ThayTheHD.Text = Chuoi_Tam
                             View_BB_DC.Lbl_Title_ThayTheHD.Visible = True
 
                         End If
-                        Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                        If Trim(Str_Tong_Trang) = "SO_BIENBAN_DC" Then
+                        Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                        If Trim(Chuoi_Tam) = "SO_BIENBAN_DC" Then
                             If Is_DieuChinhHD = 1 Then
                                 View_BB_DC.Txt_BienBan.Text = "BIÊN BẢN THAY THẾ HÓA ĐƠN"
 
@@ -313,15 +313,15 @@ Partial Public Class Frm_HoaDon
 
                         End If
 
-                        Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                        If Trim(Str_Tong_Trang) = "TIEN_DIEUCHINH" Then
+                        Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                        If Trim(Chuoi_Tam) = "TIEN_DIEUCHINH" Then
                             View_BB_DC.Txt_Tien_HD_Duoc_DC.Text = Trim([ON]("DLieu").InnerText)
 
                         End If
 
                         Try
-                            Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                            If Trim(Str_Tong_Trang) = "TONG_TIEN_XKNB" Then
+                            Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                            If Trim(Chuoi_Tam) = "TONG_TIEN_XKNB" Then
                                 View_BB_DC.Txt_Tien_HD_DieuChinh.Text = Trim([ON]("DLieu").InnerText)
 
                             End If
@@ -329,8 +329,8 @@ Partial Public Class Frm_HoaDon
 
                         End Try
                         Try
-                            Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                            If Trim(Str_Tong_Trang) = "DAIDIEN_BENMUA" Then
+                            Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                            If Trim(Chuoi_Tam) = "DAIDIEN_BENMUA" Then
                                 View_BB_DC.Txt_DaiDien_BenMua.Text = Trim([ON]("DLieu").InnerText)
                                 View_BB_DC.Txt_DaiDien_BenMua.Visible = True
                                 View_BB_DC.Lbl_DaiDien_BenMua.Visible = True
@@ -339,8 +339,8 @@ Partial Public Class Frm_HoaDon
 
                         End Try
                         Try
-                            Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                            If Trim(Str_Tong_Trang) = "DAIDIEN_BENBAN" Then
+                            Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                            If Trim(Chuoi_Tam) = "DAIDIEN_BENBAN" Then
                                 View_BB_DC.Txt_DaiDien_BenBan.Text = Trim([ON]("DLieu").InnerText)
                                 View_BB_DC.Txt_DaiDien_BenBan.Visible = True
                                 View_BB_DC.Lbl_DaiDien_BenBan.Visible = True
@@ -353,20 +353,20 @@ Partial Public Class Frm_HoaDon
                         ' FormatNumber below, so TTin has to be read before the totals and the
                         ' goods lines.
                         Try
-                            Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                            If Trim(Str_Tong_Trang) = "FGIA" Then
+                            Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                            If Trim(Chuoi_Tam) = "FGIA" Then
                                 FGia = Trim([ON]("DLieu").InnerText)
 
                             End If
 
-                            Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                            If Trim(Str_Tong_Trang) = "FLUONG" Then
+                            Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                            If Trim(Chuoi_Tam) = "FLUONG" Then
                                 FLuong = Trim([ON]("DLieu").InnerText)
 
                             End If
 
-                            Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                            If Trim(Str_Tong_Trang) = "FTIEN" Then
+                            Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                            If Trim(Chuoi_Tam) = "FTIEN" Then
                                 FTien = Trim([ON]("DLieu").InnerText)
 
                             End If
@@ -374,8 +374,8 @@ Partial Public Class Frm_HoaDon
 
                         End Try
                         Try
-                            Str_Tong_Trang = Trim([ON]("TTruong").InnerText)
-                            If Trim(Str_Tong_Trang) = "NMua_DChi" Then
+                            Chuoi_Tam = Trim([ON]("TTruong").InnerText)
+                            If Trim(Chuoi_Tam) = "NMua_DChi" Then
                                 ' This overrides the NMua address. This text is not passed through
                                 ' Convert_XMLData_Text.
                                 View_BB_DC.DIACHI_KHACHHANG.Text = Trim([ON]("DLieu").InnerText)
@@ -547,7 +547,7 @@ Partial Public Class Frm_HoaDon
                     End Try
                 End If
 
-                Str_Tong_Trang = ""
+                Chuoi_Tam = ""
                 Tong_Tien_HD = 0
                 Tong_Tien_Thue_HD = 0
                 Try
@@ -631,23 +631,23 @@ Partial Public Class Frm_HoaDon
                             End Try
 
 
-                            Str_Tong_Trang = ""
+                            Chuoi_Tam = ""
                             Tong_Tien_Thue_HD = 0
                             Try
-                                Str_Tong_Trang = Trim([ON]("TSuat").InnerText)
-                                NewRow("COL_THUE_SUAT") = Str_Tong_Trang
-                                Str_Tong_Trang = Replace(Str_Tong_Trang, "KHAC:", "")
-                                Str_Tong_Trang = Replace(Str_Tong_Trang, "%", "")
-                                Str_Tong_Trang = Replace(Str_Tong_Trang, ".", ",")
+                                Chuoi_Tam = Trim([ON]("TSuat").InnerText)
+                                NewRow("COL_THUE_SUAT") = Chuoi_Tam
+                                Chuoi_Tam = Replace(Chuoi_Tam, "KHAC:", "")
+                                Chuoi_Tam = Replace(Chuoi_Tam, "%", "")
+                                Chuoi_Tam = Replace(Chuoi_Tam, ".", ",")
 
-                                If Str_Tong_Trang = "KCT" Or Str_Tong_Trang = "KKKNT" Then
+                                If Chuoi_Tam = "KCT" Or Chuoi_Tam = "KKKNT" Then
                                     NewRow("COL_TIEN_THUE") = ""
                                 Else
                                     ' The rate text with "KHAC:" and "%" removed is applied to the
                                     ' line amount. For example, 1,000,000 at "10%" gives a tax of
                                     ' 100,000 and 1,100,000 including VAT. KCT and KKKNT carry no
                                     ' tax.
-                                    Tong_Tien_Thue_HD = Tong_Tien_HD * Double.Parse(Str_Tong_Trang) / 100
+                                    Tong_Tien_Thue_HD = Tong_Tien_HD * Double.Parse(Chuoi_Tam) / 100
                                     If Tong_Tien_Thue_HD <> 0 Then
                                         NewRow("COL_TIEN_THUE") = FormatNumber(CDbl(Tong_Tien_Thue_HD), FTien)
                                     Else

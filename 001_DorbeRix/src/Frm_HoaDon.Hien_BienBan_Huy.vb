@@ -37,7 +37,7 @@ Partial Public Class Frm_HoaDon
 
             Dim Lap_BienBan As Boolean
             Dim TTin_BienBan As XmlNodeList
-            Dim manmgr As XmlNamespaceManager
+            Dim nsmgr As XmlNamespaceManager
             Dim AttributeName As String, AttributeValue As String
             Dim FNode As Object
             Dim FNode_NB, FNode_KH As XmlNode
@@ -58,8 +58,8 @@ Partial Public Class Frm_HoaDon
                 Tb_XML.XmlResolver = Nothing
                 Tb_XML.Load(File_XML)
 
-                manmgr = New XmlNamespaceManager(Tb_XML.NameTable)
-                manmgr.AddNamespace("HDon", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
+                nsmgr = New XmlNamespaceManager(Tb_XML.NameTable)
+                nsmgr.AddNamespace("HDon", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
 
                 AttributeName = Tb_XML.DocumentElement.NamespaceURI
 

@@ -382,7 +382,7 @@ Partial Public Class Frm_HoaDon
                 End If
 
                 '.....Thông tin chung....
-                Dim YnF As Boolean = False, J As Integer = 0
+                Dim Download_OK As Boolean = False, J As Integer = 0
 
                 Module1.Create_Dir(Water_Mark)
 
@@ -655,8 +655,8 @@ Partial Public Class Frm_HoaDon
                         Me.Cursor = Cursors.WaitCursor : Application.DoEvents()
                         Try
                             For J1 = 1 To 5
-                                YnF = Module1.FTP_DowndloadFile(Water_Mark, WATER_MARK_Online, DANGNHAP_FTP_SERVER, MATKHAU_FTP_SERVER, True, 0, False)
-                                If YnF = True Then Exit For
+                                Download_OK = Module1.FTP_DowndloadFile(Water_Mark, WATER_MARK_Online, DANGNHAP_FTP_SERVER, MATKHAU_FTP_SERVER, True, 0, False)
+                                If Download_OK = True Then Exit For
                             Next J1
                         Catch ex As Exception
 

@@ -33,7 +33,7 @@ Partial Public Class Frm_HoaDon
             Dim Invoice As XmlDocument, MyxmlNamespaceManager As XmlNamespaceManager, i As Integer
             Dim listnodes As XmlNodeList, tmpText1 As String
             Dim data_row As DataRow
-            Dim U_Tag As XmlElement
+            Dim DLCTu_Element As XmlElement
             Dim cn As Object, node As XmlNode
             ''----------------------------------------------------------------
             Try
@@ -42,7 +42,7 @@ Partial Public Class Frm_HoaDon
                 MyxmlNamespaceManager.AddNamespace("CTu", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
                 Dim namespaceURI As String = Invoice.DocumentElement.NamespaceURI : Dim TienTeGoc As String = "" : Dim Tygia As String = ""
                 ''THONG TIN HOA DON
-                Try : U_Tag = Invoice.DocumentElement("DLCTu") : listnodes = U_Tag.GetElementsByTagName("TTChung")
+                Try : DLCTu_Element = Invoice.DocumentElement("DLCTu") : listnodes = DLCTu_Element.GetElementsByTagName("TTChung")
                     For Each cn In listnodes
                         Mau_Full_HD = Trim(cn("MSCTu").InnerText)
                         KyHieu_Full_HD = Trim(cn("KHCTu").InnerText)
@@ -61,7 +61,7 @@ Partial Public Class Frm_HoaDon
                     MsgBox("Chứng từ điện tử không hợp lệ. Thông tin người bán.", MsgBoxStyle.Information, TieuDe_ElroRexPro) : Exit Sub
                 End Try
 
-                Try : U_Tag = Invoice.DocumentElement("DLCTu") : listnodes = U_Tag.GetElementsByTagName("TCTTNhap")
+                Try : DLCTu_Element = Invoice.DocumentElement("DLCTu") : listnodes = DLCTu_Element.GetElementsByTagName("TCTTNhap")
                     For Each cn In listnodes
                         View_ChungTu_TNCN701.TEN_CONGTY2.Text = Convert_XMLData_Text(Trim(cn("Ten").InnerText))
                         View_ChungTu_TNCN701.TEN_CONGTY2.Text = View_ChungTu_TNCN701.TEN_CONGTY2.Text
@@ -120,7 +120,7 @@ Partial Public Class Frm_HoaDon
                     Next
                 Catch ex As Exception : End Try
                 '''--------------------------------------------------------------------------------------------------------------
-                Try : U_Tag = Invoice.DocumentElement("DLCTu") : listnodes = U_Tag.GetElementsByTagName("NNT")
+                Try : DLCTu_Element = Invoice.DocumentElement("DLCTu") : listnodes = DLCTu_Element.GetElementsByTagName("NNT")
                     For Each cn In listnodes
                         Try : View_ChungTu_TNCN701.TEN_KHACHHANG.Text = UCase(Convert_XMLData_Text(Trim(cn("Ten").InnerText)))
                         Catch ex As Exception : View_ChungTu_TNCN701.TEN_KHACHHANG.Text = "" : End Try
@@ -156,7 +156,7 @@ Partial Public Class Frm_HoaDon
                 Catch ex As Exception : MsgBox("Chứng từ điện tử không hợp lệ. Thông tin người mua.", MsgBoxStyle.Information, TieuDe_ElroRexPro) : Exit Sub
                 End Try
                 ''----------------------------------------------------------------------------------------------
-                Try : U_Tag = Invoice.DocumentElement("DLCTu") : listnodes = U_Tag.GetElementsByTagName("TTCTLQuan")
+                Try : DLCTu_Element = Invoice.DocumentElement("DLCTu") : listnodes = DLCTu_Element.GetElementsByTagName("TTCTLQuan")
                     For Each cn In listnodes
                         tmptext = Trim(cn("NLCTCLQuan").InnerText)
                         tmptext = Microsoft.VisualBasic.Day(CDate(tmptext)).ToString("00") + "/" + Microsoft.VisualBasic.Month(CDate(tmptext)).ToString("00") + "/" + Year(CDate(tmptext)).ToString("0000")
@@ -175,7 +175,7 @@ Partial Public Class Frm_HoaDon
                     Next
                 Catch ex As Exception : End Try
                 ''-----------------------------------------------------------------------------------------------
-                Try : U_Tag = Invoice.DocumentElement("DLCTu") : listnodes = U_Tag.GetElementsByTagName("TTNCNKTru")
+                Try : DLCTu_Element = Invoice.DocumentElement("DLCTu") : listnodes = DLCTu_Element.GetElementsByTagName("TTNCNKTru")
                     For Each cn In listnodes
                         Try : View_ChungTu_TNCN701.Txt_Khoan_ThuNhap.Text = Trim(cn("KTNhap").InnerText) : Catch ex As Exception : End Try
                         Try : View_ChungTu_TNCN701.Txt_TuThang.Text = Trim(cn("TThang").InnerText) : Catch ex As Exception : End Try
@@ -205,7 +205,7 @@ Partial Public Class Frm_HoaDon
                 If Is_ThuMuc_HopLe = True Then Create_Dir(Water_Mark)
                 Path_FTP_Online = "" : LogoPath_Online = "" : WATER_MARK_Online = ""
                 ''-------------------------------------------------------------------------------------------------
-                Try : U_Tag = Invoice.DocumentElement("DLCTu") : listnodes = U_Tag.GetElementsByTagName("TTin")
+                Try : DLCTu_Element = Invoice.DocumentElement("DLCTu") : listnodes = DLCTu_Element.GetElementsByTagName("TTin")
                     For Each cn In listnodes : tmptext = Trim(cn("TTruong").InnerText)
                         If Trim(tmptext) = "WATER_MARK" Then
                             WATER_MARK_Online = Convert_XMLData_Text(Trim(cn("DLieu").InnerText))
@@ -272,7 +272,7 @@ Partial Public Class Frm_HoaDon
                 If Is_ChuKySo_HopLe = True Then
                     View_ChungTu_TNCN701.Txt_Sign.Visible = False : View_ChungTu_TNCN701.Img_Sign.Visible = False
                     ''' LAY DU LIEU TREN CKSo cua Cong Ty
-                    Try : U_Tag = Invoice.DocumentElement("DSCKS")("TCTTNhap") : listnodes = U_Tag.GetElementsByTagName("SignatureProperty")
+                    Try : DLCTu_Element = Invoice.DocumentElement("DSCKS")("TCTTNhap") : listnodes = DLCTu_Element.GetElementsByTagName("SignatureProperty")
                         For Each node In listnodes
                             Try
                                 tmptext = "Ký bởi : " + View_ChungTu_TNCN701.TEN_CONGTY2.Text + vbCrLf : Ngay_Ky = Replace(Trim(node("SigningTime").InnerText), "T", " ")
@@ -284,7 +284,7 @@ Partial Public Class Frm_HoaDon
                         Next
                     Catch ex As Exception : End Try
                     ''========================================================================
-                    Try : U_Tag = Invoice.DocumentElement("DSCKS")("CQT") : listnodes = U_Tag.GetElementsByTagName("SignatureProperty")
+                    Try : DLCTu_Element = Invoice.DocumentElement("DSCKS")("CQT") : listnodes = DLCTu_Element.GetElementsByTagName("SignatureProperty")
                         For Each node In listnodes
                             Try : Ngay_Ky = Replace(Trim(node("SigningTime").InnerText), "T", " ")
                                 Ngay_Ky = Microsoft.VisualBasic.Day(CDate(Ngay_Ky)).ToString("00") + "/" + Microsoft.VisualBasic.Month(CDate(Ngay_Ky)).ToString("00") + "/" + Year(CDate(Ngay_Ky)).ToString("0000") + Microsoft.VisualBasic.Right(Ngay_Ky, 9)
@@ -293,7 +293,7 @@ Partial Public Class Frm_HoaDon
                         Next
                     Catch ex As Exception : End Try
                     ''' LAY DU LIEU TREN CKSo cua Cong Ty
-                    Try : U_Tag = Invoice.DocumentElement("DSCKS")("TCTTNhap") : listnodes = U_Tag.GetElementsByTagName("X509Data")
+                    Try : DLCTu_Element = Invoice.DocumentElement("DSCKS")("TCTTNhap") : listnodes = DLCTu_Element.GetElementsByTagName("X509Data")
                         For Each node In listnodes
                             Try
                                 View_ChungTu_TNCN701.Lbl_Key_CKSo_CTy.Text = Trim(node("X509Certificate").InnerText)

@@ -29,7 +29,7 @@ Partial Public Class Frm_HoaDon
             Dim Tong_Tien_Hang As Double = 0
 
             Dim oRow As DataRow
-            Dim nm1 As XmlNamespaceManager
+            Dim nsmgr As XmlNamespaceManager
             Dim NgayKy As String
             Dim Is_TinhChatChietKhau_1 As Integer
             Dim Tenkhachhang_Now As String
@@ -48,7 +48,7 @@ Partial Public Class Frm_HoaDon
             Dim Len_Str As Integer
             Dim Str1 As String
             Dim iCount As Integer
-            Dim Khakhacvat, Co_TSuat_0, Co_TSuat_5, Co_TSuat_10, Co_TSuat_Khac, Co_KhongChiuThue As Integer
+            Dim Co_TSuat_KCT, Co_TSuat_0, Co_TSuat_5, Co_TSuat_10, Co_TSuat_Khac, Co_KhongChiuThue As Integer
 
             Try
                 ' Create new XmlNamespaceManager.
@@ -57,9 +57,9 @@ Partial Public Class Frm_HoaDon
                 ' during Load.
                 xmlDocument.XmlResolver = Nothing
                 xmlDocument.Load(File_XML)
-                nm1 = New XmlNamespaceManager(xmlDocument.NameTable)
+                nsmgr = New XmlNamespaceManager(xmlDocument.NameTable)
 
-                nm1.AddNamespace("HDon", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
+                nsmgr.AddNamespace("HDon", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
                 NameSpace_HDon = xmlDocument.DocumentElement.NamespaceURI
 
                 Tenkhachhang_Now = ""
@@ -859,7 +859,7 @@ Partial Public Class Frm_HoaDon
                 End Try
 
                 '=======================Thong Tin Tong Hop Hoa Don
-                Khakhacvat = 0
+                Co_TSuat_KCT = 0
                 Co_TSuat_0 = 0
                 Co_TSuat_5 = 0
                 Co_TSuat_10 = 0
@@ -881,7 +881,7 @@ Partial Public Class Frm_HoaDon
                                 If Str <> "0" Then
                                     View_HoaDon_1.Txt_KhongVAT.Text = FormatNumber(Double.Parse(Str), FTien)
                                 End If
-                                Khakhacvat = 1
+                                Co_TSuat_KCT = 1
                                 ' Each recognised LTSuat entry adds one to SL_TSuat, duplicates
                                 ' included.
                                 SL_TSuat = SL_TSuat + 1
@@ -1156,7 +1156,7 @@ Partial Public Class Frm_HoaDon
                     CHIEUCAO_DONGHANG = CHIEUCAO_DONGHANG + 24
                 End If
 
-                If Khakhacvat = 0 And Co_KhongChiuThue = 0 Then
+                If Co_TSuat_KCT = 0 And Co_KhongChiuThue = 0 Then
                     View_HoaDon_1.XrRow_TienKhongVAT.Visible = False
                     CHIEUCAO_DONGHANG = CHIEUCAO_DONGHANG + 24
                 End If
@@ -1548,7 +1548,7 @@ Partial Public Class Frm_HoaDon
 
                 '=================== Khong co bang tong hop thue suat: lay theo mat hang
                 If SL_TSuat = 0 And Thue_SuatAt_Old <> "" And Mau_Full_HD = "1" Then
-                    If Khakhacvat = 0 And Thue_SuatAt_Old = "KCT" Then
+                    If Co_TSuat_KCT = 0 And Thue_SuatAt_Old = "KCT" Then
                         View_HoaDon_1.XrRow_TienKhongVAT.Visible = True
                         CHIEUCAO_DONGHANG = CHIEUCAO_DONGHANG - 24
                     End If

@@ -266,7 +266,7 @@ Partial Public Class Frm_HoaDon
                     MsgBox("Hóa đơn điện tử không hợp lệ. Thông tin người mua." & vbCrLf & ex.ToString, MsgBoxStyle.Information + MsgBoxStyle.OkOnly, TieuDe_ElroRexPro)
                     Exit Sub
                 End Try
-                Dim revi As Integer = 0
+                Dim Co_PhiDVu As Integer = 0
                 Try
                     Result_TTB_Chung = XmlDoc.DocumentElement.Item("DLHDon")
                     Result = Result_TTB_Chung.GetElementsByTagName("TTHDLQuan") 'Ngay hoa don lien quan
@@ -463,13 +463,13 @@ Partial Public Class Frm_HoaDon
                         Try
                             STKNHang = Trim(row("TTruong").InnerText)
                             If Trim(STKNHang) = "PHI_DICHVU" Then '9
-                                revi = 1
+                                Co_PhiDVu = 1
                                 View_HoaDon_10.Lbl_Title_PhiDVu.Text = Trim(row("DLieu").InnerText)
 
                             End If
                             STKNHang = Trim(row("TTruong").InnerText)
                             If Trim(STKNHang) = "TLPHI_DICHVU" Then '15/2/2023
-                                revi = 1
+                                Co_PhiDVu = 1
                                 View_HoaDon_10.Lbl_Title_PhiDVu.Text &= " " & Trim(row("DLieu").InnerText)
 
                             End If
@@ -877,7 +877,7 @@ Partial Public Class Frm_HoaDon
                     View_HoaDon_10.XrRow_TienGiamGia.Visible = False
                     BLieu_Gach += 24
                 End If
-                If revi = 0 Then
+                If Co_PhiDVu = 0 Then
                     View_HoaDon_10.XrRow_TienDichVu.Visible = False
                     BLieu_Gach += 24
                 End If

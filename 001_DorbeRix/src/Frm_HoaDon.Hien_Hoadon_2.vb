@@ -27,7 +27,7 @@ Partial Public Class Frm_HoaDon
         Dim STK_KHACHHANG As String
         Dim MSDVQHS As String
         Dim CCCD As String
-        Dim Thu_tu_biptA As String
+        Dim Chuoi_ChuKy As String
         Dim newrow As DataRow
 
         Try
@@ -1106,14 +1106,14 @@ Partial Public Class Frm_HoaDon
 
 
                 Try : nodelist = doc.DocumentElement("DSCKS")("NBan").GetElementsByTagName("SignatureProperty")
-                    For Each objNode_bipA As XmlNode In nodelist
+                    For Each objNode As XmlNode In nodelist
 
                         'Lay thoi gian ky
                         'Lay Nguoi ky
                         Try
 
-                            Thu_tu_biptA = "Ký bởi : " & View_HoaDon_2.TEN_CONGTY.Text & vbCrLf
-                            Thoi_diem_ky = Trim(objNode_bipA("SigningTime").InnerText)
+                            Chuoi_ChuKy = "Ký bởi : " & View_HoaDon_2.TEN_CONGTY.Text & vbCrLf
+                            Thoi_diem_ky = Trim(objNode("SigningTime").InnerText)
                             ' SigningTime is expected as a date, "T", then a time. After the swap,
                             ' Day, Month and Year parse it, and Right(…, 9) keeps the space plus
                             ' HH:mm:ss. Example: a value ending in T14:05:09 prints as dd/MM/yyyy
@@ -1129,8 +1129,8 @@ Partial Public Class Frm_HoaDon
                                 Thoi_diem_ky = DateAndTime.Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000")
                             End If
 
-                            Thu_tu_biptA = Thu_tu_biptA & "Ký ngày : " & Thoi_diem_ky
-                            View_HoaDon_2.Txt_Sign.Text = Thu_tu_biptA : View_HoaDon_2.Txt_Sign.Visible = True : View_HoaDon_2.Img_Sign.Visible = True
+                            Chuoi_ChuKy = Chuoi_ChuKy & "Ký ngày : " & Thoi_diem_ky
+                            View_HoaDon_2.Txt_Sign.Text = Chuoi_ChuKy : View_HoaDon_2.Txt_Sign.Visible = True : View_HoaDon_2.Img_Sign.Visible = True
                             Has_Sign = True 'Da ky tren hoa don
 
                         Catch ex As Exception
@@ -1150,7 +1150,7 @@ Partial Public Class Frm_HoaDon
                         'Lay Nguoi ky
                         Try
 
-                            Thu_tu_biptA = "Ký bởi : " & View_HoaDon_2.TEN_KHACHHANG.Text & vbCrLf
+                            Chuoi_ChuKy = "Ký bởi : " & View_HoaDon_2.TEN_KHACHHANG.Text & vbCrLf
                             Thoi_diem_ky = Trim(objNode_KhanhHang("SigningTime").InnerText)
                             Thoi_diem_ky = Replace(Thoi_diem_ky, "T", " ")
 
@@ -1160,8 +1160,8 @@ Partial Public Class Frm_HoaDon
                                 Thoi_diem_ky = DateAndTime.Day(Thoi_diem_ky).ToString("00") & "/" & Month(Thoi_diem_ky).ToString("00") & "/" & Year(Thoi_diem_ky).ToString("0000")
                             End If
 
-                            Thu_tu_biptA = Thu_tu_biptA & "Ký ngày : " & Thoi_diem_ky
-                            View_HoaDon_2.Txt_Sign_KH.Text = Thu_tu_biptA
+                            Chuoi_ChuKy = Chuoi_ChuKy & "Ký ngày : " & Thoi_diem_ky
+                            View_HoaDon_2.Txt_Sign_KH.Text = Chuoi_ChuKy
                             Has_Sign = True
                             View_HoaDon_2.Txt_Sign_KH.Visible = True : View_HoaDon_2.Img_Sign_KH.Visible = True
 

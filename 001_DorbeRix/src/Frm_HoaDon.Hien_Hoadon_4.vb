@@ -1509,7 +1509,7 @@ Partial Public Class Frm_HoaDon
 
                 End If
 
-                Dim TenNweb As String = ""
+                Dim Thue_Suat As String = ""
                 Dim GiaTri_Loai As String = ""
                 Dim GiaTri_Thue As Double = 0
                 Dim GiaTri_TThue As Double = 0
@@ -1614,16 +1614,16 @@ Partial Public Class Frm_HoaDon
                                     End Try
 
 
-                                    TenNweb = ""
+                                    Thue_Suat = ""
                                     GiaTri_Thue = 0
                                     Try
-                                        TenNweb = Trim(nod("TSuat").InnerText)
-                                        dt_Row.Item("COL_THUE_SUAT") = TenNweb
+                                        Thue_Suat = Trim(nod("TSuat").InnerText)
+                                        dt_Row.Item("COL_THUE_SUAT") = Thue_Suat
 
-                                        TenNweb = Replace(TenNweb, "KHAC:", "")
+                                        Thue_Suat = Replace(Thue_Suat, "KHAC:", "")
 
-                                        TenNweb = Replace(TenNweb, "%", "")
-                                        If TenNweb = "KCT" Or TenNweb = "KKKNT" Then
+                                        Thue_Suat = Replace(Thue_Suat, "%", "")
+                                        If Thue_Suat = "KCT" Or Thue_Suat = "KKKNT" Then
                                             dt_Row.Item("COL_TIEN_THUE") = ""
                                         Else
                                             ' Line tax is recomputed from the displayed line
@@ -1632,7 +1632,7 @@ Partial Public Class Frm_HoaDon
                                             ' first, so "KHAC:7%" uses 7. A rate that does not
                                             ' parse jumps to the Catch and leaves both tax columns
                                             ' blank.
-                                            GiaTri_Thue = ThanhTien * Double.Parse(Replace(TenNweb, ".", ",")) / 100
+                                            GiaTri_Thue = ThanhTien * Double.Parse(Replace(Thue_Suat, ".", ",")) / 100
                                             If GiaTri_Thue <> 0 Then
                                                 dt_Row.Item("COL_TIEN_THUE") = FormatNumber(GiaTri_Thue, FTien)
                                             Else
@@ -1643,7 +1643,7 @@ Partial Public Class Frm_HoaDon
                                         ' Only the last item's rate is kept here. 1507 uses it as
                                         ' the rate for the whole invoice when the file has no
                                         ' LTSuat totals.
-                                        GiaTri_Loai = TenNweb
+                                        GiaTri_Loai = Thue_Suat
 
                                         ' This sums the computed tax of every item whatever its
                                         ' rate. 1518 and 1525 show this sum as the single-rate

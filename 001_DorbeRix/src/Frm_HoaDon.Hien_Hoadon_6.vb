@@ -26,7 +26,7 @@ Partial Public Class Frm_HoaDon
 
             Dim REP_MH As DataRow
             Dim Myxml As XmlDocument
-            Dim oNole As XmlNodeList
+            Dim oNodeList As XmlNodeList
             Dim ns As XmlNamespaceManager
             Dim oEle As XmlElement, ViTri As Integer
             Dim M_NgayKy_PDF As String
@@ -51,8 +51,8 @@ Partial Public Class Frm_HoaDon
                 Dim namespace_Uri As String = Myxml.DocumentElement.NamespaceURI
                 Try
                     oEle = Myxml.DocumentElement("DLHDon")
-                    oNole = oEle.GetElementsByTagName("NBan")
-                    For Each oNode As Object In oNole
+                    oNodeList = oEle.GetElementsByTagName("NBan")
+                    For Each oNode As Object In oNodeList
                         View_HoaDon_6.TEN_CONGTY.Text = Me.Convert_XMLData_Text(Trim(oNode("Ten").InnerText))
                         View_HoaDon_6.MST_CONGTY.Text = Trim(oNode("MST").InnerText)
                         MST_Ban = Trim(oNode("MST").InnerText)
@@ -87,8 +87,8 @@ Partial Public Class Frm_HoaDon
 
                 Try
                     oEle = Myxml.DocumentElement("DLHDon")
-                    oNole = oEle.GetElementsByTagName("TTChung")
-                    For Each oNode As Object In oNole
+                    oNodeList = oEle.GetElementsByTagName("TTChung")
+                    For Each oNode As Object In oNodeList
                         View_HoaDon_6.TEN_HOADON.Text = UCase(Me.Convert_XMLData_Text(Trim(oNode("THDon").InnerText)))
                         Mau_Full_HD = Trim(oNode("KHMSHDon").InnerText)
                         KyHieu_Full_HD = Trim(oNode("KHHDon").InnerText)
@@ -194,8 +194,8 @@ Partial Public Class Frm_HoaDon
                     ' reason draws the diagonal lines across the header band. A reason containing
                     ' "bị thay thế" marks the invoice replaced; any other reason marks it
                     ' cancelled.
-                    oNole = Myxml.GetElementsByTagName("HUY_HOADON78")
-                    For Each oNode As Object In oNole
+                    oNodeList = Myxml.GetElementsByTagName("HUY_HOADON78")
+                    For Each oNode As Object In oNodeList
                         Tam = Trim(oNode("LYDO_HUY").InnerText)
                         If Trim(Tam) <> "" Then
                             View_HoaDon_6.Gach_Cheo1.Visible = True
@@ -229,8 +229,8 @@ Partial Public Class Frm_HoaDon
                 '----------------------THONG TIN MUA HANG
                 Try
                     oEle = Myxml.DocumentElement("DLHDon")
-                    oNole = oEle.GetElementsByTagName("NMua")
-                    For Each oNode As Object In oNole
+                    oNodeList = oEle.GetElementsByTagName("NMua")
+                    For Each oNode As Object In oNodeList
                         Try
                             View_HoaDon_6.TEN_NGUOIMUA.Text = Me.Convert_XMLData_Text(Trim(oNode("HVTNMHang").InnerText))
                         Catch ex As Exception
@@ -363,8 +363,8 @@ Partial Public Class Frm_HoaDon
                 '-----HOA DON DIEN TU DIEU CHINH
                 Try
                     oEle = Myxml.DocumentElement("DLHDon")
-                    oNole = oEle.GetElementsByTagName("TTHDLQuan")
-                    For Each oNode As Object In oNole
+                    oNodeList = oEle.GetElementsByTagName("TTHDLQuan")
+                    For Each oNode As Object In oNodeList
 
                         Try
                             Tam = Trim(oNode("NLHDCLQuan").InnerText)
@@ -443,8 +443,8 @@ Partial Public Class Frm_HoaDon
                     ' TIEN_TINHCHAT2, CHIETKHAU_TINHCHAT3 and BO_DONGTRANG must be read before the
                     ' tax, totals, signature and item steps below that use them.
                     oEle = Myxml.DocumentElement("DLHDon")("TTKhac")
-                    oNole = oEle.GetElementsByTagName("TTin")
-                    For Each oNode As Object In oNole
+                    oNodeList = oEle.GetElementsByTagName("TTin")
+                    For Each oNode As Object In oNodeList
                         Tam = Trim(oNode("TTruong").InnerText)
 
                         If Trim(Tam) = "LOGO" Then
@@ -834,8 +834,8 @@ Partial Public Class Frm_HoaDon
 
                 Try
                     oEle = Myxml.DocumentElement("DLHDon")
-                    oNole = oEle.GetElementsByTagName("LTSuat")
-                    For Each oNode As Object In oNole
+                    oNodeList = oEle.GetElementsByTagName("LTSuat")
+                    For Each oNode As Object In oNodeList
                         TSuat = Trim(oNode("TSuat").InnerText)
                         If Trim(TSuat) = "KCT" Then
                             Tam = Trim(oNode("TThue").InnerText)
@@ -943,8 +943,8 @@ Partial Public Class Frm_HoaDon
                 'TONG TIEN HANG  TONG TT SO
                 Try
                     oEle = Myxml.DocumentElement("DLHDon")
-                    oNole = oEle.GetElementsByTagName("TToan")
-                    For Each oNode As Object In oNole
+                    oNodeList = oEle.GetElementsByTagName("TToan")
+                    For Each oNode As Object In oNodeList
                         Try
                             Tam = Trim(oNode("TgTCThue").InnerText)
                             Tam = Replace(Tam, ".", ",")
@@ -1017,8 +1017,8 @@ Partial Public Class Frm_HoaDon
                 'HIEN THI TIEN THU PHI DV
                 Try
                     oEle = Myxml.DocumentElement("DLHDon")
-                    oNole = oEle.GetElementsByTagName("LPhi")
-                    For Each oNode As Object In oNole
+                    oNodeList = oEle.GetElementsByTagName("LPhi")
+                    For Each oNode As Object In oNodeList
 
                         Try
                             Tam = Trim(oNode("TLPhi").InnerText)
@@ -1144,8 +1144,8 @@ Partial Public Class Frm_HoaDon
                     'LAY THONG TIN KY
                     Try
                         oEle = Myxml.DocumentElement("DSCKS")("NBan")
-                        oNole = oEle.GetElementsByTagName("SignatureProperty")
-                        For Each oNode As XmlNode In oNole
+                        oNodeList = oEle.GetElementsByTagName("SignatureProperty")
+                        For Each oNode As XmlNode In oNodeList
 
                             Try
                                 Tam = "Ký bởi : " & View_HoaDon_6.TEN_CONGTY.Text & vbCrLf
@@ -1177,8 +1177,8 @@ Partial Public Class Frm_HoaDon
 
                     Try
                         oEle = Myxml.DocumentElement("DSCKS")("NMua")
-                        oNole = oEle.GetElementsByTagName("SignatureProperty")
-                        For Each oNode As XmlNode In oNole
+                        oNodeList = oEle.GetElementsByTagName("SignatureProperty")
+                        For Each oNode As XmlNode In oNodeList
                             Try
                                 Tam = "Ký bởi : " & View_HoaDon_6.TEN_KHACHHANG.Text & vbCrLf
                                 M_NgayKy_PDF = Replace(Trim(oNode("SigningTime").InnerText), "T", " ")
@@ -1205,8 +1205,8 @@ Partial Public Class Frm_HoaDon
 
                     Try
                         oEle = Myxml.DocumentElement("DSCKS")("CQT")
-                        oNole = oEle.GetElementsByTagName("SignatureProperty")
-                        For Each oNode As XmlNode In oNole
+                        oNodeList = oEle.GetElementsByTagName("SignatureProperty")
+                        For Each oNode As XmlNode In oNodeList
                             Try
                                 M_NgayKy_PDF = Replace(Trim(oNode("SigningTime").InnerText), "T", " ")
                                 If GIOKY = 0 Then
@@ -1229,8 +1229,8 @@ Partial Public Class Frm_HoaDon
                     '---DEROGATE CA
                     Try
                         oEle = Myxml.DocumentElement("DSCKS")("NBan")
-                        oNole = oEle.GetElementsByTagName("X509Data")
-                        For Each oNode As XmlNode In oNole
+                        oNodeList = oEle.GetElementsByTagName("X509Data")
+                        For Each oNode As XmlNode In oNodeList
 
                             Try
                                 View_HoaDon_6.Lbl_Key_CKSo_CTy.Text = Trim(oNode("X509Certificate").InnerText)
@@ -1245,8 +1245,8 @@ Partial Public Class Frm_HoaDon
 
                     Try
                         oEle = Myxml.DocumentElement("DSCKS")("NMua")
-                        oNole = oEle.GetElementsByTagName("X509Data")
-                        For Each oNode As XmlNode In oNole
+                        oNodeList = oEle.GetElementsByTagName("X509Data")
+                        For Each oNode As XmlNode In oNodeList
 
                             Try
                                 View_HoaDon_6.Lbl_Key_CKSo_KH.Text = Trim(oNode("X509Certificate").InnerText)
@@ -1261,8 +1261,8 @@ Partial Public Class Frm_HoaDon
 
                     Try
                         oEle = Myxml.DocumentElement("DSCKS")("CQT")
-                        oNole = oEle.GetElementsByTagName("X509Data")
-                        For Each oNode As XmlNode In oNole
+                        oNodeList = oEle.GetElementsByTagName("X509Data")
+                        For Each oNode As XmlNode In oNodeList
                             Try
                                 Tam = UCase(Trim(oNode("X509SubjectName").InnerText))
                                 ' The subject is upper-cased, then cut to the text after "CN=" up
@@ -1297,8 +1297,8 @@ Partial Public Class Frm_HoaDon
                     Try
 
                         'BAT DAU LAY MAT HANG CHA
-                        oNole = Myxml.GetElementsByTagName("HHDVu")
-                        For Each oNode As Object In oNole
+                        oNodeList = Myxml.GetElementsByTagName("HHDVu")
+                        For Each oNode As Object In oNodeList
                             ' A goods line whose name equals the 20% reduction note text, ignoring
                             ' case and outer spaces, is not added to the item table.
                             If Trim(UCase(View_HoaDon_6.Lbl_Giam20_HKD.Text)) = Trim(UCase(Trim(oNode("THHDVu").InnerText))) Then
@@ -1529,7 +1529,7 @@ Partial Public Class Frm_HoaDon
 
                 ' This is the number of rows the item table should reach with blank filler. It is
                 ' 10 for form "2", 6 for form "1", 4 with no items, and 4 − Bo_dong when items
-                ' exist and there are two or more rate groups. oNole here is the HHDVu list and
+                ' exist and there are two or more rate groups. oNodeList here is the HHDVu list and
                 ' its count includes any line skipped as the reduction note. For example, form "1"
                 ' with 2 items and one rate group adds 6 − 2 = 4 blank rows. A nonzero
                 ' BO_DONGTRANG adds none.
@@ -1537,15 +1537,15 @@ Partial Public Class Frm_HoaDon
                 If Mau_Full_HD = "1" Then
                     So_Dong_BD = 6
                 End If
-                If oNole.Count = 0 Then
+                If oNodeList.Count = 0 Then
                     So_Dong_BD = 4
                 End If
-                If Bo_dong > 1 And oNole.Count > 0 Then
+                If Bo_dong > 1 And oNodeList.Count > 0 Then
                     So_Dong_BD = 4 - Bo_dong
                 End If
 
-                If oNole.Count < So_Dong_BD And BO_DONGTRANG = 0 Then
-                    For i = 1 To So_Dong_BD - oNole.Count
+                If oNodeList.Count < So_Dong_BD And BO_DONGTRANG = 0 Then
+                    For i = 1 To So_Dong_BD - oNodeList.Count
                         REP_MH = tb_findHH.NewRow
                         ' Filler rows set every column to empty text so the table prints blank
                         ' lines.

@@ -33,20 +33,20 @@ Partial Public Class Frm_HoaDon
             SHD = ""
             KySo_OK = False
 
-            Dim Alnew As New DataSet_HoaDon.DM_HANGHOADataTable
-            Alnew.Clear()
+            Dim Dt_HangHoa As New DataSet_HoaDon.DM_HANGHOADataTable
+            Dt_HangHoa.Clear()
 
             Try
-                Dim Vbfile As System.Xml.XmlDocument
-                Vbfile = New System.Xml.XmlDocument
+                Dim XmlDoc As System.Xml.XmlDocument
+                XmlDoc = New System.Xml.XmlDocument
                 ' With no resolver, DTDs or entities referenced by the file are not fetched.
-                Vbfile.XmlResolver = Nothing
-                Vbfile.Load(File_XML)
+                XmlDoc.XmlResolver = Nothing
+                XmlDoc.Load(File_XML)
 
-                Dim nsmgr As New XmlNamespaceManager(Vbfile.NameTable)
+                Dim nsmgr As New XmlNamespaceManager(XmlDoc.NameTable)
                 nsmgr.AddNamespace("HDon", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
 
-                Dim NamSpace As String = Vbfile.DocumentElement.NamespaceURI
+                Dim NamSpace As String = XmlDoc.DocumentElement.NamespaceURI
                 Dim Chuoi_DaGiaiMa As String
 
                 Dim Str_MST_Ban As String = ""
@@ -63,7 +63,7 @@ Partial Public Class Frm_HoaDon
                 Try
                     ' Item returns Nothing when DLHDon is missing, and the next call then throws.
                     ' That is caught below, reported, and the slip is skipped.
-                    XmlNode_NVu = Vbfile.DocumentElement.Item("DLHDon")
+                    XmlNode_NVu = XmlDoc.DocumentElement.Item("DLHDon")
                     Node_XMLData = XmlNode_NVu.GetElementsByTagName("NBan")
                     ' Entry1 is late-bound; Entry1("X") is the first child element named X, or
                     ' Nothing. A missing Ten, MST or DChi throws and rejects the slip. The
@@ -111,7 +111,7 @@ Partial Public Class Frm_HoaDon
 
                 Try
 
-                    XmlNode_NVu = Vbfile.DocumentElement.Item("DLHDon")
+                    XmlNode_NVu = XmlDoc.DocumentElement.Item("DLHDon")
                     Node_XMLData = XmlNode_NVu.GetElementsByTagName("TTChung")
                     ' Every TTChung is read. A later one overwrites the symbol, number and date of
                     ' an earlier one.
@@ -192,7 +192,7 @@ Partial Public Class Frm_HoaDon
                     View_HoaDon_7.Txt_Ma_Hoadon.Visible = True
 
                     Try
-                        XmlNode_NVu = Vbfile.DocumentElement.Item("MCCQT")
+                        XmlNode_NVu = XmlDoc.DocumentElement.Item("MCCQT")
                         SHD = XmlNode_NVu.InnerText
 
                         If Trim(SHD) <> "" Then
@@ -213,7 +213,7 @@ Partial Public Class Frm_HoaDon
                     ' The cancel node is searched across the whole document. A non-empty reason
                     ' crosses out the header, sets the cancel watermark and shows the reason in
                     ' the replacement-title label.
-                    Node_XMLData = Vbfile.GetElementsByTagName("HUY_HOADON78")
+                    Node_XMLData = XmlDoc.GetElementsByTagName("HUY_HOADON78")
                     For Each Entry1 As Object In Node_XMLData
 
                         SHD = Trim(Entry1("LYDO_HUY").InnerText)
@@ -243,7 +243,7 @@ Partial Public Class Frm_HoaDon
                 ' =============Ket thuc huy---------
                 '  ==============hien ke thay the hoa don--------------------
                 Try
-                    XmlNode_NVu = Vbfile.DocumentElement.Item("DLHDon")
+                    XmlNode_NVu = XmlDoc.DocumentElement.Item("DLHDon")
                     Node_XMLData = XmlNode_NVu.GetElementsByTagName("NMua")
 
                     For Each Entry1 As Object In Node_XMLData
@@ -305,7 +305,7 @@ Partial Public Class Frm_HoaDon
                 ' -----------------------------------HOP DONG BAO CHAU----------------------------------
                 Try
 
-                    XmlNode_NVu = Vbfile.DocumentElement.Item("DLHDon")
+                    XmlNode_NVu = XmlDoc.DocumentElement.Item("DLHDon")
                     Node_XMLData = XmlNode_NVu.GetElementsByTagName("TTHDLQuan")
                     For Each Entry1 As Object In Node_XMLData
                         Try
@@ -375,7 +375,7 @@ Partial Public Class Frm_HoaDon
 
                 Try
 
-                    XmlNode_NVu = Vbfile.DocumentElement.Item("DLHDon")
+                    XmlNode_NVu = XmlDoc.DocumentElement.Item("DLHDon")
                     Node_XMLData = XmlNode_NVu.GetElementsByTagName("TTin")
                     ' TTin entries are name/value pairs (TTruong/DLieu). Each recognised name is
                     ' checked on every entry, and a later entry with the same name overwrites an
@@ -624,7 +624,7 @@ Partial Public Class Frm_HoaDon
 
                     '--------------------------Bên Bán---------------------------
                     Try
-                        XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("NBan")
+                        XmlNode_NVu = XmlDoc.DocumentElement.Item("DSCKS").Item("NBan")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("SignatureProperty")
 
                         For Each Entry1 As System.Xml.XmlNode In Node_XMLData
@@ -661,7 +661,7 @@ Partial Public Class Frm_HoaDon
 
                     '--------------------------Bên Mua---------------------------
                     Try
-                        XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("NMua")
+                        XmlNode_NVu = XmlDoc.DocumentElement.Item("DSCKS").Item("NMua")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("SignatureProperty")
 
                         For Each Entry1 As System.Xml.XmlNode In Node_XMLData
@@ -697,7 +697,7 @@ Partial Public Class Frm_HoaDon
                     End Try
                     '--------------------------Bên CQT---------------------------
                     Try
-                        XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("CQT")
+                        XmlNode_NVu = XmlDoc.DocumentElement.Item("DSCKS").Item("CQT")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("SignatureProperty")
 
                         For Each Entry1 As System.Xml.XmlNode In Node_XMLData
@@ -723,7 +723,7 @@ Partial Public Class Frm_HoaDon
 
                     '--------------------------Bên Ban - Lay Key---------------------------
                     Try
-                        XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("NBan")
+                        XmlNode_NVu = XmlDoc.DocumentElement.Item("DSCKS").Item("NBan")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("X509Data")
 
                         For Each Entry1 As System.Xml.XmlNode In Node_XMLData
@@ -737,7 +737,7 @@ Partial Public Class Frm_HoaDon
 
                     '--------------------------Mua - Lay Key---------------------------
                     Try
-                        XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("NMua")
+                        XmlNode_NVu = XmlDoc.DocumentElement.Item("DSCKS").Item("NMua")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("X509Data")
 
                         For Each Entry1 As System.Xml.XmlNode In Node_XMLData
@@ -751,7 +751,7 @@ Partial Public Class Frm_HoaDon
 
                     '--------------------------CQT - Lay Key---------------------------
                     Try
-                        XmlNode_NVu = Vbfile.DocumentElement.Item("DSCKS").Item("CQT")
+                        XmlNode_NVu = XmlDoc.DocumentElement.Item("DSCKS").Item("CQT")
                         Node_XMLData = XmlNode_NVu.GetElementsByTagName("X509Data")
 
                         For Each Entry1 As System.Xml.XmlNode In Node_XMLData
@@ -804,10 +804,10 @@ Partial Public Class Frm_HoaDon
                         ' SLuong and ThTien are required. If one is missing or a number does not
                         ' parse, the loop stops. Rows added so far are kept, and the Catch below
                         ' shows no message.
-                        Node_XMLData = Vbfile.GetElementsByTagName("HHDVu")
+                        Node_XMLData = XmlDoc.GetElementsByTagName("HHDVu")
                         For Each Entry1 As Object In Node_XMLData
 
-                            rowView = Alnew.NewRow
+                            rowView = Dt_HangHoa.NewRow
                             Try
                                 rowView("STT") = Trim(Entry1("STT").InnerText)
                             Catch ex As Exception
@@ -864,7 +864,7 @@ Partial Public Class Frm_HoaDon
                                 rowView("COL_THANH_TIEN") = ""
                             End If
 
-                            Alnew.Rows.Add(rowView)
+                            Dt_HangHoa.Rows.Add(rowView)
 
 
                         Next
@@ -929,7 +929,7 @@ Partial Public Class Frm_HoaDon
                     So_Dong_Trong = SO_DONG_HANG - Node_XMLData.Count
 
                     For I = 1 To So_Dong_Trong
-                        rowView = Alnew.NewRow
+                        rowView = Dt_HangHoa.NewRow
                         rowView("STT") = ""
                         rowView("COL_KHOHANG") = ""
                         rowView("COL_MA_VT") = ""
@@ -943,7 +943,7 @@ Partial Public Class Frm_HoaDon
 
                         rowView("COL_TIEN_THUE") = ""
                         rowView("COL_THANHTIEN_VAT") = ""
-                        Alnew.Rows.Add(rowView)
+                        Dt_HangHoa.Rows.Add(rowView)
 
                     Next
                 End If
@@ -957,7 +957,7 @@ Partial Public Class Frm_HoaDon
 
             View_HoaDon_7.ThamSo(File_XML, Pin)
 
-            View_HoaDon_7.DataSource = Alnew
+            View_HoaDon_7.DataSource = Dt_HangHoa
             View_HoaDon_7.DataMember = "DM_HANGHOA"
 
 
@@ -1034,7 +1034,7 @@ Partial Public Class Frm_HoaDon
 
 ' Every rejection jumps here. The report is left unbound and nothing is exported or printed.
 BO_QUA_HOADON:
-            Alnew = Nothing
+            Dt_HangHoa = Nothing
             rowView = Nothing
 
             Return

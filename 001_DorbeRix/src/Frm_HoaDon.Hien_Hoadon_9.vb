@@ -804,9 +804,9 @@ Partial Public Class Frm_HoaDon
                 Dim Have_KKKNT As Integer = 0
 
                 Dim nCount As Integer = 0
-                ' Totald_1st adds 24 for each totals row that gets hidden, and also when an 8%
+                ' ChieuCao_DongAn adds 24 for each totals row that gets hidden, and also when an 8%
                 ' group is present. Only whether it is above zero is used, at the relayout below.
-                Dim Totald_1st As Integer = 0
+                Dim ChieuCao_DongAn As Integer = 0
                 Dim Tong_truoc_VAT5 As Double
 
                 Try
@@ -969,7 +969,7 @@ Partial Public Class Frm_HoaDon
                                 View_HoaDon_9.Lbl_Tong_VAT8.Text = View_HoaDon_9.Lbl_Tong_VAT8.Text & Giam_Vat_Uudai
                             End If
 
-                            Totald_1st = Totald_1st + 24
+                            ChieuCao_DongAn = ChieuCao_DongAn + 24
 
                             Have_VAT_8 = 1
                             nCount = nCount + 1
@@ -984,33 +984,33 @@ Partial Public Class Frm_HoaDon
                 ''''NẾU K CÓ TỶ LỆ NÀY THÌ HIDE ĐI
                 If Have_KCT = 0 Then
                     View_HoaDon_9.XrRow_TienKhongVAT.Visible = False
-                    Totald_1st = Totald_1st + 24
+                    ChieuCao_DongAn = ChieuCao_DongAn + 24
                 End If
 
                 If Have_VAT_0 = 0 Then
                     View_HoaDon_9.XrRow_VAT0.Visible = False
-                    Totald_1st = Totald_1st + 24
+                    ChieuCao_DongAn = ChieuCao_DongAn + 24
                 End If
 
                 If Have_VAT_5 = 0 Then
                     View_HoaDon_9.XrRow_VAT5.Visible = False
-                    Totald_1st = Totald_1st + 24
+                    ChieuCao_DongAn = ChieuCao_DongAn + 24
                 End If
 
                 If Have_VAT_10 = 0 Then
                     View_HoaDon_9.XrRow_VAT10.Visible = False
-                    Totald_1st = Totald_1st + 24
+                    ChieuCao_DongAn = ChieuCao_DongAn + 24
                 End If
 
                 If Have_KKKNT = 0 Then ''k kê khai nộp thuế
                     View_HoaDon_9.XrRow_VAT_KKKNT.Visible = False
-                    Totald_1st = Totald_1st + 24
+                    ChieuCao_DongAn = ChieuCao_DongAn + 24
                 End If
 
                 Try
                     If Have_VAT_8 = 0 Then
                         View_HoaDon_9.XrRow_VAT8.Visible = False
-                        Totald_1st = Totald_1st + 24
+                        ChieuCao_DongAn = ChieuCao_DongAn + 24
                     End If
                 Catch ex As Exception
 
@@ -1142,13 +1142,13 @@ Partial Public Class Frm_HoaDon
                 ' The discount row is always hidden on form "2".
                 If Have_TienGiamGia = 0 Or Mau_Full_HD = "2" Then
                     View_HoaDon_9.XrRow_TienGiamGia.Visible = False
-                    Totald_1st = Totald_1st + 24
+                    ChieuCao_DongAn = ChieuCao_DongAn + 24
                 End If
 
                 ' Once any totals row is hidden, the amount-in-words table is moved directly under
                 ' the totals table and the footer height is recomputed. When no replace or adjust
                 ' title was set, the footer also drops that title's height.
-                If Totald_1st > 0 Then
+                If ChieuCao_DongAn > 0 Then
                     View_HoaDon_9.XrTable_TienBangChu.TopF = View_HoaDon_9.XrTable_TongTien.TopF + View_HoaDon_9.XrTable_TongTien.HeightF
 
                     If Trim(View_HoaDon_9.Lbl_Title_ThayTheHD.Text) <> "" Then
@@ -1315,7 +1315,7 @@ Partial Public Class Frm_HoaDon
                 End If
 
                 ''GET THONG TIN NOI DUNG
-                Dim Tethang7 As String = ""
+                Dim Thue_Suat As String = ""
                 Dim TongTien As Double = 0
                 Dim TienTHue As Double = 0
 
@@ -1395,15 +1395,15 @@ Partial Public Class Frm_HoaDon
                             End Try
                             ''TÌM VAT
 
-                            Tethang7 = ""
+                            Thue_Suat = ""
                             ''TINH VAT
                             TienTHue = 0
                             Try
-                                Tethang7 = Trim(Node1("TSuat").InnerText)
-                                Mydr2("COL_THUE_SUAT") = Tethang7
-                                Tethang7 = Replace(Tethang7, "KHAC:", "")
-                                Tethang7 = Replace(Tethang7, "%", "")
-                                If Tethang7 = "KCT" Or Tethang7 = "KKKNT" Then
+                                Thue_Suat = Trim(Node1("TSuat").InnerText)
+                                Mydr2("COL_THUE_SUAT") = Thue_Suat
+                                Thue_Suat = Replace(Thue_Suat, "KHAC:", "")
+                                Thue_Suat = Replace(Thue_Suat, "%", "")
+                                If Thue_Suat = "KCT" Or Thue_Suat = "KKKNT" Then
                                     Mydr2("COL_TIEN_THUE") = ""
                                 Else
                                     ' The line tax is recomputed from the amount and the rate
@@ -1412,7 +1412,7 @@ Partial Public Class Frm_HoaDon
                                     ' stripped first, so "KHAC:5.26%" is parsed as 5.26. If the
                                     ' rate cannot be parsed, both the rate and tax cells are
                                     ' cleared.
-                                    TienTHue = TongTien * Double.Parse(Replace(Tethang7, ".", ",")) / 100
+                                    TienTHue = TongTien * Double.Parse(Replace(Thue_Suat, ".", ",")) / 100
                                     If TienTHue <> 0 Then
                                         Mydr2("COL_TIEN_THUE") = FormatNumber(TienTHue, FTien)
                                     Else

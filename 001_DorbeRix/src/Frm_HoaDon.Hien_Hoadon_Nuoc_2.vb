@@ -81,7 +81,7 @@ Partial Public Class Frm_HoaDon
 
                 Catch ex As Exception
                     MsgBox("Hóa đơn điện tử không hợp lệ. Thông tin người bán.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                    GoTo Exxit
+                    GoTo Thoat_Ham
                 End Try
                 Try
 
@@ -115,14 +115,14 @@ Partial Public Class Frm_HoaDon
                         S_1 = Trim(row("NLap").InnerText)
 
                         ' NLap is read with CDate, so it is parsed with the current culture. A
-                        ' value it cannot read makes this section fail and leave through Exxit.
+                        ' value it cannot read makes this section fail and leave through Thoat_Ham.
                         View_HoaDon_Nuoc_2.Txt_NgayHoadon.Text = "Ngày " & DateAndTime.Day(CDate(S_1)).ToString("00") & " tháng " & Month(CDate(S_1)).ToString("00") & " năm " & Year(CDate(S_1)).ToString("0000")
 
                     Next
 
                 Catch ex As Exception
                     MsgBox("Hóa đơn điện tử không hợp lệ. Thông tin người bán.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                    GoTo Exxit
+                    GoTo Thoat_Ham
                 End Try 'Lấy thông tin hóa đơn
 
                 ' Only the first character of the symbol decides the layout. "C" always shows the
@@ -246,7 +246,7 @@ Partial Public Class Frm_HoaDon
 
                 Catch ex As Exception
                     MsgBox("Hóa đơn điện tử không hợp lệ. Thông tin người mua.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                    GoTo Exxit
+                    GoTo Thoat_Ham
                 End Try
                 Try
 
@@ -312,7 +312,7 @@ Partial Public Class Frm_HoaDon
                 ' or written when either path resolves outside the report folder.
                 If Not NamTrongThuMuc(LogoPath, Thu_Muc_BaoCao) Or Not NamTrongThuMuc(Water_Mark, Thu_Muc_BaoCao) Then
                     MsgBox("Hóa đơn điện tử không hợp lệ.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                    GoTo Exxit
+                    GoTo Thoat_Ham
                 End If
                 Dim Is_DowndloadOK As Boolean = False
                 Dim Thue_Mot_Truong As String = ""
@@ -858,7 +858,7 @@ Partial Public Class Frm_HoaDon
                 'Lấy thông tin mặt hàng
                 Dim Thue_Suat As String = ""
                 Dim S_value As Double = 0
-                Dim C_per As Double = 0
+                Dim Tien_Thue As Double = 0
                 Dim Tong_TienThue As Double = 0
                 Dim Thue_MT As String = ""
                 Dim STT_Int As Integer = 0
@@ -941,7 +941,7 @@ Partial Public Class Frm_HoaDon
                             End Try
 
                             Thue_Suat = ""
-                            C_per = 0
+                            Tien_Thue = 0
                             Try
 
                                 Thue_Suat = Trim(row("TSuat").InnerText)
@@ -949,7 +949,7 @@ Partial Public Class Frm_HoaDon
                                 Thue_Suat = Replace(Thue_Suat, "KHAC:", "")
                                 Thue_Suat = Replace(Thue_Suat, "%", "")
                                 Thue_Suat = Replace(Thue_Suat, ".", ",")
-                                ' KCT and KKKNT carry no tax amount, and C_per stays 0, so the
+                                ' KCT and KKKNT carry no tax amount, and Tien_Thue stays 0, so the
                                 ' total with VAT equals the amount.
                                 If Thue_Suat = "KCT" Or Thue_Suat = "KKKNT" Then
                                     Rw_BaoCao("COL_TIEN_THUE") = ""
@@ -958,25 +958,25 @@ Partial Public Class Frm_HoaDon
                                     ' "KHAC:" and "%" are stripped first. For example, ThTien
                                     ' 100000 with TSuat "10%" gives 10000, and COL_THANHTIEN_VAT
                                     ' becomes 110000.
-                                    C_per = (S_value * Double.Parse(Thue_Suat)) / 100
-                                    If C_per <> 0 Then
-                                        Rw_BaoCao("COL_TIEN_THUE") = FormatNumber(C_per, FTien)
+                                    Tien_Thue = (S_value * Double.Parse(Thue_Suat)) / 100
+                                    If Tien_Thue <> 0 Then
+                                        Rw_BaoCao("COL_TIEN_THUE") = FormatNumber(Tien_Thue, FTien)
                                     Else
                                         Rw_BaoCao("COL_TIEN_THUE") = ""
                                     End If
                                 End If
                                 Thue_MT = Thue_Suat
-                                Tong_TienThue += C_per
+                                Tong_TienThue += Tien_Thue
 
                             Catch ex As Exception
-                                ' A missing or non-numeric rate blanks both tax columns. C_per
+                                ' A missing or non-numeric rate blanks both tax columns. Tien_Thue
                                 ' keeps the 0 set above, so the row total is the amount alone.
                                 Rw_BaoCao("COL_THUE_SUAT") = ""
                                 Rw_BaoCao("COL_TIEN_THUE") = ""
                             End Try
 
-                            If S_value + C_per <> 0 Then
-                                Rw_BaoCao("COL_THANHTIEN_VAT") = FormatNumber(S_value + C_per, FTien)
+                            If S_value + Tien_Thue <> 0 Then
+                                Rw_BaoCao("COL_THANHTIEN_VAT") = FormatNumber(S_value + Tien_Thue, FTien)
                             Else
                                 Rw_BaoCao("COL_THANHTIEN_VAT") = ""
                             End If
@@ -990,12 +990,12 @@ Partial Public Class Frm_HoaDon
                 Catch ex As Exception
 
                     MsgBox("Hóa đơn điện tử không hợp lệ.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                    GoTo Exxit
+                    GoTo Thoat_Ham
                 End Try
             Catch ex As Exception
 
                 MsgBox("Hóa đơn điện tử không hợp lệ.", MsgBoxStyle.Information, TieuDe_ElroRexPro)
-                GoTo Exxit
+                GoTo Thoat_Ham
             End Try
 
             View_HoaDon_Nuoc_2.ThamSo(File_XML)
@@ -1082,7 +1082,7 @@ Partial Public Class Frm_HoaDon
             End If
 ' Every section that finds its required data missing jumps here after its message, so no report is
 ' built, shown, exported or printed.
-Exxit:
+Thoat_Ham:
             DT_KetQua = Nothing
             Rw_BaoCao = Nothing
         Catch ex As Exception

@@ -32,10 +32,10 @@ Partial Public Class Frm_HoaDon
                 nsNamespaces.AddNamespace("TDiep", "http://laphoadon.gdt.gov.vn/2014/09/invoicexml/v1")
                 Dim H As Integer
                 Dim File_Name_SRC As String = Xml_Hoadon.DocumentElement.NamespaceURI
-                Dim nit As XmlElement
+                Dim DLieu_Element As XmlElement
                 Try
-                    nit = Xml_Hoadon.DocumentElement.Item("DLieu")
-                    xn = nit.GetElementsByTagName("TTChung")
+                    DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu")
+                    xn = DLieu_Element.GetElementsByTagName("TTChung")
                     For Each nd As Object In xn
                         Try
                             ' Only "1" marks a new registration. Any other value marks a
@@ -88,7 +88,7 @@ Partial Public Class Frm_HoaDon
                         End Try
                     Next
                     '---------HTHDon---------
-                    xn = nit.GetElementsByTagName("HTHDon")
+                    xn = DLieu_Element.GetElementsByTagName("HTHDon")
                     For Each nd As Object In xn
                         Try
                             ' Every checkbox is always set to "x" or "", so values left from a
@@ -102,7 +102,7 @@ Partial Public Class Frm_HoaDon
                         End Try
                     Next
                     '-------HTGDLHDDT----------
-                    xn = nit.GetElementsByTagName("HTGDLHDDT")
+                    xn = DLieu_Element.GetElementsByTagName("HTGDLHDDT")
                     For Each nd As Object In xn
                         Try
                             View_ToKhai.Chk_NNTDBKKhan.Text = IIf(Trim(nd("NNTDBKKhan").InnerText) = "1", "x", "")
@@ -115,7 +115,7 @@ Partial Public Class Frm_HoaDon
                         End Try
                     Next
                     '-------PThuc----------
-                    xn = nit.GetElementsByTagName("PThuc")
+                    xn = DLieu_Element.GetElementsByTagName("PThuc")
                     For Each nd As Object In xn
                         Try
                             View_ToKhai.Chk_Chuyen_HD_DayDu.Text = IIf(Trim(nd("CDDu").InnerText) = "1", "x", "")
@@ -129,7 +129,7 @@ Partial Public Class Frm_HoaDon
                     '--------------------THAM GIA HD VỚI CÁC TỔ CHỨC/DOANH NGHIỆP------------
                     '-------------------------------------------------------------------------
                     '-------LHDSDung----------
-                    xn = nit.GetElementsByTagName("LHDSDung")
+                    xn = DLieu_Element.GetElementsByTagName("LHDSDung")
                     For Each nd As Object In xn
                         Try
                             View_ToKhai.Chk_HD_GTGT.Text = IIf(Trim(nd("HDGTGT").InnerText) = "1", "x", "")
@@ -165,8 +165,8 @@ Partial Public Class Frm_HoaDon
                     Try
                         ' Any missing element in this chain yields Nothing and throws. The
                         ' catch then leaves the whole signature section unset.
-                        nit = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DSCKS").Item("NNT")
-                        xn = nit.GetElementsByTagName("SignatureProperty")
+                        DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DSCKS").Item("NNT")
+                        xn = DLieu_Element.GetElementsByTagName("SignatureProperty")
                         ' These are hidden first, so the signature box and image only appear
                         ' when at least one SigningTime parsed.
                         View_ToKhai.Txt_Sign.Visible = False
@@ -199,8 +199,8 @@ Partial Public Class Frm_HoaDon
                     End Try
 
                     Try
-                        nit = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DSCKS").Item("NNT")
-                        xn = nit.GetElementsByTagName("X509Data")
+                        DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DSCKS").Item("NNT")
+                        xn = DLieu_Element.GetElementsByTagName("X509Data")
                         For Each nd As XmlNode In xn
                             Try
                                 ' With several X509Data nodes, the last certificate read is
@@ -216,8 +216,8 @@ Partial Public Class Frm_HoaDon
                 End If
 
                 Try
-                    nit = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DLTKhai").Item("NDTKhai").Item("DSCTSSDung")
-                    xn = nit.GetElementsByTagName("CTS")
+                    DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DLTKhai").Item("NDTKhai").Item("DSCTSSDung")
+                    xn = DLieu_Element.GetElementsByTagName("CTS")
                     For Each nd As Object In xn
                         Row_CKS = DS_CKS.NewRow
                         ' When a field fails, the row is still added with an empty STT and
@@ -247,8 +247,8 @@ Partial Public Class Frm_HoaDon
 
                 End Try
                 Try
-                    nit = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DLTKhai").Item("NDTKhai").Item("TTTCGP")
-                    xn = nit.GetElementsByTagName("TCGP")
+                    DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DLTKhai").Item("NDTKhai").Item("TTTCGP")
+                    xn = DLieu_Element.GetElementsByTagName("TCGP")
                     For Each nd As Object In xn
                         Row_CKS = DS_TCGP.NewRow
                         Try
@@ -267,8 +267,8 @@ Partial Public Class Frm_HoaDon
                 End Try
 
                 Try
-                    nit = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DLTKhai").Item("NDTKhai").Item("TTTCTN")
-                    xn = nit.GetElementsByTagName("TCTN")
+                    DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TKhai").Item("DLTKhai").Item("NDTKhai").Item("TTTCTN")
+                    xn = DLieu_Element.GetElementsByTagName("TCTN")
                     For Each nd As Object In xn
                         Row_CKS = DS_TCTN.NewRow
                         Try
@@ -309,8 +309,8 @@ Partial Public Class Frm_HoaDon
                     End Try
 
                     Try
-                        nit = Xml_Hoadon.DocumentElement.Item("DLieu")
-                        xn = nit.GetElementsByTagName("DLTBao")
+                        DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu")
+                        xn = DLieu_Element.GetElementsByTagName("DLTBao")
                         For Each nd As XmlNode In xn
                             ' For a 102 reply, THop 1 or 3 means received and waiting, 2 means
                             ' a registration was not received, and 4 means a change was not
@@ -328,7 +328,7 @@ Partial Public Class Frm_HoaDon
                                     End If
                                     Ten_Cong_Ty = ""
                                     Try
-                                        xn = nit.GetElementsByTagName("LDo")
+                                        xn = DLieu_Element.GetElementsByTagName("LDo")
                                         For Each mn As XmlNode In xn
                                             ' Each LDo adds one line such as "- E1: text". LDo
                                             ' is searched under the whole DLieu element, not
@@ -356,7 +356,7 @@ Partial Public Class Frm_HoaDon
                                     LoiChung = "103 - Không chấp nhận đăng ký/thay đổi thông tin sử dụng hóa đơn điện tử"
                                     Ten_Cong_Ty = ""
                                     Try
-                                        xn = nit.GetElementsByTagName("LDo")
+                                        xn = DLieu_Element.GetElementsByTagName("LDo")
                                         For Each mn As XmlNode In xn
                                             Ten_Cong_Ty = Ten_Cong_Ty & "- " & Trim(mn("MLoi").InnerText) & ": " & Trim(mn("MTa").InnerText) & vbNewLine
                                         Next
@@ -377,8 +377,8 @@ Partial Public Class Frm_HoaDon
                     '--------THÔNG TIN CƠ QUAN THUẾ-----
                     If ThongBao = "OK" Then
                         Try
-                            nit = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TBao").Item("DSCKS").Item("CQT")
-                            xn = nit.GetElementsByTagName("X509Data")
+                            DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TBao").Item("DSCKS").Item("CQT")
+                            xn = DLieu_Element.GetElementsByTagName("X509Data")
                             Dim ViTri As Integer = 0
                             For Each kn As Object In xn
                                 Try
@@ -402,8 +402,8 @@ Partial Public Class Frm_HoaDon
                         End Try
 
                         Try
-                            nit = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TBao").Item("DSCKS").Item("CQT")
-                            xn = nit.GetElementsByTagName("SignatureProperty")
+                            DLieu_Element = Xml_Hoadon.DocumentElement.Item("DLieu").Item("TBao").Item("DSCKS").Item("CQT")
+                            xn = DLieu_Element.GetElementsByTagName("SignatureProperty")
 
                             View_ToKhai.Txt_Sign_CQT.Visible = False
                             View_ToKhai.Img_Sign_CQT.Visible = False

@@ -47,22 +47,22 @@ Module Module1
         ReDim Language(0)
         Try
             Dim LoTrinh_Ngongu As String = My.Application.Info.DirectoryPath & "\CONFIG\Ngongu.xml"
-            Dim Load_XemlConfig As New XmlDocument
-            Load_XemlConfig.Load(LoTrinh_Ngongu)
-            Dim Nutdonggop As XmlNodeList = Load_XemlConfig.SelectNodes("/NewDataSet/Table")
-            Dim Lapcack As XmlNode
-            For Each Lapcack In Nutdonggop
+            Dim Xml_NgonNgu As New XmlDocument
+            Xml_NgonNgu.Load(LoTrinh_Ngongu)
+            Dim Nodes_NgonNgu As XmlNodeList = Xml_NgonNgu.SelectNodes("/NewDataSet/Table")
+            Dim Node_NgonNgu As XmlNode
+            For Each Node_NgonNgu In Nodes_NgonNgu
                 ReDim Preserve Language(j)
                 Try
-                    Language(j) = Lapcack.Item(NgonNgu_VietNam_English).InnerText
+                    Language(j) = Node_NgonNgu.Item(NgonNgu_VietNam_English).InnerText
                 Catch ex As Exception
                     Language(j) = ""
                 End Try
                 j += 1
             Next
-            Lapcack = Nothing
-            Nutdonggop = Nothing
-            Load_XemlConfig = Nothing
+            Node_NgonNgu = Nothing
+            Nodes_NgonNgu = Nothing
+            Xml_NgonNgu = Nothing
         Catch ex As Exception
             MessageBox.Show("Không thể kết nối đến CSDL ngôn ngữ, hãy kiểm tra lại." & vbNewLine & vbNewLine & ex.Message, "Ngôn ngữ", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
@@ -228,12 +228,12 @@ Module Module1
             xmlDoc.Load(FileXml)
             xmlDigitalSignature = xmlDoc.DocumentElement.Item("DSCKS")
             Keyused = xmlDigitalSignature.GetElementsByTagName("Signature")
-            For Each Lapke As XmlNode In Keyused
-                If Lapke.Attributes.ItemOf("Id").InnerText = "NBan" Or Lapke.Attributes.ItemOf("Id").InnerText = "NMua" Then
+            For Each signatureNode As XmlNode In Keyused
+                If signatureNode.Attributes.ItemOf("Id").InnerText = "NBan" Or signatureNode.Attributes.ItemOf("Id").InnerText = "NMua" Then
                     Try
-                        MyKey = Lapke.Attributes.ItemOf("Id").InnerText
+                        MyKey = signatureNode.Attributes.ItemOf("Id").InnerText
                         signedXml = New SignedXml(xmlDoc)
-                        signedXml.LoadXml(CType(Lapke, XmlElement))
+                        signedXml.LoadXml(CType(signatureNode, XmlElement))
                         If signedXml.CheckSignature() Then
                         Else
                             If Check_Auto = False Then

@@ -103,7 +103,7 @@ a1:
     ''' </summary>
     Public Function Sign_Pdf_LeTrai_Phai(ByVal File_PDF As String, ByVal Masothue As String, ByVal Left1 As Boolean) As Boolean
         Dim rdr As PdfReader = Nothing
-        Dim fsfsdfsdf As FileStream = Nothing
+        Dim outStream As FileStream = Nothing
         '' Hàm ký PDF 
         Dim Result As Boolean = True
         Dim Y As Integer = 20 '' Toạa độ ảnh khóng đổi
@@ -132,10 +132,10 @@ a1:
             Dim chain As Org.BouncyCastle.X509.X509Certificate() = cp
             Dim pks As IExternalSignature = New X509Certificate2Signature(card, "SHA-256")
             rdr = New PdfReader(File_PDF)
-            fsfsdfsdf = New FileStream(TempPDF, FileMode.Create)
+            outStream = New FileStream(TempPDF, FileMode.Create)
             ' Append mode writes an incremental update, so earlier signatures in the file stay
             ' valid.
-            Dim stp As PdfStamper = PdfStamper.CreateSignature(rdr, fsfsdfsdf, "\"c, Nothing, True)
+            Dim stp As PdfStamper = PdfStamper.CreateSignature(rdr, outStream, "\"c, Nothing, True)
             Dim sap As PdfSignatureAppearance = stp.SignatureAppearance
 
             Dim signatureImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(giaimaBase64(ImageToBase64(My.Resources.Check_Sign, ImageFormat.Png)))
@@ -211,7 +211,7 @@ a1:
             End Try
             ' Reader and stream must be closed before the original can be deleted and overwritten.
             rdr.Close()
-            fsfsdfsdf.Close()
+            outStream.Close()
             If Result = False Then Return Result
             File.Delete(File_PDF)
             File.Copy(TempPDF, File_PDF)
@@ -222,7 +222,7 @@ a1:
             Write_Str(Section2, Key2, Gtri2, File_Config)
         Catch ex As Exception
             If rdr IsNot Nothing Then rdr.Close()
-            If fsfsdfsdf IsNot Nothing Then fsfsdfsdf.Close()
+            If outStream IsNot Nothing Then outStream.Close()
             MsgBox(ex.ToString, MsgBoxStyle.Critical, TieuDe_ElroRexPro)
             Result = False
         End Try
@@ -234,7 +234,7 @@ a1:
     ''' </summary>
     Public Function Sign_Pdf_All_Page(ByVal File_PDF As String, ByVal Masothue As String, ByVal Left1 As Boolean) As Boolean
         Dim rdr As PdfReader = Nothing
-        Dim fsfsdfsdf As FileStream = Nothing
+        Dim outStream As FileStream = Nothing
         '' Hàm ký PDF 
         Dim Result As Boolean = True
         Dim Y As Integer = 20 '' Toạa độ ảnh khóng đổi
@@ -255,8 +255,8 @@ a1:
             Dim chain As Org.BouncyCastle.X509.X509Certificate() = cp
             Dim pks As IExternalSignature = New X509Certificate2Signature(card, "SHA-256")
             rdr = New PdfReader(File_PDF)
-            fsfsdfsdf = New FileStream(TempPDF, FileMode.Create)
-            Dim stp As PdfStamper = PdfStamper.CreateSignature(rdr, fsfsdfsdf, "\"c, Nothing, True)
+            outStream = New FileStream(TempPDF, FileMode.Create)
+            Dim stp As PdfStamper = PdfStamper.CreateSignature(rdr, outStream, "\"c, Nothing, True)
             Dim sap As PdfSignatureAppearance = stp.SignatureAppearance
 
             Dim signatureImage As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(giaimaBase64(ImageToBase64(My.Resources.Check_Sign, ImageFormat.Png)))
@@ -332,7 +332,7 @@ a1:
                 MsgBox("Không ký số được.", MsgBoxStyle.Exclamation, TieuDe_ElroRexPro)
             End Try
             rdr.Close()
-            fsfsdfsdf.Close()
+            outStream.Close()
             If Result = False Then Return Result
             File.Delete(File_PDF)
             File.Copy(TempPDF, File_PDF)
@@ -343,7 +343,7 @@ a1:
             Write_Str(Section2, Key2, Gtri2, File_Config)
         Catch ex As Exception
             If rdr IsNot Nothing Then rdr.Close()
-            If fsfsdfsdf IsNot Nothing Then fsfsdfsdf.Close()
+            If outStream IsNot Nothing Then outStream.Close()
             MsgBox(ex.ToString, MsgBoxStyle.Critical, TieuDe_ElroRexPro)
             Result = False
         End Try
@@ -364,7 +364,7 @@ a1:
             Dim Xml_Reference As Reference = Nothing
             Dim Src_C14N_Transf As XmlDsigC14NTransform = Nothing
             Dim Data_Env_Sig_Transf As XmlDsigEnvelopedSignatureTransform = Nothing
-            Dim Kif As KeyInfo = Nothing
+            Dim Xml_KeyInfo As KeyInfo = Nothing
             Dim Signature As XmlElement = Nothing
             Dim Ss As SecureString = Nothing
             myCert = Modul_KySo.GetCertificateFromStore(Masothue, True)
@@ -402,16 +402,16 @@ a1:
             '-- Add the Reference to the SignedXml object. 
             Xml_SignedXml.AddReference(Xml_Reference)
 
-            Kif = New KeyInfo()
-            Kif.AddClause(New KeyInfoX509Data(myCert))
+            Xml_KeyInfo = New KeyInfo()
+            Xml_KeyInfo.AddClause(New KeyInfoX509Data(myCert))
             Dim Ten_Ky As String = myCert.Subject.ToString
             If InStr(Ten_Ky, "CN=") <> 0 Then Ten_Ky = VB.Mid(Ten_Ky, InStr(Ten_Ky, "CN=") + 3) Else If _
                 InStr(Ten_Ky, "CN =") <> 0 Then Ten_Ky = VB.Mid(Ten_Ky, InStr(Ten_Ky, "CN =") + 4)
             If InStr(Ten_Ky, ",") <> 0 Then Ten_Ky = VB.Left(Ten_Ky, InStr(Ten_Ky, ",") - 1)
             Dim Ngay_Ky_Str As String = VB.Now
-            Kif.AddClause(New KeyInfoName("Ký bởi   : " & Masothue & " - " & UCase(Ten_Ky) & vbCrLf & "Ký ngày : " & Ngay_Ky_Str))
-            Kif.AddClause(New KeyInfoName(SUBJECT))
-            Xml_SignedXml.KeyInfo = Kif
+            Xml_KeyInfo.AddClause(New KeyInfoName("Ký bởi   : " & Masothue & " - " & UCase(Ten_Ky) & vbCrLf & "Ký ngày : " & Ngay_Ky_Str))
+            Xml_KeyInfo.AddClause(New KeyInfoName(SUBJECT))
+            Xml_SignedXml.KeyInfo = Xml_KeyInfo
             Try
                 Xml_SignedXml.ComputeSignature()                               '-- Compute the signature
                 Signature = Xml_SignedXml.GetXml()                             '-- Get the XmlElement object. 

@@ -455,9 +455,9 @@ Module Module1
     End Function
     Public Function KySo_File_Excel_Doc_KhachHang(ByVal FilePath As String, ByVal Masothue1 As String) As Boolean
         Dim SKey As String = "ELROREX_HOPDONG_DIENTU"
-        Dim SKwo As String = "Sign_Error"
-        Dim SDefa As String = ""
-        Write_Str(SKey, SKwo, SDefa, File_Config)
+        Dim sKeyWord As String = "Sign_Error"
+        Dim sDefault As String = ""
+        Write_Str(SKey, sKeyWord, sDefault, File_Config)
 
         Dim cert As X509Certificate2
 
@@ -470,9 +470,9 @@ Module Module1
         If Not ElroRex_Sign.SignOfficeDocument(FilePath, cert) Then
             If Get_KySo_Auto Then
                 SKey = "ELROREX_HOPDONG_DIENTU"
-                SKwo = "Sign_Error"
-                SDefa = "1"
-                Write_Str(SKey, SKwo, SDefa, File_Config)
+                sKeyWord = "Sign_Error"
+                sDefault = "1"
+                Write_Str(SKey, sKeyWord, sDefault, File_Config)
                 MsgBox("Ký số File không thành công.", MsgBoxStyle.Exclamation, "ElroRex Sign")
 
             End If
@@ -480,9 +480,9 @@ Module Module1
 
         Else
             SKey = "ELROREX_HOPDONG_DIENTU"
-            SKwo = "Sign_OK"
-            SDefa = "OK"
-            Write_Str(SKey, SKwo, SDefa, File_Config)
+            sKeyWord = "Sign_OK"
+            sDefault = "OK"
+            Write_Str(SKey, sKeyWord, sDefault, File_Config)
             Return True
 
         End If
