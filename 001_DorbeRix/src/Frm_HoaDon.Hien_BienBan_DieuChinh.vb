@@ -649,7 +649,7 @@ Partial Public Class Frm_HoaDon
                                     ' tax.
                                     Tong_Tien_Thue_HD = Tong_Tien_HD * Double.Parse(Chuoi_Tam) / 100
                                     If Tong_Tien_Thue_HD <> 0 Then
-                                        NewRow("COL_TIEN_THUE") = FormatNumber(CDbl(Tong_Tien_Thue_HD), FTien)
+                                        NewRow("COL_TIEN_THUE") = FormatNumber(Tong_Tien_Thue_HD, FTien)
                                     Else
                                         NewRow("COL_TIEN_THUE") = ""
                                     End If

@@ -1508,14 +1508,14 @@ Partial Public Class Frm_HoaDon
                     End If
                     If P_6 = 0 And Thue_suat = "5" Then
                         View_HoaDon_6.XrRow_VAT5.Visible = True
-                        View_HoaDon_6.Txt_Tong_VAT5.Text = FormatNumber(CDbl(Tong_Thue_0), FTien)
+                        View_HoaDon_6.Txt_Tong_VAT5.Text = FormatNumber(Tong_Thue_0, FTien)
                         Tong_Bo_Dong = Tong_Bo_Dong - 24
                         P_6 = 1
                     End If
 
                     If P_10 = 0 And Thue_suat = "10" Then
                         View_HoaDon_6.XrRow_VAT10.Visible = True
-                        View_HoaDon_6.Txt_Tong_VAT10.Text = FormatNumber(CDbl(Tong_Thue_0), FTien)
+                        View_HoaDon_6.Txt_Tong_VAT10.Text = FormatNumber(Tong_Thue_0, FTien)
                         P_10 = 1
                         Tong_Bo_Dong = Tong_Bo_Dong - 24
                     End If

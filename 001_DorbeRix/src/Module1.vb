@@ -145,7 +145,7 @@ Module Module1
     Public Function FTP_DowndloadFile(ByVal _FileName As String, ByVal _UploadPath As String, ByVal _FTPUser As String, ByVal _FTPPass As String, ByVal ShowTile As Boolean, ByVal SIZE1 As Double, ByVal Tb As Boolean) As Boolean
         Dim result As Boolean = True
         Const BufferSize As Integer = 1024
-        Dim Buffer As Byte() = New Byte(1023) {}
+        Dim Buffer As Byte() = New Byte(BufferSize - 1) {}
         Dim reqFTP As FtpWebRequest
         Dim bc As Long
         Dim down As IO.Stream

@@ -38,7 +38,7 @@ Partial Public Class ToKhai_CTDT
             Return
         Else
             If Pages.Count = 1 Then
-                CType(Txt_Tongtrang, XRPageInfo).Visible = False
+                Txt_Tongtrang.Visible = False
             End If
         End If
     End Sub
