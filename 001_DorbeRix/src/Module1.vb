@@ -342,8 +342,7 @@ Module Module1
         ' Convert byte[] to Image
         Dim ms As MemoryStream = New MemoryStream(imageBytes, 0, imageBytes.Length)
         ms.Write(imageBytes, 0, imageBytes.Length)
-        Dim image As Image = Image.FromStream(ms, True)
-        Return image
+        Return Image.FromStream(ms, True)
     End Function
 
 

@@ -101,7 +101,7 @@ Public Class Frm_Hopdong
             If Kq = vbNo Then Exit Sub
             ' Keeps the old position so focus can be moved back near the deleted row after
             ' rebinding.
-            Tmp = CInt(GridView1.FocusedRowHandle)
+            Tmp = GridView1.FocusedRowHandle
             GridView1.GetDataRow(GridView1.FocusedRowHandle).Delete()
             Tbl_HD.WriteXml(File_HopDong)
             GridControl1.DataSource = Tbl_HD
@@ -242,7 +242,7 @@ Public Class Frm_Hopdong
                                             ' Grid row 0 is the filtered match. Its ID gives the
                                             ' row index in Tbl_HD.
                                             Dim RowId As Int64 = GridView1.GetRowCellValue(0, "ID")
-                                            RowHandle = CInt(RowId.ToString)
+                                            RowHandle = CInt(RowId)
                                             ' An existing contract found in a later database is
                                             ' moved to that database, and the file is marked for
                                             ' rewriting.

@@ -182,7 +182,7 @@ a1:
             sap.Acro6Layers = True
             ' Level 1 certifies with no changes allowed, so later edits or added signatures break
             ' the certification.
-            sap.CertificationLevel = 1
+            sap.CertificationLevel = PdfSignatureAppearance.CERTIFIED_NO_CHANGES_ALLOWED
             Y = 20 '' Toạa độ ảnh
             X = Y + 50 '' Kích thước ảnh
             Dim hinh_vuong_ky As iTextSharp.text.Rectangle
@@ -304,7 +304,7 @@ a1:
             sap.Contact = Ten_Ky
             sap.Location = ""   '' Khóa lại không cho ghi vào sẽ lỗi          
             sap.Acro6Layers = True
-            sap.CertificationLevel = 1
+            sap.CertificationLevel = PdfSignatureAppearance.CERTIFIED_NO_CHANGES_ALLOWED
             Y = 20 '' Toạa độ ảnh
             X = Y + 50 '' Kích thước ảnh
             Dim hinh_vuong_ky As iTextSharp.text.Rectangle

@@ -285,8 +285,7 @@ Module Module1
             If image IsNot Nothing AndAlso format IsNot Nothing Then image.Save(ms, format)
             Dim bytes As Byte() = ms.ToArray()
             ' Convert byte[] to Base64 String
-            Dim base64String As String = Convert.ToBase64String(bytes)
-            Return base64String
+            Return Convert.ToBase64String(bytes)
         End Using
     End Function
  
@@ -297,8 +296,7 @@ Module Module1
 
         ' Convert byte[] to Image
         ms.Write(imageBytes, 0, imageBytes.Length)
-        Dim image__1 As Image = Image.FromStream(ms, True)
-        Return image__1
+        Return Image.FromStream(ms, True)
     End Function
 
     Public Sub Create_Dir_FTP(ByVal FTP_SERVER1 As String, ByVal _UploadPath As String, ByVal _FTPUser As String, ByVal _FTPPass As String)
