@@ -110,6 +110,27 @@ Public Class DorbeRixTests
         Assert.Contains(LaterItem, PdfText(Path.ChangeExtension(Xml, ".PDF")))
     End Sub
 
+    ' An item line without its nature (TChat) still shows its unit price and amount (layout 6 also its tax and
+    ' amount with tax), and the invoice its tax and total.
+    <Theory>
+    <InlineData("HD_LAYOUT01_SHD1101.XML", "1.234.000|3.702.000|500.200|5.502.200")>
+    <InlineData("HD_LAYOUT03_SHD3303.XML", "8.750.000|17.500.000|3.352.000|36.872.000")>
+    <InlineData("HD_LAYOUT06_SHD6606.XML", "8.290.000|16.580.000|1.658.000|18.238.000|2.727.000|29.997.000")>
+    Public Sub Open_ShowsThePriceOfAnItemWithoutItsNature(ByVal Name As String, ByVal Expected As String)
+        Dim Xml = Sample(Name)
+        Dim Doc As New Xml.XmlDocument
+        Doc.Load(Xml)
+        Dim Item = Doc.SelectSingleNode("//HHDVu")
+        Item.RemoveChild(Item("TChat"))
+        Doc.Save(Xml)
+        Open(Xml)
+        Assert.Empty(Boxes.Messages)
+        Dim Text = PdfText(Path.ChangeExtension(Xml, ".PDF"))
+        For Each Value In Expected.Split("|"c)
+            Assert.Contains(Value, Text)
+        Next
+    End Sub
+
     ' The QR codes: with MA_QRCODE the invoice's own QR code, with the seller's bank fields the VietQR payment
     ' code (Create_Img_QRCode, drawn as <file>_QRCode.PNG beside it), both printed on the invoice.
     <Fact>

@@ -1419,12 +1419,11 @@ Partial Public Class Frm_HoaDon
                             '================== Don Gia
                             Try
                                 Str = VB.Strings.Trim(Hang_Hoa.Item("DGia").InnerText)
-                                ' And binds tighter than Or, so this reads Str <> "0" Or
-                                ' (TIEN_TINHCHAT2 = 1 And TChat = "2"). A zero price is printed
-                                ' only for TChat "2" lines when TIEN_TINHCHAT2 is 1. Neither
-                                ' operator short-circuits, so TChat is read even when the price is
-                                ' non-zero.
-                                If Str <> "0" Or TIEN_TINHCHAT2 = 1 And VB.Strings.Trim(Hang_Hoa.Item("TChat").InnerText) = "2" Then
+                                ' AndAlso binds tighter than OrElse, so this reads Str <> "0"
+                                ' OrElse (TIEN_TINHCHAT2 = 1 AndAlso TChat = "2"). A zero price is
+                                ' printed only for TChat "2" lines when TIEN_TINHCHAT2 is 1. TChat
+                                ' is read only when the price is "0" and TIEN_TINHCHAT2 is 1.
+                                If Str <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso VB.Strings.Trim(Hang_Hoa.Item("TChat").InnerText) = "2" Then
 
                                     Str = Replace(Str, ".", ",")
                                     oRow.Item("COL_DON_GIA") = FormatNumber(Double.Parse(Str), FGia)
@@ -1459,7 +1458,7 @@ Partial Public Class Frm_HoaDon
                             ThanhTien = 0
                             Try
                                 Str = VB.Strings.Trim(Hang_Hoa.Item("ThTien").InnerText)
-                                If Str <> "0" Or TIEN_TINHCHAT2 = 1 And VB.Strings.Trim(Hang_Hoa.Item("TChat").InnerText) = "2" Then
+                                If Str <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso VB.Strings.Trim(Hang_Hoa.Item("TChat").InnerText) = "2" Then
                                     Str = Replace(Str, ".", ",")
                                     oRow.Item("COL_THANH_TIEN") = FormatNumber(Double.Parse(Str), FTien)
                                     ' ThanhTien takes the formatted string back as a Double, so

@@ -1115,7 +1115,7 @@ Partial Public Class Frm_HoaDon
 
                                 STKNHang = "0"
                                 If row("DGia") IsNot Nothing Then STKNHang = Trim(row("DGia").InnerText)
-                                If Not STKNHang = "0" Or TIEN_TINHCHAT2 = 1 And Trim(row("TChat").InnerText) = "2" Then
+                                If Not STKNHang = "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(row("TChat").InnerText) = "2" Then
                                     STKNHang = Replace(STKNHang, ".", ",")
                                     Dr("COL_DON_GIA") = FormatNumber(Double.Parse(STKNHang), FGia)
                                 Else
@@ -1132,7 +1132,7 @@ Partial Public Class Frm_HoaDon
                                 Tong_ChietKhau_v2 = 0
                                 STKNHang = "0"
                                 If row("ThTien") IsNot Nothing Then STKNHang = Trim(row("ThTien").InnerText)
-                                If Not STKNHang = "0" Or TIEN_TINHCHAT2 = 1 And Trim(row("TChat").InnerText) = "2" Then
+                                If Not STKNHang = "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(row("TChat").InnerText) = "2" Then
                                     STKNHang = Replace(STKNHang, ".", ",")
                                     Dr("COL_THANH_TIEN") = FormatNumber(Double.Parse(STKNHang), FTien)
                                     Tong_ChietKhau_v2 = FormatNumber(Double.Parse(STKNHang), FTien)

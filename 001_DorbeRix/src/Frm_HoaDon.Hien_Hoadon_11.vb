@@ -1322,7 +1322,7 @@ Partial Public Class Frm_HoaDon
                                 Catch ex As Exception
                                     Chuoi = "0"
                                 End Try
-                                If Chuoi <> "0" Or (TIEN_TINHCHAT2 = 1 And Trim(ChildNode11("TChat").InnerText) = "2") Then
+                                If Chuoi <> "0" OrElse (TIEN_TINHCHAT2 = 1 AndAlso Trim(ChildNode11("TChat").InnerText) = "2") Then
                                     Chuoi = Replace(Chuoi, ".", ",")
 
                                     drHH11("COL_DON_GIA") = FormatNumber(Double.Parse(Chuoi), FGia)
@@ -1353,7 +1353,7 @@ Partial Public Class Frm_HoaDon
                                 Catch ex As Exception
                                     Chuoi = "0"
                                 End Try
-                                If Chuoi <> "0" Or (TIEN_TINHCHAT2 = 1 And Trim(ChildNode11("TChat").InnerText) = "2") Then
+                                If Chuoi <> "0" OrElse (TIEN_TINHCHAT2 = 1 AndAlso Trim(ChildNode11("TChat").InnerText) = "2") Then
                                     Chuoi = Replace(Chuoi, ".", ",")
 
                                     drHH11("COL_THANH_TIEN") = FormatNumber(Double.Parse(Chuoi), FTien)

@@ -1263,11 +1263,11 @@ Partial Public Class Frm_HoaDon
                         Try : newrow("COL_DV_TINH") = Convert_XMLData_Text(Trim(obj("DVTinh").InnerText)) : Catch ex As Exception : newrow("COL_DV_TINH") = "" : End Try
                         Dim sDonGia As String = "0"
                         Try : sDonGia = Trim(obj("DGia").InnerText) : Catch ex As Exception : sDonGia = "0" : End Try
-                        ' And binds tighter than Or, so a price prints when it is not "0", or when
-                        ' TIEN_TINHCHAT2 is 1 and TChat is "2". Or does not short-circuit, so
-                        ' TChat is read for every item. An item without TChat throws, and the
-                        ' invoice is reported as not valid.
-                        If sDonGia <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(obj("TChat").InnerText) = "2" Then
+                        ' AndAlso binds tighter than OrElse, so a price prints when it is not "0",
+                        ' or when TIEN_TINHCHAT2 is 1 and TChat is "2". TChat is read only for a
+                        ' "0" price when TIEN_TINHCHAT2 is 1. Such an item without TChat throws,
+                        ' and the invoice is reported as not valid.
+                        If sDonGia <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(obj("TChat").InnerText) = "2" Then
                             sDonGia = Replace(sDonGia, ".", ",")
                             newrow("COL_DON_GIA") = FormatNumber(Double.Parse(sDonGia), FGia)
                         Else
@@ -1286,7 +1286,7 @@ Partial Public Class Frm_HoaDon
                         Tong_ThanhTien = 0
                         Dim sThanhTien As String = "0"
                         Try : sThanhTien = Trim(obj("ThTien").InnerText) : Catch ex As Exception : sThanhTien = "0" : End Try
-                        If sThanhTien <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(obj("TChat").InnerText) = "2" Then
+                        If sThanhTien <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(obj("TChat").InnerText) = "2" Then
                             sThanhTien = Replace(sThanhTien, ".", ",")
                             newrow("COL_THANH_TIEN") = FormatNumber(Double.Parse(sThanhTien), FTien)
                             ' The amount goes through FormatNumber text and back to Double, so the

@@ -1468,11 +1468,10 @@ Partial Public Class Frm_HoaDon
                                     _Category = "0"
                                 End Try
 
-                                ' And binds tighter than Or, so this reads as: price is not "0",
-                                ' or (TIEN_TINHCHAT2 is 1 and TChat is "2"). Both sides are
-                                ' evaluated every time, so TChat is read even when the price is
-                                ' non-zero.
-                                If _Category <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(node("TChat").InnerText) = "2" Then
+                                ' AndAlso binds tighter than OrElse, so this reads as: price is not
+                                ' "0", or (TIEN_TINHCHAT2 is 1 and TChat is "2"). TChat is read only
+                                ' when the price is "0" and TIEN_TINHCHAT2 is 1.
+                                If _Category <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(node("TChat").InnerText) = "2" Then
                                     _Category = Replace(_Category, ".", ",")
                                     Dong("COL_DON_GIA") = FormatNumber(Double.Parse(_Category), FGia)
                                 Else
@@ -1499,7 +1498,7 @@ Partial Public Class Frm_HoaDon
                                 ' Uses the same precedence as the unit price test: the amount is
                                 ' shown when it is non-zero, or when the TIEN_TINHCHAT2 flag is 1
                                 ' and the line has TChat "2".
-                                If _Category <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(node("TChat").InnerText) = "2" Then
+                                If _Category <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(node("TChat").InnerText) = "2" Then
                                     _Category = Replace(_Category, ".", ",")
                                     Dong("COL_THANH_TIEN") = FormatNumber(Double.Parse(_Category), FTien)
                                     ' The formatted amount string is converted back to Double for

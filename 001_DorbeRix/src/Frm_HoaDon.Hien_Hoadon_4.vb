@@ -1556,10 +1556,10 @@ Partial Public Class Frm_HoaDon
                                     End Try
 
 
-                                    ' And binds tighter than Or, so this is the same test as the
-                                    ' bracketed one at 1436. A zero price is still printed when
+                                    ' AndAlso binds tighter than OrElse, so this is the same test as
+                                    ' the bracketed one at 1436. A zero price is still printed when
                                     ' TIEN_TINHCHAT2 is 1 and the line's TChat is "2".
-                                    If (a <> "0") Or TIEN_TINHCHAT2 = 1 And Trim(nod("TChat").InnerText) = "2" Then
+                                    If (a <> "0") OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(nod("TChat").InnerText) = "2" Then
 
                                         a = Replace(a, ".", ",")
                                         dt_Row.Item("COL_DON_GIA") = FormatNumber(Double.Parse(a), FGia)
@@ -1589,7 +1589,7 @@ Partial Public Class Frm_HoaDon
                                         a = "0"
                                     End Try
 
-                                    If (a <> "0") Or (TIEN_TINHCHAT2 = 1 And Trim(nod("TChat").InnerText) = "2") Then
+                                    If (a <> "0") OrElse (TIEN_TINHCHAT2 = 1 AndAlso Trim(nod("TChat").InnerText) = "2") Then
                                         a = Replace(a, ".", ",")
                                         dt_Row.Item("COL_THANH_TIEN") = FormatNumber(Double.Parse(a), FTien)
                                         ' ThanhTien is read back from the formatted text, so it is

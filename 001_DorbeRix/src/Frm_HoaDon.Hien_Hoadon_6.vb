@@ -1336,11 +1336,11 @@ Partial Public Class Frm_HoaDon
                                 Catch ex As Exception
                                     Tam = "0"
                                 End Try
-                                ' VB's Or and And do not short-circuit, and And binds tighter than
-                                ' Or. This reads as "price is not "0", or (flag is 1 and TChat is
-                                ' "2")", and TChat is read on every line. A line missing TChat
+                                ' AndAlso binds tighter than OrElse. This reads as "price is not
+                                ' "0", or (flag is 1 and TChat is "2")", and TChat is read only
+                                ' for a "0" price when the flag is 1. Such a line missing TChat
                                 ' throws, and the invoice is reported as not valid.
-                                If Tam <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(oNode("TChat").InnerText) = "2" Then
+                                If Tam <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(oNode("TChat").InnerText) = "2" Then
                                     Tam = Replace(Tam, ".", ",")
                                     REP_MH("COL_DON_GIA") = FormatNumber(CDbl(Tam), FGia)
 
@@ -1368,7 +1368,7 @@ Partial Public Class Frm_HoaDon
                                     Tam = "0"
                                 End Try
 
-                                If Tam <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(oNode("TChat").InnerText) = "2" Then
+                                If Tam <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(oNode("TChat").InnerText) = "2" Then
                                     Tam = Replace(Tam, ".", ",")
                                     REP_MH("COL_THANH_TIEN") = FormatNumber(CDbl(Tam), FTien)
                                     ' ThTien_0 is Double, so the formatted string is converted

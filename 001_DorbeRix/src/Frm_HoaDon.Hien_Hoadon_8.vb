@@ -1253,10 +1253,10 @@ Partial Public Class Frm_HoaDon
                             Catch ex As Exception
                                 Tam_Gia = "0"
                             End Try
-                            ' VB Or evaluates both sides, so TChat is read for every line even
-                            ' when DGia is non-zero. A line without TChat throws, and the
-                            ' invoice is reported as invalid.
-                            If Tam_Gia <> "0" Or (TIEN_TINHCHAT2 = 1 And Trim(Nod_Tmp("TChat").InnerText) = "2") Then
+                            ' OrElse reads TChat only when DGia is "0" and TIEN_TINHCHAT2 is
+                            ' 1. Such a line without TChat throws, and the invoice is reported
+                            ' as invalid.
+                            If Tam_Gia <> "0" OrElse (TIEN_TINHCHAT2 = 1 AndAlso Trim(Nod_Tmp("TChat").InnerText) = "2") Then
                                 Tam_Gia = Replace(Tam_Gia, ".", ",")
                                 NewRow("COL_DON_GIA") = FormatNumber(Double.Parse(Tam_Gia), FGia)
                             Else
@@ -1283,7 +1283,7 @@ Partial Public Class Frm_HoaDon
                             Catch ex As Exception
                                 Tam_Gia = "0"
                             End Try
-                            If Tam_Gia <> "0" Or (TIEN_TINHCHAT2 = 1 And Trim(Nod_Tmp("TChat").InnerText) = "2") Then
+                            If Tam_Gia <> "0" OrElse (TIEN_TINHCHAT2 = 1 AndAlso Trim(Nod_Tmp("TChat").InnerText) = "2") Then
                                 Tam_Gia = Replace(Tam_Gia, ".", ",")
                                 NewRow("COL_THANH_TIEN") = FormatNumber(Double.Parse(Tam_Gia), FTien)
                                 Thanh_Tien = FormatNumber(Double.Parse(Tam_Gia), FTien)

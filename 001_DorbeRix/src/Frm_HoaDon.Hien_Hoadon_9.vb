@@ -1347,11 +1347,11 @@ Partial Public Class Frm_HoaDon
 
                             StrValue = "0"
                             If Node1("DGia") IsNot Nothing Then StrValue = Trim(Node1("DGia").InnerText)
-                            ' And binds tighter than Or, so the condition reads as StrValue <> "0"
-                            ' Or (TIEN_TINHCHAT2 = 1 And TChat = "2"). A zero price is printed
-                            ' only for lines of kind 2 when that option is set. Otherwise a zero
-                            ' price leaves the cell blank.
-                            If StrValue <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(Node1("TChat").InnerText) = "2" Then
+                            ' AndAlso binds tighter than OrElse, so the condition reads as
+                            ' StrValue <> "0" OrElse (TIEN_TINHCHAT2 = 1 AndAlso TChat = "2"). A
+                            ' zero price is printed only for lines of kind 2 when that option is
+                            ' set. Otherwise a zero price leaves the cell blank.
+                            If StrValue <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(Node1("TChat").InnerText) = "2" Then
                                 StrValue = Replace(StrValue, ".", ",")
                                 Mydr2("COL_DON_GIA") = FormatNumber(Double.Parse(StrValue), FGia)
                             Else
@@ -1370,7 +1370,7 @@ Partial Public Class Frm_HoaDon
 
                             StrValue = "0"
                             If Node1("ThTien") IsNot Nothing Then StrValue = Trim(Node1("ThTien").InnerText)
-                            If StrValue <> "0" Or TIEN_TINHCHAT2 = 1 And Trim(Node1("TChat").InnerText) = "2" Then
+                            If StrValue <> "0" OrElse TIEN_TINHCHAT2 = 1 AndAlso Trim(Node1("TChat").InnerText) = "2" Then
                                 StrValue = Replace(StrValue, ".", ",")
                                 Mydr2("COL_THANH_TIEN") = FormatNumber(Double.Parse(StrValue), FTien)
                                 ' TongTien is assigned the formatted string and converted back to
