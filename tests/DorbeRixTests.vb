@@ -111,11 +111,12 @@ Public Class DorbeRixTests
     End Sub
 
     ' An item line without its nature (TChat) still shows its unit price and amount (layout 6 also its tax and
-    ' amount with tax), and the invoice its tax and total.
+    ' amount with tax; layout 10 the lines after it), and the invoice its tax and total.
     <Theory>
     <InlineData("HD_LAYOUT01_SHD1101.XML", "1.234.000|3.702.000|500.200|5.502.200")>
     <InlineData("HD_LAYOUT03_SHD3303.XML", "8.750.000|17.500.000|3.352.000|36.872.000")>
     <InlineData("HD_LAYOUT06_SHD6606.XML", "8.290.000|16.580.000|1.658.000|18.238.000|2.727.000|29.997.000")>
+    <InlineData("HD_LAYOUT10_SHD10010.XML", "41.818.182|Mũ bảo hiểm 3/4 đầu|46.759.000")>
     Public Sub Open_ShowsThePriceOfAnItemWithoutItsNature(ByVal Name As String, ByVal Expected As String)
         Dim Xml = Sample(Name)
         Dim Doc As New Xml.XmlDocument

@@ -1181,7 +1181,7 @@ Partial Public Class Frm_HoaDon
                                     Dr("COL_THANHTIEN_VAT") = ""
                                 End If
 
-                                If Trim(row("TChat").InnerText) = "5" Then
+                                If row("TChat") IsNot Nothing AndAlso Trim(row("TChat").InnerText) = "5" Then
                                     Try
                                         For Each row_Tmp As Object In row("TTHHDTrung").ChildNodes
                                             Try

@@ -1419,7 +1419,7 @@ Partial Public Class Frm_HoaDon
 
 
                                 'Tính chất=5// Thêm 2 trường dynamic=0
-                                If Trim(ChildNode11("TChat").InnerText) = "5" Then
+                                If ChildNode11("TChat") IsNot Nothing AndAlso Trim(ChildNode11("TChat").InnerText) = "5" Then
                                     Try
                                         For Each ChildNode_dynamic As Object In ChildNode11("TTHHDTrung").ChildNodes
                                             Try

@@ -1436,7 +1436,7 @@ Partial Public Class Frm_HoaDon
 
                             '' SO KHUNG , SO MAY
 
-                            If Trim(Node1("TChat").InnerText) = "5" Then
+                            If Node1("TChat") IsNot Nothing AndAlso Trim(Node1("TChat").InnerText) = "5" Then
                                 Try
                                     For Each sNodeList In Node1("TTHHDTrung").ChildNodes
                                         Try
