@@ -107,7 +107,7 @@ Partial Public Class Frm_HoaDon
                         Try
                             View_ToKhai.Chk_NNTDBKKhan.Text = IIf(Trim(nd("NNTDBKKhan").InnerText) = "1", "x", "")
                             View_ToKhai.Chk_NNTKTDNUBND.Text = IIf(Trim(nd("NNTKTDNUBND").InnerText) = "1", "x", "")
-                            View_ToKhai.Chk_CQXLTSCong.Text = IIf(Trim(nd("CQXLTSCong").InnerText) = "1", "x", "")
+                            View_ToKhai.XrLabel15.Text = IIf(Trim(nd("CQXLTSCong").InnerText) = "1", "x", "")
                             View_ToKhai.Chk_CDLTTDCQT.Text = IIf(Trim(nd("CDLTTDCQT").InnerText) = "1", "x", "")
                             View_ToKhai.Chk_CDLQTCTN.Text = IIf(Trim(nd("CDLQTCTN").InnerText) = "1", "x", "")
                         Catch ex As Exception
