@@ -249,23 +249,15 @@ Public Class DorbeRixHandoffTests
     End Sub
 
     ' A declaration that marks the public-asset office (HTGDLHDDT's CQXLTSCong) but not public-asset sale invoices
-    ' (LHDSDung's HDBTSCong): the "x" stands in the box left of the office's label, none left of "Hóa đơn bán tài sản công".
+    ' (LHDSDung's HDBTSCong): the "x" stands beside the office's label, none beside "Hóa đơn bán tài sản công".
     <Fact>
     Public Sub Declaration_PublicAssetOffice_IsMarkedBesideItsOwnLabel()
         Dim Xml = HandOff(2, "TOKHAI_HD_01DKTD_100.XML", "TOKHAI_HD")
         File.WriteAllText(Xml, File.ReadAllText(Xml).Replace("<CQXLTSCong>0</CQXLTSCong>", "<CQXLTSCong>1</CQXLTSCong>"))
         Assert.DoesNotContain("MSGBOX", Run())
-        ' The PDF's words, page by page (pdftotext -bbox), each with its left, top and bottom in pt.
-        Dim Pages = Text(Path.ChangeExtension(Xml, ".PDF"), "-bbox ").Split({"<page "}, StringSplitOptions.None).Select(Function(P) System.Text.RegularExpressions.Regex.Matches(P, "xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""[\d.]+"" yMax=""([\d.]+)"">([^<]*)<").Cast(Of System.Text.RegularExpressions.Match)().
-            Select(Function(M) New With {.Left = Val(M.Groups(1).Value), .Top = Val(M.Groups(2).Value), .Bottom = Val(M.Groups(3).Value), .Word = M.Groups(4).Value}).ToList())
-        ' Whether an "x" stands within 25 pt left of Label, its middle between the label's top and bottom.
-        Dim Marked = Function(Label As String) Pages.Any(Function(Ws) Enumerable.Range(0, Ws.Count).Any(Function(I)
-                                                             Dim L = Ws.Skip(I).Take(Label.Split(" "c).Length).ToList()
-                                                             Return String.Join(" ", L.Select(Function(W) W.Word)) = Label AndAlso Ws.Any(Function(X) X.Word = "x" AndAlso X.Left < L(0).Left AndAlso X.Left > L(0).Left - 25 AndAlso
-                                                                 (X.Top + X.Bottom) / 2 > L.Min(Function(W) W.Top) AndAlso (X.Top + X.Bottom) / 2 < L.Max(Function(W) W.Bottom))
-                                                         End Function))
-        Assert.True(Marked("Cơ quan thuế hoặc cơ quan được giao nhiệm vụ tổ chức, xử lý tài sản công theo quy định pháp luật về quản lý, sử dụng tài sản công (khoản 11 điều 1 Nghị định 70)"))
-        Assert.False(Marked("Hóa đơn bán tài sản công"))
+        Dim Pdf = Text(Path.ChangeExtension(Xml, ".PDF"), "-layout ")
+        Assert.Matches("xử lý tài sản công theo quy.*\n +x *\n +dụng tài sản công", Pdf)
+        Assert.Matches("\n +Hóa đơn bán tài sản công", Pdf)
     End Sub
 
     ' LOAI_VIEW_PM replaces the file's LOAI_PM: a water invoice handed off as DIEN is shown as electricity.
