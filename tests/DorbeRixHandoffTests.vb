@@ -248,6 +248,18 @@ Public Class DorbeRixHandoffTests
         Assert.Contains(Paper, Text(Path.ChangeExtension(Xml, ".PDF")))
     End Sub
 
+    ' A declaration that marks the public-asset office (HTGDLHDDT's CQXLTSCong) but not public-asset sale invoices
+    ' (LHDSDung's HDBTSCong): the "x" stands beside the office's label, none beside "Hóa đơn bán tài sản công".
+    <Fact>
+    Public Sub Declaration_PublicAssetOffice_IsMarkedBesideItsOwnLabel()
+        Dim Xml = HandOff(2, "TOKHAI_HD_01DKTD_100.XML", "TOKHAI_HD")
+        File.WriteAllText(Xml, File.ReadAllText(Xml).Replace("<CQXLTSCong>0</CQXLTSCong>", "<CQXLTSCong>1</CQXLTSCong>"))
+        Assert.DoesNotContain("MSGBOX", Run())
+        Dim Pdf = Text(Path.ChangeExtension(Xml, ".PDF"), "-layout ")
+        Assert.Matches("xử lý tài sản công theo quy.*\n +x *\n +dụng tài sản công", Pdf)
+        Assert.Matches("\n +Hóa đơn bán tài sản công", Pdf)
+    End Sub
+
     ' LOAI_VIEW_PM replaces the file's LOAI_PM: a water invoice handed off as DIEN is shown as electricity.
     <Fact>
     Public Sub LoaiViewPm_ReplacesTheFilesLoaiPm()
