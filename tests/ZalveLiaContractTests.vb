@@ -112,6 +112,35 @@ Public Class ZalveLiaContractTests
         End Using
     End Sub
 
+    ' A search text left in the find panel hides no contract from the duplicate check: each is listed and saved once.
+    <Fact>
+    Public Sub Reload_WithASearchTextMergesDuplicates()
+        Using Sql As New SqlStandIn("ZalveLia_Seed.sql")
+            Write_Str("CONECTDATA", "MyConnectString_BQ", Sql.BQ, File_Config)
+            Dim File = ThreeContracts()
+            Dim List = OpenList()
+            List.Cmd_TimKiem.PerformClick()
+            List.GridControl1.Controls.OfType(Of Panel).Where(Function(P) P.Visible).SelectMany(Function(P) P.Controls.OfType(Of TextBox)).Single().Text = "HD02"
+            List.Cmd_Them_HD.PerformClick()
+            Assert.Equal({"HD01/2026 ", "HD02/2026 ", "HD05/2026 ", "HD02/2026 "}, CachedRows(File))
+            Assert.Equal({"HD05/2026", "HD02/2026", "HD02/2026", "HD01/2026"}, Column(List, "SO_HD"))
+        End Using
+    End Sub
+
+    ' With the central server out of reach (a closed port) the reload keeps the cached list and its file.
+    <Fact>
+    Public Sub Reload_WithoutTheServerKeepsTheCache()
+        Dim Free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Free.Start()
+        Write_Str("CONECTDATA", "MyConnectString_BQ", "server=127.0.0.1," & CType(Free.LocalEndpoint, Net.IPEndPoint).Port & ";database=qlkh_banquyen;trusted_connection=false;uid=banquyen;pwd=BanQuyen@2026;Connect Timeout=5", File_Config)
+        Free.Stop()
+        Dim File = ThreeContracts()
+        Dim List = OpenList()
+        List.Cmd_Them_HD.PerformClick()
+        Assert.Equal({"HD02/2026", "HD03/2026", "HD01/2026"}, Column(List, "SO_HD"))
+        Assert.True(IO.File.Exists(File))
+    End Sub
+
     ' "Chi tiết hợp đồng" shows the focused contract in the detail dialog; with no row nothing opens.
     <Fact>
     Public Sub Details_ShowTheFocusedContract()

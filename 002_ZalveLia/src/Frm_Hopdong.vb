@@ -119,8 +119,6 @@ Public Class Frm_Hopdong
             File_HopDong = My.Application.Info.DirectoryPath & "\DATABASE\" & MST_CongTy & "\DULIEU_HOPDONG_" & Txt_MST_Ban.EditValue & ".xml"
             Create_Dir(File_HopDong)
             Tbl_HD = New DataTable
-            ' The cache is rebuilt from the server, so the old file is removed first.
-            If Dir(File_HopDong) <> "" Then Kill(File_HopDong)
             ' The grid is bound to the new table before the loop, because the loop uses the grid's
             ' filter to look up rows already added.
             GridControl1.DataSource = Tbl_HD
@@ -155,6 +153,7 @@ Public Class Frm_Hopdong
             MyConnectString_HOPDONG = ""
             TenCongTy_TaoHD = ""
             GridView1.ActiveFilter.Clear()
+            GridView1.ClearFindFilter()
             GridView1.OptionsView.ShowAutoFilterRow = True
             GridView1.FocusedColumn = GridView1.Columns("MST_TAO_HD")
             GridView1.Focus()
@@ -162,6 +161,8 @@ Public Class Frm_Hopdong
 
             MyConnectString_HoaDonDT = MyConnectString_BQ
             If CData_HoadonDT.Connect() = True Then
+                ' The cache is rebuilt from the server, so the old file is removed first.
+                If Dir(File_HopDong) <> "" Then Kill(File_HopDong)
                 Dim M_TABLE As DataTable = CData_HoadonDT.ExecuteProcedure_DataTable("Read_HopDongDienTu_Server_Online", MyP, MyV, 0)
                 If M_TABLE.Rows.Count <> 0 Then
                     For i = 0 To M_TABLE.Rows.Count - 1
@@ -273,11 +274,12 @@ Public Class Frm_Hopdong
             CData_HoadonDT.CloseConnect()
             CData_HoadonDT = Nothing
             GridView1.ActiveFilter.Clear()
-            ' The file is written only if a row was added or changed. Otherwise it stays deleted
-            ' and InitGrid finds no cache.
+            ' The file is written only if a row was added or changed. Otherwise, when the server was
+            ' reached, it stays deleted and InitGrid finds no cache; when it was not, the old file
+            ' is kept and InitGrid shows it again.
             If DaTao = True Then Tbl_HD.WriteXml(File_HopDong)
             LanDau = False
-            ' Reloads from the XML just written, replacing the table built above.
+            ' Reloads from the cache file, replacing the table built above.
             Call InitGrid()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, TieuDe_ElroRexPro)

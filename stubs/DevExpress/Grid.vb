@@ -324,6 +324,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Host.FindBox.Focus()
         End Sub
 
+        ' Empties the find panel's text, so the rows are filtered again without it; the panel stays shown.
+        Public Sub ClearFindFilter()
+            Host.FindBox.Text = ""
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
